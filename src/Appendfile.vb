@@ -1,0 +1,141 @@
+Public Class AppendFile
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOpen.Click
+
+        Funcs.FileManipulation.OpenFileForAdding(txt1)
+
+    End Sub
+
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        ' If neither button is checked, Add does nothing and the dialog stays open.
+        If rdBtnBegining.Checked = True Then
+            AddAtBegining()
+
+        ElseIf rdBtnEnd.Checked = True Then
+            AddAtEnd()
+        End If
+
+
+    End Sub
+
+    Private Sub AddAtBegining()
+
+        Dim strText As String
+
+        ' The file text goes first, then a CrLf, then the document. For example, file "A" and
+        ' document "B" give "A" & vbCrLf & "B".
+        strText = txt1.Text & ControlChars.NewLine
+        ' This assumes the selected tab's first control is a RichTextBoxPrintCtrl. Any other
+        ' control throws InvalidCastException.
+        strText &= CType(Notepad.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text
+
+        ' Assigning Text replaces the whole document rather than inserting at the caret.
+        CType(Notepad.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = strText
+
+        Me.Close()
+
+    End Sub
+
+
+    Private Sub AddAtEnd()
+
+        Dim strText As String
+
+        ' The existing content stays in front, followed by a CrLf and then the file text.
+        strText = CType(Notepad.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text & ControlChars.NewLine
+        strText &= txt1.Text
+
+        CType(Notepad.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = strText
+
+        Me.Close()
+
+    End Sub
+
+
+
+    Private Sub txt1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt1.TextChanged
+        ' vbNullString compares equal to "", so Add stays disabled until txt1 holds some text.
+        If txt1.Text = vbNullString Then
+            btnAdd.Enabled = False
+        Else : btnAdd.Enabled = True
+        End If
+    End Sub
+
+    Private Sub rdBtnBegining_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdBtnBegining.CheckedChanged
+        My.Settings.RadAddToBegin = rdBtnBegining.Checked
+    End Sub
+
+    Private Sub rdBtnEnd_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdBtnEnd.CheckedChanged
+        My.Settings.RadAddToEnd = rdBtnEnd.Checked
+    End Sub
+
+    Private Sub AppendFile_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' This runs on every close, including Cancel and after Add, so the chosen position
+        ' persists.
+        My.Settings.Save()
+    End Sub
+
+    Private Sub AppendFile_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Order matters: the two buttons share a group, so checking one unchecks the other and
+        ' fires its CheckedChanged, which writes that setting back. If both settings are false,
+        ' nothing gets checked.
+        rdBtnBegining.Checked = My.Settings.RadAddToBegin
+        rdBtnEnd.Checked = My.Settings.RadAddToEnd
+
+        ' The first checked mode wins. With none checked, the designer labels stay.
+        If Notepad.CaptioningToolStripMenuItem.Checked = True Then
+
+            btnCancel.Text = AppStringsResource.Captioning_Btn_CancelCptn
+            btnAdd.Text = AppStringsResource.Captioning_Btn_AddCptn
+            btnOpen.Text = AppStringsResource.Captioning_Btn_OpenFileCPTN
+            Me.Text = AppStringsResource.Captioning_TitleCPTN
+            GroupBox2.Text = AppStringsResource.Captioning_GrpBoxCPTN
+            GroupBox3.Text = AppStringsResource.Captioning_GrpBox2CPTN
+            rdBtnBegining.Text = AppStringsResource.Captioning_BeginCPTN
+            rdBtnEnd.Text = AppStringsResource.Captioning_EndCPTN
+
+        ElseIf Notepad.SummarizingToolStripMenuItem.Checked = True Then
+
+            btnCancel.Text = AppStringsResource.Summarizing_Btn_Cancel
+            btnAdd.Text = AppStringsResource.Summarizing_Btn_Add
+            btnOpen.Text = AppStringsResource.Summarizing_Btn_OpenFile
+            Me.Text = AppStringsResource.Summarizing_Title
+            GroupBox2.Text = AppStringsResource.Summarizing_GrpBox
+            GroupBox3.Text = AppStringsResource.Summarizing_GrpBox2
+            rdBtnBegining.Text = AppStringsResource.Summarizing_Begin
+            rdBtnEnd.Text = AppStringsResource.Summarizing_End
+
+
+        ElseIf Notepad.InterpretationToolStripMenuItem.Checked = True Then
+
+            btnCancel.Text = AppStringsResource.Interpretation_Btn_Cancel
+            btnAdd.Text = AppStringsResource.Interpretation_Btn_Add
+            btnOpen.Text = AppStringsResource.Interpretation_Btn_OpenFile
+            Me.Text = AppStringsResource.Interpretation_Title
+            GroupBox2.Text = AppStringsResource.Interpretation_GrpBox
+            GroupBox3.Text = AppStringsResource.Interpretation_GrpBox2
+            rdBtnBegining.Text = AppStringsResource.Interpretation_Begin
+            rdBtnEnd.Text = AppStringsResource.Interpretation_End
+
+        ElseIf Notepad.TranscriptionToolStripMenuItem.Checked = True Then
+
+            btnCancel.Text = AppStringsResource.Transcription_Btn_Cancel
+            btnAdd.Text = AppStringsResource.Transcription_Btn_Add
+            btnOpen.Text = AppStringsResource.Transcription_Btn_OpenFile
+            Me.Text = AppStringsResource.Transcription_Title
+            GroupBox2.Text = AppStringsResource.Transcription_GrpBox
+            GroupBox3.Text = AppStringsResource.Transcription_GrpBox2
+            rdBtnBegining.Text = AppStringsResource.Transcription_Begin
+            rdBtnEnd.Text = AppStringsResource.Transcription_End
+        End If
+
+
+
+
+    End Sub
+
+End Class

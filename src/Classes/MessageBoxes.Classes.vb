@@ -1,0 +1,30 @@
+Imports Tordalor
+Namespace Global.Classes
+Partial Module MessageBoxes
+    ''' <summary>
+    ''' If Rubrik is Nothing or "", the default title for the type is used. A MessageType with no
+    ''' Case here shows no box at all.
+    ''' </summary>
+    Public Sub ShowMessage(ByVal NyaMeddelandet As String, Optional ByVal RubrikenTyp As MessageType = MessageType.Felmeddelande, Optional ByVal Rubrik As String = Nothing, Optional ByVal Skorna As MessageBoxButtons = MessageBoxButtons.OK)
+        Select Case RubrikenTyp
+            Case MessageType.Felmeddelande
+                If Rubrik = Nothing Then
+                    Rubrik = "Fel"
+                End If
+                MessageBox.Show(NyaMeddelandet, Rubrik, Skorna, MessageBoxIcon.Error)
+
+            Case MessageType.Varning
+                If Rubrik = Nothing Then
+                    Rubrik = "Varning"
+                End If
+                MessageBox.Show(NyaMeddelandet, Rubrik, Skorna, MessageBoxIcon.Warning)
+
+            Case MessageType.Information
+                If Rubrik = Nothing Then
+                    Rubrik = "Information"
+                End If
+                MessageBox.Show(NyaMeddelandet, Rubrik, Skorna, MessageBoxIcon.Information)
+        End Select
+    End Sub
+End Module
+End Namespace

@@ -1,0 +1,12 @@
+Public Class ComparerClass
+    Implements System.Collections.IComparer
+
+#Region " IComparer Members "
+
+    Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
+        Return x > y
+    End Function
+
+
+#End Region
+End Class

@@ -1,0 +1,10 @@
+Public Class FIN
+
+    ''' <summary>
+    ''' Closes only this dialog and sets no dialog result.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+End Class

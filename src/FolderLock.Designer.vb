@@ -1,0 +1,110 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FolderLock
+  Inherits System.Windows.Forms.Form
+
+  'Form overrides dispose to clean up the component list.
+  <System.Diagnostics.DebuggerNonUserCode()> _
+  Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+    Try
+      If disposing AndAlso components IsNot Nothing Then
+        components.Dispose()
+      End If
+    Finally
+      MyBase.Dispose(disposing)
+    End Try
+  End Sub
+
+  'Required by the Windows Form Designer
+  Private components As System.ComponentModel.IContainer
+
+  'NOTE: The following procedure is required by the Windows Form Designer
+  'It can be modified using the Windows Form Designer.  
+  'Do not modify it using the code editor.
+  <System.Diagnostics.DebuggerStepThrough()> _
+  Private Sub InitializeComponent()
+    Me.TextBox1 = New System.Windows.Forms.TextBox
+    Me.Label1 = New System.Windows.Forms.Label
+    Me.Button1 = New System.Windows.Forms.Button
+    Me.Button2 = New System.Windows.Forms.Button
+    Me.Button3 = New System.Windows.Forms.Button
+    Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog
+    Me.SuspendLayout()
+    '
+    'TextBox1
+    '
+    Me.TextBox1.BackColor = System.Drawing.Color.White
+    Me.TextBox1.Location = New System.Drawing.Point(12, 25)
+    Me.TextBox1.Name = "TextBox1"
+    Me.TextBox1.ReadOnly = True
+    Me.TextBox1.Size = New System.Drawing.Size(291, 20)
+    Me.TextBox1.TabIndex = 0
+    '
+    'Label1
+    '
+    Me.Label1.AutoSize = True
+    Me.Label1.BackColor = System.Drawing.Color.Transparent
+    Me.Label1.Location = New System.Drawing.Point(9, 9)
+    Me.Label1.Name = "Label1"
+    Me.Label1.Size = New System.Drawing.Size(33, 13)
+    Me.Label1.TabIndex = 1
+    Me.Label1.Text = "Folder"
+    '
+    'Button1
+    '
+    Me.Button1.Location = New System.Drawing.Point(228, 51)
+    Me.Button1.Name = "Button1"
+    Me.Button1.Size = New System.Drawing.Size(75, 23)
+    Me.Button1.TabIndex = 2
+    Me.Button1.Text = "Browse"
+    Me.Button1.UseVisualStyleBackColor = True
+    '
+    'Button2
+    '
+    Me.Button2.Enabled = False
+    Me.Button2.Location = New System.Drawing.Point(12, 51)
+    Me.Button2.Name = "Button2"
+    Me.Button2.Size = New System.Drawing.Size(75, 23)
+    Me.Button2.TabIndex = 3
+    Me.Button2.Text = "Lock Folder"
+    Me.Button2.UseVisualStyleBackColor = True
+    '
+    'Button3
+    '
+    Me.Button3.Enabled = False
+    Me.Button3.Location = New System.Drawing.Point(93, 51)
+    Me.Button3.Name = "Button3"
+    Me.Button3.Size = New System.Drawing.Size(75, 23)
+    Me.Button3.TabIndex = 4
+    Me.Button3.Text = "Unlock Folder"
+    Me.Button3.UseVisualStyleBackColor = True
+    '
+    'FolderLock
+    '
+    Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+    Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+    Me.ClientSize = New System.Drawing.Size(315, 86)
+    Me.Controls.Add(Me.Button3)
+    Me.Controls.Add(Me.Button2)
+    Me.Controls.Add(Me.Button1)
+    Me.Controls.Add(Me.Label1)
+    Me.Controls.Add(Me.TextBox1)
+    Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+    Me.MaximizeBox = False
+    Me.MinimizeBox = False
+    Me.Name = "FolderLock"
+    Me.ShowIcon = False
+    Me.ShowInTaskbar = False
+    Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+    Me.Text = "Folder Lock"
+    Me.TopMost = True
+    Me.ResumeLayout(False)
+    Me.PerformLayout()
+
+  End Sub
+  Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+  Friend WithEvents Label1 As System.Windows.Forms.Label
+  Friend WithEvents Button1 As System.Windows.Forms.Button
+  Friend WithEvents Button2 As System.Windows.Forms.Button
+  Friend WithEvents Button3 As System.Windows.Forms.Button
+  Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+End Class

@@ -1,0 +1,442 @@
+Partial Public Class LangWrite
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Rebuilt from the tab pages on every UpdateWindowList call.
+    ''' </summary>
+    Dim windowList As Collection
+    ''' <summary>
+    ''' Every editor created by the new-tab handlers is added here.
+    ''' </summary>
+    Dim fastTabs As ArrayList
+    Dim wwTabN As Integer
+    Private Sub BlocNotesToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        Notepad.ShowDialog()
+    End Sub
+    Private Sub ExitnToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' Choosing No closes nothing.
+        Select Case MsgBox(JSWriteClass.JSMessages.ExitQuestion, _
+       MsgBoxStyle.YesNo, JSWriteClass.JSMessages.Quit)
+            Case MsgBoxResult.No
+            Case MsgBoxResult.Yes
+                Me.Close()
+        End Select
+    End Sub
+    Private Sub LClecturetoolstripmenuitem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' Read-only is set only on the selected tab's editor; other tabs keep their own setting.
+        ' EditorYo1 mirrors the state.
+        If Readerbtn1.Checked Then
+            ' Every tab page must hold its editor as Controls(0); another first control makes this
+            ' cast throw InvalidCastException.
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).ReadOnly = True
+            EditorYo1.Checked = True
+        Else
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).ReadOnly = False
+            EditorYo1.Checked = False
+        End If
+    End Sub
+    Private Sub AllowWordWrap_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' Word wrap applies only to the selected tab's editor.
+        If Altpdf2.Checked = True Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).WordWrap = True
+        Else
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).WordWrap = False
+        End If
+    End Sub
+    ''' <summary>
+    ''' Opens an independent editor window with its own tabs.
+    ''' </summary>
+    Private Sub NewWindowToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        Dim norm As Form
+        norm = New LangWrite
+        norm.Show()
+    End Sub
+    Private Sub NewDistanceToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        Dim until As New FastColoredTextBoxNS.FastColoredTextBox
+        Dim marker As New TabPage
+        marker.Controls.Add(until)
+        fastTabs.Add(until)
+        until.Dock = System.Windows.Forms.DockStyle.Fill
+        ' The number is the tab count before adding, plus one: with 2 tabs open the new one is
+        ' numbered 3. Numbers can repeat, since closing tab 2 of 3 and adding again gives 3.
+        Dim earlier As Integer = Tabz1.TabPages.Count + 1
+        marker.Text = JSMessages.Anew & CStr(earlier) & JSMessages.AnewString
+        Tabz1.Controls.Add(marker)
+        Tabz1.SelectedTab = marker
+
+        until.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+
+        until.PreferredLineWidth = 0
+        until.LineNumberColor = System.Drawing.Color.Gray
+        until.Language = FastColoredTextBoxNS.Language.Custom
+        ' SelectedTab was set to the new page above, so this cast reaches the editor just created.
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).CurrentLineColor _
+        = System.Drawing.Color.Silver
+    End Sub
+    Private Sub CloseTabToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' At least one tab is always kept, so the Controls(0) casts in other handlers have a tab
+        ' to work on.
+        If Tabz1.TabCount = 1 Then
+            MsgBox(JSMessages.FirstTab, MsgBoxStyle.Exclamation, JSMessages.ATten)
+        Else
+            Tabz1.TabPages.RemoveAt(Tabz1.SelectedIndex)
+            ' After a close, the last tab is selected, not the neighbour of the closed one.
+            Tabz1.SelectTab(Tabz1.TabPages.Count - 1)
+            wwTabN = wwTabN - 1
+        End If
+    End Sub
+    Private Sub PasteToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' Forwards to Cut2Tool1's click handler.
+        Cut2Tool1.PerformClick()
+    End Sub
+    Private Sub AToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' Forwards to Copy2Tool1's click handler.
+        Copy2Tool1.PerformClick()
+    End Sub
+    Public Sub startdebug()
+        HTMDebug.Show()
+        WindowState = FormWindowState.Normal
+        ' Application.StartupPath is absolute, so fileName is already rooted and Path.Combine
+        ' returns it unchanged.
+        Dim fileName As String = Application.StartupPath & JSMessages.ATTdefault
+        Dim pathName As String = System.IO.Path.Combine(Application.StartupPath, fileName)
+        ' FileMode.Create overwrites the previous preview file on every run.
+        Dim writer As New IO.StreamWriter(New IO.FileStream(pathName, IO.FileMode.Create))
+        writer.Write(DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Text)
+        ' The writer must be closed before Navigate so the browser reads the complete file.
+        writer.Close()
+        HTMDebug.WBXToolstripmenuitem.Navigate(pathName)
+    End Sub
+    Private Sub TImerabd1_Tick(ByVal e As System.Object, ByVal l As System.EventArgs)
+        Timer1.Start()
+    End Sub
+    Private Sub StopTimerz2_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' The timer is stopped first so it does not trigger another preview.
+        Timer1.Enabled = False
+        startdebug()
+    End Sub
+    Private Sub CutToolGlobalStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
+    End Sub
+    Private Sub CopyToolGlobalStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Copy()
+    End Sub
+    Private Sub PasteGlobalToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Paste()
+    End Sub
+    Private Sub DeleteToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' Assigning "" deletes the selection; with an empty selection the text is unchanged.
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectedText = ""
+    End Sub
+    Private Sub selectAllToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectAll()
+    End Sub
+    Private Sub RefreshToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Refresh()
+    End Sub
+    Private Sub TableToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        HTMLTable.Show()
+    End Sub
+    Private Sub HtmlToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' VB compares strings with Nothing as if it were "", so this branch runs for an empty
+        ' editor as well as an unset text.
+        If DirectCast(Tabz1.SelectedTab.Controls(0), _
+        FastColoredTextBoxNS.FastColoredTextBox).Text = Nothing Then
+            ' The mode items work as a radio group: every other mode is unchecked so that later
+            ' handlers, which take the first checked mode, pick this one.
+            DoublespaceToolStripMenuItem.Checked = False
+            NewhtmlToolStripMenuItm.Checked = False
+            DebugoutToolstripmenuitem.Checked = False
+            SpaceOTToolStripMenuItem.Checked = False
+            SpeedhtmToolGStripMenu.Checked = False
+            OtherModeToolStripMenuItem.Checked = False
+            FiveToolStripMenuItem1.Checked = True
+            If FiveToolStripMenuItem1.Checked Then
+                DirectCast(Tabz1.SelectedTab.Controls(0), _
+                FastColoredTextBoxNS.FastColoredTextBox).Language = FastColoredTextBoxNS.Language.PHP
+                DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Text = JSMessages.EqualsHtml
+            End If
+        Else
+
+            ' A non-empty editor is replaced in full, so the user must confirm first; Cancel
+            ' leaves the text untouched and unchecks this mode.
+            Dim answ As DialogResult
+            answ = MessageBox.Show(JSMessages.registercode, JSMessages.ChangeCode, _
+            MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
+            If answ = DialogResult.Cancel Then
+                FiveToolStripMenuItem1.Checked = False
+                Exit Sub
+            ElseIf answ = DialogResult.OK Then
+                DoublespaceToolStripMenuItem.Checked = False
+                NewhtmlToolStripMenuItm.Checked = False
+                DebugoutToolstripmenuitem.Checked = False
+                SpaceOTToolStripMenuItem.Checked = False
+                SpeedhtmToolGStripMenu.Checked = False
+                OtherModeToolStripMenuItem.Checked = False
+                FiveToolStripMenuItem1.Checked = True
+                If FiveToolStripMenuItem1.Checked Then
+                    DirectCast(Tabz1.SelectedTab.Controls(0), _
+                    FastColoredTextBoxNS.FastColoredTextBox).Language = FastColoredTextBoxNS.Language.PHP
+                    ' The confirmed switch loads a different template from the empty-editor path.
+                    DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Text = JSMessages.EqualsHfrs
+                End If
+            End If
+        End If
+
+    End Sub
+    Private Sub ModeSable_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        SES.Show()
+    End Sub
+    Private Sub CloseAllToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        Dim yo As Integer
+        ' Walking backward keeps the indexes of pages not yet visited valid while pages are
+        ' removed; the selected tab is the one kept.
+        For yo = Tabz1.TabPages.Count - 1 To 0 Step -1
+            If Tabz1.TabPages(yo) Is Tabz1.SelectedTab Then
+            Else
+                Tabz1.TabPages.RemoveAt(yo)
+            End If
+        Next
+    End Sub
+    Private Sub CloseAllButThisToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        CloseatoolZmenuItem.PerformClick()
+    End Sub
+    Private Sub CloseAllToolStripMenuItem1_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' Clearing leaves no tab, so a fresh one is created right away; handlers that cast
+        ' SelectedTab.Controls(0) need a tab to exist.
+        Tabz1.TabPages.Clear()
+        Dim until As New FastColoredTextBoxNS.FastColoredTextBox
+        Dim playConBarramarker As New TabPage
+        playConBarramarker.Controls.Add(until)
+        fastTabs.Add(until)
+        until.Dock = System.Windows.Forms.DockStyle.Fill
+        ' Count is 0 after Clear, so this tab is always numbered 1.
+        Dim SaberMarker As Integer = Tabz1.TabPages.Count + 1
+        playConBarramarker.Text = JSMessages.FilleName & CStr(SaberMarker) & JSMessages.FilleExt
+        Tabz1.Controls.Add(playConBarramarker)
+        Tabz1.SelectedTab = playConBarramarker
+
+        until.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+
+        until.PreferredLineWidth = 0
+        until.LineNumberColor = System.Drawing.Color.Gray
+        ' This handler attaches ContextTabs to the new editor; the other new-tab handler does not.
+        until.ContextMenuStrip = ContextTabs
+    End Sub
+    Private Sub NewCtoolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        NewZtoolZCsubstripZbutton.PerformClick()
+    End Sub
+    ''' <summary>
+    ''' Rebuilds the open-tabs submenu from the current tab pages each time it is called.
+    ''' </summary>
+    Public Sub UpdateWindowList()
+        Dim form As TabPage
+        windowList = New Collection
+        Dim counter As Integer = OpenTabsmyMenuItem.DropDownItems.Count
+        ' Items at indexes 0 and 1 are fixed entries and are kept; everything from index 2 on is
+        ' rebuilt. Removal runs backward so indexes stay valid.
+        For i As Integer = counter - 1 To 2 Step -1
+            OpenTabsmyMenuItem.DropDownItems.RemoveAt(i)
+        Next
+        If Tabz1.TabPages.Count = 0 Then
+            RecenttoolStripSeparator3.Visible = False
+        Else
+            RecenttoolStripSeparator3.Visible = True
+            For Each form In Tabz1.TabPages
+                windowList.Add(form)
+            Next
+            Dim j As Integer
+            ' Collection is 1-based, so the menu numbering starts at 1.
+            For j = 1 To windowList.Count
+                Dim item As New ToolStripMenuItem
+                Dim observarClass As TabPage
+                observarClass = DirectCast(windowList.Item(j), TabPage)
+                item.Text = CStr(j) & JSMessages.DeuxPoints & observarClass.Text
+                ' The tab page is stored in Tag so WindowMenuItem_Click can select it.
+                item.Tag = observarClass
+                ' The check mark shows which tab is selected.
+                item.Checked = observarClass Is Tabz1.SelectedTab
+                AddHandler item.Click, AddressOf WindowMenuItem_Click
+                OpenTabsmyMenuItem.DropDownItems.Add(item)
+            Next
+        End If
+    End Sub
+    Private Sub WindowMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        Dim item As ToolStripItem = DirectCast(e, ToolStripItem)
+        Dim observarClass As TabPage = DirectCast(item.Tag, TabPage)
+        Tabz1.SelectedTab = observarClass
+        ' The list is rebuilt so the check mark moves to the newly selected tab.
+        UpdateWindowList()
+    End Sub
+    Private Sub OpenTabsmyMenuItem_DropDownOpened(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' The list is refreshed on every open, so it reflects tabs added or closed since the last
+        ' time.
+        UpdateWindowList()
+    End Sub
+    Private Sub UndoToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Undo()
+    End Sub
+    Private Sub cutsab_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
+    End Sub
+    Private Sub CopyToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Copy()
+    End Sub
+    Private Sub PasteToolStripButto_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Paste()
+    End Sub
+    Private Sub DeleteToolStripButton_Click2(ByVal e As System.Object, ByVal l As System.EventArgs)
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectedText = ""
+    End Sub
+    Private Sub DoublespaceToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' Only the first checked mode in this chain applies; if none is checked, nothing happens.
+        If DoublespaceToolStripMenuItem.Checked Then
+            ' Begin/EndAutoUndo group the prefix and the inserted copy into a single undo step.
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            ' Expand widens the selection to whole lines, so prefix and copy cover complete lines.
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            Dim selection1 As String
+            ' The text is captured before the prefix is inserted, so the copy placed below the
+            ' original lines has no prefix.
+            selection1 = Environment.NewLine &
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es720)
+            ' Collapsing the selection to its end makes InsertText add after the block instead of
+            ' replacing it.
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection1)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+        ElseIf NewhtmlToolStripMenuItm.Checked Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            Dim selection2 As String
+            selection2 = Environment.NewLine &
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es721)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection2)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+        ElseIf DebugoutToolstripmenuitem.Checked Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            Dim selection3 As String
+            selection3 = Environment.NewLine &
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es722)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection3)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+        ElseIf SpaceOTToolStripMenuItem.Checked Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            Dim selection4 As String
+            selection4 = Environment.NewLine &
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es723)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection4)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+            ' This append runs after EndAutoUndo, so it is a separate undo step, and it goes to
+            ' the end of the document rather than after the copy.
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).AppendText _
+            (JSMessages.es724)
+        ElseIf FiveToolStripMenuItem1.Checked Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            Dim selection5 As String
+            selection5 = Environment.NewLine &
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es725)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection5)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+        ElseIf OtherModeToolStripMenuItem.Checked Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            Dim selection6 As String
+            selection6 = Environment.NewLine &
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es726)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection6)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+        ElseIf SpeedhtmToolGStripMenu.Checked Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            Dim selection7 As String
+            selection7 = Environment.NewLine &
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es727)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection7)
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+        End If
+    End Sub
+    Private Sub DuplicateLineToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' Same duplicate-below pattern as the mode handler, but with no prefix and no auto-undo
+        ' grouping.
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+        Dim selection7 As String
+        selection7 = Environment.NewLine &
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection7)
+    End Sub
+    Private Sub DeleteAclipboardToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' This clears the system clipboard, which other applications share.
+        Clipboard.Clear()
+    End Sub
+    Private Sub PasteToolStripButton_Click2(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' In this mode a message is shown instead of a prefix; in the other modes the prefix goes
+        ' on each line of the current selection.
+        If DoublespaceToolStripMenuItem.Checked Then
+            MsgBox(JSMessages.htmepdebug)
+        ElseIf NewhtmlToolStripMenuItm.Checked Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es730)
+        ElseIf DebugoutToolstripmenuitem.Checked Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es731)
+        ElseIf SpaceOTToolStripMenuItem.Checked Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es732)
+            ' Appended at the end of the document, not after the selection.
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).AppendText _
+            (JSMessages.es733)
+        ElseIf FiveToolStripMenuItem1.Checked Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es734)
+        ElseIf OtherModeToolStripMenuItem.Checked Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es735)
+        ElseIf SpeedhtmToolGStripMenu.Checked Then
+            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            (JSMessages.es736)
+        End If
+
+    End Sub
+    Private Sub RepeatToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Redo()
+    End Sub
+    Private Sub GotolanguetoolGbutton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        MozToolstripButton.PerformClick()
+
+    End Sub
+    Private Sub GotohtmlandsaveToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        GorunbackToolStripButton.PerformClick()
+
+    End Sub
+    Private Sub BookmarkToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+        ' The bookmark goes on the line where the selection starts; iLine is zero-based.
+        DirectCast(Tabz1.SelectedTab.Controls(0), _
+       FastColoredTextBoxNS.FastColoredTextBox).Bookmarks.Add(DirectCast(Tabz1.SelectedTab.Controls(0), _
+       FastColoredTextBoxNS.FastColoredTextBox).Selection.Start.iLine)
+    End Sub
+End Class

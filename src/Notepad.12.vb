@@ -1,0 +1,146 @@
+Partial Public Class Notepad
+    Inherits Form
+
+    Private Const LINE_INDEX As Integer = &HBB
+    Private Const LINE_FROM_CHAR As Integer = &HC9
+    Private customizeDialog As CustomizeToolStrip
+
+    Private Sub SaveCopy_Click(ByVal e As Object, ByVal l As EventArgs)
+        Try
+            Dim Itm As ListViewItem
+            ' The checked format item picks which routine writes the copy.
+            If wikstripmenuTextBulletsPointedList.Checked = True Then
+                Funcs.FileManipulation.SaveAsCopy(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl))
+            ElseIf wikstripmenuTextBulletsPlainText.Checked = True Then
+                FuncsTXT.FileManipulation.SaveAsCopy(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl))
+            ElseIf wikstripmenuTextBulletsUnicode.Checked = True Then
+                FuncsUniTXT.FileManipulation.SaveAsCopy(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl))
+            End If
+            ' If saving throws, the message is shown and no log entry is added.
+            Itm = Logger.ListView1.Items.Add(Rm(160044))
+            Itm.SubItems.Add(CStr(DateTime.Now))
+            Itm.SubItems.Add(Rm(160058))
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Private Sub DateTimeShort_Click(ByVal e As Object, ByVal l As EventArgs)
+        CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160106)
+    End Sub
+    Private Sub DateTimeShortReverse_Click(ByVal e As Object, ByVal l As EventArgs)
+        CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160112)
+    End Sub
+    Private Sub DateTimeNormal_Click(ByVal e As Object, ByVal l As EventArgs)
+        CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160118)
+    End Sub
+    Private Sub Superscript_Click(ByVal e As Object, ByVal l As EventArgs)
+        If SuperscriptMenuStrip11.Checked = True Then
+            ' Setting Checked from code does not raise the other item's Click handler, so only the
+            ' menu mark is cleared. The offset below replaces the subscript one.
+            subscriptMenuStrip12.Checked = False
+            ' The offset is in pixels above the baseline, and 0 restores normal text.
+            CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 10
+        Else
+            CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 0
+        End If
+    End Sub
+    Private Sub Subscript_Click(ByVal e As Object, ByVal l As EventArgs)
+        If subscriptMenuStrip12.Checked = True Then
+            SuperscriptMenuStrip11.Checked = False
+            ' A negative offset lowers the text below the baseline.
+            CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = -10
+        Else
+            CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 0
+        End If
+    End Sub
+    Private Sub InsertLinePrefix_Click(ByVal e As Object, ByVal l As EventArgs)
+        Try
+            If CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).TextLength > 0 Then
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
+
+                Dim Line_Number As Integer
+                ' With no selection, passing -1 returns the line holding the caret, so the
+                ' selection is collapsed first.
+                Line_Number = SendMessageA(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_FROM_CHAR, -1, 0)
+
+                Dim Line_Start As Integer
+                Line_Start = SendMessageA(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_INDEX, Line_Number, 0)
+
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160124)
+
+                ' The caret goes back to the line start, in front of the inserted text. Any
+                ' exception in this handler is swallowed.
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Focus()
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub RemoveLinePrefix_Click(ByVal e As Object, ByVal l As EventArgs)
+        Dim Line_Number, Line_Start As Integer
+        Try
+            Dim X As IntPtr
+            If CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).TextLength > 0 Then
+                ' Hiding the selection and locking window updates keep the temporary one-character
+                ' selection below from being drawn.
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = True
+                X = CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle
+                LockWindowUpdate(X.ToInt32)
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
+
+                Line_Number = SendMessageA(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_FROM_CHAR, -1, 0)
+
+                Line_Start = SendMessageA(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_INDEX, Line_Number, 0)
+
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
+                ' Only one character is taken, so only a one-character prefix can ever match and
+                ' be removed.
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 1
+
+                ' The comparison ignores case, and the line is left unchanged when its first
+                ' character differs.
+                If String.Compare(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText, Rm(160134), True) = 0 Then
+                    CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = ""
+                End If
+
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
+
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = False
+
+                ' Passing 0 unlocks window updates, so the control repaints again.
+                LockWindowUpdate(0)
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Focus()
+            End If
+        Catch ex As Exception
+            ' After a failure the selection is collapsed and shown again, so the control is not
+            ' left with a hidden one-character selection.
+            CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
+            CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = False
+        End Try
+    End Sub
+    Private Sub SelectionProtect_Click(ByVal e As Object, ByVal l As EventArgs)
+        Try
+            If CotentttttttttToolStripMenuItem.Checked = True Then
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionProtected = True
+            Else
+                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionProtected = False
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Private Sub TransparentMode_Click(ByVal e As Object, ByVal l As EventArgs)
+        If serkVysToolStripMenuItem.Checked = True Then
+            ' The form becomes 80% opaque.
+            Me.Opacity = 0.8
+        Else
+            Me.Opacity = 1
+        End If
+    End Sub
+    Private Sub CustomizeToolbar_Click(ByVal e As Object, ByVal l As EventArgs)
+        customizeDialog.ShowDialog()
+    End Sub
+    Private Sub Unused_Click(ByVal e As Object, ByVal l As EventArgs)
+    End Sub
+End Class

@@ -1,0 +1,374 @@
+Partial Public Class Notepad
+    Inherits System.Windows.Forms.Form
+
+    Dim NumberCount As String
+    Dim SymbolCount As String
+    Dim MatchCount As String
+
+    ''' <summary>
+    ''' Every box created by InsertNewTab is added here.
+    ''' </summary>
+    Private TextBoxes As ArrayList
+
+    Private Sub ShowChangelog(ByVal e As Object, ByVal l As EventArgs)
+
+        Changelog.ShowDialog()
+        ' Each log row holds a label, the current time converted to text and a description.
+        With Logger.ListView1.Items.Add(StringTable.Decode(123962))
+            .SubItems.Add(Date.Now)
+            .SubItems.Add(StringTable.Decode(123976))
+        End With
+    End Sub
+    Dim Speaker As System.Speech.Synthesis.SpeechSynthesizer
+    Private Sub InsertNewTab(ByVal e As Object, ByVal l As EventArgs)
+        Dim newBox As New RichTextBoxPrintCtrl
+        Dim newPage As New TabPage
+        newPage.Controls.Add(newBox)
+        TextBoxes.Add(newBox)
+        newBox.Dock = DockStyle.Fill
+        ' The number is taken before the page is added, so with two tabs open the new one is
+        ' labelled with 3.
+        Dim tabNumber As Integer = TabControl1.TabPages.Count + 1
+        newPage.Text = StringTable.Decode(124034) & tabNumber & StringTable.Decode(124040)
+        TabControl1.Controls.Add(newPage)
+        TabControl1.SelectedTab = newPage
+        newBox.SelectionFont = New Font(StringTable.Decode(124080), 8.0, FontStyle.Regular)
+
+
+        DocumentName = StringTable.Decode(124096)
+        newBox.BorderStyle = BorderStyle.Fixed3D
+        ' Every handler reads the box as Controls(0) of the selected tab. This holds because the
+        ' box is the page's first control and the new page was selected above.
+        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).ContextMenuStrip = ContextMenuStrip2
+        ' A new tab copies the current menu setting. ToggleAutoDragDrop changes only the selected
+        ' tab, so each tab keeps its own value.
+        If MicrosoftWriteOptionToolStripMenuItem.Checked = True Then
+            CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = True
+        Else
+            CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = False
+        End If
+    End Sub
+
+    Private TabCounter As Integer
+    Private Sub CloseTab(ByVal e As Object, ByVal l As EventArgs)
+        ' The last tab cannot be closed, so SelectedTab always has a box for the other handlers to
+        ' read.
+        If TabControl1.TabCount = 1 Then
+            MsgBox(StringTable.Decode(124116), MsgBoxStyle.Exclamation, StringTable.Decode(124182))
+            Exit Sub
+        Else
+            If CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Modified = True Then
+
+                ' Yes removes the tab without saving; No leaves it open.
+                Dim answer As MsgBoxResult = MsgBox(StringTable.Decode(124218), MsgBoxStyle.YesNo, StringTable.Decode(124358))
+                If answer = MsgBoxResult.No Then
+                    Exit Sub
+                End If
+                If answer = MsgBoxResult.Yes Then
+                    TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
+                    ' After a close, the last remaining tab is selected, not the neighbour of the
+                    ' closed one.
+                    TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
+                    TabCounter -= 1
+                    Exit Sub
+                End If
+            Else
+                TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
+                TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
+                TabCounter -= 1
+                Exit Sub
+            End If
+        End If
+
+    End Sub
+
+    Private Sub RefreshStatus(ByVal e As Object, ByVal l As EventArgs)
+        ' The loop adds to these counters, so they are reset on every refresh.
+        NumberCount = 0
+        SymbolCount = 0
+        MatchCount = 0
+
+        Dim content As String = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text
+        Dim k As Integer
+        For k = 0 To content.Length - 1
+            Dim current As Char = content(k)
+
+
+            ' Char.IsNumber accepts any Unicode numeric character, such as '½', and not only 0 to
+            ' 9.
+            If Char.IsNumber(current) Then
+                NumberCount += 1
+            End If
+
+            ' A character counts once even if it is both symbol and punctuation. For "a+b, 3" the
+            ' result is 2 symbols ('+', ',') and 1 number.
+            If Char.IsSymbol(current) Or Char.IsPunctuation(current) Then
+                SymbolCount += 1
+            End If
+            If current = StringTable.Decode(124394) Then
+                MatchCount += 1
+            End If
+        Next
+
+        Label6.Text = StringTable.Decode(124400) & SymbolCount
+        Label4.Text = StringTable.Decode(124446) & NumberCount
+
+
+        ' The title and Save button show the Modified flag of the selected tab only.
+        If CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Modified = True Then
+            Me.Text = StringTable.Decode(124470)
+            SaveToolStripButton.Enabled = True
+        Else
+            Me.Text = StringTable.Decode(124528)
+            SaveToolStripButton.Enabled = False
+        End If
+        ' The main menu and context menu items are kept in step.
+        If CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).ReadOnly = True Then
+            ReadonlyToolStripMenuItem.Checked = True
+            ReadonlyToolStripMenuItem1.Checked = True
+        Else
+            ReadonlyToolStripMenuItem.Checked = False
+            ReadonlyToolStripMenuItem1.Checked = False
+        End If
+
+        If CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).WordWrap = True Then
+            WordWrapToolStripMenuItem.Checked = True
+            WordWrapToolStripMenuItem1.Checked = True
+        Else
+            WordWrapToolStripMenuItem.Checked = False
+            WordWrapToolStripMenuItem1.Checked = False
+        End If
+
+    End Sub
+
+    Private Sub PasteWithLog(ByVal e As Object, ByVal l As EventArgs)
+        ' This goes through the toolbar button's Click handler, so the menu and the toolbar share
+        ' one paste path.
+        PasteToolStripButton.PerformClick()
+        With Logger.ListView1.Items.Add(StringTable.Decode(124542))
+            .SubItems.Add(Date.Now)
+            .SubItems.Add(StringTable.Decode(124556))
+        End With
+    End Sub
+    Private Sub CutMenu(ByVal e As Object, ByVal l As EventArgs)
+        CutToolStripButton.PerformClick()
+    End Sub
+    Private Sub PasteMenu(ByVal e As Object, ByVal l As EventArgs)
+        PasteToolStripButton.PerformClick()
+    End Sub
+    Private Sub ConvertToProperCase(ByVal e As Object, ByVal l As EventArgs)
+        Dim converted As String
+        converted = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText
+        ' ProperCase capitalises the first letter of each word and lowercases the rest, so "hELLO
+        ' world" becomes "Hello World".
+        converted = StrConv(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText, VbStrConv.ProperCase)
+        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = converted
+        With Logger.ListView1.Items.Add(StringTable.Decode(124584))
+            .SubItems.Add(Date.Now)
+            .SubItems.Add(StringTable.Decode(124598))
+        End With
+    End Sub
+
+    Private Sub ShowContents(ByVal e As Object, ByVal l As EventArgs)
+
+        Contents.Show()
+        With Logger.ListView1.Items.Add(StringTable.Decode(124634))
+            .SubItems.Add(Date.Now)
+            .SubItems.Add(StringTable.Decode(124648))
+        End With
+    End Sub
+    Private Sub OpenLicence(ByVal e As Object, ByVal l As EventArgs)
+
+
+        ' Process.Start with a string opens it with the shell's default handler.
+        Process.Start(StringTable.Decode(124704))
+        With Logger.ListView1.Items.Add(StringTable.Decode(124732))
+            .SubItems.Add(Date.Now)
+            .SubItems.Add(StringTable.Decode(124746))
+        End With
+    End Sub
+    Private Sub ShowMaxL(ByVal e As Object, ByVal l As EventArgs)
+        MaxL.Show()
+        With Logger.ListView1.Items.Add(StringTable.Decode(124792))
+            .SubItems.Add(Date.Now)
+            .SubItems.Add(StringTable.Decode(124806))
+        End With
+    End Sub
+
+    Private Sub ToggleAutoDragDrop(ByVal e As Object, ByVal l As EventArgs)
+        If MicrosoftWriteOptionToolStripMenuItem.Checked = True Then
+            CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = True
+        Else
+            CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = False
+
+        End If
+        With Logger.ListView1.Items.Add(StringTable.Decode(124848))
+            .SubItems.Add(Date.Now)
+            .SubItems.Add(StringTable.Decode(124862))
+        End With
+    End Sub
+
+
+    Private Sub InsertUnicode(ByVal e As Object, ByVal l As EventArgs)
+        UnicodeChar.ShowDialog()
+        With Logger.ListView1.Items.Add(StringTable.Decode(124914))
+            .SubItems.Add(Date.Now)
+            .SubItems.Add(StringTable.Decode(124928))
+        End With
+    End Sub
+    Private Sub OpenSecondLicence(ByVal e As Object, ByVal l As EventArgs)
+        Process.Start(StringTable.Decode(124990))
+        With Logger.ListView1.Items.Add(StringTable.Decode(125008))
+            .SubItems.Add(Date.Now)
+            .SubItems.Add(StringTable.Decode(125022))
+        End With
+    End Sub
+
+    Private Sub ShowSupport(ByVal e As Object, ByVal l As EventArgs)
+        SupportToolStripButton.PerformClick()
+    End Sub
+    Private Sub UpdateTrayState(ByVal e As Object, ByVal l As EventArgs)
+        If Me.WindowState = FormWindowState.Minimized Then
+            TransparentPanel1.MouseTrackingOn = False
+        Else
+            TransparentPanel1.MouseTrackingOn = True
+        End If
+        ' The window hides to the tray only when this option is checked. Otherwise it stays
+        ' minimised in the taskbar.
+        If ToolStripMenuItem100.Checked = True Then
+            If Me.WindowState = FormWindowState.Minimized Then
+                TransparentPanel1.MouseTrackingOn = False
+                ' Once hidden, the tray icon is the only way back, through RestoreFromTray.
+                Me.Hide()
+
+                NotifyIcon1.Visible = True
+                NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+                NotifyIcon1.BalloonTipTitle = StringTable.Decode(125056)
+                NotifyIcon1.BalloonTipText = StringTable.Decode(125080)
+                NotifyIcon1.ShowBalloonTip(1)
+            Else
+
+            End If
+        End If
+    End Sub
+    Private Sub RestoreFromTray(ByVal e As Object, ByVal l As System.Windows.Forms.MouseEventArgs)
+        ' Show must come before restoring WindowState, or the hidden form stays invisible.
+        If Me.WindowState = FormWindowState.Minimized Then
+            Me.Show()
+            NotifyIcon1.Visible = False
+            Me.WindowState = FormWindowState.Normal
+        End If
+    End Sub
+    Private Sub ShowEncro(ByVal e As Object, ByVal l As EventArgs)
+        Encro.Show()
+    End Sub
+
+    Private Sub SpeakText(ByVal e As Object, ByVal l As EventArgs)
+        ' Volume runs from 0 to 100, and it is reset to the maximum on every call.
+        Speaker.Volume = 100
+        ' A non-empty selection is read aloud; otherwise the whole text is read. SpeakAsync
+        ' returns at once and queues behind any speech still playing.
+        If CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText <> "" Then
+
+            Speaker.SpeakAsync(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText)
+        Else
+            Speaker.SpeakAsync(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text)
+        End If
+        With Logger.ListView1.Items.Add(StringTable.Decode(125154))
+            .SubItems.Add(Date.Now)
+            .SubItems.Add(StringTable.Decode(125168))
+        End With
+    End Sub
+    Private Sub ToggleSound(ByVal e As Object, ByVal l As EventArgs)
+        If EnableSoundToolStripMenuItem3.Checked = True Then
+            SoundToolStripMenuItem3.Enabled = False
+        Else
+            SoundToolStripMenuItem3.Enabled = True
+        End If
+        With Logger.ListView1.Items.Add(StringTable.Decode(125196))
+            .SubItems.Add(Date.Now)
+            .SubItems.Add(StringTable.Decode(125210))
+        End With
+    End Sub
+
+
+    Private Sub RunSpellCheck(ByVal e As Object, ByVal l As EventArgs)
+        Try
+            Dim folder As String = Application.StartupPath.Replace(StringTable.Decode(125258), StringTable.Decode(125268))
+            NetSpellChecker1.DictionaryFolder = folder
+            NetSpellChecker1.DictionaryFile = StringTable.Decode(125292)
+            ' Text is given to the checker only when this file exists. Otherwise a message is
+            ' shown and nothing is checked.
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & StringTable.Decode(125314)) Then
+                JSpellChecker1.Text = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text
+                JSpellChecker1.SpellCheck()
+            Else
+                MsgBox(StringTable.Decode(125370), MsgBoxStyle.Exclamation, StringTable.Decode(125574))
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        ' The log row is added whether the check ran, failed or was skipped.
+        With Logger.ListView1.Items.Add(StringTable.Decode(125596))
+            .SubItems.Add(Date.Now)
+            .SubItems.Add(StringTable.Decode(125610))
+        End With
+    End Sub
+
+    Private Sub SpellChecker_Misspelling(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs)
+        ' The caret and selection are saved before the word is edited, because the edit changes
+        ' the text length. Example: in 20 characters with start 18 and length 2, removing a
+        ' 5-letter word leaves 15. Start is clamped to 15, and since 15+2 > 15 the length becomes
+        ' 0.
+        Dim start As Integer = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart
+        Dim length As Integer = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength
+
+        ' TextIndex and Word refer to the checker's copy of the text. They line up with the box
+        ' only while both hold the same text.
+        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(e.TextIndex, e.Word.Length)
+
+        ' The flagged word is deleted from the box.
+        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = ""
+        If start > CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
+            start = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length
+        End If
+        If start + length > CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
+            length = 0
+        End If
+        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(start, length)
+    End Sub
+    Private Sub SpellChecker_Replace(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.ReplaceWordEventArgs)
+        Dim start As Integer = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart
+        Dim length As Integer = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength
+
+        ' The same restore logic as the misspelling handler, but here the replacement can lengthen
+        ' the text as well as shorten it.
+        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(e.TextIndex, e.Word.Length)
+
+        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = e.ReplacementWord
+        If start > CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
+            start = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length
+        End If
+        If start + length > CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
+            length = 0
+        End If
+        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(start, length)
+    End Sub
+
+    Private Sub SpellChecker_EndOfText(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs)
+        ' Setting Text replaces the box content with the checker's plain text. Rich formatting and
+        ' edits made by the handlers above are replaced.
+        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = JSpellChecker1.Text
+    End Sub
+    Private Sub WriteConsoleMessage(ByVal e As Object, ByVal l As EventArgs)
+        Console.WriteLine(StringTable.Decode(125652))
+
+    End Sub
+
+    Private Sub SpellChecker_Finished(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs)
+        ' As at end of text, the box takes the checker's final text.
+        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = JSpellChecker1.Text
+
+
+    End Sub
+End Class

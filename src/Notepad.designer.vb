@@ -1,0 +1,2648 @@
+Partial Class Notepad
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Notepad))
+        Me.frmNotepadMenu = New System.Windows.Forms.MenuStrip
+        Me.itmFile = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmNew = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmOpen = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmOpenInNewTab = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmOpenFolder = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmOpenFolderInNewTab = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmOpenFirstFileInFolder = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSetViewToEncoding = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowUseAutoDetect = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFileLoadUnicodeAsUTF16 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFileLoadAnsieAsUTF16 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSave = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSaveAs = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSaveAll = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmPrint = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmPrintPreview = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmClose = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmCloseAll = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmCloseOtherTabs = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmReopenLastFileClosed = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmCurrentFileInformation = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmGoTo = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmMergeFiles = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSummary = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmShowPageDetailsDialog = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmFileEncoding = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowUseUTF8 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowUseUTF16 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowUseUTF32 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowUseANSI = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator9 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmClearAllBookmarks = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmToggleCurrentBookmark = New System.Windows.Forms.ToolStripMenuItem
+        Me.menuEdit = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmEdit = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmUndo = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRedo = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator10 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmCut = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmCopy = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmPaste = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmDelete = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator11 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSelectAll = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmClearAllFormatting = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmConvert = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmDose = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmPercentage = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator12 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmConvertMore = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator13 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmCutAndAppend = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator14 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSelectedTextEncoding = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmUnescapeUnicodeInSelectedText = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmEscapeUnicodeInSelectedText = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmEncodeHTMLTags = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFormatSelectedTextAsParagraph = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator15 = New System.Windows.Forms.ToolStripSeparator
+        Me.toolsmenuCaseChange = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmCurrentSentenceLower = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmCurrentSentenceCamlCase = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator16 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSelectionLowerCase = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSelectionCamlCase = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator17 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSelectionTitleCase = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSelectionUpperCase = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator18 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmPadToSamePosition = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmReverseSelectedLines = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSelectedTextMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmIndentSelectedText = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmOutdentSelectedText = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFoldSelectedLines = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmExpandCurrentLine = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator19 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmRowStripWhiteSpace = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator20 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSearch = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFindNext = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmGoToSymbol = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmGoToNextBookmark = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmGoToPreviousBookmark = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmShowGoToRow = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator21 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmFindNextSelected = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmShowGoToColumn = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmViewSpaces = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator22 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmViewTabs = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator23 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmShowURLFiles = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmCautionAboutExecutableFiles = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator24 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmRegionCollapseAllRegions = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowAutomaticallyIndent = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortrules = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortCaseSensetive = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmUseLanguageRules = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator25 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSortitemsAscending = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortitemsDescending = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator26 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSortBy = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortitemsNumerically = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortitemsNumericallyandDescending = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmUseASCIIcode = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortARowAlgorithm = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortAlgorithmDefault = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator27 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSortAlgorithm1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortAlgorithm2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortAlgorithm3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortAlgorithm4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortAlgorithm5 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortARow = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortRowDefault = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator28 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSortRow1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortRow2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortRow3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortRow4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortRow5 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator29 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSortPopulateCollection = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator30 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmReplaceSortedItems = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator31 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmFind = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFindandReplace = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSearchInFiles = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFindReferencedFiles = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator32 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmFindNextWord = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFindPreviousWord = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator33 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSpellingCheck = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmCheckSpelling = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSpellingLanguage = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmCustomizeCurrentLanguageDictionary = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator34 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmWordWrap = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmWordCount = New System.Windows.Forms.ToolStripMenuItem
+        Me.menuSearch = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmNumbering = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmStartNumbering = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmStopNumbering = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator35 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmResetNumbering = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmToolbar = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmViewToolbarIcons = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmToolbarsViewToolbarText = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator36 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmToolbarsTextFormatting = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmToolbarsRearrangeToolbars = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator37 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmToolbarsThemes = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator38 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmRowShowLineNumbers = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowAlignToGrid = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmVerticalRuler = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator39 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmDefaultFont = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFont = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRow = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowShowTabsSpaces = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmHorizontalRuler = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowFormatJustified = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowInserttab = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator40 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmLineInsertSpaces = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmLineConvertTabsToSpaces = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmLineConvertSpacesToTabs = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator41 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmRowAutomaticIndentationSettings = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmLineTabSettings = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowTrimWhiteSpace = New System.Windows.Forms.ToolStripMenuItem
+        Me.ItmRowExtraSpein = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowAddLineSpacing = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRowRemoveLineSpacing = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmMenuText = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmMenuTextTextEditing = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmGroupUnsortedItems = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSortGroups = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator42 = New System.Windows.Forms.ToolStripSeparator
+        Me.toolsmenuSortAsc = New System.Windows.Forms.ToolStripMenuItem
+        Me.toolsmenuSortDesc = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator43 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmDecodeHTMLtags = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmTextfontsize = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator44 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmSpelling = New System.Windows.Forms.ToolStripMenuItem
+        Me.menuHot = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmDefaultFontSize = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSetFontSize = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator45 = New System.Windows.Forms.ToolStripSeparator
+        Me.menuTools = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmIncreaseFontSize = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmDecreaseFontSize = New System.Windows.Forms.ToolStripMenuItem
+        Me.menuFormat = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFormatItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFormatItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFormatItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator46 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmFormatItem4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFormatItem5 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFormatItem6 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator47 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmFormatItem7 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator48 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmFormatItem8 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFormatItem9 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmFormatItem10 = New System.Windows.Forms.ToolStripMenuItem
+        Me.menuHelp = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSaveStatusOnClose = New System.Windows.Forms.FolderBrowserDialog
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
+        Me.statusRow = New System.Windows.Forms.ToolStripStatusLabel
+        Me.statusCol = New System.Windows.Forms.ToolStripStatusLabel
+        Me.statusSchemaLabel = New System.Windows.Forms.ToolStripStatusLabel
+        Me.statusSchema = New System.Windows.Forms.ToolStripStatusLabel
+        Me.statusEncodingLabel = New System.Windows.Forms.ToolStripStatusLabel
+        Me.statusEncoding = New System.Windows.Forms.ToolStripStatusLabel
+        Me.statusCulture = New System.Windows.Forms.ToolStripStatusLabel
+        Me.statusItems = New System.Windows.Forms.ToolStripStatusLabel
+        Me.ToolStripStatusPluginLabel = New System.Windows.Forms.ToolStripStatusLabel
+        Me.ToolStripStatusReadOnly = New System.Windows.Forms.ToolStripStatusLabel
+        Me.ToolStripStatusOverwriteMode = New System.Windows.Forms.ToolStripStatusLabel
+        Me.ColorDialog = New System.Windows.Forms.ColorDialog
+        Me.FontDialog = New System.Windows.Forms.FontDialog
+        Me.TimerGoToPrevious = New System.Windows.Forms.Timer(Me.components)
+        Me.mnuSchemaMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.itmOpenFileContaingCM = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnuOpenFolderContainingCM = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmCutToSchema = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmDeleteSchemaCM = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator67 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmRemoveSchemafromToolbar = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSchemaAddMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator68 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmFavoritesToMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSchemaItem10 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSchemaItem11 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSchemaItem12 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmSchemaItem13 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmStayOnTop = New System.Windows.Forms.Timer(Me.components)
+        Me.ToolbarDocumentsVertical = New System.Windows.Forms.ToolStrip
+        Me.toolsSchemaCombo = New System.Windows.Forms.ToolStripComboBox
+        Me.toolsFontCombo = New System.Windows.Forms.ToolStripComboBox
+        Me.toolsbuttonSaveSchema = New System.Windows.Forms.ToolStripButton
+        Me.toolsbuttonNewSchema = New System.Windows.Forms.ToolStripButton
+        Me.toolsbuttonAddFavoritToTab = New System.Windows.Forms.ToolStripButton
+        Me.toolsbuttonOpenFavorite = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator77 = New System.Windows.Forms.ToolStripSeparator
+        Me.toolsbuttonRichText = New System.Windows.Forms.ToolStripButton
+        Me.toolsbuttonNotePad = New System.Windows.Forms.ToolStripButton
+        Me.toolsbuttonBulletRichText = New System.Windows.Forms.ToolStripButton
+        Me.tbtnCodeCompletion = New System.Windows.Forms.ToolStripButton
+        Me.toolBtnFormatHTMLWithHTMLTidy = New System.Windows.Forms.ToolStripButton
+        Me.toolbarbuttonSystemEditor = New System.Windows.Forms.ToolStripButton
+        Me.toolbarbuttonExtra = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator73 = New System.Windows.Forms.ToolStripSeparator
+        Me.toolsbuttonFind = New System.Windows.Forms.ToolStripButton
+        Me.statusStripTopPanel = New System.Windows.Forms.ToolStrip
+        Me.tbtnCalculatorHolder = New System.Windows.Forms.ToolStripButton
+        Me.tbnRowCollapseRegions = New System.Windows.Forms.ToolStripButton
+        Me.tbtnCollapseRowSection = New System.Windows.Forms.ToolStripButton
+        Me.tbtnToggleFoldOnRow = New System.Windows.Forms.ToolStripButton
+        Me.tbnExpandRow = New System.Windows.Forms.ToolStripButton
+        Me.tbtnExpandRowSection = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator51 = New System.Windows.Forms.ToolStripSeparator
+        Me.tbtnRowExpandAllRegions = New System.Windows.Forms.ToolStripButton
+        Me.tbtnToolbar9 = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator52 = New System.Windows.Forms.ToolStripSeparator
+        Me.tbtnToolbar11 = New System.Windows.Forms.ToolStripButton
+        Me.tbtnToolbar12 = New System.Windows.Forms.ToolStripButton
+        Me.tbtnToolbar13 = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator53 = New System.Windows.Forms.ToolStripSeparator
+        Me.tbtnToolbar15 = New System.Windows.Forms.ToolStripButton
+        Me.tbtnToolbar16 = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator54 = New System.Windows.Forms.ToolStripSeparator
+        Me.tbtnToolbar18 = New System.Windows.Forms.ToolStripButton
+        Me.tbtnToolbar19 = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator55 = New System.Windows.Forms.ToolStripSeparator
+        Me.tbtnToolbar21 = New System.Windows.Forms.ToolStripButton
+        Me.tbtnToolbar22 = New System.Windows.Forms.ToolStripButton
+        Me.tbtnToolbar23 = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator56 = New System.Windows.Forms.ToolStripSeparator
+        Me.tbtnToolbar25 = New System.Windows.Forms.ToolStripButton
+        Me.cmnuFavorites = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.itmDeleteFavorite = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmRenameFavourite = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmOpenFavorite = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmOpenFavoriteInNewTab = New System.Windows.Forms.ToolStripMenuItem
+        Me.cmnuPreviewText = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.itmRichtextTextEdit = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmNotepadTextedit = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmPreviewTextItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator57 = New System.Windows.Forms.ToolStripSeparator
+        Me.itmPreviewTextItem5 = New System.Windows.Forms.ToolStripMenuItem
+        Me.itmPreviewTextItem6 = New System.Windows.Forms.ToolStripMenuItem
+        Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
+        Me.PageSetupDialog = New System.Windows.Forms.PageSetupDialog
+        Me.PrintDialog = New System.Windows.Forms.PrintDialog
+        Me.PrintPreviewDialog = New System.Windows.Forms.PrintPreviewDialog
+        Me.StatusStriptimerLoadDelay = New System.Windows.Forms.Timer(Me.components)
+        Me.ToolTipSchemaReplacements = New System.Windows.Forms.ToolTip(Me.components)
+        Me.RulerControl = New Lyquidity.UtilityLibrary.Controls.RulerControl
+        Me.NotifyIconTaskBarIcon = New System.Windows.Forms.NotifyIcon(Me.components)
+        Me.HunspellDictionary = New NetSpell.SpellChecker.Spelling(Me.components)
+        Me.DictionaryHunspell = New NetSpell.SpellChecker.Dictionary.WordDictionary(Me.components)
+        Me.NotepadOpenFileNonText = New System.Windows.Forms.OpenFileDialog
+        Me.NotepadOpenFile = New System.Windows.Forms.OpenFileDialog
+        Me.DisplayTabControl = New System.Windows.Forms.TabControl
+        Me.ToolStripPanel1 = New System.Windows.Forms.ToolStripPanel
+        Me.ToolStripPanel2 = New System.Windows.Forms.ToolStripPanel
+        Me.ToolStripVert = New System.Windows.Forms.ToolStripPanel
+        Me.ToolStripPanel4 = New System.Windows.Forms.ToolStripPanel
+        Me.ToolStripContentPanel1 = New System.Windows.Forms.ToolStripContentPanel
+        Me.frmNotepadMenu.SuspendLayout()
+        Me.StatusStrip1.SuspendLayout()
+        Me.mnuSchemaMenu.SuspendLayout()
+        Me.ToolbarDocumentsVertical.SuspendLayout()
+        Me.statusStripTopPanel.SuspendLayout()
+        Me.cmnuFavorites.SuspendLayout()
+        Me.cmnuPreviewText.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'frmNotepadMenu
+        '
+        Me.frmNotepadMenu.AllowDrop = True
+        Me.frmNotepadMenu.BackColor = System.Drawing.SystemColors.Control
+        Me.frmNotepadMenu.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.frmNotepadMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmFile, Me.menuEdit, Me.menuSearch, Me.itmRow, Me.menuHot, Me.menuTools, Me.menuFormat, Me.menuHelp})
+        Me.frmNotepadMenu.Location = New System.Drawing.Point(0, 0)
+        Me.frmNotepadMenu.MdiWindowListItem = Me.itmFile
+        Me.frmNotepadMenu.Name = "frmNotepadMenu"
+        Me.frmNotepadMenu.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.frmNotepadMenu.ShowItemToolTips = True
+        Me.frmNotepadMenu.Size = New System.Drawing.Size(497, 24)
+        Me.frmNotepadMenu.TabIndex = 0
+        Me.frmNotepadMenu.Text = "MenuStrip1"
+        '
+        'itmFile
+        '
+        Me.itmFile.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.itmFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmNew, Me.ToolStripSeparator1, Me.itmOpen, Me.itmOpenInNewTab, Me.itmOpenFolder, Me.itmOpenFolderInNewTab, Me.itmOpenFirstFileInFolder, Me.ToolStripSeparator2, Me.itmSetViewToEncoding, Me.ToolStripSeparator3, Me.itmSave, Me.itmSaveAs, Me.itmSaveAll, Me.itmPrint, Me.itmPrintPreview, Me.itmClose, Me.ToolStripSeparator4, Me.itmCloseAll, Me.itmCloseOtherTabs, Me.ToolStripSeparator5, Me.itmReopenLastFileClosed, Me.itmCurrentFileInformation, Me.itmGoTo, Me.ToolStripSeparator6, Me.itmMergeFiles, Me.ToolStripSeparator7, Me.itmSummary, Me.itmShowPageDetailsDialog, Me.ToolStripSeparator8, Me.itmFileEncoding, Me.ToolStripSeparator9, Me.itmClearAllBookmarks, Me.itmToggleCurrentBookmark})
+        Me.itmFile.Name = "itmFile"
+        Me.itmFile.Size = New System.Drawing.Size(37, 20)
+        Me.itmFile.Text = "&File"
+        '
+        'itmNew
+        '
+        Me.itmNew.Name = "itmNew"
+        Me.itmNew.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
+        Me.itmNew.Size = New System.Drawing.Size(221, 22)
+        Me.itmNew.Text = "&New Document"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(218, 6)
+        '
+        'itmOpen
+        '
+        Me.itmOpen.Name = "itmOpen"
+        Me.itmOpen.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.T), System.Windows.Forms.Keys)
+        Me.itmOpen.Size = New System.Drawing.Size(221, 22)
+        Me.itmOpen.Text = "&Open File..."
+        '
+        'itmOpenInNewTab
+        '
+        Me.itmOpenInNewTab.Name = "itmOpenInNewTab"
+        Me.itmOpenInNewTab.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.D), System.Windows.Forms.Keys)
+        Me.itmOpenInNewTab.Size = New System.Drawing.Size(221, 22)
+        Me.itmOpenInNewTab.Text = "Open File &In a New Tab"
+        '
+        'itmOpenFolder
+        '
+        Me.itmOpenFolder.Name = "itmOpenFolder"
+        Me.itmOpenFolder.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.M), System.Windows.Forms.Keys)
+        Me.itmOpenFolder.Size = New System.Drawing.Size(221, 22)
+        Me.itmOpenFolder.Text = "Open &Folder"
+        '
+        'itmOpenFolderInNewTab
+        '
+        Me.itmOpenFolderInNewTab.Name = "itmOpenFolderInNewTab"
+        Me.itmOpenFolderInNewTab.Size = New System.Drawing.Size(221, 22)
+        Me.itmOpenFolderInNewTab.Text = "Open Folder in a &New Tab"
+        '
+        'itmOpenFirstFileInFolder
+        '
+        Me.itmOpenFirstFileInFolder.Name = "itmOpenFirstFileInFolder"
+        Me.itmOpenFirstFileInFolder.Size = New System.Drawing.Size(221, 22)
+        Me.itmOpenFirstFileInFolder.Text = "Open &First File in Folder"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(218, 6)
+        '
+        'itmSetViewToEncoding
+        '
+        Me.itmSetViewToEncoding.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmRowUseAutoDetect, Me.itmFileLoadUnicodeAsUTF16, Me.itmFileLoadAnsieAsUTF16})
+        Me.itmSetViewToEncoding.Name = "itmSetViewToEncoding"
+        Me.itmSetViewToEncoding.ShowShortcutKeys = False
+        Me.itmSetViewToEncoding.Size = New System.Drawing.Size(221, 22)
+        Me.itmSetViewToEncoding.Text = "Set View to Encoding"
+        '
+        'itmRowUseAutoDetect
+        '
+        Me.itmRowUseAutoDetect.Checked = True
+        Me.itmRowUseAutoDetect.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmRowUseAutoDetect.Name = "itmRowUseAutoDetect"
+        Me.itmRowUseAutoDetect.Size = New System.Drawing.Size(173, 22)
+        Me.itmRowUseAutoDetect.Text = "Use Auto Detect"
+        '
+        'itmFileLoadUnicodeAsUTF16
+        '
+        Me.itmFileLoadUnicodeAsUTF16.Name = "itmFileLoadUnicodeAsUTF16"
+        Me.itmFileLoadUnicodeAsUTF16.ShowShortcutKeys = False
+        Me.itmFileLoadUnicodeAsUTF16.Size = New System.Drawing.Size(173, 22)
+        Me.itmFileLoadUnicodeAsUTF16.Text = "Load Unicode as UTF-16"
+        '
+        'itmFileLoadAnsieAsUTF16
+        '
+        Me.itmFileLoadAnsieAsUTF16.Name = "itmFileLoadAnsieAsUTF16"
+        Me.itmFileLoadAnsieAsUTF16.ShowShortcutKeys = False
+        Me.itmFileLoadAnsieAsUTF16.Size = New System.Drawing.Size(173, 22)
+        Me.itmFileLoadAnsieAsUTF16.Text = "Load Ansie as UTF-16"
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(218, 6)
+        '
+        'itmSave
+        '
+        Me.itmSave.Name = "itmSave"
+        Me.itmSave.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.O), System.Windows.Forms.Keys)
+        Me.itmSave.Size = New System.Drawing.Size(221, 22)
+        Me.itmSave.Text = "&Save"
+        '
+        'itmSaveAs
+        '
+        Me.itmSaveAs.Name = "itmSaveAs"
+        Me.itmSaveAs.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+                    Or System.Windows.Forms.Keys.O), System.Windows.Forms.Keys)
+        Me.itmSaveAs.Size = New System.Drawing.Size(221, 22)
+        Me.itmSaveAs.Text = "Save &As"
+        '
+        'itmSaveAll
+        '
+        Me.itmSaveAll.Name = "itmSaveAll"
+        Me.itmSaveAll.Size = New System.Drawing.Size(221, 22)
+        Me.itmSaveAll.Text = "Save A&ll"
+        '
+        'itmPrint
+        '
+        Me.itmPrint.Name = "itmPrint"
+        Me.itmPrint.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
+        Me.itmPrint.Size = New System.Drawing.Size(221, 22)
+        Me.itmPrint.Text = "P&rint..."
+        '
+        'itmPrintPreview
+        '
+        Me.itmPrintPreview.Name = "itmPrintPreview"
+        Me.itmPrintPreview.Size = New System.Drawing.Size(221, 22)
+        Me.itmPrintPreview.Text = "Print Pre&view"
+        '
+        'itmClose
+        '
+        Me.itmClose.Name = "itmClose"
+        Me.itmClose.Size = New System.Drawing.Size(221, 22)
+        Me.itmClose.Text = "&Close Document"
+        '
+        'ToolStripSeparator4
+        '
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(218, 6)
+        '
+        'itmCloseAll
+        '
+        Me.itmCloseAll.Name = "itmCloseAll"
+        Me.itmCloseAll.Size = New System.Drawing.Size(221, 22)
+        Me.itmCloseAll.Text = "Close All Documents"
+        '
+        'itmCloseOtherTabs
+        '
+        Me.itmCloseOtherTabs.Name = "itmCloseOtherTabs"
+        Me.itmCloseOtherTabs.Size = New System.Drawing.Size(221, 22)
+        Me.itmCloseOtherTabs.Text = "Close Other Tabs"
+        '
+        'ToolStripSeparator5
+        '
+        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
+        Me.ToolStripSeparator5.Size = New System.Drawing.Size(218, 6)
+        '
+        'itmReopenLastFileClosed
+        '
+        Me.itmReopenLastFileClosed.Name = "itmReopenLastFileClosed"
+        Me.itmReopenLastFileClosed.Size = New System.Drawing.Size(221, 22)
+        Me.itmReopenLastFileClosed.Text = "Reopen Last File Closed"
+        '
+        'itmCurrentFileInformation
+        '
+        Me.itmCurrentFileInformation.Name = "itmCurrentFileInformation"
+        Me.itmCurrentFileInformation.Size = New System.Drawing.Size(221, 22)
+        Me.itmCurrentFileInformation.Text = "Current File Information"
+        '
+        'itmGoTo
+        '
+        Me.itmGoTo.Name = "itmGoTo"
+        Me.itmGoTo.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
+        Me.itmGoTo.Size = New System.Drawing.Size(221, 22)
+        Me.itmGoTo.Text = "&Go To..."
+        '
+        'ToolStripSeparator6
+        '
+        Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
+        Me.ToolStripSeparator6.Size = New System.Drawing.Size(218, 6)
+        '
+        'itmMergeFiles
+        '
+        Me.itmMergeFiles.Name = "itmMergeFiles"
+        Me.itmMergeFiles.Size = New System.Drawing.Size(221, 22)
+        Me.itmMergeFiles.Text = "Merge Files..."
+        '
+        'ToolStripSeparator7
+        '
+        Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
+        Me.ToolStripSeparator7.Size = New System.Drawing.Size(218, 6)
+        '
+        'itmSummary
+        '
+        Me.itmSummary.Name = "itmSummary"
+        Me.itmSummary.Size = New System.Drawing.Size(221, 22)
+        Me.itmSummary.Text = "Summary..."
+        '
+        'itmShowPageDetailsDialog
+        '
+        Me.itmShowPageDetailsDialog.Enabled = False
+        Me.itmShowPageDetailsDialog.Name = "itmShowPageDetailsDialog"
+        Me.itmShowPageDetailsDialog.Size = New System.Drawing.Size(221, 22)
+        Me.itmShowPageDetailsDialog.Text = "Page Details"
+        '
+        'ToolStripSeparator8
+        '
+        Me.ToolStripSeparator8.Name = "ToolStripSeparator8"
+        Me.ToolStripSeparator8.Size = New System.Drawing.Size(218, 6)
+        '
+        'itmFileEncoding
+        '
+        Me.itmFileEncoding.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmRowUseUTF8, Me.itmRowUseUTF16, Me.itmRowUseUTF32, Me.itmRowUseANSI})
+        Me.itmFileEncoding.Name = "itmFileEncoding"
+        Me.itmFileEncoding.ShowShortcutKeys = False
+        Me.itmFileEncoding.Size = New System.Drawing.Size(221, 22)
+        Me.itmFileEncoding.Text = ""
+        '
+        'itmRowUseUTF8
+        '
+        Me.itmRowUseUTF8.Name = "itmRowUseUTF8"
+        Me.itmRowUseUTF8.Size = New System.Drawing.Size(164, 22)
+        Me.itmRowUseUTF8.Text = "Use UTF-8"
+        '
+        'itmRowUseUTF16
+        '
+        Me.itmRowUseUTF16.Checked = True
+        Me.itmRowUseUTF16.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmRowUseUTF16.Name = "itmRowUseUTF16"
+        Me.itmRowUseUTF16.Size = New System.Drawing.Size(164, 22)
+        Me.itmRowUseUTF16.Text = "Use UTF-16"
+        '
+        'itmRowUseUTF32
+        '
+        Me.itmRowUseUTF32.Name = "itmRowUseUTF32"
+        Me.itmRowUseUTF32.Size = New System.Drawing.Size(164, 22)
+        Me.itmRowUseUTF32.Text = "Use UTF-32"
+        '
+        'itmRowUseANSI
+        '
+        Me.itmRowUseANSI.Name = "itmRowUseANSI"
+        Me.itmRowUseANSI.Size = New System.Drawing.Size(164, 22)
+        Me.itmRowUseANSI.Text = ""
+        '
+        'ToolStripSeparator9
+        '
+        Me.ToolStripSeparator9.Name = "ToolStripSeparator9"
+        Me.ToolStripSeparator9.Size = New System.Drawing.Size(218, 6)
+        '
+        'itmClearAllBookmarks
+        '
+        Me.itmClearAllBookmarks.Name = "itmClearAllBookmarks"
+        Me.itmClearAllBookmarks.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+                    Or System.Windows.Forms.Keys.E), System.Windows.Forms.Keys)
+        Me.itmClearAllBookmarks.Size = New System.Drawing.Size(221, 22)
+        Me.itmClearAllBookmarks.Text = "Clear All Bookmarks"
+        '
+        'itmToggleCurrentBookmark
+        '
+        Me.itmToggleCurrentBookmark.Name = "itmToggleCurrentBookmark"
+        Me.itmToggleCurrentBookmark.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.E), System.Windows.Forms.Keys)
+        Me.itmToggleCurrentBookmark.Size = New System.Drawing.Size(221, 22)
+        Me.itmToggleCurrentBookmark.Text = "Toggle Current Bookmark"
+        '
+        'menuEdit
+        '
+        Me.menuEdit.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.menuEdit.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmEdit, Me.itmClearAllFormatting, Me.itmConvert, Me.ToolStripSeparator13, Me.itmCutAndAppend, Me.ToolStripSeparator14, Me.itmSelectedTextEncoding, Me.itmFormatSelectedTextAsParagraph, Me.ToolStripSeparator15, Me.toolsmenuCaseChange, Me.itmSelectedTextMenu, Me.ToolStripSeparator20, Me.itmSearch, Me.itmSortrules, Me.ToolStripSeparator31, Me.itmFind, Me.itmFindandReplace, Me.itmSearchInFiles, Me.itmFindReferencedFiles, Me.ToolStripSeparator32, Me.itmFindNextWord, Me.itmFindPreviousWord, Me.ToolStripSeparator33, Me.itmSpellingCheck, Me.ToolStripSeparator34, Me.itmWordWrap, Me.itmWordCount})
+        Me.menuEdit.ForeColor = System.Drawing.Color.Black
+        Me.menuEdit.Name = "menuEdit"
+        Me.menuEdit.Size = New System.Drawing.Size(39, 20)
+        Me.menuEdit.Text = ""
+        '
+        'itmEdit
+        '
+        Me.itmEdit.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmUndo, Me.itmRedo, Me.ToolStripSeparator10, Me.itmCut, Me.itmCopy, Me.itmPaste, Me.itmDelete, Me.ToolStripSeparator11, Me.itmSelectAll})
+        Me.itmEdit.Name = "itmEdit"
+        Me.itmEdit.ShowShortcutKeys = False
+        Me.itmEdit.Size = New System.Drawing.Size(184, 22)
+        Me.itmEdit.Text = "&Edit"
+        '
+        'itmUndo
+        '
+        Me.itmUndo.Enabled = False
+        Me.itmUndo.Name = "itmUndo"
+        Me.itmUndo.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Z), System.Windows.Forms.Keys)
+        Me.itmUndo.Size = New System.Drawing.Size(144, 22)
+        Me.itmUndo.Text = "&Undo"
+        '
+        'itmRedo
+        '
+        Me.itmRedo.Enabled = False
+        Me.itmRedo.Name = "itmRedo"
+        Me.itmRedo.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.R), System.Windows.Forms.Keys)
+        Me.itmRedo.Size = New System.Drawing.Size(144, 22)
+        Me.itmRedo.Text = "R&edo"
+        '
+        'ToolStripSeparator10
+        '
+        Me.ToolStripSeparator10.Name = "ToolStripSeparator10"
+        Me.ToolStripSeparator10.Size = New System.Drawing.Size(141, 6)
+        '
+        'itmCut
+        '
+        Me.itmCut.Enabled = False
+        Me.itmCut.Name = "itmCut"
+        Me.itmCut.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.itmCut.Size = New System.Drawing.Size(144, 22)
+        Me.itmCut.Text = "Cu&t"
+        '
+        'itmCopy
+        '
+        Me.itmCopy.Enabled = False
+        Me.itmCopy.Name = "itmCopy"
+        Me.itmCopy.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
+        Me.itmCopy.Size = New System.Drawing.Size(144, 22)
+        Me.itmCopy.Text = "&Copy"
+        '
+        'itmPaste
+        '
+        Me.itmPaste.Name = "itmPaste"
+        Me.itmPaste.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
+        Me.itmPaste.Size = New System.Drawing.Size(144, 22)
+        Me.itmPaste.Text = "&Paste"
+        '
+        'itmDelete
+        '
+        Me.itmDelete.Enabled = False
+        Me.itmDelete.Name = "itmDelete"
+        Me.itmDelete.ShortcutKeys = System.Windows.Forms.Keys.Delete
+        Me.itmDelete.Size = New System.Drawing.Size(144, 22)
+        Me.itmDelete.Text = "Delete"
+        '
+        'ToolStripSeparator11
+        '
+        Me.ToolStripSeparator11.Name = "ToolStripSeparator11"
+        Me.ToolStripSeparator11.Size = New System.Drawing.Size(141, 6)
+        '
+        'itmSelectAll
+        '
+        Me.itmSelectAll.Name = "itmSelectAll"
+        Me.itmSelectAll.Size = New System.Drawing.Size(144, 22)
+        Me.itmSelectAll.Text = "Select &All"
+        '
+        'itmClearAllFormatting
+        '
+        Me.itmClearAllFormatting.Name = "itmClearAllFormatting"
+        Me.itmClearAllFormatting.Size = New System.Drawing.Size(184, 22)
+        Me.itmClearAllFormatting.Text = "Clea&r All Formatting"
+        '
+        'itmConvert
+        '
+        Me.itmConvert.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmDose, Me.itmPercentage, Me.ToolStripSeparator12, Me.itmConvertMore})
+        Me.itmConvert.Name = "itmConvert"
+        Me.itmConvert.ShowShortcutKeys = False
+        Me.itmConvert.Size = New System.Drawing.Size(184, 22)
+        Me.itmConvert.Text = "Convert"
+        '
+        'itmDose
+        '
+        Me.itmDose.Name = "itmDose"
+        Me.itmDose.Size = New System.Drawing.Size(157, 22)
+        Me.itmDose.Text = "Dose"
+        '
+        'itmPercentage
+        '
+        Me.itmPercentage.Name = "itmPercentage"
+        Me.itmPercentage.Size = New System.Drawing.Size(157, 22)
+        Me.itmPercentage.Text = "Percentage"
+        '
+        'ToolStripSeparator12
+        '
+        Me.ToolStripSeparator12.Name = "ToolStripSeparator12"
+        Me.ToolStripSeparator12.Size = New System.Drawing.Size(154, 6)
+        '
+        'itmConvertMore
+        '
+        Me.itmConvertMore.Name = "itmConvertMore"
+        Me.itmConvertMore.Size = New System.Drawing.Size(157, 22)
+        Me.itmConvertMore.Text = ""
+        '
+        'ToolStripSeparator13
+        '
+        Me.ToolStripSeparator13.Name = "ToolStripSeparator13"
+        Me.ToolStripSeparator13.Size = New System.Drawing.Size(181, 6)
+        '
+        'itmCutAndAppend
+        '
+        Me.itmCutAndAppend.CheckOnClick = True
+        Me.itmCutAndAppend.Name = "itmCutAndAppend"
+        Me.itmCutAndAppend.Size = New System.Drawing.Size(184, 22)
+        Me.itmCutAndAppend.Text = "Cut and App&end"
+        Me.itmCutAndAppend.ToolTipText = ""
+        '
+        'ToolStripSeparator14
+        '
+        Me.ToolStripSeparator14.Name = "ToolStripSeparator14"
+        Me.ToolStripSeparator14.Size = New System.Drawing.Size(181, 6)
+        '
+        'itmSelectedTextEncoding
+        '
+        Me.itmSelectedTextEncoding.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmUnescapeUnicodeInSelectedText, Me.itmEscapeUnicodeInSelectedText, Me.itmEncodeHTMLTags})
+        Me.itmSelectedTextEncoding.Name = "itmSelectedTextEncoding"
+        Me.itmSelectedTextEncoding.ShowShortcutKeys = False
+        Me.itmSelectedTextEncoding.Size = New System.Drawing.Size(184, 22)
+        Me.itmSelectedTextEncoding.Text = ""
+        '
+        'itmUnescapeUnicodeInSelectedText
+        '
+        Me.itmUnescapeUnicodeInSelectedText.Name = "itmUnescapeUnicodeInSelectedText"
+        Me.itmUnescapeUnicodeInSelectedText.Size = New System.Drawing.Size(255, 22)
+        Me.itmUnescapeUnicodeInSelectedText.Text = "Unescape Unicode in Selected Text"
+        '
+        'itmEscapeUnicodeInSelectedText
+        '
+        Me.itmEscapeUnicodeInSelectedText.Name = "itmEscapeUnicodeInSelectedText"
+        Me.itmEscapeUnicodeInSelectedText.Size = New System.Drawing.Size(255, 22)
+        Me.itmEscapeUnicodeInSelectedText.Text = "Escape Unicode in Selected Text"
+        '
+        'itmEncodeHTMLTags
+        '
+        Me.itmEncodeHTMLTags.Name = "itmEncodeHTMLTags"
+        Me.itmEncodeHTMLTags.Size = New System.Drawing.Size(255, 22)
+        Me.itmEncodeHTMLTags.Text = "Encode HTML Tags"
+        '
+        'itmFormatSelectedTextAsParagraph
+        '
+        Me.itmFormatSelectedTextAsParagraph.Name = "itmFormatSelectedTextAsParagraph"
+        Me.itmFormatSelectedTextAsParagraph.Size = New System.Drawing.Size(184, 22)
+        Me.itmFormatSelectedTextAsParagraph.Text = "Format Selected Text as Paragraph"
+        '
+        'ToolStripSeparator15
+        '
+        Me.ToolStripSeparator15.Name = "ToolStripSeparator15"
+        Me.ToolStripSeparator15.Size = New System.Drawing.Size(181, 6)
+        '
+        'toolsmenuCaseChange
+        '
+        Me.toolsmenuCaseChange.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmCurrentSentenceLower, Me.itmCurrentSentenceCamlCase, Me.ToolStripSeparator16, Me.itmSelectionLowerCase, Me.itmSelectionCamlCase, Me.ToolStripSeparator17, Me.itmSelectionTitleCase, Me.itmSelectionUpperCase, Me.ToolStripSeparator18, Me.itmPadToSamePosition, Me.itmReverseSelectedLines})
+        Me.toolsmenuCaseChange.Name = "toolsmenuCaseChange"
+        Me.toolsmenuCaseChange.ShowShortcutKeys = False
+        Me.toolsmenuCaseChange.Size = New System.Drawing.Size(184, 22)
+        Me.toolsmenuCaseChange.Text = "&Change Case"
+        Me.toolsmenuCaseChange.TextDirection = System.Windows.Forms.ToolStripTextDirection.Horizontal
+        '
+        'itmCurrentSentenceLower
+        '
+        Me.itmCurrentSentenceLower.Name = "itmCurrentSentenceLower"
+        Me.itmCurrentSentenceLower.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D6), System.Windows.Forms.Keys)
+        Me.itmCurrentSentenceLower.Size = New System.Drawing.Size(224, 22)
+        Me.itmCurrentSentenceLower.Text = "Change Sentance to Lower Case"
+        '
+        'itmCurrentSentenceCamlCase
+        '
+        Me.itmCurrentSentenceCamlCase.Name = "itmCurrentSentenceCamlCase"
+        Me.itmCurrentSentenceCamlCase.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D7), System.Windows.Forms.Keys)
+        Me.itmCurrentSentenceCamlCase.Size = New System.Drawing.Size(224, 22)
+        Me.itmCurrentSentenceCamlCase.Text = "Change Sen&tance to Camel Case"
+        '
+        'ToolStripSeparator16
+        '
+        Me.ToolStripSeparator16.Name = "ToolStripSeparator16"
+        Me.ToolStripSeparator16.Size = New System.Drawing.Size(221, 6)
+        '
+        'itmSelectionLowerCase
+        '
+        Me.itmSelectionLowerCase.Name = "itmSelectionLowerCase"
+        Me.itmSelectionLowerCase.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D8), System.Windows.Forms.Keys)
+        Me.itmSelectionLowerCase.Size = New System.Drawing.Size(224, 22)
+        Me.itmSelectionLowerCase.Text = "Change Selection to lower case"
+        '
+        'itmSelectionCamlCase
+        '
+        Me.itmSelectionCamlCase.Name = "itmSelectionCamlCase"
+        Me.itmSelectionCamlCase.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D9), System.Windows.Forms.Keys)
+        Me.itmSelectionCamlCase.Size = New System.Drawing.Size(224, 22)
+        Me.itmSelectionCamlCase.Text = "Change Selection to Camel Case"
+        '
+        'ToolStripSeparator17
+        '
+        Me.ToolStripSeparator17.Name = "ToolStripSeparator17"
+        Me.ToolStripSeparator17.Size = New System.Drawing.Size(221, 6)
+        '
+        'itmSelectionTitleCase
+        '
+        Me.itmSelectionTitleCase.Name = "itmSelectionTitleCase"
+        Me.itmSelectionTitleCase.Size = New System.Drawing.Size(224, 22)
+        Me.itmSelectionTitleCase.Text = "Change Selection to Title Case"
+        '
+        'itmSelectionUpperCase
+        '
+        Me.itmSelectionUpperCase.Name = "itmSelectionUpperCase"
+        Me.itmSelectionUpperCase.Size = New System.Drawing.Size(224, 22)
+        Me.itmSelectionUpperCase.Text = "Change Selection to Upper Case"
+        '
+        'ToolStripSeparator18
+        '
+        Me.ToolStripSeparator18.Name = "ToolStripSeparator18"
+        Me.ToolStripSeparator18.Size = New System.Drawing.Size(221, 6)
+        '
+        'itmPadToSamePosition
+        '
+        Me.itmPadToSamePosition.Name = "itmPadToSamePosition"
+        Me.itmPadToSamePosition.Size = New System.Drawing.Size(224, 22)
+        Me.itmPadToSamePosition.Text = "Pad Selected Text to Same Position"
+        '
+        'itmReverseSelectedLines
+        '
+        Me.itmReverseSelectedLines.Name = "itmReverseSelectedLines"
+        Me.itmReverseSelectedLines.Size = New System.Drawing.Size(224, 22)
+        Me.itmReverseSelectedLines.Text = "Reverse Selected Lines"
+        '
+        'itmSelectedTextMenu
+        '
+        Me.itmSelectedTextMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmIndentSelectedText, Me.itmOutdentSelectedText, Me.itmFoldSelectedLines, Me.itmExpandCurrentLine, Me.ToolStripSeparator19, Me.itmRowStripWhiteSpace})
+        Me.itmSelectedTextMenu.Name = "itmSelectedTextMenu"
+        Me.itmSelectedTextMenu.ShowShortcutKeys = False
+        Me.itmSelectedTextMenu.Size = New System.Drawing.Size(184, 22)
+        Me.itmSelectedTextMenu.Text = ""
+        '
+        'itmIndentSelectedText
+        '
+        Me.itmIndentSelectedText.Name = "itmIndentSelectedText"
+        Me.itmIndentSelectedText.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D1), System.Windows.Forms.Keys)
+        Me.itmIndentSelectedText.Size = New System.Drawing.Size(190, 22)
+        Me.itmIndentSelectedText.Text = "Indent Selected Text"
+        '
+        'itmOutdentSelectedText
+        '
+        Me.itmOutdentSelectedText.Name = "itmOutdentSelectedText"
+        Me.itmOutdentSelectedText.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D2), System.Windows.Forms.Keys)
+        Me.itmOutdentSelectedText.Size = New System.Drawing.Size(190, 22)
+        Me.itmOutdentSelectedText.Text = "Outdent Selected Text"
+        '
+        'itmFoldSelectedLines
+        '
+        Me.itmFoldSelectedLines.Name = "itmFoldSelectedLines"
+        Me.itmFoldSelectedLines.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D3), System.Windows.Forms.Keys)
+        Me.itmFoldSelectedLines.Size = New System.Drawing.Size(190, 22)
+        Me.itmFoldSelectedLines.Text = "Create Region/Collapse Selected Lines"
+        '
+        'itmExpandCurrentLine
+        '
+        Me.itmExpandCurrentLine.Name = "itmExpandCurrentLine"
+        Me.itmExpandCurrentLine.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D4), System.Windows.Forms.Keys)
+        Me.itmExpandCurrentLine.Size = New System.Drawing.Size(190, 22)
+        Me.itmExpandCurrentLine.Text = "Expand Current Line"
+        '
+        'ToolStripSeparator19
+        '
+        Me.ToolStripSeparator19.Name = "ToolStripSeparator19"
+        Me.ToolStripSeparator19.Size = New System.Drawing.Size(menuSeparatorWidth, 6)
+        '
+        'itmRowStripWhiteSpace
+        '
+        Me.itmRowStripWhiteSpace.Name = "itmRowStripWhiteSpace"
+        Me.itmRowStripWhiteSpace.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D5), System.Windows.Forms.Keys)
+        Me.itmRowStripWhiteSpace.Size = New System.Drawing.Size(190, 22)
+        Me.itmRowStripWhiteSpace.Text = "Stri&p Whitespace"
+        '
+        'ToolStripSeparator20
+        '
+        Me.ToolStripSeparator20.Name = "ToolStripSeparator20"
+        Me.ToolStripSeparator20.Size = New System.Drawing.Size(181, 6)
+        '
+        'itmSearch
+        '
+        Me.itmSearch.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmFindNext, Me.itmGoToSymbol, Me.ToolStripSeparator21, Me.itmFindNextSelected, Me.itmShowGoToColumn, Me.itmViewSpaces, Me.ToolStripSeparator22, Me.itmViewTabs, Me.ToolStripSeparator23, Me.itmShowURLFiles, Me.itmCautionAboutExecutableFiles, Me.ToolStripSeparator24, Me.itmRegionCollapseAllRegions, Me.itmRowAutomaticallyIndent})
+        Me.itmSearch.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.itmSearch.Name = "itmSearch"
+        Me.itmSearch.ShowShortcutKeys = False
+        Me.itmSearch.Size = New System.Drawing.Size(184, 22)
+        Me.itmSearch.Text = "&Search"
+        '
+        'itmFindNext
+        '
+        Me.itmFindNext.Name = "itmFindNext"
+        Me.itmFindNext.ShortcutKeys = System.Windows.Forms.Keys.F4
+        Me.itmFindNext.Size = New System.Drawing.Size(204, 22)
+        Me.itmFindNext.Text = "Find &Next"
+        '
+        'itmGoToSymbol
+        '
+        Me.itmGoToSymbol.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmGoToNextBookmark, Me.itmGoToPreviousBookmark, Me.itmShowGoToRow})
+        Me.itmGoToSymbol.Name = "itmGoToSymbol"
+        Me.itmGoToSymbol.Size = New System.Drawing.Size(204, 22)
+        Me.itmGoToSymbol.Text = "Go to S&ymbol"
+        '
+        'itmGoToNextBookmark
+        '
+        Me.itmGoToNextBookmark.Name = "itmGoToNextBookmark"
+        Me.itmGoToNextBookmark.Size = New System.Drawing.Size(131, 22)
+        Me.itmGoToNextBookmark.Text = "Go to Next Bookmark"
+        '
+        'itmGoToPreviousBookmark
+        '
+        Me.itmGoToPreviousBookmark.Name = "itmGoToPreviousBookmark"
+        Me.itmGoToPreviousBookmark.Size = New System.Drawing.Size(131, 22)
+        Me.itmGoToPreviousBookmark.Text = "Go to Previous Bookmark"
+        '
+        'itmShowGoToRow
+        '
+        Me.itmShowGoToRow.Name = "itmShowGoToRow"
+        Me.itmShowGoToRow.Size = New System.Drawing.Size(131, 22)
+        Me.itmShowGoToRow.Text = "Show GoTo Line"
+        '
+        'ToolStripSeparator21
+        '
+        Me.ToolStripSeparator21.Name = "ToolStripSeparator21"
+        Me.ToolStripSeparator21.Size = New System.Drawing.Size(menuItemWidth, 6)
+        '
+        'itmFindNextSelected
+        '
+        Me.itmFindNextSelected.Name = "itmFindNextSelected"
+        Me.itmFindNextSelected.ShortcutKeys = System.Windows.Forms.Keys.F5
+        Me.itmFindNextSelected.Size = New System.Drawing.Size(204, 22)
+        Me.itmFindNextSelected.Text = "Find Next S&elected"
+        '
+        'itmShowGoToColumn
+        '
+        Me.itmShowGoToColumn.Name = "itmShowGoToColumn"
+        Me.itmShowGoToColumn.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F5), System.Windows.Forms.Keys)
+        Me.itmShowGoToColumn.Size = New System.Drawing.Size(204, 22)
+        Me.itmShowGoToColumn.Text = "Show GoTo Column"
+        '
+        'itmViewSpaces
+        '
+        Me.itmViewSpaces.Name = "itmViewSpaces"
+        Me.itmViewSpaces.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+                    Or System.Windows.Forms.Keys.F5), System.Windows.Forms.Keys)
+        Me.itmViewSpaces.Size = New System.Drawing.Size(204, 22)
+        Me.itmViewSpaces.Text = "View &Spaces"
+        '
+        'ToolStripSeparator22
+        '
+        Me.ToolStripSeparator22.Name = "ToolStripSeparator22"
+        Me.ToolStripSeparator22.Size = New System.Drawing.Size(menuItemWidth, 6)
+        '
+        'itmViewTabs
+        '
+        Me.itmViewTabs.Name = "itmViewTabs"
+        Me.itmViewTabs.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Insert), System.Windows.Forms.Keys)
+        Me.itmViewTabs.Size = New System.Drawing.Size(204, 22)
+        Me.itmViewTabs.Text = "View &Tabs"
+        '
+        'ToolStripSeparator23
+        '
+        Me.ToolStripSeparator23.Name = "ToolStripSeparator23"
+        Me.ToolStripSeparator23.Size = New System.Drawing.Size(menuItemWidth, 6)
+        '
+        'itmShowURLFiles
+        '
+        Me.itmShowURLFiles.Name = "itmShowURLFiles"
+        Me.itmShowURLFiles.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+                    Or System.Windows.Forms.Keys.I), System.Windows.Forms.Keys)
+        Me.itmShowURLFiles.Size = New System.Drawing.Size(204, 22)
+        Me.itmShowURLFiles.Text = "Show Paths As Text Files"
+        '
+        'itmCautionAboutExecutableFiles
+        '
+        Me.itmCautionAboutExecutableFiles.Name = "itmCautionAboutExecutableFiles"
+        Me.itmCautionAboutExecutableFiles.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+                    Or System.Windows.Forms.Keys.L), System.Windows.Forms.Keys)
+        Me.itmCautionAboutExecutableFiles.Size = New System.Drawing.Size(204, 22)
+        Me.itmCautionAboutExecutableFiles.Text = "Caution About Executable Files"
+        '
+        'ToolStripSeparator24
+        '
+        Me.ToolStripSeparator24.Name = "ToolStripSeparator24"
+        Me.ToolStripSeparator24.Size = New System.Drawing.Size(menuItemWidth, 6)
+        '
+        'itmRegionCollapseAllRegions
+        '
+        Me.itmRegionCollapseAllRegions.Name = "itmRegionCollapseAllRegions"
+        Me.itmRegionCollapseAllRegions.Size = New System.Drawing.Size(204, 22)
+        Me.itmRegionCollapseAllRegions.Text = "Collapse All Regions"
+        '
+        'itmRowAutomaticallyIndent
+        '
+        Me.itmRowAutomaticallyIndent.Name = "itmRowAutomaticallyIndent"
+        Me.itmRowAutomaticallyIndent.Size = New System.Drawing.Size(204, 22)
+        Me.itmRowAutomaticallyIndent.Text = "Automatically Indent Lines"
+        '
+        'itmSortrules
+        '
+        Me.itmSortrules.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmSortCaseSensetive, Me.itmUseLanguageRules, Me.ToolStripSeparator25, Me.itmSortitemsAscending, Me.itmSortitemsDescending, Me.ToolStripSeparator26, Me.itmSortBy, Me.itmSortARowAlgorithm, Me.itmSortARow, Me.ToolStripSeparator29, Me.itmSortPopulateCollection, Me.ToolStripSeparator30, Me.itmReplaceSortedItems})
+        Me.itmSortrules.Name = "itmSortrules"
+        Me.itmSortrules.ShowShortcutKeys = False
+        Me.itmSortrules.Size = New System.Drawing.Size(184, 22)
+        Me.itmSortrules.Text = "Sort rules"
+        '
+        'itmSortCaseSensetive
+        '
+        Me.itmSortCaseSensetive.Checked = True
+        Me.itmSortCaseSensetive.CheckOnClick = True
+        Me.itmSortCaseSensetive.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmSortCaseSensetive.Name = "itmSortCaseSensetive"
+        Me.itmSortCaseSensetive.Size = New System.Drawing.Size(207, 22)
+        Me.itmSortCaseSensetive.Text = "Sort Case Sensetive"
+        '
+        'itmUseLanguageRules
+        '
+        Me.itmUseLanguageRules.Checked = True
+        Me.itmUseLanguageRules.CheckOnClick = True
+        Me.itmUseLanguageRules.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmUseLanguageRules.Name = "itmUseLanguageRules"
+        Me.itmUseLanguageRules.Size = New System.Drawing.Size(207, 22)
+        Me.itmUseLanguageRules.Text = "Use Language Rules"
+        '
+        'ToolStripSeparator25
+        '
+        Me.ToolStripSeparator25.Name = "ToolStripSeparator25"
+        Me.ToolStripSeparator25.Size = New System.Drawing.Size(204, 6)
+        '
+        'itmSortitemsAscending
+        '
+        Me.itmSortitemsAscending.Name = "itmSortitemsAscending"
+        Me.itmSortitemsAscending.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+                    Or System.Windows.Forms.Keys.R), System.Windows.Forms.Keys)
+        Me.itmSortitemsAscending.Size = New System.Drawing.Size(207, 22)
+        Me.itmSortitemsAscending.Text = "Sort Selected Items Ascending"
+        '
+        'itmSortitemsDescending
+        '
+        Me.itmSortitemsDescending.Name = "itmSortitemsDescending"
+        Me.itmSortitemsDescending.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+                    Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
+        Me.itmSortitemsDescending.Size = New System.Drawing.Size(207, 22)
+        Me.itmSortitemsDescending.Text = "Sort Selected Items Descending"
+        '
+        'ToolStripSeparator26
+        '
+        Me.ToolStripSeparator26.Name = "ToolStripSeparator26"
+        Me.ToolStripSeparator26.Size = New System.Drawing.Size(204, 6)
+        '
+        'itmSortBy
+        '
+        Me.itmSortBy.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmSortitemsNumerically, Me.itmSortitemsNumericallyandDescending, Me.itmUseASCIIcode})
+        Me.itmSortBy.Name = "itmSortBy"
+        Me.itmSortBy.Size = New System.Drawing.Size(207, 22)
+        Me.itmSortBy.Text = "Sort By"
+        '
+        'itmSortitemsNumerically
+        '
+        Me.itmSortitemsNumerically.Name = "itmSortitemsNumerically"
+        Me.itmSortitemsNumerically.Size = New System.Drawing.Size(109, 22)
+        Me.itmSortitemsNumerically.Text = "Sort Selected Items Numerically"
+        '
+        'itmSortitemsNumericallyandDescending
+        '
+        Me.itmSortitemsNumericallyandDescending.Name = "itmSortitemsNumericallyandDescending"
+        Me.itmSortitemsNumericallyandDescending.Size = New System.Drawing.Size(109, 22)
+        Me.itmSortitemsNumericallyandDescending.Text = "Sort Selected Items Numerically and Descending"
+        '
+        'itmUseASCIIcode
+        '
+        Me.itmUseASCIIcode.Name = "itmUseASCIIcode"
+        Me.itmUseASCIIcode.Size = New System.Drawing.Size(109, 22)
+        Me.itmUseASCIIcode.Text = "Use ASCII Code"
+        '
+        'itmSortARowAlgorithm
+        '
+        Me.itmSortARowAlgorithm.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmSortAlgorithmDefault, Me.ToolStripSeparator27, Me.itmSortAlgorithm1, Me.itmSortAlgorithm2, Me.itmSortAlgorithm3, Me.itmSortAlgorithm4, Me.itmSortAlgorithm5})
+        Me.itmSortARowAlgorithm.Name = "itmSortARowAlgorithm"
+        Me.itmSortARowAlgorithm.Size = New System.Drawing.Size(207, 22)
+        Me.itmSortARowAlgorithm.Text = "Sort Using An Algorithm"
+        '
+        'itmSortAlgorithmDefault
+        '
+        Me.itmSortAlgorithmDefault.Checked = True
+        Me.itmSortAlgorithmDefault.CheckOnClick = True
+        Me.itmSortAlgorithmDefault.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmSortAlgorithmDefault.Name = "itmSortAlgorithmDefault"
+        Me.itmSortAlgorithmDefault.Size = New System.Drawing.Size(105, 22)
+        Me.itmSortAlgorithmDefault.Text = ""
+        '
+        'ToolStripSeparator27
+        '
+        Me.ToolStripSeparator27.Name = "ToolStripSeparator27"
+        Me.ToolStripSeparator27.Size = New System.Drawing.Size(102, 6)
+        '
+        'itmSortAlgorithm1
+        '
+        Me.itmSortAlgorithm1.CheckOnClick = True
+        Me.itmSortAlgorithm1.Name = "itmSortAlgorithm1"
+        Me.itmSortAlgorithm1.Size = New System.Drawing.Size(105, 22)
+        Me.itmSortAlgorithm1.Text = ""
+        '
+        'itmSortAlgorithm2
+        '
+        Me.itmSortAlgorithm2.CheckOnClick = True
+        Me.itmSortAlgorithm2.Name = "itmSortAlgorithm2"
+        Me.itmSortAlgorithm2.Size = New System.Drawing.Size(105, 22)
+        Me.itmSortAlgorithm2.Text = ""
+        '
+        'itmSortAlgorithm3
+        '
+        Me.itmSortAlgorithm3.CheckOnClick = True
+        Me.itmSortAlgorithm3.Name = "itmSortAlgorithm3"
+        Me.itmSortAlgorithm3.Size = New System.Drawing.Size(105, 22)
+        Me.itmSortAlgorithm3.Text = ""
+        '
+        'itmSortAlgorithm4
+        '
+        Me.itmSortAlgorithm4.CheckOnClick = True
+        Me.itmSortAlgorithm4.Name = "itmSortAlgorithm4"
+        Me.itmSortAlgorithm4.Size = New System.Drawing.Size(105, 22)
+        Me.itmSortAlgorithm4.Text = ""
+        '
+        'itmSortAlgorithm5
+        '
+        Me.itmSortAlgorithm5.CheckOnClick = True
+        Me.itmSortAlgorithm5.Name = "itmSortAlgorithm5"
+        Me.itmSortAlgorithm5.Size = New System.Drawing.Size(105, 22)
+        Me.itmSortAlgorithm5.Text = ""
+        '
+        'itmSortARow
+        '
+        Me.itmSortARow.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmSortRowDefault, Me.ToolStripSeparator28, Me.itmSortRow1, Me.itmSortRow2, Me.itmSortRow3, Me.itmSortRow4, Me.itmSortRow5})
+        Me.itmSortARow.Name = "itmSortARow"
+        Me.itmSortARow.Size = New System.Drawing.Size(207, 22)
+        Me.itmSortARow.Text = "Sort A Row"
+        '
+        'itmSortRowDefault
+        '
+        Me.itmSortRowDefault.Checked = True
+        Me.itmSortRowDefault.CheckOnClick = True
+        Me.itmSortRowDefault.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmSortRowDefault.Name = "itmSortRowDefault"
+        Me.itmSortRowDefault.Size = New System.Drawing.Size(105, 22)
+        Me.itmSortRowDefault.Text = ""
+        '
+        'ToolStripSeparator28
+        '
+        Me.ToolStripSeparator28.Name = "ToolStripSeparator28"
+        Me.ToolStripSeparator28.Size = New System.Drawing.Size(102, 6)
+        '
+        'itmSortRow1
+        '
+        Me.itmSortRow1.CheckOnClick = True
+        Me.itmSortRow1.Name = "itmSortRow1"
+        Me.itmSortRow1.Size = New System.Drawing.Size(105, 22)
+        Me.itmSortRow1.Text = ""
+        '
+        'itmSortRow2
+        '
+        Me.itmSortRow2.CheckOnClick = True
+        Me.itmSortRow2.Name = "itmSortRow2"
+        Me.itmSortRow2.Size = New System.Drawing.Size(105, 22)
+        Me.itmSortRow2.Text = ""
+        '
+        'itmSortRow3
+        '
+        Me.itmSortRow3.CheckOnClick = True
+        Me.itmSortRow3.Name = "itmSortRow3"
+        Me.itmSortRow3.Size = New System.Drawing.Size(105, 22)
+        Me.itmSortRow3.Text = ""
+        '
+        'itmSortRow4
+        '
+        Me.itmSortRow4.CheckOnClick = True
+        Me.itmSortRow4.Name = "itmSortRow4"
+        Me.itmSortRow4.Size = New System.Drawing.Size(105, 22)
+        Me.itmSortRow4.Text = ""
+        '
+        'itmSortRow5
+        '
+        Me.itmSortRow5.CheckOnClick = True
+        Me.itmSortRow5.Name = "itmSortRow5"
+        Me.itmSortRow5.Size = New System.Drawing.Size(105, 22)
+        Me.itmSortRow5.Text = ""
+        '
+        'ToolStripSeparator29
+        '
+        Me.ToolStripSeparator29.Name = "ToolStripSeparator29"
+        Me.ToolStripSeparator29.Size = New System.Drawing.Size(204, 6)
+        '
+        'itmSortPopulateCollection
+        '
+        Me.itmSortPopulateCollection.Name = "itmSortPopulateCollection"
+        Me.itmSortPopulateCollection.Size = New System.Drawing.Size(207, 22)
+        Me.itmSortPopulateCollection.Text = "Populate Collection"
+        '
+        'ToolStripSeparator30
+        '
+        Me.ToolStripSeparator30.Name = "ToolStripSeparator30"
+        Me.ToolStripSeparator30.Size = New System.Drawing.Size(204, 6)
+        '
+        'itmReplaceSortedItems
+        '
+        Me.itmReplaceSortedItems.Name = "itmReplaceSortedItems"
+        Me.itmReplaceSortedItems.Size = New System.Drawing.Size(207, 22)
+        Me.itmReplaceSortedItems.Text = "Replace Sorted Items"
+        '
+        'ToolStripSeparator31
+        '
+        Me.ToolStripSeparator31.Name = "ToolStripSeparator31"
+        Me.ToolStripSeparator31.Size = New System.Drawing.Size(181, 6)
+        '
+        'itmFind
+        '
+        Me.itmFind.Name = "itmFind"
+        Me.itmFind.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F), System.Windows.Forms.Keys)
+        Me.itmFind.Size = New System.Drawing.Size(184, 22)
+        Me.itmFind.Text = "&Find"
+        '
+        'itmFindandReplace
+        '
+        Me.itmFindandReplace.Name = "itmFindandReplace"
+        Me.itmFindandReplace.ShortcutKeys = System.Windows.Forms.Keys.F3
+        Me.itmFindandReplace.Size = New System.Drawing.Size(184, 22)
+        Me.itmFindandReplace.Text = "Find and &Replace..."
+        '
+        'itmSearchInFiles
+        '
+        Me.itmSearchInFiles.Name = "itmSearchInFiles"
+        Me.itmSearchInFiles.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.H), System.Windows.Forms.Keys)
+        Me.itmSearchInFiles.Size = New System.Drawing.Size(184, 22)
+        Me.itmSearchInFiles.Text = "Search In Files..."
+        '
+        'itmFindReferencedFiles
+        '
+        Me.itmFindReferencedFiles.Enabled = False
+        Me.itmFindReferencedFiles.Name = "itmFindReferencedFiles"
+        Me.itmFindReferencedFiles.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.G), System.Windows.Forms.Keys)
+        Me.itmFindReferencedFiles.Size = New System.Drawing.Size(184, 22)
+        Me.itmFindReferencedFiles.Text = "Find Referenced Files..."
+        '
+        'ToolStripSeparator32
+        '
+        Me.ToolStripSeparator32.Name = "ToolStripSeparator32"
+        Me.ToolStripSeparator32.Size = New System.Drawing.Size(181, 6)
+        '
+        'itmFindNextWord
+        '
+        Me.itmFindNextWord.Name = "itmFindNextWord"
+        Me.itmFindNextWord.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
+        Me.itmFindNextWord.Size = New System.Drawing.Size(184, 22)
+        Me.itmFindNextWord.Text = "Find Next Word"
+        '
+        'itmFindPreviousWord
+        '
+        Me.itmFindPreviousWord.Name = "itmFindPreviousWord"
+        Me.itmFindPreviousWord.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D), System.Windows.Forms.Keys)
+        Me.itmFindPreviousWord.Size = New System.Drawing.Size(184, 22)
+        Me.itmFindPreviousWord.Text = "Fi&nd Previous Word"
+        '
+        'ToolStripSeparator33
+        '
+        Me.ToolStripSeparator33.Name = "ToolStripSeparator33"
+        Me.ToolStripSeparator33.Size = New System.Drawing.Size(181, 6)
+        '
+        'itmSpellingCheck
+        '
+        Me.itmSpellingCheck.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmCheckSpelling, Me.itmSpellingLanguage, Me.itmCustomizeCurrentLanguageDictionary})
+        Me.itmSpellingCheck.Name = "itmSpellingCheck"
+        Me.itmSpellingCheck.ShowShortcutKeys = False
+        Me.itmSpellingCheck.Size = New System.Drawing.Size(184, 22)
+        Me.itmSpellingCheck.Text = "Spelling Check"
+        '
+        'itmCheckSpelling
+        '
+        Me.itmCheckSpelling.Name = "itmCheckSpelling"
+        Me.itmCheckSpelling.Size = New System.Drawing.Size(menuItemWidth, 22)
+        Me.itmCheckSpelling.Text = "&Check Spelling"
+        '
+        'itmSpellingLanguage
+        '
+        Me.itmSpellingLanguage.Name = "itmSpellingLanguage"
+        Me.itmSpellingLanguage.Size = New System.Drawing.Size(menuItemWidth, 22)
+        Me.itmSpellingLanguage.Text = "Spelling Language"
+        '
+        'itmCustomizeCurrentLanguageDictionary
+        '
+        Me.itmCustomizeCurrentLanguageDictionary.Name = "itmCustomizeCurrentLanguageDictionary"
+        Me.itmCustomizeCurrentLanguageDictionary.Size = New System.Drawing.Size(menuItemWidth, 22)
+        Me.itmCustomizeCurrentLanguageDictionary.Text = "Customize Current Language Dictionary"
+        '
+        'ToolStripSeparator34
+        '
+        Me.ToolStripSeparator34.Name = "ToolStripSeparator34"
+        Me.ToolStripSeparator34.Size = New System.Drawing.Size(181, 6)
+        '
+        'itmWordWrap
+        '
+        Me.itmWordWrap.CheckOnClick = True
+        Me.itmWordWrap.Name = "itmWordWrap"
+        Me.itmWordWrap.Size = New System.Drawing.Size(184, 22)
+        Me.itmWordWrap.Text = "W&ord Wrap"
+        '
+        'itmWordCount
+        '
+        Me.itmWordCount.Name = "itmWordCount"
+        Me.itmWordCount.Size = New System.Drawing.Size(184, 22)
+        Me.itmWordCount.Text = "Word Count"
+        Me.itmWordCount.ToolTipText = ""
+        '
+        'menuSearch
+        '
+        Me.menuSearch.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.menuSearch.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmNumbering, Me.itmToolbar, Me.ToolStripSeparator36, Me.itmToolbarsTextFormatting, Me.ToolStripSeparator38, Me.itmRowShowLineNumbers, Me.itmRowAlignToGrid, Me.itmVerticalRuler, Me.ToolStripSeparator39, Me.itmDefaultFont, Me.itmFont})
+        Me.menuSearch.Name = "menuSearch"
+        Me.menuSearch.Size = New System.Drawing.Size(57, 20)
+        Me.menuSearch.Text = ""
+        '
+        'itmNumbering
+        '
+        Me.itmNumbering.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmStartNumbering, Me.itmStopNumbering, Me.ToolStripSeparator35, Me.itmResetNumbering})
+        Me.itmNumbering.Name = "itmNumbering"
+        Me.itmNumbering.Size = New System.Drawing.Size(158, 22)
+        Me.itmNumbering.Text = "Start Automatic Numbering"
+        '
+        'itmStartNumbering
+        '
+        Me.itmStartNumbering.Name = "itmStartNumbering"
+        Me.itmStartNumbering.Size = New System.Drawing.Size(170, 22)
+        Me.itmStartNumbering.Text = "Start Numbering"
+        '
+        'itmStopNumbering
+        '
+        Me.itmStopNumbering.Name = "itmStopNumbering"
+        Me.itmStopNumbering.Size = New System.Drawing.Size(170, 22)
+        Me.itmStopNumbering.Text = "Stop Numbering"
+        '
+        'ToolStripSeparator35
+        '
+        Me.ToolStripSeparator35.Name = "ToolStripSeparator35"
+        Me.ToolStripSeparator35.Size = New System.Drawing.Size(167, 6)
+        '
+        'itmResetNumbering
+        '
+        Me.itmResetNumbering.Name = "itmResetNumbering"
+        Me.itmResetNumbering.Size = New System.Drawing.Size(170, 22)
+        Me.itmResetNumbering.Text = "Reset Numbering"
+        '
+        'itmToolbar
+        '
+        Me.itmToolbar.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmViewToolbarIcons, Me.itmToolbarsViewToolbarText})
+        Me.itmToolbar.Name = "itmToolbar"
+        Me.itmToolbar.Size = New System.Drawing.Size(158, 22)
+        Me.itmToolbar.Text = "Toolbars"
+        '
+        'itmViewToolbarIcons
+        '
+        Me.itmViewToolbarIcons.Checked = True
+        Me.itmViewToolbarIcons.CheckOnClick = True
+        Me.itmViewToolbarIcons.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmViewToolbarIcons.Name = "itmViewToolbarIcons"
+        Me.itmViewToolbarIcons.Size = New System.Drawing.Size(107, 22)
+        Me.itmViewToolbarIcons.Text = "View Toolb&ar Icons"
+        '
+        'itmToolbarsViewToolbarText
+        '
+        Me.itmToolbarsViewToolbarText.CheckOnClick = True
+        Me.itmToolbarsViewToolbarText.Name = "itmToolbarsViewToolbarText"
+        Me.itmToolbarsViewToolbarText.Size = New System.Drawing.Size(107, 22)
+        Me.itmToolbarsViewToolbarText.Text = "View Toolbar Text"
+        '
+        'ToolStripSeparator36
+        '
+        Me.ToolStripSeparator36.Name = "ToolStripSeparator36"
+        Me.ToolStripSeparator36.Size = New System.Drawing.Size(155, 6)
+        '
+        'itmToolbarsTextFormatting
+        '
+        Me.itmToolbarsTextFormatting.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmToolbarsRearrangeToolbars, Me.ToolStripSeparator37, Me.itmToolbarsThemes})
+        Me.itmToolbarsTextFormatting.Name = "itmToolbarsTextFormatting"
+        Me.itmToolbarsTextFormatting.Size = New System.Drawing.Size(158, 22)
+        Me.itmToolbarsTextFormatting.Text = "Text &Formatting"
+        '
+        'itmToolbarsRearrangeToolbars
+        '
+        Me.itmToolbarsRearrangeToolbars.Name = "itmToolbarsRearrangeToolbars"
+        Me.itmToolbarsRearrangeToolbars.Size = New System.Drawing.Size(165, 22)
+        Me.itmToolbarsRearrangeToolbars.Text = "Rearrange Toolbars"
+        '
+        'ToolStripSeparator37
+        '
+        Me.ToolStripSeparator37.Name = "ToolStripSeparator37"
+        Me.ToolStripSeparator37.Size = New System.Drawing.Size(162, 6)
+        '
+        'itmToolbarsThemes
+        '
+        Me.itmToolbarsThemes.CheckOnClick = True
+        Me.itmToolbarsThemes.Name = "itmToolbarsThemes"
+        Me.itmToolbarsThemes.Size = New System.Drawing.Size(165, 22)
+        Me.itmToolbarsThemes.Text = "Themes"
+        '
+        'ToolStripSeparator38
+        '
+        Me.ToolStripSeparator38.Name = "ToolStripSeparator38"
+        Me.ToolStripSeparator38.Size = New System.Drawing.Size(155, 6)
+        '
+        'itmRowShowLineNumbers
+        '
+        Me.itmRowShowLineNumbers.Checked = True
+        Me.itmRowShowLineNumbers.CheckOnClick = True
+        Me.itmRowShowLineNumbers.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmRowShowLineNumbers.Name = "itmRowShowLineNumbers"
+        Me.itmRowShowLineNumbers.Size = New System.Drawing.Size(158, 22)
+        Me.itmRowShowLineNumbers.Text = "Show &Line Numbers"
+        '
+        'itmRowAlignToGrid
+        '
+        Me.itmRowAlignToGrid.Name = "itmRowAlignToGrid"
+        Me.itmRowAlignToGrid.Size = New System.Drawing.Size(158, 22)
+        Me.itmRowAlignToGrid.Text = "Align To Grid"
+        '
+        'itmVerticalRuler
+        '
+        Me.itmVerticalRuler.CheckOnClick = True
+        Me.itmVerticalRuler.Name = "itmVerticalRuler"
+        Me.itmVerticalRuler.Size = New System.Drawing.Size(158, 22)
+        Me.itmVerticalRuler.Text = "Show Vertical Ruler"
+        '
+        'ToolStripSeparator39
+        '
+        Me.ToolStripSeparator39.Name = "ToolStripSeparator39"
+        Me.ToolStripSeparator39.Size = New System.Drawing.Size(155, 6)
+        '
+        'itmDefaultFont
+        '
+        Me.itmDefaultFont.Name = "itmDefaultFont"
+        Me.itmDefaultFont.Size = New System.Drawing.Size(158, 22)
+        Me.itmDefaultFont.Text = "Set &Default Font"
+        '
+        'itmFont
+        '
+        Me.itmFont.Name = "itmFont"
+        Me.itmFont.Size = New System.Drawing.Size(158, 22)
+        Me.itmFont.Text = "&Font"
+        '
+        'itmRow
+        '
+        Me.itmRow.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.itmRow.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmRowShowTabsSpaces, Me.itmHorizontalRuler, Me.itmRowFormatJustified, Me.itmRowInserttab, Me.ToolStripSeparator40, Me.itmLineInsertSpaces, Me.itmLineConvertTabsToSpaces, Me.itmLineConvertSpacesToTabs, Me.ToolStripSeparator41, Me.itmRowAutomaticIndentationSettings, Me.itmLineTabSettings, Me.itmRowTrimWhiteSpace, Me.ItmRowExtraSpein, Me.itmRowAddLineSpacing, Me.itmRowRemoveLineSpacing, Me.itmMenuText, Me.itmMenuTextTextEditing, Me.itmGroupUnsortedItems, Me.itmSortGroups, Me.ToolStripSeparator42, Me.toolsmenuSortAsc, Me.toolsmenuSortDesc, Me.ToolStripSeparator43, Me.itmDecodeHTMLtags, Me.itmTextfontsize, Me.ToolStripSeparator44, Me.itmSpelling})
+        Me.itmRow.Name = "itmRow"
+        Me.itmRow.Size = New System.Drawing.Size(44, 20)
+        Me.itmRow.Text = ""
+        '
+        'itmRowShowTabsSpaces
+        '
+        Me.itmRowShowTabsSpaces.CheckOnClick = True
+        Me.itmRowShowTabsSpaces.Name = "itmRowShowTabsSpaces"
+        Me.itmRowShowTabsSpaces.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+                    Or System.Windows.Forms.Keys.T), System.Windows.Forms.Keys)
+        Me.itmRowShowTabsSpaces.Size = New System.Drawing.Size(230, 22)
+        Me.itmRowShowTabsSpaces.Text = "Show Tabs &and Spaces"
+        '
+        'itmHorizontalRuler
+        '
+        Me.itmHorizontalRuler.CheckOnClick = True
+        Me.itmHorizontalRuler.Name = "itmHorizontalRuler"
+        Me.itmHorizontalRuler.ShortcutKeys = System.Windows.Forms.Keys.F10
+        Me.itmHorizontalRuler.Size = New System.Drawing.Size(230, 22)
+        Me.itmHorizontalRuler.Text = "Show Horizontal Ruler"
+        '
+        'itmRowFormatJustified
+        '
+        Me.itmRowFormatJustified.Name = "itmRowFormatJustified"
+        Me.itmRowFormatJustified.ShortcutKeys = System.Windows.Forms.Keys.F11
+        Me.itmRowFormatJustified.Size = New System.Drawing.Size(230, 22)
+        Me.itmRowFormatJustified.Text = "Fo&rmat Justified"
+        '
+        'itmRowInserttab
+        '
+        Me.itmRowInserttab.Name = "itmRowInserttab"
+        Me.itmRowInserttab.Size = New System.Drawing.Size(230, 22)
+        Me.itmRowInserttab.Text = "Insert &Tab"
+        '
+        'ToolStripSeparator40
+        '
+        Me.ToolStripSeparator40.Name = "ToolStripSeparator40"
+        Me.ToolStripSeparator40.Size = New System.Drawing.Size(227, 6)
+        '
+        'itmLineInsertSpaces
+        '
+        Me.itmLineInsertSpaces.Name = "itmLineInsertSpaces"
+        Me.itmLineInsertSpaces.Size = New System.Drawing.Size(230, 22)
+        Me.itmLineInsertSpaces.Text = "Insert S&paces"
+        '
+        'itmLineConvertTabsToSpaces
+        '
+        Me.itmLineConvertTabsToSpaces.Name = "itmLineConvertTabsToSpaces"
+        Me.itmLineConvertTabsToSpaces.Size = New System.Drawing.Size(230, 22)
+        Me.itmLineConvertTabsToSpaces.Text = "Convert Tab's to Space's"
+        '
+        'itmLineConvertSpacesToTabs
+        '
+        Me.itmLineConvertSpacesToTabs.Name = "itmLineConvertSpacesToTabs"
+        Me.itmLineConvertSpacesToTabs.Size = New System.Drawing.Size(230, 22)
+        Me.itmLineConvertSpacesToTabs.Text = "Convert S&pace's to Tab's"
+        '
+        'ToolStripSeparator41
+        '
+        Me.ToolStripSeparator41.Name = "ToolStripSeparator41"
+        Me.ToolStripSeparator41.Size = New System.Drawing.Size(227, 6)
+        '
+        'itmRowAutomaticIndentationSettings
+        '
+        Me.itmRowAutomaticIndentationSettings.Checked = True
+        Me.itmRowAutomaticIndentationSettings.CheckOnClick = True
+        Me.itmRowAutomaticIndentationSettings.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmRowAutomaticIndentationSettings.Name = "itmRowAutomaticIndentationSettings"
+        Me.itmRowAutomaticIndentationSettings.Size = New System.Drawing.Size(230, 22)
+        Me.itmRowAutomaticIndentationSettings.Text = "Automatic Indentation Settings"
+        '
+        'itmLineTabSettings
+        '
+        Me.itmLineTabSettings.Checked = True
+        Me.itmLineTabSettings.CheckOnClick = True
+        Me.itmLineTabSettings.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmLineTabSettings.Name = "itmLineTabSettings"
+        Me.itmLineTabSettings.Size = New System.Drawing.Size(230, 22)
+        Me.itmLineTabSettings.Text = "Tab Settings"
+        '
+        'itmRowTrimWhiteSpace
+        '
+        Me.itmRowTrimWhiteSpace.Checked = True
+        Me.itmRowTrimWhiteSpace.CheckOnClick = True
+        Me.itmRowTrimWhiteSpace.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmRowTrimWhiteSpace.Name = "itmRowTrimWhiteSpace"
+        Me.itmRowTrimWhiteSpace.Size = New System.Drawing.Size(230, 22)
+        Me.itmRowTrimWhiteSpace.Text = "Trim Whitespace"
+        '
+        'ItmRowExtraSpein
+        '
+        Me.ItmRowExtraSpein.Checked = True
+        Me.ItmRowExtraSpein.CheckOnClick = True
+        Me.ItmRowExtraSpein.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.ItmRowExtraSpein.Name = "ItmRowExtraSpein"
+        Me.ItmRowExtraSpein.Size = New System.Drawing.Size(230, 22)
+        Me.ItmRowExtraSpein.Text = "Extra Space In A Line"
+        '
+        'itmRowAddLineSpacing
+        '
+        Me.itmRowAddLineSpacing.CheckOnClick = True
+        Me.itmRowAddLineSpacing.Name = "itmRowAddLineSpacing"
+        Me.itmRowAddLineSpacing.Size = New System.Drawing.Size(230, 22)
+        Me.itmRowAddLineSpacing.Text = "Add Line Spacing"
+        '
+        'itmRowRemoveLineSpacing
+        '
+        Me.itmRowRemoveLineSpacing.CheckOnClick = True
+        Me.itmRowRemoveLineSpacing.Name = "itmRowRemoveLineSpacing"
+        Me.itmRowRemoveLineSpacing.Size = New System.Drawing.Size(230, 22)
+        Me.itmRowRemoveLineSpacing.Text = "Remove Line Spacing"
+        '
+        'itmMenuText
+        '
+        Me.itmMenuText.CheckOnClick = True
+        Me.itmMenuText.Name = "itmMenuText"
+        Me.itmMenuText.Size = New System.Drawing.Size(230, 22)
+        Me.itmMenuText.Text = "&Text"
+        '
+        'itmMenuTextTextEditing
+        '
+        Me.itmMenuTextTextEditing.CheckOnClick = True
+        Me.itmMenuTextTextEditing.Name = "itmMenuTextTextEditing"
+        Me.itmMenuTextTextEditing.Size = New System.Drawing.Size(230, 22)
+        Me.itmMenuTextTextEditing.Text = "Text &Editing"
+        '
+        'itmGroupUnsortedItems
+        '
+        Me.itmGroupUnsortedItems.Checked = True
+        Me.itmGroupUnsortedItems.CheckOnClick = True
+        Me.itmGroupUnsortedItems.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmGroupUnsortedItems.Name = "itmGroupUnsortedItems"
+        Me.itmGroupUnsortedItems.Size = New System.Drawing.Size(230, 22)
+        Me.itmGroupUnsortedItems.Text = "Group Unsorted Items"
+        '
+        'itmSortGroups
+        '
+        Me.itmSortGroups.CheckOnClick = True
+        Me.itmSortGroups.Name = "itmSortGroups"
+        Me.itmSortGroups.Size = New System.Drawing.Size(230, 22)
+        Me.itmSortGroups.Text = "Sort Groups"
+        '
+        'ToolStripSeparator42
+        '
+        Me.ToolStripSeparator42.Name = "ToolStripSeparator42"
+        Me.ToolStripSeparator42.Size = New System.Drawing.Size(227, 6)
+        '
+        'toolsmenuSortAsc
+        '
+        Me.toolsmenuSortAsc.Name = "toolsmenuSortAsc"
+        Me.toolsmenuSortAsc.Size = New System.Drawing.Size(230, 22)
+        Me.toolsmenuSortAsc.Text = "S&ort Ascending"
+        '
+        'toolsmenuSortDesc
+        '
+        Me.toolsmenuSortDesc.Name = "toolsmenuSortDesc"
+        Me.toolsmenuSortDesc.Size = New System.Drawing.Size(230, 22)
+        Me.toolsmenuSortDesc.Text = "So&rt Descending"
+        '
+        'ToolStripSeparator43
+        '
+        Me.ToolStripSeparator43.Name = "ToolStripSeparator43"
+        Me.ToolStripSeparator43.Size = New System.Drawing.Size(227, 6)
+        '
+        'itmDecodeHTMLtags
+        '
+        Me.itmDecodeHTMLtags.Enabled = False
+        Me.itmDecodeHTMLtags.Name = "itmDecodeHTMLtags"
+        Me.itmDecodeHTMLtags.Size = New System.Drawing.Size(230, 22)
+        Me.itmDecodeHTMLtags.Text = "Decode HTML tags"
+        '
+        'itmTextfontsize
+        '
+        Me.itmTextfontsize.Enabled = False
+        Me.itmTextfontsize.Name = "itmTextfontsize"
+        Me.itmTextfontsize.Size = New System.Drawing.Size(230, 22)
+        Me.itmTextfontsize.Text = "Te&xt font size"
+        '
+        'ToolStripSeparator44
+        '
+        Me.ToolStripSeparator44.Name = "ToolStripSeparator44"
+        Me.ToolStripSeparator44.Size = New System.Drawing.Size(227, 6)
+        '
+        'itmSpelling
+        '
+        Me.itmSpelling.Checked = True
+        Me.itmSpelling.CheckOnClick = True
+        Me.itmSpelling.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.itmSpelling.Name = "itmSpelling"
+        Me.itmSpelling.Size = New System.Drawing.Size(230, 22)
+        Me.itmSpelling.Text = "Sp&elling"
+        '
+        'menuHot
+        '
+        Me.menuHot.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.menuHot.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmDefaultFontSize, Me.itmSetFontSize, Me.ToolStripSeparator45})
+        Me.menuHot.Name = "menuHot"
+        Me.menuHot.Size = New System.Drawing.Size(63, 20)
+        Me.menuHot.Text = ""
+        '
+        'itmDefaultFontSize
+        '
+        Me.itmDefaultFontSize.Name = "itmDefaultFontSize"
+        Me.itmDefaultFontSize.Size = New System.Drawing.Size(184, 22)
+        Me.itmDefaultFontSize.Text = "Restore Default Font Size"
+        '
+        'itmSetFontSize
+        '
+        Me.itmSetFontSize.Name = "itmSetFontSize"
+        Me.itmSetFontSize.Size = New System.Drawing.Size(184, 22)
+        Me.itmSetFontSize.Text = "Set Font Size"
+        '
+        'ToolStripSeparator45
+        '
+        Me.ToolStripSeparator45.Name = "ToolStripSeparator45"
+        Me.ToolStripSeparator45.Size = New System.Drawing.Size(181, 6)
+        '
+        'menuTools
+        '
+        Me.menuTools.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.menuTools.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmIncreaseFontSize, Me.itmDecreaseFontSize})
+        Me.menuTools.Name = "menuTools"
+        Me.menuTools.Size = New System.Drawing.Size(93, 20)
+        Me.menuTools.Text = ""
+        '
+        'itmIncreaseFontSize
+        '
+        Me.itmIncreaseFontSize.Name = "itmIncreaseFontSize"
+        Me.itmIncreaseFontSize.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Alt) _
+                    Or System.Windows.Forms.Keys.L), System.Windows.Forms.Keys)
+        Me.itmIncreaseFontSize.Size = New System.Drawing.Size(238, 22)
+        Me.itmIncreaseFontSize.Text = "&Increase Font Size"
+        '
+        'itmDecreaseFontSize
+        '
+        Me.itmDecreaseFontSize.Name = "itmDecreaseFontSize"
+        Me.itmDecreaseFontSize.Size = New System.Drawing.Size(238, 22)
+        Me.itmDecreaseFontSize.Text = "&Decrease Font Size"
+        '
+        'menuFormat
+        '
+        Me.menuFormat.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.menuFormat.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmFormatItem1, Me.itmFormatItem2, Me.itmFormatItem3, Me.ToolStripSeparator46, Me.itmFormatItem4, Me.itmFormatItem5, Me.itmFormatItem6, Me.ToolStripSeparator47, Me.itmFormatItem7, Me.ToolStripSeparator48, Me.itmFormatItem8, Me.itmFormatItem9, Me.itmFormatItem10})
+        Me.menuFormat.Name = "menuFormat"
+        Me.menuFormat.Size = New System.Drawing.Size(44, 20)
+        Me.menuFormat.Text = "Format"
+        '
+        'itmFormatItem1
+        '
+        Me.itmFormatItem1.Name = "itmFormatItem1"
+        Me.itmFormatItem1.ShortcutKeys = System.Windows.Forms.Keys.F1
+        Me.itmFormatItem1.Size = New System.Drawing.Size(178, 22)
+        Me.itmFormatItem1.Text = ""
+        '
+        'itmFormatItem2
+        '
+        Me.itmFormatItem2.Name = "itmFormatItem2"
+        Me.itmFormatItem2.Size = New System.Drawing.Size(178, 22)
+        Me.itmFormatItem2.Text = ""
+        '
+        'itmFormatItem3
+        '
+        Me.itmFormatItem3.Name = "itmFormatItem3"
+        Me.itmFormatItem3.Size = New System.Drawing.Size(178, 22)
+        Me.itmFormatItem3.Text = ""
+        '
+        'ToolStripSeparator46
+        '
+        Me.ToolStripSeparator46.Name = "ToolStripSeparator46"
+        Me.ToolStripSeparator46.Size = New System.Drawing.Size(175, 6)
+        '
+        'itmFormatItem4
+        '
+        Me.itmFormatItem4.Name = "itmFormatItem4"
+        Me.itmFormatItem4.Size = New System.Drawing.Size(178, 22)
+        Me.itmFormatItem4.Text = ""
+        '
+        'itmFormatItem5
+        '
+        Me.itmFormatItem5.Name = "itmFormatItem5"
+        Me.itmFormatItem5.Size = New System.Drawing.Size(178, 22)
+        Me.itmFormatItem5.Text = ""
+        '
+        'itmFormatItem6
+        '
+        Me.itmFormatItem6.Name = "itmFormatItem6"
+        Me.itmFormatItem6.Size = New System.Drawing.Size(178, 22)
+        Me.itmFormatItem6.Text = ""
+        '
+        'ToolStripSeparator47
+        '
+        Me.ToolStripSeparator47.Name = "ToolStripSeparator47"
+        Me.ToolStripSeparator47.Size = New System.Drawing.Size(175, 6)
+        '
+        'itmFormatItem7
+        '
+        Me.itmFormatItem7.Name = "itmFormatItem7"
+        Me.itmFormatItem7.Size = New System.Drawing.Size(178, 22)
+        Me.itmFormatItem7.Text = ""
+        '
+        'ToolStripSeparator48
+        '
+        Me.ToolStripSeparator48.Name = "ToolStripSeparator48"
+        Me.ToolStripSeparator48.Size = New System.Drawing.Size(175, 6)
+        '
+        'itmFormatItem8
+        '
+        Me.itmFormatItem8.Name = "itmFormatItem8"
+        Me.itmFormatItem8.Size = New System.Drawing.Size(178, 22)
+        Me.itmFormatItem8.Text = ""
+        '
+        'itmFormatItem9
+        '
+        Me.itmFormatItem9.Name = "itmFormatItem9"
+        Me.itmFormatItem9.Size = New System.Drawing.Size(178, 22)
+        Me.itmFormatItem9.Text = ""
+        '
+        'itmFormatItem10
+        '
+        Me.itmFormatItem10.Name = "itmFormatItem10"
+        Me.itmFormatItem10.Size = New System.Drawing.Size(178, 22)
+        Me.itmFormatItem10.Text = ""
+        '
+        'menuHelp
+        '
+        Me.menuHelp.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.menuHelp.Checked = True
+        Me.menuHelp.CheckState = System.Windows.Forms.CheckState.Indeterminate
+        Me.menuHelp.Name = "menuHelp"
+        Me.menuHelp.Size = New System.Drawing.Size(26, 20)
+        Me.menuHelp.Text = ""
+        Me.menuHelp.ToolTipText = ""
+        '
+        'itmSaveStatusOnClose
+        '
+        Me.itmSaveStatusOnClose.Description = ""
+        Me.itmSaveStatusOnClose.SelectedPath = ""
+        Me.itmSaveStatusOnClose.Tag = ""
+        '
+        'StatusStrip1
+        '
+        Me.StatusStrip1.BackColor = System.Drawing.SystemColors.Control
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.statusRow, Me.statusCol, Me.statusSchemaLabel, Me.statusSchema, Me.statusEncodingLabel, Me.statusEncoding, Me.statusCulture, Me.statusItems, Me.ToolStripStatusPluginLabel, Me.ToolStripStatusReadOnly, Me.ToolStripStatusOverwriteMode})
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 355)
+        Me.StatusStrip1.Name = "StatusStrip1"
+        Me.StatusStrip1.Size = New System.Drawing.Size(497, 22)
+        Me.StatusStrip1.TabIndex = 2
+        Me.StatusStrip1.Text = "StatusStrip1"
+        '
+        'statusRow
+        '
+        Me.statusRow.Name = "statusRow"
+        Me.statusRow.Size = New System.Drawing.Size(23, 17)
+        Me.statusRow.Text = "Row"
+        '
+        'statusCol
+        '
+        Me.statusCol.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.statusCol.ForeColor = System.Drawing.Color.Gray
+        Me.statusCol.Name = "statusCol"
+        Me.statusCol.Size = New System.Drawing.Size(10, 17)
+        Me.statusCol.Text = "."
+        '
+        'statusSchemaLabel
+        '
+        Me.statusSchemaLabel.Name = "statusSchemaLabel"
+        Me.statusSchemaLabel.Size = New System.Drawing.Size(28, 17)
+        Me.statusSchemaLabel.Text = "Tab"
+        '
+        'statusSchema
+        '
+        Me.statusSchema.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.statusSchema.ForeColor = System.Drawing.Color.Gray
+        Me.statusSchema.Name = "statusSchema"
+        Me.statusSchema.Size = New System.Drawing.Size(10, 17)
+        Me.statusSchema.Text = "."
+        '
+        'statusEncodingLabel
+        '
+        Me.statusEncodingLabel.Name = "statusEncodingLabel"
+        Me.statusEncodingLabel.Size = New System.Drawing.Size(115, 17)
+        Me.statusEncodingLabel.Text = "Document Encoding"
+        '
+        'statusEncoding
+        '
+        Me.statusEncoding.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.statusEncoding.ForeColor = System.Drawing.Color.Gray
+        Me.statusEncoding.Name = "statusEncoding"
+        Me.statusEncoding.Size = New System.Drawing.Size(10, 17)
+        Me.statusEncoding.Text = "."
+        '
+        'statusCulture
+        '
+        Me.statusCulture.Name = "statusCulture"
+        Me.statusCulture.Size = New System.Drawing.Size(68, 17)
+        Me.statusCulture.Text = "Regional Ops"
+        '
+        'statusItems
+        '
+        Me.statusItems.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.statusItems.ForeColor = System.Drawing.Color.Gray
+        Me.statusItems.Name = "statusItems"
+        Me.statusItems.Size = New System.Drawing.Size(10, 17)
+        Me.statusItems.Text = "0"
+        '
+        'ToolStripStatusPluginLabel
+        '
+        Me.ToolStripStatusPluginLabel.Name = "ToolStripStatusPluginLabel"
+        Me.ToolStripStatusPluginLabel.Size = New System.Drawing.Size(69, 17)
+        Me.ToolStripStatusPluginLabel.Text = "ExtensionID"
+        '
+        'ToolStripStatusReadOnly
+        '
+        Me.ToolStripStatusReadOnly.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripStatusReadOnly.ForeColor = System.Drawing.Color.Gray
+        Me.ToolStripStatusReadOnly.Name = "ToolStripStatusReadOnly"
+        Me.ToolStripStatusReadOnly.Size = New System.Drawing.Size(10, 17)
+        Me.ToolStripStatusReadOnly.Text = "."
+        Me.ToolStripStatusReadOnly.Visible = False
+        '
+        'ToolStripStatusOverwriteMode
+        '
+        Me.ToolStripStatusOverwriteMode.Name = "ToolStripStatusOverwriteMode"
+        Me.ToolStripStatusOverwriteMode.Size = New System.Drawing.Size(87, 17)
+        Me.ToolStripStatusOverwriteMode.Text = "Overwrite Mode"
+        Me.ToolStripStatusOverwriteMode.Visible = False
+        '
+        'ColorDialog
+        '
+        Me.ColorDialog.FullOpen = True
+        '
+        'FontDialog
+        '
+        Me.FontDialog.ShowApply = True
+        '
+        'mnuSchemaMenu
+        '
+        Me.mnuSchemaMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmOpenFileContaingCM, Me.mnuOpenFolderContainingCM, Me.itmCutToSchema, Me.itmDeleteSchemaCM, Me.ToolStripSeparator67, Me.itmRemoveSchemafromToolbar, Me.itmSchemaAddMenuItem, Me.ToolStripSeparator68, Me.itmFavoritesToMenuItem, Me.itmSchemaItem10, Me.itmSchemaItem11, Me.itmSchemaItem12, Me.itmSchemaItem13})
+        Me.mnuSchemaMenu.Name = "mnuSchemaMenu"
+        Me.mnuSchemaMenu.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.mnuSchemaMenu.Size = New System.Drawing.Size(151, 258)
+        '
+        'itmOpenFileContaingCM
+        '
+        Me.itmOpenFileContaingCM.Name = "itmOpenFileContaingCM"
+        Me.itmOpenFileContaingCM.Size = New System.Drawing.Size(150, 22)
+        Me.itmOpenFileContaingCM.Text = "Open File Containing"
+        '
+        'mnuOpenFolderContainingCM
+        '
+        Me.mnuOpenFolderContainingCM.Name = "mnuOpenFolderContainingCM"
+        Me.mnuOpenFolderContainingCM.Size = New System.Drawing.Size(150, 22)
+        Me.mnuOpenFolderContainingCM.Text = "Open Containing Folder"
+        '
+        'itmCutToSchema
+        '
+        Me.itmCutToSchema.Name = "itmCutToSchema"
+        Me.itmCutToSchema.Size = New System.Drawing.Size(150, 22)
+        Me.itmCutToSchema.Text = "Collapse To Schema"
+        '
+        'itmDeleteSchemaCM
+        '
+        Me.itmDeleteSchemaCM.Name = "itmDeleteSchemaCM"
+        Me.itmDeleteSchemaCM.Size = New System.Drawing.Size(150, 22)
+        Me.itmDeleteSchemaCM.Text = "Delete Current Schema"
+        '
+        'ToolStripSeparator67
+        '
+        Me.ToolStripSeparator67.Name = "ToolStripSeparator67"
+        Me.ToolStripSeparator67.Size = New System.Drawing.Size(147, 6)
+        '
+        'itmRemoveSchemafromToolbar
+        '
+        Me.itmRemoveSchemafromToolbar.Name = "itmRemoveSchemafromToolbar"
+        Me.itmRemoveSchemafromToolbar.Size = New System.Drawing.Size(150, 22)
+        Me.itmRemoveSchemafromToolbar.Text = "Remove Schema"
+        '
+        'itmSchemaAddMenuItem
+        '
+        Me.itmSchemaAddMenuItem.Name = "itmSchemaAddMenuItem"
+        Me.itmSchemaAddMenuItem.Size = New System.Drawing.Size(150, 22)
+        Me.itmSchemaAddMenuItem.Text = "Add to New Schema"
+        '
+        'ToolStripSeparator68
+        '
+        Me.ToolStripSeparator68.Name = "ToolStripSeparator68"
+        Me.ToolStripSeparator68.Size = New System.Drawing.Size(147, 6)
+        '
+        'itmFavoritesToMenuItem
+        '
+        Me.itmFavoritesToMenuItem.Name = "itmFavoritesToMenuItem"
+        Me.itmFavoritesToMenuItem.Size = New System.Drawing.Size(150, 22)
+        Me.itmFavoritesToMenuItem.Text = "Add To Favorites"
+        '
+        'itmSchemaItem10
+        '
+        Me.itmSchemaItem10.Name = "itmSchemaItem10"
+        Me.itmSchemaItem10.Size = New System.Drawing.Size(150, 22)
+        Me.itmSchemaItem10.Text = ""
+        '
+        'itmSchemaItem11
+        '
+        Me.itmSchemaItem11.Name = "itmSchemaItem11"
+        Me.itmSchemaItem11.Size = New System.Drawing.Size(150, 22)
+        Me.itmSchemaItem11.Text = ""
+        '
+        'itmSchemaItem12
+        '
+        Me.itmSchemaItem12.Name = "itmSchemaItem12"
+        Me.itmSchemaItem12.Size = New System.Drawing.Size(150, 22)
+        Me.itmSchemaItem12.Text = ""
+        '
+        'itmSchemaItem13
+        '
+        Me.itmSchemaItem13.Name = "itmSchemaItem13"
+        Me.itmSchemaItem13.Size = New System.Drawing.Size(150, 22)
+        Me.itmSchemaItem13.Text = ""
+        '
+        'itmStayOnTop
+        '
+        Me.itmStayOnTop.Enabled = True
+        '
+        'ToolbarDocumentsVertical
+        '
+        Me.ToolbarDocumentsVertical.AllowItemReorder = True
+        Me.ToolbarDocumentsVertical.BackColor = System.Drawing.SystemColors.Control
+        Me.ToolbarDocumentsVertical.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.toolsSchemaCombo, Me.toolsFontCombo, Me.toolsbuttonSaveSchema, Me.toolsbuttonNewSchema, Me.toolsbuttonAddFavoritToTab, Me.toolsbuttonOpenFavorite, Me.ToolStripSeparator77, Me.toolsbuttonRichText, Me.toolsbuttonNotePad, Me.toolsbuttonBulletRichText, Me.tbtnCodeCompletion, Me.toolBtnFormatHTMLWithHTMLTidy, Me.toolbarbuttonSystemEditor, Me.toolbarbuttonExtra, Me.ToolStripSeparator73, Me.toolsbuttonFind})
+        Me.ToolbarDocumentsVertical.Location = New System.Drawing.Point(0, 24)
+        Me.ToolbarDocumentsVertical.Name = "ToolbarDocumentsVertical"
+        Me.ToolbarDocumentsVertical.Padding = New System.Windows.Forms.Padding(0, 2, 1, 4)
+        Me.ToolbarDocumentsVertical.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.ToolbarDocumentsVertical.Size = New System.Drawing.Size(497, 29)
+        Me.ToolbarDocumentsVertical.TabIndex = 4
+        Me.ToolbarDocumentsVertical.Text = "ToolStrip3"
+        '
+        'toolsSchemaCombo
+        '
+        Me.toolsSchemaCombo.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Append
+        Me.toolsSchemaCombo.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.toolsSchemaCombo.DropDownHeight = 306
+        Me.toolsSchemaCombo.DropDownWidth = 206
+        Me.toolsSchemaCombo.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.toolsSchemaCombo.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
+        Me.toolsSchemaCombo.IntegralHeight = False
+        Me.toolsSchemaCombo.Name = "toolsSchemaCombo"
+        Me.toolsSchemaCombo.Size = New System.Drawing.Size(106, 23)
+        Me.toolsSchemaCombo.Text = "Schema"
+        Me.toolsSchemaCombo.ToolTipText = "Schema"
+        '
+        'toolsFontCombo
+        '
+        Me.toolsFontCombo.DropDownHeight = 200
+        Me.toolsFontCombo.DropDownWidth = 75
+        Me.toolsFontCombo.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.toolsFontCombo.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
+        Me.toolsFontCombo.IntegralHeight = False
+        Me.toolsFontCombo.MaxLength = 2
+        Me.toolsFontCombo.MergeAction = System.Windows.Forms.MergeAction.MatchOnly
+        Me.toolsFontCombo.Name = "toolsFontCombo"
+        Me.toolsFontCombo.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.toolsFontCombo.Size = New System.Drawing.Size(75, 23)
+        Me.toolsFontCombo.Text = "14"
+        Me.toolsFontCombo.ToolTipText = "Font Size"
+        '
+        'toolsbuttonSaveSchema
+        '
+        Me.toolsbuttonSaveSchema.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.toolsbuttonSaveSchema.Image = CType(resources.GetObject("toolsbuttonSaveSchema.Image"), System.Drawing.Image)
+        Me.toolsbuttonSaveSchema.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.toolsbuttonSaveSchema.Name = "toolsbuttonSaveSchema"
+        Me.toolsbuttonSaveSchema.Size = New System.Drawing.Size(23, 20)
+        Me.toolsbuttonSaveSchema.Text = "Save Schema"
+        '
+        'toolsbuttonNewSchema
+        '
+        Me.toolsbuttonNewSchema.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.toolsbuttonNewSchema.Image = CType(resources.GetObject("toolsbuttonNewSchema.Image"), System.Drawing.Image)
+        Me.toolsbuttonNewSchema.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.toolsbuttonNewSchema.Name = "toolsbuttonNewSchema"
+        Me.toolsbuttonNewSchema.Size = New System.Drawing.Size(23, 20)
+        Me.toolsbuttonNewSchema.Text = "New Sch&ema"
+        '
+        'toolsbuttonAddFavoritToTab
+        '
+        Me.toolsbuttonAddFavoritToTab.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.toolsbuttonAddFavoritToTab.Image = CType(resources.GetObject("toolsbuttonAddFavoritToTab.Image"), System.Drawing.Image)
+        Me.toolsbuttonAddFavoritToTab.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.toolsbuttonAddFavoritToTab.Name = "toolsbuttonAddFavoritToTab"
+        Me.toolsbuttonAddFavoritToTab.Size = New System.Drawing.Size(23, 20)
+        Me.toolsbuttonAddFavoritToTab.Text = "Add Favorite to Tab"
+        '
+        'toolsbuttonOpenFavorite
+        '
+        Me.toolsbuttonOpenFavorite.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.toolsbuttonOpenFavorite.Image = CType(resources.GetObject("toolsbuttonOpenFavorite.Image"), System.Drawing.Image)
+        Me.toolsbuttonOpenFavorite.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.toolsbuttonOpenFavorite.Name = "toolsbuttonOpenFavorite"
+        Me.toolsbuttonOpenFavorite.Size = New System.Drawing.Size(23, 20)
+        Me.toolsbuttonOpenFavorite.Text = "Add Schema as a Favorite"
+        '
+        'ToolStripSeparator77
+        '
+        Me.ToolStripSeparator77.Name = "ToolStripSeparator77"
+        Me.ToolStripSeparator77.Size = New System.Drawing.Size(6, 23)
+        '
+        'toolsbuttonRichText
+        '
+        Me.toolsbuttonRichText.Checked = True
+        Me.toolsbuttonRichText.CheckOnClick = True
+        Me.toolsbuttonRichText.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.toolsbuttonRichText.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.toolsbuttonRichText.Image = CType(resources.GetObject("toolsbuttonRichText.Image"), System.Drawing.Image)
+        Me.toolsbuttonRichText.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.toolsbuttonRichText.Name = "toolsbuttonRichText"
+        Me.toolsbuttonRichText.Size = New System.Drawing.Size(23, 20)
+        Me.toolsbuttonRichText.Text = "Rich Text"
+        '
+        'toolsbuttonNotePad
+        '
+        Me.toolsbuttonNotePad.CheckOnClick = True
+        Me.toolsbuttonNotePad.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.toolsbuttonNotePad.Image = CType(resources.GetObject("toolsbuttonNotePad.Image"), System.Drawing.Image)
+        Me.toolsbuttonNotePad.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.toolsbuttonNotePad.Name = "toolsbuttonNotePad"
+        Me.toolsbuttonNotePad.Size = New System.Drawing.Size(23, 20)
+        Me.toolsbuttonNotePad.Text = "Plain Text Edit"
+        '
+        'toolsbuttonBulletRichText
+        '
+        Me.toolsbuttonBulletRichText.CheckOnClick = True
+        Me.toolsbuttonBulletRichText.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.toolsbuttonBulletRichText.Image = CType(resources.GetObject("toolsbuttonBulletRichText.Image"), System.Drawing.Image)
+        Me.toolsbuttonBulletRichText.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.toolsbuttonBulletRichText.Name = "toolsbuttonBulletRichText"
+        Me.toolsbuttonBulletRichText.Size = New System.Drawing.Size(23, 20)
+        Me.toolsbuttonBulletRichText.Text = "Start bullets"
+        '
+        'tbtnCodeCompletion
+        '
+        Me.tbtnCodeCompletion.CheckOnClick = True
+        Me.tbtnCodeCompletion.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnCodeCompletion.Image = CType(resources.GetObject("tbtnCodeCompletion.Image"), System.Drawing.Image)
+        Me.tbtnCodeCompletion.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnCodeCompletion.Name = "tbtnCodeCompletion"
+        Me.tbtnCodeCompletion.Size = New System.Drawing.Size(23, 20)
+        Me.tbtnCodeCompletion.Text = "Use Auto Completon"
+        '
+        'toolBtnFormatHTMLWithHTMLTidy
+        '
+        Me.toolBtnFormatHTMLWithHTMLTidy.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.toolBtnFormatHTMLWithHTMLTidy.Enabled = False
+        Me.toolBtnFormatHTMLWithHTMLTidy.Image = CType(resources.GetObject("toolBtnFormatHTMLWithHTMLTidy.Image"), System.Drawing.Image)
+        Me.toolBtnFormatHTMLWithHTMLTidy.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.toolBtnFormatHTMLWithHTMLTidy.Name = "toolBtnFormatHTMLWithHTMLTidy"
+        Me.toolBtnFormatHTMLWithHTMLTidy.Size = New System.Drawing.Size(23, 20)
+        Me.toolBtnFormatHTMLWithHTMLTidy.Text = "Format HTML"
+        '
+        'toolbarbuttonSystemEditor
+        '
+        Me.toolbarbuttonSystemEditor.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.toolbarbuttonSystemEditor.Enabled = False
+        Me.toolbarbuttonSystemEditor.Image = CType(resources.GetObject("toolbarbuttonSystemEditor.Image"), System.Drawing.Image)
+        Me.toolbarbuttonSystemEditor.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.toolbarbuttonSystemEditor.Name = "toolbarbuttonSystemEditor"
+        Me.toolbarbuttonSystemEditor.Size = New System.Drawing.Size(23, 20)
+        Me.toolbarbuttonSystemEditor.Text = "Open File in an External Editor"
+        '
+        'toolbarbuttonExtra
+        '
+        Me.toolbarbuttonExtra.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.toolbarbuttonExtra.Enabled = False
+        Me.toolbarbuttonExtra.Image = CType(resources.GetObject("toolbarbuttonExtra.Image"), System.Drawing.Image)
+        Me.toolbarbuttonExtra.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.toolbarbuttonExtra.Name = "toolbarbuttonExtra"
+        Me.toolbarbuttonExtra.Size = New System.Drawing.Size(23, 20)
+        Me.toolbarbuttonExtra.Text = ""
+        '
+        'ToolStripSeparator73
+        '
+        Me.ToolStripSeparator73.Name = "ToolStripSeparator73"
+        Me.ToolStripSeparator73.Size = New System.Drawing.Size(6, 23)
+        '
+        'toolsbuttonFind
+        '
+        Me.toolsbuttonFind.CheckOnClick = True
+        Me.toolsbuttonFind.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.toolsbuttonFind.Image = CType(resources.GetObject("toolsbuttonFind.Image"), System.Drawing.Image)
+        Me.toolsbuttonFind.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.toolsbuttonFind.Name = "toolsbuttonFind"
+        Me.toolsbuttonFind.Size = New System.Drawing.Size(23, 20)
+        Me.toolsbuttonFind.Text = "Change to Vertical Taskbar"
+        '
+        'statusStripTopPanel
+        '
+        Me.statusStripTopPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.statusStripTopPanel.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tbtnCalculatorHolder, Me.tbnRowCollapseRegions, Me.tbtnCollapseRowSection, Me.tbtnToggleFoldOnRow, Me.tbnExpandRow, Me.tbtnExpandRowSection, Me.ToolStripSeparator51, Me.tbtnRowExpandAllRegions, Me.tbtnToolbar9, Me.ToolStripSeparator52, Me.tbtnToolbar11, Me.tbtnToolbar12, Me.tbtnToolbar13, Me.ToolStripSeparator53, Me.tbtnToolbar15, Me.tbtnToolbar16, Me.ToolStripSeparator54, Me.tbtnToolbar18, Me.tbtnToolbar19, Me.ToolStripSeparator55, Me.tbtnToolbar21, Me.tbtnToolbar22, Me.tbtnToolbar23, Me.ToolStripSeparator56, Me.tbtnToolbar25})
+        Me.statusStripTopPanel.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
+        Me.statusStripTopPanel.Location = New System.Drawing.Point(0, 53)
+        Me.statusStripTopPanel.Name = "statusStripTopPanel"
+        Me.statusStripTopPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.statusStripTopPanel.Size = New System.Drawing.Size(497, 25)
+        Me.statusStripTopPanel.TabIndex = 5
+        Me.statusStripTopPanel.Text = "ToolStrip1"
+        '
+        'tbtnCalculatorHolder
+        '
+        Me.tbtnCalculatorHolder.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnCalculatorHolder.Image = CType(resources.GetObject("tbtnCalculatorHolder.Image"), System.Drawing.Image)
+        Me.tbtnCalculatorHolder.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnCalculatorHolder.Name = "tbtnCalculatorHolder"
+        Me.tbtnCalculatorHolder.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnCalculatorHolder.Text = "Calculator Holder"
+        '
+        'tbnRowCollapseRegions
+        '
+        Me.tbnRowCollapseRegions.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbnRowCollapseRegions.Image = CType(resources.GetObject("tbnRowCollapseRegions.Image"), System.Drawing.Image)
+        Me.tbnRowCollapseRegions.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbnRowCollapseRegions.Name = "tbnRowCollapseRegions"
+        Me.tbnRowCollapseRegions.Size = New System.Drawing.Size(23, 22)
+        Me.tbnRowCollapseRegions.Text = "Collapse All Regions"
+        '
+        'tbtnCollapseRowSection
+        '
+        Me.tbtnCollapseRowSection.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnCollapseRowSection.Image = CType(resources.GetObject("tbtnCollapseRowSection.Image"), System.Drawing.Image)
+        Me.tbtnCollapseRowSection.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnCollapseRowSection.Name = "tbtnCollapseRowSection"
+        Me.tbtnCollapseRowSection.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnCollapseRowSection.Text = "Collapse Section"
+        '
+        'tbtnToggleFoldOnRow
+        '
+        Me.tbtnToggleFoldOnRow.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToggleFoldOnRow.Image = CType(resources.GetObject("tbtnToggleFoldOnRow.Image"), System.Drawing.Image)
+        Me.tbtnToggleFoldOnRow.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToggleFoldOnRow.Name = "tbtnToggleFoldOnRow"
+        Me.tbtnToggleFoldOnRow.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToggleFoldOnRow.Text = "Fold Current Line"
+        '
+        'tbnExpandRow
+        '
+        Me.tbnExpandRow.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbnExpandRow.Image = CType(resources.GetObject("tbnExpandRow.Image"), System.Drawing.Image)
+        Me.tbnExpandRow.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbnExpandRow.Name = "tbnExpandRow"
+        Me.tbnExpandRow.Size = New System.Drawing.Size(23, 22)
+        Me.tbnExpandRow.Text = "Expand Current Line"
+        '
+        'tbtnExpandRowSection
+        '
+        Me.tbtnExpandRowSection.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnExpandRowSection.Image = CType(resources.GetObject("tbtnExpandRowSection.Image"), System.Drawing.Image)
+        Me.tbtnExpandRowSection.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnExpandRowSection.Name = "tbtnExpandRowSection"
+        Me.tbtnExpandRowSection.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnExpandRowSection.Text = "Expand All Regions"
+        '
+        'ToolStripSeparator51
+        '
+        Me.ToolStripSeparator51.Name = "ToolStripSeparator51"
+        Me.ToolStripSeparator51.Size = New System.Drawing.Size(6, 25)
+        '
+        'tbtnRowExpandAllRegions
+        '
+        Me.tbtnRowExpandAllRegions.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnRowExpandAllRegions.Enabled = False
+        Me.tbtnRowExpandAllRegions.Image = CType(resources.GetObject("tbtnRowExpandAllRegions.Image"), System.Drawing.Image)
+        Me.tbtnRowExpandAllRegions.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnRowExpandAllRegions.Name = "tbtnRowExpandAllRegions"
+        Me.tbtnRowExpandAllRegions.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnRowExpandAllRegions.Text = "Toggle Fold State on current row"
+        '
+        'tbtnToolbar9
+        '
+        Me.tbtnToolbar9.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToolbar9.Enabled = False
+        Me.tbtnToolbar9.Image = CType(resources.GetObject("tbtnToolbar9.Image"), System.Drawing.Image)
+        Me.tbtnToolbar9.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToolbar9.Name = "tbtnToolbar9"
+        Me.tbtnToolbar9.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToolbar9.Text = ""
+        '
+        'ToolStripSeparator52
+        '
+        Me.ToolStripSeparator52.Name = "ToolStripSeparator52"
+        Me.ToolStripSeparator52.Size = New System.Drawing.Size(6, 25)
+        '
+        'tbtnToolbar11
+        '
+        Me.tbtnToolbar11.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToolbar11.Enabled = False
+        Me.tbtnToolbar11.Image = CType(resources.GetObject("tbtnToolbar11.Image"), System.Drawing.Image)
+        Me.tbtnToolbar11.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToolbar11.Name = "tbtnToolbar11"
+        Me.tbtnToolbar11.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToolbar11.Text = ""
+        '
+        'tbtnToolbar12
+        '
+        Me.tbtnToolbar12.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToolbar12.Enabled = False
+        Me.tbtnToolbar12.Image = CType(resources.GetObject("tbtnToolbar12.Image"), System.Drawing.Image)
+        Me.tbtnToolbar12.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToolbar12.Name = "tbtnToolbar12"
+        Me.tbtnToolbar12.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToolbar12.Text = ""
+        '
+        'tbtnToolbar13
+        '
+        Me.tbtnToolbar13.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToolbar13.Enabled = False
+        Me.tbtnToolbar13.Image = CType(resources.GetObject("tbtnToolbar13.Image"), System.Drawing.Image)
+        Me.tbtnToolbar13.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToolbar13.Name = "tbtnToolbar13"
+        Me.tbtnToolbar13.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToolbar13.Text = ""
+        '
+        'ToolStripSeparator53
+        '
+        Me.ToolStripSeparator53.Name = "ToolStripSeparator53"
+        Me.ToolStripSeparator53.Size = New System.Drawing.Size(6, 25)
+        '
+        'tbtnToolbar15
+        '
+        Me.tbtnToolbar15.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToolbar15.Enabled = False
+        Me.tbtnToolbar15.Image = CType(resources.GetObject("tbtnToolbar15.Image"), System.Drawing.Image)
+        Me.tbtnToolbar15.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToolbar15.Name = "tbtnToolbar15"
+        Me.tbtnToolbar15.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToolbar15.Text = ""
+        '
+        'tbtnToolbar16
+        '
+        Me.tbtnToolbar16.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToolbar16.Enabled = False
+        Me.tbtnToolbar16.Image = CType(resources.GetObject("tbtnToolbar16.Image"), System.Drawing.Image)
+        Me.tbtnToolbar16.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToolbar16.Name = "tbtnToolbar16"
+        Me.tbtnToolbar16.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToolbar16.Text = ""
+        '
+        'ToolStripSeparator54
+        '
+        Me.ToolStripSeparator54.Name = "ToolStripSeparator54"
+        Me.ToolStripSeparator54.Size = New System.Drawing.Size(6, 25)
+        '
+        'tbtnToolbar18
+        '
+        Me.tbtnToolbar18.Checked = True
+        Me.tbtnToolbar18.CheckOnClick = True
+        Me.tbtnToolbar18.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.tbtnToolbar18.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToolbar18.Image = CType(resources.GetObject("tbtnToolbar18.Image"), System.Drawing.Image)
+        Me.tbtnToolbar18.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToolbar18.Name = "tbtnToolbar18"
+        Me.tbtnToolbar18.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToolbar18.Text = ""
+        '
+        'tbtnToolbar19
+        '
+        Me.tbtnToolbar19.CheckOnClick = True
+        Me.tbtnToolbar19.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToolbar19.Image = CType(resources.GetObject("tbtnToolbar19.Image"), System.Drawing.Image)
+        Me.tbtnToolbar19.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToolbar19.Name = "tbtnToolbar19"
+        Me.tbtnToolbar19.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToolbar19.Text = ""
+        '
+        'ToolStripSeparator55
+        '
+        Me.ToolStripSeparator55.Name = "ToolStripSeparator55"
+        Me.ToolStripSeparator55.Size = New System.Drawing.Size(6, 25)
+        '
+        'tbtnToolbar21
+        '
+        Me.tbtnToolbar21.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToolbar21.Image = CType(resources.GetObject("tbtnToolbar21.Image"), System.Drawing.Image)
+        Me.tbtnToolbar21.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToolbar21.Name = "tbtnToolbar21"
+        Me.tbtnToolbar21.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToolbar21.Text = ""
+        '
+        'tbtnToolbar22
+        '
+        Me.tbtnToolbar22.CheckOnClick = True
+        Me.tbtnToolbar22.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToolbar22.Image = CType(resources.GetObject("tbtnToolbar22.Image"), System.Drawing.Image)
+        Me.tbtnToolbar22.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToolbar22.Name = "tbtnToolbar22"
+        Me.tbtnToolbar22.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToolbar22.Text = ""
+        '
+        'tbtnToolbar23
+        '
+        Me.tbtnToolbar23.CheckOnClick = True
+        Me.tbtnToolbar23.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToolbar23.Image = CType(resources.GetObject("tbtnToolbar23.Image"), System.Drawing.Image)
+        Me.tbtnToolbar23.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToolbar23.Name = "tbtnToolbar23"
+        Me.tbtnToolbar23.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToolbar23.Text = ""
+        '
+        'ToolStripSeparator56
+        '
+        Me.ToolStripSeparator56.Name = "ToolStripSeparator56"
+        Me.ToolStripSeparator56.Size = New System.Drawing.Size(6, 25)
+        '
+        'tbtnToolbar25
+        '
+        Me.tbtnToolbar25.CheckOnClick = True
+        Me.tbtnToolbar25.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tbtnToolbar25.Image = CType(resources.GetObject("tbtnToolbar25.Image"), System.Drawing.Image)
+        Me.tbtnToolbar25.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tbtnToolbar25.Name = "tbtnToolbar25"
+        Me.tbtnToolbar25.Size = New System.Drawing.Size(23, 22)
+        Me.tbtnToolbar25.Text = ""
+        '
+        'cmnuFavorites
+        '
+        Me.cmnuFavorites.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmDeleteFavorite, Me.itmRenameFavourite, Me.itmOpenFavorite, Me.itmOpenFavoriteInNewTab})
+        Me.cmnuFavorites.Name = "cmnuFavorites"
+        Me.cmnuFavorites.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.cmnuFavorites.Size = New System.Drawing.Size(90, 92)
+        '
+        'itmDeleteFavorite
+        '
+        Me.itmDeleteFavorite.Name = "itmDeleteFavorite"
+        Me.itmDeleteFavorite.Size = New System.Drawing.Size(89, 22)
+        Me.itmDeleteFavorite.Text = "Delete"
+        '
+        'itmRenameFavourite
+        '
+        Me.itmRenameFavourite.Name = "itmRenameFavourite"
+        Me.itmRenameFavourite.Size = New System.Drawing.Size(89, 22)
+        Me.itmRenameFavourite.Text = "Rename"
+        '
+        'itmOpenFavorite
+        '
+        Me.itmOpenFavorite.Name = "itmOpenFavorite"
+        Me.itmOpenFavorite.Size = New System.Drawing.Size(89, 22)
+        Me.itmOpenFavorite.Text = "Open"
+        '
+        'itmOpenFavoriteInNewTab
+        '
+        Me.itmOpenFavoriteInNewTab.Name = "itmOpenFavoriteInNewTab"
+        Me.itmOpenFavoriteInNewTab.Size = New System.Drawing.Size(89, 22)
+        Me.itmOpenFavoriteInNewTab.Text = "Open in new file"
+        '
+        'cmnuPreviewText
+        '
+        Me.cmnuPreviewText.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmRichtextTextEdit, Me.itmNotepadTextedit, Me.itmPreviewTextItem3, Me.ToolStripSeparator57, Me.itmPreviewTextItem5, Me.itmPreviewTextItem6})
+        Me.cmnuPreviewText.Name = "cmnuPreviewText"
+        Me.cmnuPreviewText.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.cmnuPreviewText.Size = New System.Drawing.Size(195, 120)
+        '
+        'itmRichtextTextEdit
+        '
+        Me.itmRichtextTextEdit.ForeColor = System.Drawing.Color.Black
+        Me.itmRichtextTextEdit.Name = "itmRichtextTextEdit"
+        Me.itmRichtextTextEdit.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.T), System.Windows.Forms.Keys)
+        Me.itmRichtextTextEdit.Size = New System.Drawing.Size(194, 22)
+        Me.itmRichtextTextEdit.Text = "Guided"
+        '
+        'itmNotepadTextedit
+        '
+        Me.itmNotepadTextedit.Name = "itmNotepadTextedit"
+        Me.itmNotepadTextedit.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.D), System.Windows.Forms.Keys)
+        Me.itmNotepadTextedit.Size = New System.Drawing.Size(194, 22)
+        Me.itmNotepadTextedit.Text = "Notepad"
+        '
+        'itmPreviewTextItem3
+        '
+        Me.itmPreviewTextItem3.ForeColor = System.Drawing.Color.Black
+        Me.itmPreviewTextItem3.Name = "itmPreviewTextItem3"
+        Me.itmPreviewTextItem3.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.M), System.Windows.Forms.Keys)
+        Me.itmPreviewTextItem3.Size = New System.Drawing.Size(194, 22)
+        Me.itmPreviewTextItem3.Text = ""
+        '
+        'ToolStripSeparator57
+        '
+        Me.ToolStripSeparator57.Name = "ToolStripSeparator57"
+        Me.ToolStripSeparator57.Size = New System.Drawing.Size(191, 6)
+        '
+        'itmPreviewTextItem5
+        '
+        Me.itmPreviewTextItem5.Name = "itmPreviewTextItem5"
+        Me.itmPreviewTextItem5.Size = New System.Drawing.Size(194, 22)
+        Me.itmPreviewTextItem5.Text = ""
+        '
+        'itmPreviewTextItem6
+        '
+        Me.itmPreviewTextItem6.Name = "itmPreviewTextItem6"
+        Me.itmPreviewTextItem6.Size = New System.Drawing.Size(194, 22)
+        Me.itmPreviewTextItem6.Text = ""
+        '
+        'PrintDocument1
+        '
+        Me.PrintDocument1.DocumentName = ""
+        '
+        'PageSetupDialog
+        '
+        Me.PageSetupDialog.Document = Me.PrintDocument1
+        '
+        'PrintDialog
+        '
+        Me.PrintDialog.Document = Me.PrintDocument1
+        Me.PrintDialog.UseEXDialog = True
+        '
+        'PrintPreviewDialog
+        '
+        Me.PrintPreviewDialog.AutoScrollMargin = New System.Drawing.Size(0, 0)
+        Me.PrintPreviewDialog.AutoScrollMinSize = New System.Drawing.Size(0, 0)
+        Me.PrintPreviewDialog.ClientSize = New System.Drawing.Size(367, 266)
+        Me.PrintPreviewDialog.Document = Me.PrintDocument1
+        Me.PrintPreviewDialog.Enabled = True
+        Me.PrintPreviewDialog.Icon = CType(resources.GetObject("PrintPreviewDialog.Icon"), System.Drawing.Icon)
+        Me.PrintPreviewDialog.Name = "PrintPreviewDialog"
+        Me.PrintPreviewDialog.ShowIcon = False
+        Me.PrintPreviewDialog.Visible = False
+        '
+        'StatusStriptimerLoadDelay
+        '
+        Me.StatusStriptimerLoadDelay.Enabled = True
+        '
+        'RulerControl
+        '
+        Me.RulerControl.BackColor = System.Drawing.SystemColors.Control
+        Me.RulerControl.DivisionMarkFactor = 5
+        Me.RulerControl.Divisions = 10
+        Me.RulerControl.Dock = System.Windows.Forms.DockStyle.Top
+        Me.RulerControl.ForeColor = System.Drawing.Color.Black
+        Me.RulerControl.Location = New System.Drawing.Point(0, 78)
+        Me.RulerControl.MajorInterval = 1
+        Me.RulerControl.MiddleMarkFactor = 3
+        Me.RulerControl.MouseTrackingOn = True
+        Me.RulerControl.Name = "RulerControl"
+        Me.RulerControl.Orientation = Lyquidity.UtilityLibrary.Controls.enumOrientation.HorizontalOrientation
+        Me.RulerControl.RulerAlignment = Lyquidity.UtilityLibrary.Controls.enumRulerAlignment.BottomOrRightAlignment
+        Me.RulerControl.ScaleMode = Lyquidity.UtilityLibrary.Controls.enumScaleMode.Inches
+        Me.RulerControl.Size = New System.Drawing.Size(497, 26)
+        Me.RulerControl.StartValue = 0
+        Me.RulerControl.TabIndex = 7
+        Me.RulerControl.VerticalNumbers = False
+        Me.RulerControl.ZoomFactor = 1
+        '
+        'NotifyIconTaskBarIcon
+        '
+        Me.NotifyIconTaskBarIcon.Icon = CType(resources.GetObject("NotifyIconTaskBarIcon.Icon"), System.Drawing.Icon)
+        Me.NotifyIconTaskBarIcon.Text = "NotifyIcon1"
+        '
+        'HunspellDictionary
+        '
+        Me.HunspellDictionary.Dictionary = Me.DictionaryHunspell
+        '
+        'DictionaryHunspell
+        '
+        Me.DictionaryHunspell.DictionaryFile = "en-US.dic"
+        '
+        'NotepadOpenFileNonText
+        '
+        Me.NotepadOpenFileNonText.FileName = "OpenFileDialog1"
+        '
+        'NotepadOpenFile
+        '
+        Me.NotepadOpenFile.FileName = ""
+        '
+        'DisplayTabControl
+        '
+        Me.DisplayTabControl.AllowDrop = True
+        Me.DisplayTabControl.ContextMenuStrip = Me.cmnuPreviewText
+        Me.DisplayTabControl.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DisplayTabControl.HotTrack = True
+        Me.DisplayTabControl.Location = New System.Drawing.Point(0, 104)
+        Me.DisplayTabControl.Name = "DisplayTabControl"
+        Me.DisplayTabControl.SelectedIndex = 0
+        Me.DisplayTabControl.Size = New System.Drawing.Size(497, 251)
+        Me.DisplayTabControl.TabIndex = 8
+        '
+        'ToolStripPanel1
+        '
+        Me.ToolStripPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStripPanel1.Name = "ToolStripPanel1"
+        Me.ToolStripPanel1.Orientation = System.Windows.Forms.Orientation.Horizontal
+        Me.ToolStripPanel1.RowMargin = New System.Windows.Forms.Padding(3, 0, 0, 0)
+        Me.ToolStripPanel1.Size = New System.Drawing.Size(0, 0)
+        '
+        'ToolStripPanel2
+        '
+        Me.ToolStripPanel2.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStripPanel2.Name = "ToolStripPanel2"
+        Me.ToolStripPanel2.Orientation = System.Windows.Forms.Orientation.Horizontal
+        Me.ToolStripPanel2.RowMargin = New System.Windows.Forms.Padding(3, 0, 0, 0)
+        Me.ToolStripPanel2.Size = New System.Drawing.Size(0, 0)
+        '
+        'ToolStripVert
+        '
+        Me.ToolStripVert.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStripVert.Name = "ToolStripVert"
+        Me.ToolStripVert.Orientation = System.Windows.Forms.Orientation.Horizontal
+        Me.ToolStripVert.RowMargin = New System.Windows.Forms.Padding(3, 0, 0, 0)
+        Me.ToolStripVert.Size = New System.Drawing.Size(0, 0)
+        '
+        'ToolStripPanel4
+        '
+        Me.ToolStripPanel4.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStripPanel4.Name = "ToolStripPanel4"
+        Me.ToolStripPanel4.Orientation = System.Windows.Forms.Orientation.Horizontal
+        Me.ToolStripPanel4.RowMargin = New System.Windows.Forms.Padding(3, 0, 0, 0)
+        Me.ToolStripPanel4.Size = New System.Drawing.Size(0, 0)
+        '
+        'ToolStripContentPanel1
+        '
+        Me.ToolStripContentPanel1.Size = New System.Drawing.Size(8, 0)
+        '
+        'Notepad
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.SystemColors.Control
+        Me.ClientSize = New System.Drawing.Size(497, 377)
+        Me.Controls.Add(Me.DisplayTabControl)
+        Me.Controls.Add(Me.RulerControl)
+        Me.Controls.Add(Me.statusStripTopPanel)
+        Me.Controls.Add(Me.ToolbarDocumentsVertical)
+        Me.Controls.Add(Me.StatusStrip1)
+        Me.Controls.Add(Me.frmNotepadMenu)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
+        Me.MainMenuStrip = Me.frmNotepadMenu
+        Me.MinimumSize = New System.Drawing.Size(268, 286)
+        Me.Name = "Notepad"
+        Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Show
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Tordalor : DocuTool"
+        Me.frmNotepadMenu.ResumeLayout(False)
+        Me.frmNotepadMenu.PerformLayout()
+        Me.StatusStrip1.ResumeLayout(False)
+        Me.StatusStrip1.PerformLayout()
+        Me.mnuSchemaMenu.ResumeLayout(False)
+        Me.ToolbarDocumentsVertical.ResumeLayout(False)
+        Me.ToolbarDocumentsVertical.PerformLayout()
+        Me.statusStripTopPanel.ResumeLayout(False)
+        Me.statusStripTopPanel.PerformLayout()
+        Me.cmnuFavorites.ResumeLayout(False)
+        Me.cmnuPreviewText.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class

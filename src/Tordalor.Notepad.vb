@@ -1,0 +1,543 @@
+Imports Tordalor.BrariLio
+Imports ICSharpCode.SharpZipLib.Zip
+Imports System.Drawing
+Imports System.Resources
+Imports ICSharpCode.SharpZipLib.Core
+Imports iTextSharp
+Imports iTextSharp.text
+Imports iTextSharp.text.pdf
+Imports System.Environment
+Imports System.Security.Permissions
+Imports System.Security
+Imports ICSharpCode.SharpZipLib
+Imports ICSharpCode.SharpZipLib.GZip
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports SplitButton
+Imports SpellChecker
+Imports FastColoredTextBoxNS
+Imports System.Media
+Imports System.Runtime.Serialization.Formatters
+Imports PrintAsImage
+Imports PaintDotNet.SystemLayer
+
+Partial Public Class Notepad
+    Inherits System.Windows.Forms.Form
+
+    Private printTitle As String
+
+    Private Sub ReplaceAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        Dim linototal As Boolean = False
+        Dim TextToReplace As String = InputBox("Set text to replace", "Write text", "")
+
+        Dim ep As Integer = 0
+        Dim xp As Integer = 0
+        Dim lenso As Integer = 0
+
+        ' This only reports whether the text occurs; nothing is replaced. InputBox returns "" on
+        ' Cancel, and Contains("") is True, so Cancel or blank input reports that the text exists.
+        Dim ContainsTextToReplace As Boolean = DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text.Contains(TextToReplace)
+        If ContainsTextToReplace = True Then
+            MsgBox("The text inserted exists", MsgBoxStyle.OkOnly)
+        Else
+            MsgBox("The text inserted not exist", MsgBoxStyle.OkOnly)
+        End If
+
+    End Sub
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        About.ShowDialog()
+
+        ' Log rows hold three columns: the action, the time and a description. This runs only
+        ' after the modal About dialog closes.
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.FormLog)
+        item.SubItems.Add(Date.Now)
+        item.SubItems.Add(MyLanguage.Viewed + ": " + MyLanguage.FormLog)
+
+    End Sub
+    Private Sub TextColorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        ' The ShowDialog result is not checked, so the dialog's current Color is applied even on
+        ' Cancel. ColorDialog1 is shared with the background handler, so it holds the last colour
+        ' chosen in either.
+        ColorDialog1.ShowDialog()
+        DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).ForeColor = ColorDialog1.Color
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.ChangeTextColor)
+        item.SubItems.Add(Date.Now)
+        item.SubItems.Add(MyLanguage.ChangeTextColor)
+    End Sub
+    Private Sub BackgroundColorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        ' This uses the same shared dialog as the text colour, so Cancel applies whatever colour
+        ' it last held.
+        ColorDialog1.ShowDialog()
+        DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).BackColor = ColorDialog1.Color
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.ChangeBackColor)
+        item.SubItems.Add(Date.Now)
+        item.SubItems.Add(MyLanguage.ChangeBackColor)
+    End Sub
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Funcs.FileManipulation.NewDocument(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+        ' The tab caption returns to the default title because the tab now holds a new document.
+        tabDinamicas.SelectedTab.Text = MyLanguage.Title
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.newd)
+        item.SubItems.Add(Date.Now)
+        item.SubItems.Add(MyLanguage.Created + ": " + MyLanguage.NewDocuments)
+
+    End Sub
+    Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectAll()
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.selectAlld)
+        item.SubItems.Add(Date.Now)
+        item.SubItems.Add(MyLanguage.Selected)
+
+    End Sub
+    Private Sub ShowToolbarToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Toolbar visibility follows the menu check. The log entry is written for both hiding and
+        ' showing.
+        If ShowToolbarToolStripMenuItem.Checked = True = True Then
+
+            ToolStrip1.Visible = True
+        Else
+            ToolStrip1.Visible = False
+        End If
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.Showtoolbar)
+        item.SubItems.Add(Date.Now)
+        item.SubItems.Add(MyLanguage.Showtoolbar)
+    End Sub
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        ' The whole text is drawn in one call at 100,100 in blue with the editor's font.
+        ' HasMorePages is never set, so output is a single page.
+        e.Graphics.DrawString(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text, DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font, Brushes.Blue, 100, 100)
+    End Sub
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' "Checked = True = True" reads as (Checked = True) = True, the same as Checked. The
+        ' format follows the first checked item among RTF, plain and Unicode text. If none is
+        ' checked nothing opens, but the log entry is still written.
+        If RTFToolStripMenuItem.Checked = True = True Then
+
+            Funcs.FileManipulation.Open(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+
+
+        ElseIf TXTToolStripMenuItem.Checked = True = True Then
+
+            FuncsTXT.FileManipulation.Open(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+
+        ElseIf UniTXTToolStripMenuItem.Checked = True = True Then
+
+
+            FuncsUniTXT.FileManipulation.Open(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+
+        End If
+
+
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.open)
+        item.SubItems.Add(Date.Now)
+        item.SubItems.Add(MyLanguage.Opened + ": " + MyLanguage.Document)
+    End Sub
+
+
+    Function printPreview()
+        Dim MyPrintPreview As PrintPreviewDialog = New PrintPreviewDialog
+        With MyPrintPreview
+            ' Empty text shows the printer warning instead of opening the preview.
+            If (DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = "") Then
+                MsgBox(MyLanguage.Printer, MsgBoxStyle.Exclamation, MyLanguage.Definers8)
+
+            Else
+                ' printTitle becomes the document name the preview and print job use.
+                PrintDocument1.DocumentName = printTitle
+                .Document = PrintDocument1
+                .ShowDialog()
+            End If
+
+
+        End With
+
+        ' The return value is always 0.
+        printPreview = 0
+    End Function
+    Private Sub PagePreview_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Unlike printPreview, there is no empty-text check here; the preview shows whatever
+        ' PrintDocument1 draws.
+        PrintPreviewDialog1.Document = PrintDocument1
+
+        PrintPreviewDialog1.ShowDialog()
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.Preview)
+        item.SubItems.Add(Date.Now)
+        item.SubItems.Add(MyLanguage.Viewed + " " + MyLanguage.Preview)
+    End Sub
+
+    'FUNCION PRINTPAGE
+    Private Sub PrintPage_Click(ByVal sender As Object, ByVal e As EventArgs)
+        If (DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = "") Then
+            MsgBox(MyLanguage.Printer, MsgBoxStyle.Exclamation, MyLanguage.Definers8)
+
+        Else
+
+
+            PrintDialog1.Document = PrintDocument1
+
+
+            If PrintDialog1.ShowDialog() = DialogResult.OK Then
+                PrintDocument1.Print()
+            End If
+        End If
+
+        ' The log entry is written even when the text was empty or the print dialog was cancelled.
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.printDocument)
+        item.SubItems.Add(Date.Now)
+        item.SubItems.Add(MyLanguage.Printed)
+    End Sub
+
+
+    Private Sub FindToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Find.Show()
+
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.FindaString)
+        item.SubItems.Add(Date.Now)
+        item.SubItems.Add(MyLanguage.OpenWindow)
+    End Sub
+
+    Private Sub FindToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Find.Show()
+
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.FindaString)
+        item.SubItems.Add(Date.Now)
+        item.SubItems.Add(MyLanguage.OpenWindow)
+    End Sub
+    Private Sub FindAndReplaceToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        ' This opens the same Find window as plain search; only the log text differs.
+        Find.Show()
+
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.findreplacestring)
+        item.SubItems.Add(Date.Now)
+        item.SubItems.Add(MyLanguage.OpenWindow)
+
+    End Sub
+
+    Private Sub SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim posColumn As Integer
+        Dim posLine As Long
+
+        ' Undo and redo availability is refreshed on every selection change, since edits move the
+        ' caret.
+        If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).CanUndo = True Then
+            UndoToolstrip.Enabled = True
+            UndoEditToolStripMenuItem.Enabled = True
+        Else
+            UndoToolstrip.Enabled = False
+            UndoEditToolStripMenuItem.Enabled = False
+
+        End If
+
+        If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).CanRedo = True Then
+            RedoToolstrip.Enabled = True
+            RedoToolStripMenuItem.Enabled = True
+        Else
+            RedoToolstrip.Enabled = False
+            RedoToolStripMenuItem.Enabled = False
+        End If
+
+        posLine = DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).GetLineFromCharIndex(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionStart)
+        posColumn = DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionStart - DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).GetFirstCharIndexFromLine(CInt(posLine))
+        TStripLineCounter.Text = MyLanguage.Line + " " & (posLine + 1)
+        TStripColumnCounter.Text = MyLanguage.Column + " " & posColumn
+
+        If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionLength < 0 Then
+            BoldTxtToolstrip.Checked = False
+            UnderlineToolstrip.Checked = False
+            ItalicToolstrip.Checked = False
+            ProtectTxtToolStripMenuItem.Enabled = False
+            FindToolstrip.Enabled = False
+            SearchToolstrip.Enabled = False
+            CopyToolstrip.Enabled = False
+            ProtectedTxtToolstrip.Enabled = False
+            LinesCountToolStripMenuItem.Enabled = False
+            SuperToolStripMenuItem.Enabled = False
+            SubToolStripMenuItem.Enabled = False
+            ReadWriteTextToolStripMenuItem.Enabled = False
+            WordCountToolstrip.Enabled = False
+            CutToolstrip.Enabled = False
+            CopyEditToolStripMenuItem.Enabled = False
+            CutEditToolStripMenuItem.Enabled = False
+            CopyToolStripMenuItem.Enabled = False
+            DeleteToolStripMenuItem.Enabled = False
+            DeleteToolstrip.Enabled = False
+            UpperSelectionToolStripMenuItem.Enabled = False
+            LowerSelectionToolStripMenuItem.Enabled = False
+            TitleSelectionToolStripMenuItem.Enabled = False
+            SelectionColorToolStripMenuItem.Enabled = False
+            SelectionFontToolStripMenuItem.Enabled = False
+            SelectionBackColorToolStripMenuItem.Enabled = False
+            SpeakSelectionToolStripMenuItem.Enabled = False
+            SpellCheckSelectionToolStripMenuItem.Enabled = False
+            TranslateSelectionToolStripMenuItem.Enabled = False
+
+        ElseIf DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionLength > 0 Then
+
+            ProtectTxtToolStripMenuItem.Enabled = True
+            FindToolstrip.Enabled = True
+            SearchToolstrip.Enabled = True
+            CopyToolstrip.Enabled = True
+            ProtectedTxtToolstrip.Enabled = True
+            LinesCountToolStripMenuItem.Enabled = True
+            SuperToolStripMenuItem.Enabled = True
+            SubToolStripMenuItem.Enabled = True
+            ReadWriteTextToolStripMenuItem.Enabled = True
+            WordCountToolstrip.Enabled = True
+            CutToolstrip.Enabled = True
+            CopyEditToolStripMenuItem.Enabled = True
+            DeleteToolStripMenuItem.Enabled = True
+            DeleteToolstrip.Enabled = True
+            CutEditToolStripMenuItem.Enabled = True
+            CopyToolStripMenuItem.Enabled = True
+            UpperSelectionToolStripMenuItem.Enabled = True
+            LowerSelectionToolStripMenuItem.Enabled = True
+            TitleSelectionToolStripMenuItem.Enabled = True
+            SelectionColorToolStripMenuItem.Enabled = True
+            SelectionFontToolStripMenuItem.Enabled = True
+            SelectionBackColorToolStripMenuItem.Enabled = True
+            SpeakSelectionToolStripMenuItem.Enabled = True
+            SpellCheckSelectionToolStripMenuItem.Enabled = True
+            TranslateSelectionToolStripMenuItem.Enabled = True
+        Else : BoldTxtToolstrip.Checked = False
+            UnderlineToolstrip.Checked = False
+            ItalicToolstrip.Checked = False
+            ProtectTxtToolStripMenuItem.Enabled = False
+            FindToolstrip.Enabled = False
+            SearchToolstrip.Enabled = False
+            CopyToolstrip.Enabled = False
+            ProtectedTxtToolstrip.Enabled = False
+            LinesCountToolStripMenuItem.Enabled = False
+            SuperToolStripMenuItem.Enabled = False
+            SubToolStripMenuItem.Enabled = False
+            ReadWriteTextToolStripMenuItem.Enabled = False
+            WordCountToolstrip.Enabled = False
+            CutToolstrip.Enabled = False
+            CopyEditToolStripMenuItem.Enabled = False
+            DeleteToolStripMenuItem.Enabled = False
+            DeleteToolstrip.Enabled = False
+            CutEditToolStripMenuItem.Enabled = False
+            CopyToolStripMenuItem.Enabled = False
+            UpperSelectionToolStripMenuItem.Enabled = False
+            LowerSelectionToolStripMenuItem.Enabled = False
+            TitleSelectionToolStripMenuItem.Enabled = False
+            SelectionColorToolStripMenuItem.Enabled = False
+            SelectionFontToolStripMenuItem.Enabled = False
+            SelectionBackColorToolStripMenuItem.Enabled = False
+            SpeakSelectionToolStripMenuItem.Enabled = False
+            SpellCheckSelectionToolStripMenuItem.Enabled = False
+            TranslateSelectionToolStripMenuItem.Enabled = False
+
+        End If
+        ' Paste items follow whether the clipboard holds text. The check runs only on selection
+        ' change, so clipboard changes made elsewhere show after the caret moves.
+        If Clipboard.ContainsText() = True = True Then
+            PasteEditToolStripMenuItem.Enabled = True
+            PasteToolstrip.Enabled = True
+            PasteToolStripMenuItem.Enabled = True
+        Else
+            PasteEditToolStripMenuItem.Enabled = False
+            PasteToolstrip.Enabled = False
+            PasteToolStripMenuItem.Enabled = False
+        End If
+
+        ' This item is enabled by clipboard text, not by the selection as the other cut items are.
+        If Not Clipboard.ContainsText() Then
+            CutToolStripMenuItem.Enabled = False
+        Else
+            CutToolStripMenuItem.Enabled = True
+        End If
+        ' In VB, comparing a String with Nothing is also true for "". An emptied document lands
+        ' here and Modified is cleared, so closing does not prompt for it.
+        If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = Nothing Then
+            BulletToolStripMenuItem1.Enabled = False
+            HyperLinkToolStripMenuItem.Enabled = False
+            LowerToolStripMenuItem.Enabled = False
+            UpperToolStripMenuItem.Enabled = False
+            TitleCaseToolStripMenuItem.Enabled = False
+            GoLineToolstrip.Enabled = False
+            LineasToolStripMenuItem.Enabled = False
+            ParagraphToolStripMenuItem.Enabled = False
+            SentenceToolStripMenuItem.Enabled = False
+            LetterToolStripMenuItem.Enabled = False
+            CharacterToolStripMenuItem.Enabled = False
+            WordsToolStripMenuItem.Enabled = False
+            GoToLineToolStripMenuItem.Enabled = False
+            DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Modified = False
+        Else
+            BulletToolStripMenuItem1.Enabled = True
+            HyperLinkToolStripMenuItem.Enabled = True
+            LowerToolStripMenuItem.Enabled = True
+            UpperToolStripMenuItem.Enabled = True
+            TitleCaseToolStripMenuItem.Enabled = True
+            GoLineToolstrip.Enabled = True
+            LineasToolStripMenuItem.Enabled = True
+            ParagraphToolStripMenuItem.Enabled = True
+            SentenceToolStripMenuItem.Enabled = True
+            LetterToolStripMenuItem.Enabled = True
+            CharacterToolStripMenuItem.Enabled = True
+            WordsToolStripMenuItem.Enabled = True
+            GoToLineToolStripMenuItem.Enabled = True
+        End If
+        Try
+
+            ' When the selection spans more than one font, SelectionFont is Nothing and this line
+            ' throws. The empty Catch then skips every check below for this event, so alignment,
+            ' bullet, offset, protection and the mode label keep their previous states.
+            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Bold = True Then
+                BoldTxtToolstrip.Checked = True
+            Else
+                BoldTxtToolstrip.Checked = False
+            End If
+            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Italic = True Then
+                ItalicToolstrip.Checked = True
+
+
+            Else
+                ItalicToolstrip.Checked = False
+
+            End If
+            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Underline = True Then
+                UnderlineToolstrip.Checked = True
+            Else
+                UnderlineToolstrip.Checked = False
+            End If
+            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Strikeout = True Then
+                StreakoutToolstrip.Checked = True
+            Else
+                StreakoutToolstrip.Checked = False
+            End If
+
+            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Left Then
+                AlignLeftToolstrip.Checked = True
+            Else
+                AlignLeftToolstrip.Checked = False
+
+            End If
+
+            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Center Then
+                AlignCenterToolstrip.Checked = True
+
+            Else
+                AlignCenterToolstrip.Checked = False
+            End If
+            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Right Then
+                AlignRightToolstrip.Checked = True
+
+            Else
+                AlignRightToolstrip.Checked = False
+
+            End If
+
+            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionBullet = True Then
+                BulletToolstrip.Checked = True
+            Else
+                BulletToolstrip.Checked = False
+            End If
+
+            ' Only an offset of exactly 10 counts as superscript and exactly -10 as subscript. Any
+            ' other offset leaves both buttons unchecked.
+            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionCharOffset = 10 Then
+                SuperToolStrip.Checked = True
+            Else
+                SuperToolStrip.Checked = False
+            End If
+            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionCharOffset = -10 Then
+                SubToolStrip.Checked = True
+            Else
+                SubToolStrip.Checked = False
+
+            End If
+
+            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionProtected = True Then
+                ProtectTxtToolStripMenuItem.Checked = True
+
+            Else
+                ProtectTxtToolStripMenuItem.Checked = False
+            End If
+
+            ' The label shows the RichTextBoxSelectionTypes value as text, with combined flags
+            ' listed by name.
+            SelectionTextToolStripMenuItem.Text = MyLanguage.SelectionMode + ": " + DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionType.ToString
+
+
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    Private Sub RadButton7_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+        ' Frame captions turn black while the pointer is over the button and gray again on leave.
+        QuickAccessFrame.ForeColor = System.Drawing.Color.Black
+        AccessibilityFrame.ForeColor = System.Drawing.Color.Black
+        TextFrame.ForeColor = System.Drawing.Color.Black
+        FormatFrame.ForeColor = System.Drawing.Color.Black
+        DateFrame.ForeColor = System.Drawing.Color.Black
+        ColorFrame.ForeColor = System.Drawing.Color.Black
+        InfoFrame.ForeColor = System.Drawing.Color.Black
+    End Sub
+    Private Sub RadButton7_MouseleaveWhite(ByVal sender As Object, ByVal e As EventArgs)
+        QuickAccessFrame.ForeColor = System.Drawing.Color.Gray
+        AccessibilityFrame.ForeColor = System.Drawing.Color.Gray
+        TextFrame.ForeColor = System.Drawing.Color.Gray
+        FormatFrame.ForeColor = System.Drawing.Color.Gray
+        DateFrame.ForeColor = System.Drawing.Color.Gray
+        ColorFrame.ForeColor = System.Drawing.Color.Gray
+        InfoFrame.ForeColor = System.Drawing.Color.Gray
+    End Sub
+
+
+    Private Sub NotepadProClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+        Try
+
+            ' The recent-files list is saved before the prompt, so it persists even when the user
+            ' cancels the close.
+            mruList.Save()
+            ' Only the selected tab's Modified flag is checked, so other tabs close without a
+            ' prompt.
+            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Modified Then
+                Dim msg As Microsoft.VisualBasic.MsgBoxResult = MsgBox(MyLanguage.SaveAlert + DocumentName + MyLanguage.Extension, MsgBoxStyle.YesNoCancel, MyLanguage.AlertTitle1)
+                If msg = Microsoft.VisualBasic.MsgBoxResult.No Then
+
+                    ' Nothing
+                ElseIf msg = Microsoft.VisualBasic.MsgBoxResult.Yes Then
+
+                    ' This saves in the format checked on the menu, tested in the same order as
+                    ' when opening.
+                    If RTFToolStripMenuItem.Checked = True = True Then
+
+                        Funcs.FileManipulation.Save(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+
+
+                    ElseIf TXTToolStripMenuItem.Checked = True = True Then
+
+                        FuncsTXT.FileManipulation.Save(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+
+                    ElseIf UniTXTToolStripMenuItem.Checked = True = True Then
+
+
+                        FuncsUniTXT.FileManipulation.Save(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+
+                    End If
+
+                ElseIf msg = Microsoft.VisualBasic.MsgBoxResult.Cancel Then
+                    ' Cancelling leaves before settings are saved or the process ends.
+                    e.Cancel = True
+                    Exit Sub
+
+                End If
+            End If
+            ' After a Yes or No answer, settings are saved when the option is checked. End then
+            ' stops the process at once, without further form events.
+            If SaveSettingsOnCloseToolStripMenuItem.Checked = True = True Then
+                Funcs.FileManipulation.SaveUserSettings()
+            End If
+            End
+        Catch ex As Exception
+            ' A failure while saving shows its message. Cancel stays unset, so the form still
+            ' closes.
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+End Class

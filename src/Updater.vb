@@ -1,0 +1,67 @@
+Imports System.Net
+Imports System.IO
+
+Public Class Updater
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Both result branches enable it again, so repeated clicks cannot start overlapping
+        ' checks.
+        Button1.Enabled = False
+        If Notepad.MenuItem29.Checked = True Then
+            Button1.Text = "Скачать"
+        ElseIf Notepad.MenuItem30.Checked = True Then
+            Button1.Text = "Скачать"
+        ElseIf Notepad.MenuItem31.Checked = True Then
+            Button1.Text = "Скачать"
+        ElseIf Notepad.MenuItem32.Checked = True Then
+            Button1.Text = "Скачать"
+        End If
+        Label1.Visible = True
+        Dim DataReader As HttpWebRequest = WebRequest.Create("http://www.vendor.example/res/version.html")
+        ' The request runs on the UI thread, so the window does not respond until the page has
+        ' been read.
+        Dim DataResponse As HttpWebResponse = DataReader.GetResponse()
+        Dim DataStream As New StreamReader(DataResponse.GetResponseStream())
+        Dim html As String = DataStream.ReadToEnd()
+        Dim version As String = Application.ProductVersion
+        ' Any occurrence of the product version anywhere in the downloaded page counts as current;
+        ' the page is not parsed further.
+        If html.Contains(version) Then
+            Label1.Text = "У вас последняя версия."
+            Button1.Enabled = True
+        Else
+            Label1.Text = "У вас не последняя версия."
+            ' The website button opens only when the copy is not current.
+            Button2.Enabled = True
+            Button1.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Updater_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Label1.Visible = False
+        Button2.Enabled = False
+        ToolStripStatusLabel1.Text = "Версия: " & Application.ProductVersion
+        ' The first checked menu item wins; with none checked, the designer captions stay.
+        If Notepad.MenuItem29.Checked = True Then
+            Me.Text = "Обновление версии EN"
+            Button1.Text = "Check for an update!"
+            Button2.Text = "Cancel"
+        ElseIf Notepad.MenuItem30.Checked = True Then
+            Me.Text = "Оновлення версії RU"
+            Button1.Text = "Перевірити на оновлення!"
+            Button2.Text = "Відміна"
+        ElseIf Notepad.MenuItem31.Checked = True Then
+            Me.Text = "Обновление версии UA"
+            Button1.Text = "Перевірити на оновлення!"
+            Button2.Text = "Відміна"
+        ElseIf Notepad.MenuItem32.Checked = True Then
+            Me.Text = "Update version DE"
+            Button1.Text = "Prüfen Sie auf ein Update!"
+            Button2.Text = "Stornieren"
+        End If
+    End Sub
+
+    Private Sub Label2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Process.Start("http://www.vendor.example")
+    End Sub
+End Class
