@@ -336,6 +336,60 @@ Partial Class Notepad
         Me.ToolStripVert = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripPanel4 = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripContentPanel1 = New System.Windows.Forms.ToolStripContentPanel
+        Me.EditorContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.menuLanguage = New System.Windows.Forms.ToolStripMenuItem
+        Me.LanguageItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.LanguageItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.LanguageItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.LanguageItem4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.RTFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TXTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.UniTXTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ReadOnlyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ActivatedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.StatusBarMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FullScreenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MicrosoftWriteOptionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.BulletsMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.IndentOption1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.IndentOption2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.IndentOption3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.IndentOption4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.IndentOption5 = New System.Windows.Forms.ToolStripMenuItem
+        Me.IndentOption6 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SuperToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SubToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ProtectTxtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContextItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContextItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContextItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContextItem4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContextSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.ContextItem5 = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewFileButton = New System.Windows.Forms.ToolStripButton
+        Me.SaveFileButton = New System.Windows.Forms.ToolStripButton
+        Me.PrintButton = New System.Windows.Forms.ToolStripButton
+        Me.PrintPreviewButton = New System.Windows.Forms.ToolStripButton
+        Me.UndoToolstrip = New System.Windows.Forms.ToolStripButton
+        Me.RedoToolstrip = New System.Windows.Forms.ToolStripButton
+        Me.CutToolstrip = New System.Windows.Forms.ToolStripButton
+        Me.CopyToolstrip = New System.Windows.Forms.ToolStripButton
+        Me.PasteToolstrip = New System.Windows.Forms.ToolStripButton
+        Me.DeleteToolstrip = New System.Windows.Forms.ToolStripButton
+        Me.FindToolstrip = New System.Windows.Forms.ToolStripButton
+        Me.SearchToolstrip = New System.Windows.Forms.ToolStripButton
+        Me.WordCountToolstrip = New System.Windows.Forms.ToolStripButton
+        Me.GoLineToolstrip = New System.Windows.Forms.ToolStripButton
+        Me.ProtectedTxtToolstrip = New System.Windows.Forms.ToolStripButton
+        Me.BoldB = New System.Windows.Forms.ToolStripButton
+        Me.ItalicB = New System.Windows.Forms.ToolStripButton
+        Me.UnderlineB = New System.Windows.Forms.ToolStripButton
+        Me.StreakoutToolstrip = New System.Windows.Forms.ToolStripButton
+        Me.AlignLeftButton = New System.Windows.Forms.ToolStripButton
+        Me.AlignCenterButton = New System.Windows.Forms.ToolStripButton
+        Me.AlignRightButton = New System.Windows.Forms.ToolStripButton
+        Me.SuperToolStrip = New System.Windows.Forms.ToolStripButton
+        Me.SubToolStrip = New System.Windows.Forms.ToolStripButton
         Me.frmNotepadMenu.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
         Me.mnuSchemaMenu.SuspendLayout()
@@ -350,7 +404,7 @@ Partial Class Notepad
         Me.frmNotepadMenu.AllowDrop = True
         Me.frmNotepadMenu.BackColor = System.Drawing.SystemColors.Control
         Me.frmNotepadMenu.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.frmNotepadMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmFile, Me.menuEdit, Me.menuSearch, Me.itmRow, Me.menuHot, Me.menuTools, Me.menuFormat, Me.menuHelp})
+        Me.frmNotepadMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmFile, Me.menuEdit, Me.menuSearch, Me.itmRow, Me.menuHot, Me.menuTools, Me.menuFormat, Me.menuHelp, Me.menuLanguage})
         Me.frmNotepadMenu.Location = New System.Drawing.Point(0, 0)
         Me.frmNotepadMenu.MdiWindowListItem = Me.itmFile
         Me.frmNotepadMenu.Name = "frmNotepadMenu"
@@ -363,7 +417,7 @@ Partial Class Notepad
         'itmFile
         '
         Me.itmFile.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.itmFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmNew, Me.ToolStripSeparator1, Me.itmOpen, Me.itmOpenInNewTab, Me.itmOpenFolder, Me.itmOpenFolderInNewTab, Me.itmOpenFirstFileInFolder, Me.ToolStripSeparator2, Me.itmSetViewToEncoding, Me.ToolStripSeparator3, Me.itmSave, Me.itmSaveAs, Me.itmSaveAll, Me.itmPrint, Me.itmPrintPreview, Me.itmClose, Me.ToolStripSeparator4, Me.itmCloseAll, Me.itmCloseOtherTabs, Me.ToolStripSeparator5, Me.itmReopenLastFileClosed, Me.itmCurrentFileInformation, Me.itmGoTo, Me.ToolStripSeparator6, Me.itmMergeFiles, Me.ToolStripSeparator7, Me.itmSummary, Me.itmShowPageDetailsDialog, Me.ToolStripSeparator8, Me.itmFileEncoding, Me.ToolStripSeparator9, Me.itmClearAllBookmarks, Me.itmToggleCurrentBookmark})
+        Me.itmFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmNew, Me.ToolStripSeparator1, Me.itmOpen, Me.itmOpenInNewTab, Me.itmOpenFolder, Me.itmOpenFolderInNewTab, Me.itmOpenFirstFileInFolder, Me.ToolStripSeparator2, Me.itmSetViewToEncoding, Me.ToolStripSeparator3, Me.itmSave, Me.itmSaveAs, Me.itmSaveAll, Me.itmPrint, Me.itmPrintPreview, Me.itmClose, Me.ToolStripSeparator4, Me.itmCloseAll, Me.itmCloseOtherTabs, Me.ToolStripSeparator5, Me.itmReopenLastFileClosed, Me.itmCurrentFileInformation, Me.itmGoTo, Me.ToolStripSeparator6, Me.itmMergeFiles, Me.ToolStripSeparator7, Me.itmSummary, Me.itmShowPageDetailsDialog, Me.ToolStripSeparator8, Me.itmFileEncoding, Me.ToolStripSeparator9, Me.itmClearAllBookmarks, Me.itmToggleCurrentBookmark, Me.RTFToolStripMenuItem, Me.TXTToolStripMenuItem, Me.UniTXTToolStripMenuItem})
         Me.itmFile.Name = "itmFile"
         Me.itmFile.Size = New System.Drawing.Size(37, 20)
         Me.itmFile.Text = "&File"
@@ -625,7 +679,7 @@ Partial Class Notepad
         'menuEdit
         '
         Me.menuEdit.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.menuEdit.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmEdit, Me.itmClearAllFormatting, Me.itmConvert, Me.ToolStripSeparator13, Me.itmCutAndAppend, Me.ToolStripSeparator14, Me.itmSelectedTextEncoding, Me.itmFormatSelectedTextAsParagraph, Me.ToolStripSeparator15, Me.toolsmenuCaseChange, Me.itmSelectedTextMenu, Me.ToolStripSeparator20, Me.itmSearch, Me.itmSortrules, Me.ToolStripSeparator31, Me.itmFind, Me.itmFindandReplace, Me.itmSearchInFiles, Me.itmFindReferencedFiles, Me.ToolStripSeparator32, Me.itmFindNextWord, Me.itmFindPreviousWord, Me.ToolStripSeparator33, Me.itmSpellingCheck, Me.ToolStripSeparator34, Me.itmWordWrap, Me.itmWordCount})
+        Me.menuEdit.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmEdit, Me.itmClearAllFormatting, Me.itmConvert, Me.ToolStripSeparator13, Me.itmCutAndAppend, Me.ToolStripSeparator14, Me.itmSelectedTextEncoding, Me.itmFormatSelectedTextAsParagraph, Me.ToolStripSeparator15, Me.toolsmenuCaseChange, Me.itmSelectedTextMenu, Me.ToolStripSeparator20, Me.itmSearch, Me.itmSortrules, Me.ToolStripSeparator31, Me.itmFind, Me.itmFindandReplace, Me.itmSearchInFiles, Me.itmFindReferencedFiles, Me.ToolStripSeparator32, Me.itmFindNextWord, Me.itmFindPreviousWord, Me.ToolStripSeparator33, Me.itmSpellingCheck, Me.ToolStripSeparator34, Me.itmWordWrap, Me.itmWordCount, Me.ReadOnlyToolStripMenuItem, Me.ActivatedToolStripMenuItem})
         Me.menuEdit.ForeColor = System.Drawing.Color.Black
         Me.menuEdit.Name = "menuEdit"
         Me.menuEdit.Size = New System.Drawing.Size(39, 20)
@@ -1358,7 +1412,7 @@ Partial Class Notepad
         'menuSearch
         '
         Me.menuSearch.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.menuSearch.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmNumbering, Me.itmToolbar, Me.ToolStripSeparator36, Me.itmToolbarsTextFormatting, Me.ToolStripSeparator38, Me.itmRowShowLineNumbers, Me.itmRowAlignToGrid, Me.itmVerticalRuler, Me.ToolStripSeparator39, Me.itmDefaultFont, Me.itmFont})
+        Me.menuSearch.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmNumbering, Me.itmToolbar, Me.ToolStripSeparator36, Me.itmToolbarsTextFormatting, Me.ToolStripSeparator38, Me.itmRowShowLineNumbers, Me.itmRowAlignToGrid, Me.itmVerticalRuler, Me.ToolStripSeparator39, Me.itmDefaultFont, Me.itmFont, Me.StatusBarMenuItem, Me.FullScreenToolStripMenuItem})
         Me.menuSearch.Name = "menuSearch"
         Me.menuSearch.Size = New System.Drawing.Size(57, 20)
         Me.menuSearch.Text = ""
@@ -1714,7 +1768,7 @@ Partial Class Notepad
         'menuTools
         '
         Me.menuTools.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.menuTools.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmIncreaseFontSize, Me.itmDecreaseFontSize})
+        Me.menuTools.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmIncreaseFontSize, Me.itmDecreaseFontSize, Me.MicrosoftWriteOptionToolStripMenuItem})
         Me.menuTools.Name = "menuTools"
         Me.menuTools.Size = New System.Drawing.Size(93, 20)
         Me.menuTools.Text = ""
@@ -1736,7 +1790,7 @@ Partial Class Notepad
         'menuFormat
         '
         Me.menuFormat.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.menuFormat.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmFormatItem1, Me.itmFormatItem2, Me.itmFormatItem3, Me.ToolStripSeparator46, Me.itmFormatItem4, Me.itmFormatItem5, Me.itmFormatItem6, Me.ToolStripSeparator47, Me.itmFormatItem7, Me.ToolStripSeparator48, Me.itmFormatItem8, Me.itmFormatItem9, Me.itmFormatItem10})
+        Me.menuFormat.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmFormatItem1, Me.itmFormatItem2, Me.itmFormatItem3, Me.ToolStripSeparator46, Me.itmFormatItem4, Me.itmFormatItem5, Me.itmFormatItem6, Me.ToolStripSeparator47, Me.itmFormatItem7, Me.ToolStripSeparator48, Me.itmFormatItem8, Me.itmFormatItem9, Me.itmFormatItem10, Me.BulletsMenuItem, Me.IndentOption1, Me.IndentOption2, Me.IndentOption3, Me.IndentOption4, Me.IndentOption5, Me.IndentOption6, Me.SuperToolStripMenuItem, Me.SubToolStripMenuItem, Me.ProtectTxtToolStripMenuItem})
         Me.menuFormat.Name = "menuFormat"
         Me.menuFormat.Size = New System.Drawing.Size(44, 20)
         Me.menuFormat.Text = "Format"
@@ -2189,7 +2243,7 @@ Partial Class Notepad
         'statusStripTopPanel
         '
         Me.statusStripTopPanel.BackColor = System.Drawing.SystemColors.Control
-        Me.statusStripTopPanel.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tbtnCalculatorHolder, Me.tbnRowCollapseRegions, Me.tbtnCollapseRowSection, Me.tbtnToggleFoldOnRow, Me.tbnExpandRow, Me.tbtnExpandRowSection, Me.ToolStripSeparator51, Me.tbtnRowExpandAllRegions, Me.tbtnToolbar9, Me.ToolStripSeparator52, Me.tbtnToolbar11, Me.tbtnToolbar12, Me.tbtnToolbar13, Me.ToolStripSeparator53, Me.tbtnToolbar15, Me.tbtnToolbar16, Me.ToolStripSeparator54, Me.tbtnToolbar18, Me.tbtnToolbar19, Me.ToolStripSeparator55, Me.tbtnToolbar21, Me.tbtnToolbar22, Me.tbtnToolbar23, Me.ToolStripSeparator56, Me.tbtnToolbar25})
+        Me.statusStripTopPanel.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tbtnCalculatorHolder, Me.tbnRowCollapseRegions, Me.tbtnCollapseRowSection, Me.tbtnToggleFoldOnRow, Me.tbnExpandRow, Me.tbtnExpandRowSection, Me.ToolStripSeparator51, Me.tbtnRowExpandAllRegions, Me.tbtnToolbar9, Me.ToolStripSeparator52, Me.tbtnToolbar11, Me.tbtnToolbar12, Me.tbtnToolbar13, Me.ToolStripSeparator53, Me.tbtnToolbar15, Me.tbtnToolbar16, Me.ToolStripSeparator54, Me.tbtnToolbar18, Me.tbtnToolbar19, Me.ToolStripSeparator55, Me.tbtnToolbar21, Me.tbtnToolbar22, Me.tbtnToolbar23, Me.ToolStripSeparator56, Me.tbtnToolbar25, Me.NewFileButton, Me.SaveFileButton, Me.PrintButton, Me.PrintPreviewButton, Me.UndoToolstrip, Me.RedoToolstrip, Me.CutToolstrip, Me.CopyToolstrip, Me.PasteToolstrip, Me.DeleteToolstrip, Me.FindToolstrip, Me.SearchToolstrip, Me.WordCountToolstrip, Me.GoLineToolstrip, Me.ProtectedTxtToolstrip, Me.BoldB, Me.ItalicB, Me.UnderlineB, Me.StreakoutToolstrip, Me.AlignLeftButton, Me.AlignCenterButton, Me.AlignRightButton, Me.SuperToolStrip, Me.SubToolStrip})
         Me.statusStripTopPanel.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
         Me.statusStripTopPanel.Location = New System.Drawing.Point(0, 53)
         Me.statusStripTopPanel.Name = "statusStripTopPanel"
@@ -2573,6 +2627,297 @@ Partial Class Notepad
         Me.DisplayTabControl.SelectedIndex = 0
         Me.DisplayTabControl.Size = New System.Drawing.Size(497, 251)
         Me.DisplayTabControl.TabIndex = 8
+        '
+        'EditorContextMenu
+        '
+        Me.EditorContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ContextItem1, Me.ContextItem2, Me.ContextItem3, Me.ContextItem4, Me.ContextSeparator1, Me.ContextItem5})
+        Me.EditorContextMenu.Name = "EditorContextMenu"
+        Me.EditorContextMenu.Size = New System.Drawing.Size(135, 120)
+        '
+        'menuLanguage
+        '
+        Me.menuLanguage.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LanguageItem1, Me.LanguageItem2, Me.LanguageItem3, Me.LanguageItem4})
+        Me.menuLanguage.Name = "menuLanguage"
+        Me.menuLanguage.Text = "&Language"
+        '
+        'LanguageItem1
+        '
+        Me.LanguageItem1.Checked = True
+        Me.LanguageItem1.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.LanguageItem1.Name = "LanguageItem1"
+        Me.LanguageItem1.Text = "Language &1"
+        '
+        'LanguageItem2
+        '
+        Me.LanguageItem2.Name = "LanguageItem2"
+        Me.LanguageItem2.Text = "Language &2"
+        '
+        'LanguageItem3
+        '
+        Me.LanguageItem3.Name = "LanguageItem3"
+        Me.LanguageItem3.Text = "Language &3"
+        '
+        'LanguageItem4
+        '
+        Me.LanguageItem4.Name = "LanguageItem4"
+        Me.LanguageItem4.Text = "Language &4"
+        '
+        'RTFToolStripMenuItem
+        '
+        Me.RTFToolStripMenuItem.Checked = True
+        Me.RTFToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.RTFToolStripMenuItem.Name = "RTFToolStripMenuItem"
+        Me.RTFToolStripMenuItem.Text = "&RTF"
+        '
+        'TXTToolStripMenuItem
+        '
+        Me.TXTToolStripMenuItem.Name = "TXTToolStripMenuItem"
+        Me.TXTToolStripMenuItem.Text = "&TXT"
+        '
+        'UniTXTToolStripMenuItem
+        '
+        Me.UniTXTToolStripMenuItem.Name = "UniTXTToolStripMenuItem"
+        Me.UniTXTToolStripMenuItem.Text = "&Unicode TXT"
+        '
+        'ReadOnlyToolStripMenuItem
+        '
+        Me.ReadOnlyToolStripMenuItem.CheckOnClick = True
+        Me.ReadOnlyToolStripMenuItem.Name = "ReadOnlyToolStripMenuItem"
+        Me.ReadOnlyToolStripMenuItem.Text = "&Read Only"
+        '
+        'ActivatedToolStripMenuItem
+        '
+        Me.ActivatedToolStripMenuItem.Name = "ActivatedToolStripMenuItem"
+        Me.ActivatedToolStripMenuItem.Text = "Activated"
+        '
+        'StatusBarMenuItem
+        '
+        Me.StatusBarMenuItem.Checked = True
+        Me.StatusBarMenuItem.CheckOnClick = True
+        Me.StatusBarMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.StatusBarMenuItem.Name = "StatusBarMenuItem"
+        Me.StatusBarMenuItem.Text = "Status &Bar"
+        '
+        'FullScreenToolStripMenuItem
+        '
+        Me.FullScreenToolStripMenuItem.CheckOnClick = True
+        Me.FullScreenToolStripMenuItem.Name = "FullScreenToolStripMenuItem"
+        Me.FullScreenToolStripMenuItem.Text = "F&ull Screen"
+        '
+        'MicrosoftWriteOptionToolStripMenuItem
+        '
+        Me.MicrosoftWriteOptionToolStripMenuItem.CheckOnClick = True
+        Me.MicrosoftWriteOptionToolStripMenuItem.Name = "MicrosoftWriteOptionToolStripMenuItem"
+        Me.MicrosoftWriteOptionToolStripMenuItem.Text = "&Drag and Drop Editing"
+        '
+        'BulletsMenuItem
+        '
+        Me.BulletsMenuItem.CheckOnClick = True
+        Me.BulletsMenuItem.Name = "BulletsMenuItem"
+        Me.BulletsMenuItem.Text = "&Bullets"
+        '
+        'IndentOption1
+        '
+        Me.IndentOption1.Checked = True
+        Me.IndentOption1.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.IndentOption1.Name = "IndentOption1"
+        Me.IndentOption1.Text = "Indent &None"
+        '
+        'IndentOption2
+        '
+        Me.IndentOption2.Name = "IndentOption2"
+        Me.IndentOption2.Text = "Indent &5 px"
+        '
+        'IndentOption3
+        '
+        Me.IndentOption3.Name = "IndentOption3"
+        Me.IndentOption3.Text = "Indent &10 px"
+        '
+        'IndentOption4
+        '
+        Me.IndentOption4.Name = "IndentOption4"
+        Me.IndentOption4.Text = "Indent 1&5 px"
+        '
+        'IndentOption5
+        '
+        Me.IndentOption5.Name = "IndentOption5"
+        Me.IndentOption5.Text = "Indent &20 px"
+        '
+        'IndentOption6
+        '
+        Me.IndentOption6.Name = "IndentOption6"
+        Me.IndentOption6.Text = "Indent 2&5 px"
+        '
+        'SuperToolStripMenuItem
+        '
+        Me.SuperToolStripMenuItem.Name = "SuperToolStripMenuItem"
+        Me.SuperToolStripMenuItem.Text = "Su&perscript"
+        '
+        'SubToolStripMenuItem
+        '
+        Me.SubToolStripMenuItem.Name = "SubToolStripMenuItem"
+        Me.SubToolStripMenuItem.Text = "Su&bscript"
+        '
+        'ProtectTxtToolStripMenuItem
+        '
+        Me.ProtectTxtToolStripMenuItem.Name = "ProtectTxtToolStripMenuItem"
+        Me.ProtectTxtToolStripMenuItem.Text = "Pro&tect"
+        '
+        'ContextItem1
+        '
+        Me.ContextItem1.Name = "ContextItem1"
+        Me.ContextItem1.Text = "Cu&t"
+        '
+        'ContextItem2
+        '
+        Me.ContextItem2.Name = "ContextItem2"
+        Me.ContextItem2.Text = "&Copy"
+        '
+        'ContextItem3
+        '
+        Me.ContextItem3.Name = "ContextItem3"
+        Me.ContextItem3.Text = "&Paste"
+        '
+        'ContextItem4
+        '
+        Me.ContextItem4.Name = "ContextItem4"
+        Me.ContextItem4.Text = "&Delete"
+        '
+        'ContextSeparator1
+        '
+        Me.ContextSeparator1.Name = "ContextSeparator1"
+        '
+        'ContextItem5
+        '
+        Me.ContextItem5.Name = "ContextItem5"
+        Me.ContextItem5.Text = "Select &All"
+        '
+        'NewFileButton
+        '
+        Me.NewFileButton.Name = "NewFileButton"
+        Me.NewFileButton.Text = "New"
+        '
+        'SaveFileButton
+        '
+        Me.SaveFileButton.Name = "SaveFileButton"
+        Me.SaveFileButton.Text = "Save"
+        '
+        'PrintButton
+        '
+        Me.PrintButton.Name = "PrintButton"
+        Me.PrintButton.Text = "Print"
+        '
+        'PrintPreviewButton
+        '
+        Me.PrintPreviewButton.Name = "PrintPreviewButton"
+        Me.PrintPreviewButton.Text = "Print Preview"
+        '
+        'UndoToolstrip
+        '
+        Me.UndoToolstrip.Enabled = False
+        Me.UndoToolstrip.Name = "UndoToolstrip"
+        Me.UndoToolstrip.Text = "Undo"
+        '
+        'RedoToolstrip
+        '
+        Me.RedoToolstrip.Enabled = False
+        Me.RedoToolstrip.Name = "RedoToolstrip"
+        Me.RedoToolstrip.Text = "Redo"
+        '
+        'CutToolstrip
+        '
+        Me.CutToolstrip.Enabled = False
+        Me.CutToolstrip.Name = "CutToolstrip"
+        Me.CutToolstrip.Text = "Cut"
+        '
+        'CopyToolstrip
+        '
+        Me.CopyToolstrip.Enabled = False
+        Me.CopyToolstrip.Name = "CopyToolstrip"
+        Me.CopyToolstrip.Text = "Copy"
+        '
+        'PasteToolstrip
+        '
+        Me.PasteToolstrip.Name = "PasteToolstrip"
+        Me.PasteToolstrip.Text = "Paste"
+        '
+        'DeleteToolstrip
+        '
+        Me.DeleteToolstrip.Enabled = False
+        Me.DeleteToolstrip.Name = "DeleteToolstrip"
+        Me.DeleteToolstrip.Text = "Delete"
+        '
+        'FindToolstrip
+        '
+        Me.FindToolstrip.Name = "FindToolstrip"
+        Me.FindToolstrip.Text = "Find"
+        '
+        'SearchToolstrip
+        '
+        Me.SearchToolstrip.Name = "SearchToolstrip"
+        Me.SearchToolstrip.Text = "Find and Replace"
+        '
+        'WordCountToolstrip
+        '
+        Me.WordCountToolstrip.Name = "WordCountToolstrip"
+        Me.WordCountToolstrip.Text = "Word Count"
+        '
+        'GoLineToolstrip
+        '
+        Me.GoLineToolstrip.Name = "GoLineToolstrip"
+        Me.GoLineToolstrip.Text = "Go To Line"
+        '
+        'ProtectedTxtToolstrip
+        '
+        Me.ProtectedTxtToolstrip.Name = "ProtectedTxtToolstrip"
+        Me.ProtectedTxtToolstrip.Text = "Protect"
+        '
+        'BoldB
+        '
+        Me.BoldB.Name = "BoldB"
+        Me.BoldB.Text = "Bold"
+        '
+        'ItalicB
+        '
+        Me.ItalicB.Name = "ItalicB"
+        Me.ItalicB.Text = "Italic"
+        '
+        'UnderlineB
+        '
+        Me.UnderlineB.Name = "UnderlineB"
+        Me.UnderlineB.Text = "Underline"
+        '
+        'StreakoutToolstrip
+        '
+        Me.StreakoutToolstrip.Name = "StreakoutToolstrip"
+        Me.StreakoutToolstrip.Text = "Strikeout"
+        '
+        'AlignLeftButton
+        '
+        Me.AlignLeftButton.Checked = True
+        Me.AlignLeftButton.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.AlignLeftButton.Name = "AlignLeftButton"
+        Me.AlignLeftButton.Text = "Align Left"
+        '
+        'AlignCenterButton
+        '
+        Me.AlignCenterButton.Name = "AlignCenterButton"
+        Me.AlignCenterButton.Text = "Align Center"
+        '
+        'AlignRightButton
+        '
+        Me.AlignRightButton.Name = "AlignRightButton"
+        Me.AlignRightButton.Text = "Align Right"
+        '
+        'SuperToolStrip
+        '
+        Me.SuperToolStrip.Name = "SuperToolStrip"
+        Me.SuperToolStrip.Text = "Superscript"
+        '
+        'SubToolStrip
+        '
+        Me.SubToolStrip.Name = "SubToolStrip"
+        Me.SubToolStrip.Text = "Subscript"
         '
         'ToolStripPanel1
         '
@@ -2959,6 +3304,49 @@ Partial Class Notepad
     Friend WithEvents ToolStripVert As System.Windows.Forms.ToolStripPanel
     Friend WithEvents ToolStripPanel4 As System.Windows.Forms.ToolStripPanel
     Friend WithEvents ToolStripContentPanel1 As System.Windows.Forms.ToolStripContentPanel
+    Friend WithEvents menuLanguage As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanguageItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanguageItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanguageItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanguageItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RTFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TXTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UniTXTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReadOnlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ActivatedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusBarMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FullScreenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MicrosoftWriteOptionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BulletsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndentOption1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndentOption2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndentOption3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndentOption4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndentOption5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndentOption6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SuperToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SubToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProtectTxtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewFileButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveFileButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintPreviewButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents UndoToolstrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents RedoToolstrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CutToolstrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CopyToolstrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PasteToolstrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DeleteToolstrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FindToolstrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SearchToolstrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents WordCountToolstrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GoLineToolstrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ProtectedTxtToolstrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents StreakoutToolstrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AlignLeftButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AlignCenterButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AlignRightButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SuperToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SubToolStrip As System.Windows.Forms.ToolStripButton
     Private Const menuItemWidth As Integer = 250
     Private Const menuSeparatorWidth As Integer = 187
 End Class
