@@ -7,17 +7,17 @@ Public Class Updater
         ' Both result branches enable it again, so repeated clicks cannot start overlapping
         ' checks.
         Button1.Enabled = False
-        If Notepad.MenuItem29.Checked = True Then
+        If Notepad.LanguageItem1.Checked = True Then
             Button1.Text = "Скачать"
-        ElseIf Notepad.MenuItem30.Checked = True Then
+        ElseIf Notepad.LanguageItem2.Checked = True Then
             Button1.Text = "Скачать"
-        ElseIf Notepad.MenuItem31.Checked = True Then
+        ElseIf Notepad.LanguageItem3.Checked = True Then
             Button1.Text = "Скачать"
-        ElseIf Notepad.MenuItem32.Checked = True Then
+        ElseIf Notepad.LanguageItem4.Checked = True Then
             Button1.Text = "Скачать"
         End If
         Label1.Visible = True
-        Dim DataReader As HttpWebRequest = WebRequest.Create("http://www.vendor.example/res/version.html")
+        Dim DataReader As HttpWebRequest = WebRequest.Create(My.Settings.UpdateAddress)
         ' The request runs on the UI thread, so the window does not respond until the page has
         ' been read.
         Dim DataResponse As HttpWebResponse = DataReader.GetResponse()
@@ -42,19 +42,19 @@ Public Class Updater
         Button2.Enabled = False
         ToolStripStatusLabel1.Text = "Версия: " & Application.ProductVersion
         ' The first checked menu item wins; with none checked, the designer captions stay.
-        If Notepad.MenuItem29.Checked = True Then
+        If Notepad.LanguageItem1.Checked = True Then
             Me.Text = "Обновление версии EN"
             Button1.Text = "Check for an update!"
             Button2.Text = "Cancel"
-        ElseIf Notepad.MenuItem30.Checked = True Then
+        ElseIf Notepad.LanguageItem2.Checked = True Then
             Me.Text = "Оновлення версії RU"
             Button1.Text = "Перевірити на оновлення!"
             Button2.Text = "Відміна"
-        ElseIf Notepad.MenuItem31.Checked = True Then
+        ElseIf Notepad.LanguageItem3.Checked = True Then
             Me.Text = "Обновление версии UA"
             Button1.Text = "Перевірити на оновлення!"
             Button2.Text = "Відміна"
-        ElseIf Notepad.MenuItem32.Checked = True Then
+        ElseIf Notepad.LanguageItem4.Checked = True Then
             Me.Text = "Update version DE"
             Button1.Text = "Prüfen Sie auf ein Update!"
             Button2.Text = "Stornieren"

@@ -64,7 +64,7 @@ Namespace FastColoredTextBoxNS
         Private ReadOnly hotkeys As HotkeysMapping
         Private ReadOnly list As New ListView() With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True,
                                                       .MultiSelect = False, .HideSelection = False}
-        Private ReadOnly keyBox As New TextBox() With {.ReadOnly = True, .Width = 150}
+        Private ReadOnly keyBox As New TextBox() With {.ReadOnly = True, .Width = 150, .Text = "(press the keys here)"}
         Private ReadOnly actionBox As New ComboBox() With {.DropDownStyle = ComboBoxStyle.DropDownList, .Width = 130}
         Private ReadOnly names As New KeysConverter()
         Private chosenKeys As Keys = Keys.None
