@@ -15,6 +15,11 @@ Public Class ColorComboBox
 
     Private mMinimumSize As Size
 
+    Public Sub New()
+        Me.InitializeControl()
+        Me.LoadColors()
+    End Sub
+
     <Category("Colors"), DefaultValue(False), Description("Sort the colors in the DropDown alphabetically")> _
     Public Property SortAlphabetically() As Boolean
         Get

@@ -27,4 +27,10 @@ Partial Module MessageBoxes
         End Select
     End Sub
 End Module
+
+Public Enum MessageType
+    Felmeddelande
+    Varning
+    Information
+End Enum
 End Namespace
