@@ -12,10 +12,10 @@ Partial Public Class Notepad
     ''' Runs on every CheckedChanged, whether the item was ticked or unticked, because the new
     ''' Checked state is never read.
     ''' </summary>
-    Private Sub BuildToolStripMenuItem_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BuildToolStripMenuItem_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LanguageItem2.Click
         ' The new log row's first column is left blank. Sub-items are appended in column order, so
         ' the time goes in the second column and the third stays blank.
-        Dim m As ListViewItem = Logger.Logs.Items.Add("")
+        Dim m As ListViewItem = Logger.ListView1.Items.Add("")
         ' With Option Strict Off, the DateTime is turned into text in the current culture's
         ' format, so the logged time looks different on machines with other regional settings.
         m.SubItems.Add(DateTime.Now)
@@ -23,10 +23,10 @@ Partial Public Class Notepad
         ' Exactly one of these four options is left ticked. Setting Checked to a new value raises
         ' that item's own CheckedChanged, so any handler wired to it runs here, before the
         ' relabelling below.
-        BuildToolStripMenuItem1.Checked = False
-        DebugToolStripMenuItem.Checked = True
-        RevisionToolStripMenuItem.Checked = False
-        ReleaseToolStripMenuItem.Checked = False
+        LanguageItem1.Checked = False
+        LanguageItem2.Checked = True
+        LanguageItem3.Checked = False
+        LanguageItem4.Checked = False
         ' Labels are set one control at a time. A control added to the form needs its own line
         ' here, or it keeps its previous text after the switch.
         creatorToolStripMenuItem.Text = ""
@@ -207,8 +207,8 @@ Partial Public Class Notepad
         localizedItem127.Text = ""
         ' Items 128 and 129 get ToolTipText, not Text. Their label shows only on hover, and
         ' setting Text instead would change the visible caption.
-        localizedItem128.ToolTipText = ""
-        localizedItem129.ToolTipText = ""
+        ToolButton1.ToolTipText = ""
+        ToolButton2.ToolTipText = ""
         localizedItem130.Text = ""
         localizedItem131.Text = ""
         localizedItem132.Text = ""

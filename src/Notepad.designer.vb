@@ -336,6 +336,199 @@ Partial Class Notepad
         Me.ToolStripVert = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripPanel4 = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripContentPanel1 = New System.Windows.Forms.ToolStripContentPanel
+        Me.creatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.dateCreatedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.copyrightToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TradeMarkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.microsoftToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.versionMicrosoftToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.licenseTypeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.litiationTypeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.extenisionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.legalNoticeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.licenseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.privacyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.legalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.visualeVikonToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.newFileTemplateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.debugTextBox = New System.Windows.Forms.TextBox
+        Me.debugCheckBox = New System.Windows.Forms.CheckBox
+        Me.batchModeTermsTextBox = New System.Windows.Forms.TextBox
+        Me.cleanUpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.languagesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.iGLangToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.dLangToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.cLangToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.languagesToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.webDeveloperToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.rToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.basicToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.domToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.adaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.polyFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.oBJToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.mD2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.sTLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.machTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.messageQToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.systemCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.cSVToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.encoingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ePubToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.dOCXToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.rELAXToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.pSTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.keepSMCAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.stringTypeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.viewBufferToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.viewListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolButton1 = New System.Windows.Forms.ToolStripButton
+        Me.ToolButton2 = New System.Windows.Forms.ToolStripButton
+        Me.localizedItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem5 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem6 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem7 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem8 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem9 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem10 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem11 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem12 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem13 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem14 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem15 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem16 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem17 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem18 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem19 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem20 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem21 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem22 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem23 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem24 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem25 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem26 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem27 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem28 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem29 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem30 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem31 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem32 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem33 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem34 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem35 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem36 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem37 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem38 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem39 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem40 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem41 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem42 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem43 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem44 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem45 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem46 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem47 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem48 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem49 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem50 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem51 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem52 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem53 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem54 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem55 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem56 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem57 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem58 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem59 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem60 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem61 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem62 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem63 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem64 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem65 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem66 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem67 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem68 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem69 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem70 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem71 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem72 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem73 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem74 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem75 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem76 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem77 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem78 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem79 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem80 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem81 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem82 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem83 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem84 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem85 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem86 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem87 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem88 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem89 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem90 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem91 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem92 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem93 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem94 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem95 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem96 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem97 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem98 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem99 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem100 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem101 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem102 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem103 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem104 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem105 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem106 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem107 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem108 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem109 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem110 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem111 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem112 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem113 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem114 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem115 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem116 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem117 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem118 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem119 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem120 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem121 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem122 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem123 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem124 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem125 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem126 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem127 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem130 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem131 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem132 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem133 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem134 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem135 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem136 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem137 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem138 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem139 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem140 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem141 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem142 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem143 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem144 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem145 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem146 = New System.Windows.Forms.ToolStripMenuItem
+        Me.localizedItem147 = New System.Windows.Forms.ToolStripMenuItem
         Me.EditorContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.menuLanguage = New System.Windows.Forms.ToolStripMenuItem
         Me.LanguageItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -2919,6 +3112,277 @@ Partial Class Notepad
         Me.SubToolStrip.Name = "SubToolStrip"
         Me.SubToolStrip.Text = "Subscript"
         '
+        'creatorToolStripMenuItem
+        '
+        Me.creatorToolStripMenuItem.Name = "creatorToolStripMenuItem"
+        Me.creatorToolStripMenuItem.Text = "Creator"
+        Me.menuHelp.DropDownItems.Add(Me.creatorToolStripMenuItem)
+        '
+        'dateCreatedToolStripMenuItem
+        '
+        Me.dateCreatedToolStripMenuItem.Name = "dateCreatedToolStripMenuItem"
+        Me.dateCreatedToolStripMenuItem.Text = "Date Created"
+        Me.menuHelp.DropDownItems.Add(Me.dateCreatedToolStripMenuItem)
+        '
+        'copyrightToolStripMenuItem
+        '
+        Me.copyrightToolStripMenuItem.Name = "copyrightToolStripMenuItem"
+        Me.copyrightToolStripMenuItem.Text = "Copyright"
+        Me.menuHelp.DropDownItems.Add(Me.copyrightToolStripMenuItem)
+        '
+        'TradeMarkToolStripMenuItem
+        '
+        Me.TradeMarkToolStripMenuItem.Name = "TradeMarkToolStripMenuItem"
+        Me.TradeMarkToolStripMenuItem.Text = "Trademark"
+        Me.menuHelp.DropDownItems.Add(Me.TradeMarkToolStripMenuItem)
+        '
+        'microsoftToolStripMenuItem
+        '
+        Me.microsoftToolStripMenuItem.Name = "microsoftToolStripMenuItem"
+        Me.microsoftToolStripMenuItem.Text = "Microsoft"
+        Me.menuHelp.DropDownItems.Add(Me.microsoftToolStripMenuItem)
+        '
+        'versionMicrosoftToolStripMenuItem
+        '
+        Me.versionMicrosoftToolStripMenuItem.Name = "versionMicrosoftToolStripMenuItem"
+        Me.versionMicrosoftToolStripMenuItem.Text = "Version Microsoft"
+        Me.menuHelp.DropDownItems.Add(Me.versionMicrosoftToolStripMenuItem)
+        '
+        'licenseTypeToolStripMenuItem
+        '
+        Me.licenseTypeToolStripMenuItem.Name = "licenseTypeToolStripMenuItem"
+        Me.licenseTypeToolStripMenuItem.Text = "License Type"
+        Me.menuHelp.DropDownItems.Add(Me.licenseTypeToolStripMenuItem)
+        '
+        'litiationTypeToolStripMenuItem
+        '
+        Me.litiationTypeToolStripMenuItem.Name = "litiationTypeToolStripMenuItem"
+        Me.litiationTypeToolStripMenuItem.Text = "Litigation Type"
+        Me.menuHelp.DropDownItems.Add(Me.litiationTypeToolStripMenuItem)
+        '
+        'extenisionsToolStripMenuItem
+        '
+        Me.extenisionsToolStripMenuItem.Name = "extenisionsToolStripMenuItem"
+        Me.extenisionsToolStripMenuItem.Text = "Extensions"
+        Me.menuHelp.DropDownItems.Add(Me.extenisionsToolStripMenuItem)
+        '
+        'legalNoticeToolStripMenuItem
+        '
+        Me.legalNoticeToolStripMenuItem.Name = "legalNoticeToolStripMenuItem"
+        Me.legalNoticeToolStripMenuItem.Text = "Legal Notice"
+        Me.menuHelp.DropDownItems.Add(Me.legalNoticeToolStripMenuItem)
+        '
+        'licenseToolStripMenuItem
+        '
+        Me.licenseToolStripMenuItem.Name = "licenseToolStripMenuItem"
+        Me.licenseToolStripMenuItem.Text = "License"
+        Me.menuHelp.DropDownItems.Add(Me.licenseToolStripMenuItem)
+        '
+        'privacyToolStripMenuItem
+        '
+        Me.privacyToolStripMenuItem.Name = "privacyToolStripMenuItem"
+        Me.privacyToolStripMenuItem.Text = "Privacy"
+        Me.menuHelp.DropDownItems.Add(Me.privacyToolStripMenuItem)
+        '
+        'legalToolStripMenuItem
+        '
+        Me.legalToolStripMenuItem.Name = "legalToolStripMenuItem"
+        Me.legalToolStripMenuItem.Text = "Legal"
+        Me.menuHelp.DropDownItems.Add(Me.legalToolStripMenuItem)
+        '
+        'visualeVikonToolStripMenuItem
+        '
+        Me.visualeVikonToolStripMenuItem.Name = "visualeVikonToolStripMenuItem"
+        Me.visualeVikonToolStripMenuItem.Text = "Visuale Vikon"
+        Me.menuHelp.DropDownItems.Add(Me.visualeVikonToolStripMenuItem)
+        '
+        'newFileTemplateToolStripMenuItem
+        '
+        Me.newFileTemplateToolStripMenuItem.Name = "newFileTemplateToolStripMenuItem"
+        Me.newFileTemplateToolStripMenuItem.Text = "New File Template"
+        Me.itmFile.DropDownItems.Add(Me.newFileTemplateToolStripMenuItem)
+        '
+        'debugTextBox
+        '
+        Me.debugTextBox.Name = "debugTextBox"
+        '
+        'debugCheckBox
+        '
+        Me.debugCheckBox.Name = "debugCheckBox"
+        Me.debugCheckBox.Text = "Debug"
+        '
+        'batchModeTermsTextBox
+        '
+        Me.batchModeTermsTextBox.Name = "batchModeTermsTextBox"
+        '
+        'cleanUpToolStripMenuItem
+        '
+        Me.cleanUpToolStripMenuItem.Name = "cleanUpToolStripMenuItem"
+        Me.cleanUpToolStripMenuItem.Text = "Clean Up"
+        Me.menuTools.DropDownItems.Add(Me.cleanUpToolStripMenuItem)
+        '
+        'languagesToolStripMenuItem
+        '
+        Me.languagesToolStripMenuItem.Name = "languagesToolStripMenuItem"
+        Me.languagesToolStripMenuItem.Text = "Languages"
+        Me.menuTools.DropDownItems.Add(Me.languagesToolStripMenuItem)
+        '
+        'iGLangToolStripMenuItem
+        '
+        Me.iGLangToolStripMenuItem.Name = "iGLangToolStripMenuItem"
+        Me.iGLangToolStripMenuItem.Text = "IG Lang"
+        Me.languagesToolStripMenuItem.DropDownItems.Add(Me.iGLangToolStripMenuItem)
+        '
+        'dLangToolStripMenuItem
+        '
+        Me.dLangToolStripMenuItem.Name = "dLangToolStripMenuItem"
+        Me.dLangToolStripMenuItem.Text = "D Lang"
+        Me.languagesToolStripMenuItem.DropDownItems.Add(Me.dLangToolStripMenuItem)
+        '
+        'cLangToolStripMenuItem
+        '
+        Me.cLangToolStripMenuItem.Name = "cLangToolStripMenuItem"
+        Me.cLangToolStripMenuItem.Text = "C Lang"
+        Me.languagesToolStripMenuItem.DropDownItems.Add(Me.cLangToolStripMenuItem)
+        '
+        'languagesToolStripMenuItem1
+        '
+        Me.languagesToolStripMenuItem1.Name = "languagesToolStripMenuItem1"
+        Me.languagesToolStripMenuItem1.Text = "Languages"
+        Me.menuTools.DropDownItems.Add(Me.languagesToolStripMenuItem1)
+        '
+        'webDeveloperToolStripMenuItem
+        '
+        Me.webDeveloperToolStripMenuItem.Name = "webDeveloperToolStripMenuItem"
+        Me.webDeveloperToolStripMenuItem.Text = "Web Developer"
+        Me.languagesToolStripMenuItem1.DropDownItems.Add(Me.webDeveloperToolStripMenuItem)
+        '
+        'rToolStripMenuItem
+        '
+        Me.rToolStripMenuItem.Name = "rToolStripMenuItem"
+        Me.rToolStripMenuItem.Text = "R"
+        Me.languagesToolStripMenuItem1.DropDownItems.Add(Me.rToolStripMenuItem)
+        '
+        'basicToolStripMenuItem
+        '
+        Me.basicToolStripMenuItem.Name = "basicToolStripMenuItem"
+        Me.basicToolStripMenuItem.Text = "Basic"
+        Me.languagesToolStripMenuItem1.DropDownItems.Add(Me.basicToolStripMenuItem)
+        '
+        'domToolStripMenuItem
+        '
+        Me.domToolStripMenuItem.Name = "domToolStripMenuItem"
+        Me.domToolStripMenuItem.Text = "DOM"
+        Me.languagesToolStripMenuItem1.DropDownItems.Add(Me.domToolStripMenuItem)
+        '
+        'adaToolStripMenuItem
+        '
+        Me.adaToolStripMenuItem.Name = "adaToolStripMenuItem"
+        Me.adaToolStripMenuItem.Text = "Ada"
+        Me.languagesToolStripMenuItem1.DropDownItems.Add(Me.adaToolStripMenuItem)
+        '
+        'polyFileToolStripMenuItem
+        '
+        Me.polyFileToolStripMenuItem.Name = "polyFileToolStripMenuItem"
+        Me.polyFileToolStripMenuItem.Text = "Poly File"
+        Me.menuTools.DropDownItems.Add(Me.polyFileToolStripMenuItem)
+        '
+        'oBJToolStripMenuItem
+        '
+        Me.oBJToolStripMenuItem.Name = "oBJToolStripMenuItem"
+        Me.oBJToolStripMenuItem.Text = "OBJ"
+        Me.polyFileToolStripMenuItem.DropDownItems.Add(Me.oBJToolStripMenuItem)
+        '
+        'mD2ToolStripMenuItem
+        '
+        Me.mD2ToolStripMenuItem.Name = "mD2ToolStripMenuItem"
+        Me.mD2ToolStripMenuItem.Text = "MD2"
+        Me.polyFileToolStripMenuItem.DropDownItems.Add(Me.mD2ToolStripMenuItem)
+        '
+        'sTLToolStripMenuItem
+        '
+        Me.sTLToolStripMenuItem.Name = "sTLToolStripMenuItem"
+        Me.sTLToolStripMenuItem.Text = "STL"
+        Me.polyFileToolStripMenuItem.DropDownItems.Add(Me.sTLToolStripMenuItem)
+        '
+        'machTextToolStripMenuItem
+        '
+        Me.machTextToolStripMenuItem.Name = "machTextToolStripMenuItem"
+        Me.machTextToolStripMenuItem.Text = "Mach Text"
+        Me.menuTools.DropDownItems.Add(Me.machTextToolStripMenuItem)
+        '
+        'messageQToolStripMenuItem
+        '
+        Me.messageQToolStripMenuItem.Name = "messageQToolStripMenuItem"
+        Me.messageQToolStripMenuItem.Text = "Message Q"
+        Me.menuTools.DropDownItems.Add(Me.messageQToolStripMenuItem)
+        '
+        'systemCToolStripMenuItem
+        '
+        Me.systemCToolStripMenuItem.Name = "systemCToolStripMenuItem"
+        Me.systemCToolStripMenuItem.Text = "SystemC"
+        Me.menuTools.DropDownItems.Add(Me.systemCToolStripMenuItem)
+        '
+        'cSVToolStripMenuItem
+        '
+        Me.cSVToolStripMenuItem.Name = "cSVToolStripMenuItem"
+        Me.cSVToolStripMenuItem.Text = "CSV"
+        Me.menuTools.DropDownItems.Add(Me.cSVToolStripMenuItem)
+        '
+        'encoingToolStripMenuItem
+        '
+        Me.encoingToolStripMenuItem.Name = "encoingToolStripMenuItem"
+        Me.encoingToolStripMenuItem.Text = "Encoding"
+        Me.menuTools.DropDownItems.Add(Me.encoingToolStripMenuItem)
+        '
+        'ePubToolStripMenuItem
+        '
+        Me.ePubToolStripMenuItem.Name = "ePubToolStripMenuItem"
+        Me.ePubToolStripMenuItem.Text = "ePub"
+        Me.menuTools.DropDownItems.Add(Me.ePubToolStripMenuItem)
+        '
+        'dOCXToolStripMenuItem
+        '
+        Me.dOCXToolStripMenuItem.Name = "dOCXToolStripMenuItem"
+        Me.dOCXToolStripMenuItem.Text = "DOCX"
+        Me.menuTools.DropDownItems.Add(Me.dOCXToolStripMenuItem)
+        '
+        'rELAXToolStripMenuItem
+        '
+        Me.rELAXToolStripMenuItem.Name = "rELAXToolStripMenuItem"
+        Me.rELAXToolStripMenuItem.Text = "RELAX"
+        Me.menuTools.DropDownItems.Add(Me.rELAXToolStripMenuItem)
+        '
+        'pSTToolStripMenuItem
+        '
+        Me.pSTToolStripMenuItem.Name = "pSTToolStripMenuItem"
+        Me.pSTToolStripMenuItem.Text = "PST"
+        Me.menuTools.DropDownItems.Add(Me.pSTToolStripMenuItem)
+        '
+        'keepSMCAsToolStripMenuItem
+        '
+        Me.keepSMCAsToolStripMenuItem.Name = "keepSMCAsToolStripMenuItem"
+        Me.keepSMCAsToolStripMenuItem.Text = "Keep SMC As"
+        Me.menuSearch.DropDownItems.Add(Me.keepSMCAsToolStripMenuItem)
+        '
+        'stringTypeToolStripMenuItem
+        '
+        Me.stringTypeToolStripMenuItem.Name = "stringTypeToolStripMenuItem"
+        Me.stringTypeToolStripMenuItem.Text = "String Type"
+        Me.menuSearch.DropDownItems.Add(Me.stringTypeToolStripMenuItem)
+        '
+        'viewBufferToolStripMenuItem
+        '
+        Me.viewBufferToolStripMenuItem.Name = "viewBufferToolStripMenuItem"
+        Me.viewBufferToolStripMenuItem.Text = "View Buffer"
+        Me.menuSearch.DropDownItems.Add(Me.viewBufferToolStripMenuItem)
+        '
+        'viewListToolStripMenuItem
+        '
+        Me.viewListToolStripMenuItem.Name = "viewListToolStripMenuItem"
+        Me.viewListToolStripMenuItem.Text = "View List"
+        Me.menuSearch.DropDownItems.Add(Me.viewListToolStripMenuItem)
+        '
         'ToolStripPanel1
         '
         Me.ToolStripPanel1.Location = New System.Drawing.Point(0, 0)
@@ -3347,6 +3811,197 @@ Partial Class Notepad
     Friend WithEvents AlignRightButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SuperToolStrip As System.Windows.Forms.ToolStripButton
     Friend WithEvents SubToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents creatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents dateCreatedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents copyrightToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TradeMarkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents microsoftToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents versionMicrosoftToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents licenseTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents litiationTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents extenisionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents legalNoticeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents licenseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents privacyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents legalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents visualeVikonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents newFileTemplateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents debugTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents debugCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents batchModeTermsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents cleanUpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents languagesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents iGLangToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents dLangToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cLangToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents languagesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents webDeveloperToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents rToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents basicToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents domToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents adaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents polyFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents oBJToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mD2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sTLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents machTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents messageQToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents systemCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cSVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents encoingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ePubToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents dOCXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents rELAXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pSTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents keepSMCAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents stringTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents viewBufferToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents viewListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem41 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem42 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem43 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem44 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem45 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem46 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem47 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem48 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem49 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem50 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem51 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem52 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem53 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem54 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem55 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem56 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem57 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem58 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem59 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem60 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem61 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem62 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem63 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem64 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem65 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem66 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem67 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem68 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem69 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem70 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem71 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem72 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem73 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem74 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem75 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem76 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem77 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem78 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem79 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem80 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem81 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem82 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem83 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem84 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem85 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem86 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem87 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem88 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem89 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem90 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem91 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem92 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem93 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem94 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem95 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem96 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem97 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem98 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem99 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem101 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem102 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem103 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem104 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem105 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem106 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem107 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem108 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem109 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem110 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem111 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem112 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem113 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem114 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem115 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem116 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem117 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem118 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem119 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem120 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem121 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem122 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem123 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem124 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem125 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem126 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem127 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem130 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem131 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem132 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem133 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem134 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem135 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem136 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem137 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem138 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem139 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem140 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem141 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem142 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem143 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem144 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem145 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem146 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents localizedItem147 As System.Windows.Forms.ToolStripMenuItem
     Private Const menuItemWidth As Integer = 250
     Private Const menuSeparatorWidth As Integer = 187
 End Class
