@@ -3,18 +3,18 @@ Public Class Find
         ' Searching starts one past Funcs.Editing.targetPosition, so pressing Find again moves on
         ' to the next match instead of finding the same one. The first control of the active tab
         ' is passed as the editor.
-        Funcs.Editing.FindText(Funcs.Editing.targetPosition + 1, Notepad.tabmain.SelectedTab.Controls.Item(0), textToFind, chkCase.Checked)
+        Funcs.Editing.FindText(Funcs.Editing.targetPosition + 1, Notepad.DisplayTabControl.SelectedTab.Controls.Item(0), textToFind, chkCase.Checked)
     End Sub
 
     Private Sub btnReplace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReplace.Click
         ' Me.ReplaceText is this form's replacement TextBox, not the Funcs.Editing.ReplaceText
         ' method of the same name.
-        Funcs.Editing.ReplaceText(Funcs.Editing.targetPosition + 1, Notepad.tabmain.SelectedTab.Controls.Item(0), textToFind, chkCase.Checked, Me.ReplaceText)
+        Funcs.Editing.ReplaceText(Funcs.Editing.targetPosition + 1, Notepad.DisplayTabControl.SelectedTab.Controls.Item(0), textToFind, chkCase.Checked, Me.ReplaceText)
     End Sub
 
     Private Sub btnReplaceAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReplaceAll.Click
         ' Replace All takes no start position, unlike Find and Replace.
-        Funcs.Editing.ReplaceAll(Notepad.tabmain.SelectedTab.Controls.Item(0), textToFind, chkCase.Checked, Me.ReplaceText)
+        Funcs.Editing.ReplaceAll(Notepad.DisplayTabControl.SelectedTab.Controls.Item(0), textToFind, chkCase.Checked, Me.ReplaceText)
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
@@ -70,7 +70,7 @@ Public Class Find
     Private Sub Find_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The first checked language wins, tested in this order. If none is checked, the
         ' designer's English texts stay.
-        If Notepad.EnglishToolStripMenuItem.Checked = True Then
+        If Notepad.LanguageItem1.Checked = True Then
             Me.Text = "Find and Replace"
             btnCancel.Text = "Cancel"
             lblFind.Text = "Find What:"
@@ -79,7 +79,7 @@ Public Class Find
             btnFind.Text = "Find"
             btnReplace.Text = "Replace"
             btnReplaceAll.Text = "Replace All"
-        ElseIf Notepad.SoomaaliToolStripMenuItem.Checked = True Then
+        ElseIf Notepad.LanguageItem2.Checked = True Then
             Me.Text = "Baddal oo ka door"
             btnCancel.Text = "Iska daa"
             lblFind.Text = "Raadi wixii aad rabtaa:"
@@ -88,7 +88,7 @@ Public Class Find
             btnFind.Text = "Raadi"
             btnReplace.Text = "Beddel"
             btnReplaceAll.Text = "Beddel Dhammaan"
-        ElseIf Notepad.ArabicToolStripMenuItem.Checked = True Then
+        ElseIf Notepad.LanguageItem3.Checked = True Then
             Me.Text = "البحث و استبدال"
             btnCancel.Text = "إلغاء"
             lblFind.Text = "بحث عن:"
@@ -97,7 +97,7 @@ Public Class Find
             btnFind.Text = "بحث"
             btnReplace.Text = "استبدال"
             btnReplaceAll.Text = "استبدال الكل"
-        ElseIf Notepad.DariToolStripMenuItem.Checked = True Then
+        ElseIf Notepad.LanguageItem4.Checked = True Then
             Me.Text = "Di qarinaanka"
             btnCancel.Text = "Ka noqo"
             lblFind.Text = "Aad Raadisay:"
