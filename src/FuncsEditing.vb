@@ -20,6 +20,8 @@ Partial Public Class Funcs
             If targetPosition < 0 Then
                 MsgBox("Cannot find """ + findBox.Text + """.", MsgBoxStyle.Information, "Find and Replace")
             Else
+                ' Find keeps the focus, so the selection must show without it.
+                txtDisplay.HideSelection = False
                 txtDisplay.Select(targetPosition, findBox.Text.Length)
                 txtDisplay.ScrollToCaret()
             End If

@@ -33,6 +33,7 @@ Public Class FindTests
     Public Sub FindWalksThroughTheMatches()
         Dim editor = Open("Cat cat CAT cat", "cat", False)
         Assert.Equal(New Integer() {0, 4, 8, 12}, {FindNext(editor), FindNext(editor), FindNext(editor), FindNext(editor)})
+        Assert.False(editor.HideSelection)
         Open("Cat cat CAT cat", "cat", True)
         Assert.Equal(New Integer() {4, 12}, {FindNext(editor), FindNext(editor)})
     End Sub
