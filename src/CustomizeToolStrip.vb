@@ -286,3 +286,19 @@ Public Class CustomizeToolStrip
         Next
     End Sub
 End Class
+
+Public Enum CustomizableToolStripLanguageStrings
+    Add
+    AvailableToolBarButtons
+    Cancel
+    CurrentToolBatButtons
+    MoveDown
+    MoveUp
+    OK
+    Remove
+    Reset
+    Separator
+    TitleBar
+    WarningTitle
+    WarningText
+End Enum
