@@ -26,6 +26,8 @@ Partial Class FIN
         Me.Label1 = New System.Windows.Forms.Label
         Me.Button1 = New System.Windows.Forms.Button
         Me.TextBox2 = New System.Windows.Forms.TextBox
+        Me.FullPath = New System.Windows.Forms.TextBox
+        Me.mdiPath = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
         'TextBox1
@@ -62,11 +64,29 @@ Partial Class FIN
         Me.TextBox2.Size = New System.Drawing.Size(190, 20)
         Me.TextBox2.TabIndex = 3
         '
+        'FullPath
+        '
+        Me.FullPath.Location = New System.Drawing.Point(12, 80)
+        Me.FullPath.Name = "FullPath"
+        Me.FullPath.ReadOnly = True
+        Me.FullPath.Size = New System.Drawing.Size(271, 20)
+        Me.FullPath.TabIndex = 4
+        '
+        'mdiPath
+        '
+        Me.mdiPath.Location = New System.Drawing.Point(12, 106)
+        Me.mdiPath.Name = "mdiPath"
+        Me.mdiPath.ReadOnly = True
+        Me.mdiPath.Size = New System.Drawing.Size(271, 20)
+        Me.mdiPath.TabIndex = 5
+        '
         'FIN
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(295, 86)
+        Me.ClientSize = New System.Drawing.Size(295, 138)
+        Me.Controls.Add(Me.mdiPath)
+        Me.Controls.Add(Me.FullPath)
         Me.Controls.Add(Me.TextBox2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label1)
@@ -88,4 +108,6 @@ Partial Class FIN
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents FullPath As System.Windows.Forms.TextBox
+    Friend WithEvents mdiPath As System.Windows.Forms.TextBox
 End Class

@@ -34,6 +34,8 @@ Partial Public Class Notepad : Inherits Form
 
     Public DocumentName As String = "NewDocument"
 
+    Public DocumentPath As String
+
     Public ofd As New OpenFileDialog
 
 #End Region
