@@ -48,7 +48,7 @@ Public Class FuncsTXT
                         Tordalor.Notepad.DocumentPath = .FileName
                         ' SafeFileName has no folder part, so the tab shows "a.txt" for
                         ' "C:\docs\a.txt".
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = FileDialog.SafeFileName
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = FileDialog.SafeFileName
                         Tordalor.Notepad.mruList.AddItem(FileDialog.FileName)
                         FIN.FullPath.Text = FileDialog.FileName
                         Dim openedFileInfo As FileInfo = My.Computer.FileSystem.GetFileInfo(FileDialog.FileName)
@@ -137,7 +137,7 @@ Public Class FuncsTXT
                         txtDisplay.Modified = False
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = System.IO.Path.GetFileName(SaveFileDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(SaveFileDialog.FileName)
                         End
                     End If
                 End With
@@ -166,7 +166,7 @@ Public Class FuncsTXT
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
                     End If
                 End With
             Catch ex As Exception
@@ -196,7 +196,7 @@ Public Class FuncsTXT
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
                     End If
                 End With
             Catch ex As Exception

@@ -47,7 +47,7 @@ Public Class FuncsUniTXT
                         Tordalor.Notepad.DocumentPath = .FileName
                         ' SafeFileName is the bare file name, for example "notes.txt" from
                         ' "D:\work\notes.txt".
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = FileDialog.SafeFileName
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = FileDialog.SafeFileName
                         Tordalor.Notepad.mruList.AddItem(FileDialog.FileName)
                         FIN.FullPath.Text = FileDialog.FileName
                         Dim openedFileInfo As FileInfo = My.Computer.FileSystem.GetFileInfo(FileDialog.FileName)
@@ -135,7 +135,7 @@ Public Class FuncsUniTXT
                         txtDisplay.Modified = False
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = System.IO.Path.GetFileName(SaveFileDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(SaveFileDialog.FileName)
                         End
                     End If
                 End With
@@ -165,7 +165,7 @@ Public Class FuncsUniTXT
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
                     End If
                 End With
             Catch ex As Exception
@@ -195,7 +195,7 @@ Public Class FuncsUniTXT
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
                     End If
                 End With
             Catch ex As Exception
