@@ -5,120 +5,120 @@ Partial Public Class Notepad
     Private acEg3wwI36 As CustomizeToolStrip
     Public WithEvents mruList As BrariLio.MRUMenu
 
-    Private Sub ReadOnlyToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ActivatedToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActivatedToolStripMenuItem.Click
         ' The second menu item's check mark follows the read-only state, so the two items always
         ' agree after a click.
-        If lwJ8nPaH60().Checked Then
-            CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).ReadOnly = True
-            if78NInE3H().Checked = True
+        If ReadOnlyToolStripMenuItem.Checked Then
+            CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).ReadOnly = True
+            ActivatedToolStripMenuItem.Checked = True
         Else
-            CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).ReadOnly = False
-            if78NInE3H().Checked = False
+            CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).ReadOnly = False
+            ActivatedToolStripMenuItem.Checked = False
         End If
         ' The log row holds the action text, then the timestamp, then a detail text.
         ' CType(DateTime.Now, String) formats with the current culture, so the timestamp format
         ' depends on the machine's regional settings.
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118096))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118096))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118110))
     End Sub
 
-    Private Sub ALIGNLEFTToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ALIGNLEFTToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlignLeftButton.Click
         ' Exactly one of the three alignment items stays checked. Each alignment handler sets all
         ' three explicitly.
-        gdnjtMIJQC().Checked = True
-        yafjRNYoRQ().Checked = False
-        aDhjwetlJc().Checked = False
+        AlignLeftButton.Checked = True
+        AlignCenterButton.Checked = False
+        AlignRightButton.Checked = False
         ' SelectionAlignment applies to every paragraph touched by the selection, or to the
         ' caret's paragraph when nothing is selected.
-        CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Left
+        CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Left
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118158))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118158))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118172))
     End Sub
 
-    Private Sub ALIGNCENTERToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        gdnjtMIJQC().Checked = False
-        yafjRNYoRQ().Checked = True
-        aDhjwetlJc().Checked = False
-        CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Center
+    Private Sub ALIGNCENTERToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlignCenterButton.Click
+        AlignLeftButton.Checked = False
+        AlignCenterButton.Checked = True
+        AlignRightButton.Checked = False
+        CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Center
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118196))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118196))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118210))
     End Sub
 
-    Private Sub ALIGNRIGHTToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        gdnjtMIJQC().Checked = False
-        yafjRNYoRQ().Checked = False
-        aDhjwetlJc().Checked = True
-        CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Right
+    Private Sub ALIGNRIGHTToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlignRightButton.Click
+        AlignLeftButton.Checked = False
+        AlignCenterButton.Checked = False
+        AlignRightButton.Checked = True
+        CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Right
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118238))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118238))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118252))
     End Sub
 
-    Private Sub BoldSelectedText(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BoldSelectedText(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoldB.Click
         Try
             ' SelectionFont is Nothing when the selection spans more than one font. In that case
             ' the style is left unchanged instead of being forced onto mixed text.
-            If Not (CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont Is Nothing) Then
-                Dim currentFont As Font = CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont
+            If Not (CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont Is Nothing) Then
+                Dim currentFont As Font = CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont
                 ' Xor flips only the bold bit and keeps the other styles. For example, Bold|Italic
                 ' (1+2=3) Xor Bold (1) gives Italic (2), and Italic (2) Xor Bold gives 3.
-                Dim newFontStyle As FontStyle = CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Style Xor FontStyle.Bold
+                Dim newFontStyle As FontStyle = CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Style Xor FontStyle.Bold
                 ' Family and size are copied from the current font, so only the style changes.
-                CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
+                CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
         Catch exc As Exception
             MessageBox.Show(exc.Message.ToString(), sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118278))
         End Try
         ' The log entry is written even when nothing changed or an exception was shown.
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118292))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118292))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118306))
     End Sub
 
-    Private Sub ItalicSelectedText(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ItalicSelectedText(ByVal sender As Object, ByVal e As System.EventArgs) Handles ItalicB.Click
         Try
-            If Not (CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont Is Nothing) Then
-                Dim currentFont As Font = CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont
+            If Not (CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont Is Nothing) Then
+                Dim currentFont As Font = CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont
                 ' Same toggle as bold, on the Italic bit (2).
-                Dim newFontStyle As FontStyle = CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Style Xor FontStyle.Italic
-                CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
+                Dim newFontStyle As FontStyle = CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Style Xor FontStyle.Italic
+                CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
         Catch exc As Exception
             MessageBox.Show(exc.Message.ToString(), sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118342))
         End Try
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118356))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118356))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118370))
     End Sub
 
-    Private Sub UnderlineSelectedText(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UnderlineSelectedText(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnderlineB.Click
         Try
-            If Not (CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont Is Nothing) Then
-                Dim currentFont As Font = CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont
+            If Not (CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont Is Nothing) Then
+                Dim currentFont As Font = CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont
                 ' Same toggle, on the Underline bit (4).
-                Dim newFontStyle As FontStyle = CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Style Xor FontStyle.Underline
-                CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl). _
+                Dim newFontStyle As FontStyle = CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Style Xor FontStyle.Underline
+                CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl). _
                 SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
         Catch exc As Exception
             MessageBox.Show(exc.Message.ToString(), sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118410))
         End Try
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118424))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118424))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118438))
     End Sub
 
-    Private Sub Notepad_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Notepad_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Escape is acted on only while the form is borderless. In any other state the key passes
         ' through untouched.
         If (Me.FormBorderStyle <> Windows.Forms.FormBorderStyle.None) Then
@@ -131,16 +131,16 @@ Partial Public Class Notepad
                 Me.Size = New Size(513, 416)
                 Me.Location = New Point(400, 190)
                 Me.StartPosition = FormStartPosition.CenterScreen
-                fEtn17hNb1().Checked = False
+                FullScreenToolStripMenuItem.Checked = False
                 Me.TopMost = False
             End If
         End If
     End Sub
 
-    Private Sub TEXT_edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TEXT_edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' User settings are loaded first, so later steps that read settings see the stored values.
         Funcs.FileManipulation.LoadUserSettings()
-        Me.mruList = New BrariLio.MRUMenu(O6HYUfHAJQ(), Me)
+        Me.mruList = New BrariLio.MRUMenu(itmReopenLastFileClosed, Me)
         Me.mruList.FileName = System.Windows.Forms.Application.StartupPath & sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118484)
         ' The recent-files list is given a maximum of three items before Load reads its file.
         Me.mruList.MaxItems = 3
@@ -153,20 +153,20 @@ Partial Public Class Notepad
         TEXT_edit.Focus()
         ' The number is taken before this page is added to the tab control. With no existing tabs
         ' the first page gets 1.
-        Me.I4XgnKpvHB = Vf58Y1Le6t().TabPages.Count + 1
+        Me.I4XgnKpvHB = DisplayTabControl.TabPages.Count + 1
         Me.QlKg949t7G.Text = sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118522) & CType(Me.I4XgnKpvHB, String) & sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118528)
-        Vf58Y1Le6t().Controls.Add(Me.QlKg949t7G)
-        Vf58Y1Le6t().SelectedTab = Me.QlKg949t7G
+        DisplayTabControl.Controls.Add(Me.QlKg949t7G)
+        DisplayTabControl.SelectedTab = Me.QlKg949t7G
         TEXT_edit.SelectionFont = New System.Drawing.Font(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118568), 8, System.Drawing.FontStyle.Regular)
         TEXT_edit.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        TEXT_edit.ContextMenuStrip = DrHdWHwRsp()
+        TEXT_edit.ContextMenuStrip = EditorContextMenu
         ' These boxes show the control's base Font, not the font at the caret.
-        uB1jUav8Zx().Text = CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font.Name
-        rxtjfpMwJ1().Text = CType(CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font.Size, String)
+        toolsSchemaCombo.Text = CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font.Name
+        toolsFontCombo.Text = CType(CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font.Size, String)
         Try 'add availabe fonts to comboBox in ToolBar
             ' If enumerating fonts fails, the sizes added here stay in the list and only the
             ' family list may be incomplete.
-            rxtjfpMwJ1().Items.AddRange(New String() {sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118584), _
+            toolsFontCombo.Items.AddRange(New String() {sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118584), _
             sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118590), _
             sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118596), _
             sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118602), _
@@ -185,19 +185,19 @@ Partial Public Class Notepad
             sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118704), _
             sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118712)})
             For Each oneFamily As System.Drawing.FontFamily In System.Drawing.FontFamily.Families
-                uB1jUav8Zx().Items.Add(oneFamily.Name)
+                toolsSchemaCombo.Items.Add(oneFamily.Name)
             Next
         Catch e1 As Exception
             MsgBox(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118720), MsgBoxStyle.Exclamation, sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118762))
         End Try
-        CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Multiline = True
+        CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Multiline = True
 
         ' Drag-and-drop editing follows the menu check at load time only. Later changes to the
         ' check are not applied here.
-        If (lB5I2qsNRG().Checked = True) Then
-            CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = True
+        If (MicrosoftWriteOptionToolStripMenuItem.Checked = True) Then
+            CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = True
         Else
-            CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = False
+            CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = False
         End If
 
         ' Command() returns everything after the executable name as one string. Surrounding spaces
@@ -210,20 +210,20 @@ Partial Public Class Notepad
             If System.IO.File.Exists(cmd) Then
                 ' The file is read as plain text into Text. Any existing content is replaced, and
                 ' RTF markup would appear literally.
-                CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = My.Computer.FileSystem.ReadAllText(cmd)
+                CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = My.Computer.FileSystem.ReadAllText(cmd)
             End If
         End If
         ' These handlers are attached once per Load call. Running Load again would attach them a
         ' second time.
-        AddHandler TEXT_edit.DragEnter, AddressOf Me.C8XAMcvmrv
-        AddHandler TEXT_edit.DragDrop, AddressOf Me.enxArTduf2
+        'AddHandler TEXT_edit.DragEnter, AddressOf Me.RichText_DragEnter
+        'AddHandler TEXT_edit.DragDrop, AddressOf Me.FileDragDrop
 
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118788))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118788))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118802))
         acEg3wwI36 = New CustomizeToolStrip
-        acEg3wwI36.ToolStrip = iI4gEQF8FO()
+        acEg3wwI36.ToolStrip = ToolbarDocumentsVertical
         acEg3wwI36.DefaultSetting = sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118838)
         ' The toolstrip layout is restored from the saved setting. DefaultSetting is assigned
         ' first so the customizer has a layout to fall back on.
@@ -234,146 +234,146 @@ Partial Public Class Notepad
         e.Handled = True
     End Sub
 
-    Private Sub FontSize_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FontSize_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles toolsFontCombo.SelectedIndexChanged
         Try
             ' SelectedIndex is -1 when the typed text matches no list item, and the font is left
             ' unchanged. A non-numeric item fails the Single conversion and lands in the catch.
-            If (Not rxtjfpMwJ1().SelectedIndex = -1) Then
+            If (Not toolsFontCombo.SelectedIndex = -1) Then
                 ' This replaces the whole control's Font with Regular style, not just the
                 ' selection's font.
-                CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font = New Font(CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font.Name, _
-                CType(rxtjfpMwJ1().SelectedItem, Single), System.Drawing.FontStyle.Regular)
+                CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font = New Font(CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font.Name, _
+                CType(toolsFontCombo.SelectedItem, Single), System.Drawing.FontStyle.Regular)
             End If
         Catch exc As Exception
             MsgBox(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119636), MsgBoxStyle.Exclamation, sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119688))
         End Try
     End Sub
 
-    Private Sub StrikeoutSelectedText(ByVal sender As Object, ByVal e As System.EventArgs) 'in textbox
+    Private Sub StrikeoutSelectedText(ByVal sender As Object, ByVal e As System.EventArgs) Handles StreakoutToolstrip.Click 'in textbox
         Try
-            If Not (CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont Is Nothing) Then
-                Dim currentFont As Font = CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont
+            If Not (CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont Is Nothing) Then
+                Dim currentFont As Font = CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont
                 ' Same toggle as bold, on the Strikeout bit (8).
-                Dim newFontStyle As FontStyle = CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Style Xor FontStyle.Strikeout
-                CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl). _
+                Dim newFontStyle As FontStyle = CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Style Xor FontStyle.Strikeout
+                CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl). _
                 SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
         Catch exc As Exception
             MessageBox.Show(exc.Message.ToString(), sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119714))
         End Try
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119728))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119728))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119742))
     End Sub
 
-    Private Sub FontName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FontName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles toolsSchemaCombo.SelectedIndexChanged
         Try
             ' With no family selected, SelectedItem is Nothing and ToString throws; the catch
             ' reports it. Size and style are kept from the current control font.
-            CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font = New Font(uB1jUav8Zx().SelectedItem.ToString(), CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font.Size, _
-            CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), System.Windows.Forms.RichTextBox).Font.Style)
+            CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font = New Font(toolsSchemaCombo.SelectedItem.ToString(), CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font.Size, _
+            CType(DisplayTabControl.SelectedTab.Controls.Item(0), System.Windows.Forms.RichTextBox).Font.Style)
         Catch exc As Exception
             MsgBox(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119788), MsgBoxStyle.Exclamation, sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119830))
         End Try
     End Sub
 
-    Private Sub StatusBar_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StatusBar_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusBarMenuItem.CheckStateChanged
 
         ' The status strip's visibility mirrors the menu check on every state change.
-        If Jy8jZXwqmv().Checked Then
-            IAOj0cuCbK().Visible = True
+        If StatusBarMenuItem.Checked Then
+            StatusStrip1.Visible = True
         Else
-            IAOj0cuCbK().Visible = False
+            StatusStrip1.Visible = False
         End If
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119856))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119856))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119870))
     End Sub
 
-    Private Sub NewFileButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Funcs.FileManipulation.NewDocument(CType(Vf58Y1Le6t().SelectedTab.Controls(0), RichTextBoxPrintCtrl))
+    Private Sub NewFileButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewFileButton.Click
+        Funcs.FileManipulation.NewDocument(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119910))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119910))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119924))
     End Sub
 
-    Private Sub SaveFileButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Funcs.FileManipulation.Save(CType(Vf58Y1Le6t().SelectedTab.Controls(0), RichTextBoxPrintCtrl))
+    Private Sub SaveFileButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveFileButton.Click
+        Funcs.FileManipulation.Save(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119974))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119974))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119988))
     End Sub
 
-    Private Sub Print_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Print_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintButton.Click
 
         ' An empty document shows a warning instead of the print dialog. The action is still
         ' logged.
-        If (CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = "") Then
+        If (CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = "") Then
             MsgBox(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120038), MsgBoxStyle.Exclamation, sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120090))
         Else
             ' The dialog is bound to the print document before it is shown, so the printer the
             ' user chooses is applied to that document.
-            RWAJnpkQsn().Document = AyCJ8hiQoy()
-            If (RWAJnpkQsn().ShowDialog() = DialogResult.OK) Then
-                AyCJ8hiQoy().Print()
+            PrintDialog.Document = PrintDocument1
+            If (PrintDialog.ShowDialog() = DialogResult.OK) Then
+                PrintDocument1.Print()
             End If
         End If
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120104))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120104))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120118))
     End Sub
 
-    Private Sub PrintPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        printPreview()
+    Private Sub PrintPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintPreviewButton.Click
+        'printPreview()
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120168))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120168))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120182))
     End Sub
 
-    Private Sub Find_und_Replace_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Find.Show()
+    Private Sub Find_und_Replace_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchToolstrip.Click
+        'Find.Show()
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120248))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120248))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120262))
     End Sub
 
-    Private Sub Kick_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Kick_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CutToolstrip.Click
         ' Cut, Copy, Paste and Undo act on the current tab's editor only. Each action is logged
         ' whether or not it had any effect.
-        CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Cut()
+        CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Cut()
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120330))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120330))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120344))
     End Sub
 
-    Private Sub Copy_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Copy()
+    Private Sub Copy_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CopyToolstrip.Click
+        CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Copy()
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120372))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120372))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120386))
     End Sub
 
-    Private Sub Klistra_in_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Paste()
+    Private Sub Klistra_in_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteToolstrip.Click
+        CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Paste()
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120416))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120416))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120430))
     End Sub
 
-    Private Sub Upphva_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        CType(Vf58Y1Le6t().SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Undo()
+    Private Sub Upphva_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UndoToolstrip.Click
+        CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Undo()
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.lmPgHnmSFk().Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120462))
+        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120462))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120476))
     End Sub
