@@ -33,7 +33,8 @@ Public Class Dialogs
             poller.Stop()
             Return
         End If
-        For Each f As Form In Application.OpenForms
+        ' The last modal form opened is the one on top.
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse()
             If f.Modal AndAlso f.Visible Then
                 Dim a = pending.Dequeue()
                 Seen.Add(f.Text)
