@@ -1,0 +1,16 @@
+' The look-up Notepad.5.vb reaches through Imports VikonLogic: its texts are hidden, so each key comes back as it is.
+Namespace Global.VikonLogic
+
+    Public Class language
+
+        Public Class FunctionObjects
+
+            Public Shared Function Signature(ByVal key As String) As String
+                Return key
+            End Function
+
+        End Class
+
+    End Class
+
+End Namespace
