@@ -336,6 +336,30 @@ Partial Class Notepad
         Me.ToolStripVert = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripPanel4 = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripContentPanel1 = New System.Windows.Forms.ToolStripContentPanel
+        Me.ClearClipboardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RemoveEmptyLinesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SplitWordsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.GoToStartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.GoToMiddleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.GoToEndToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RestoreViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ZoomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DetectUrlsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AcceptsTabsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EnableAutoWordSelectionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ShowSelectionMarginToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CursorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ActivatedToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.DeactivateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SaveSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.BulletIndentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TwoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ThreeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FoudToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FiveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SixToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AboveButton = New System.Windows.Forms.ToolStripButton
         Me.EditorContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.menuLanguage = New System.Windows.Forms.ToolStripMenuItem
         Me.LanguageItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -2919,6 +2943,160 @@ Partial Class Notepad
         Me.SubToolStrip.Name = "SubToolStrip"
         Me.SubToolStrip.Text = "Subscript"
         '
+        'ClearClipboardToolStripMenuItem
+        '
+        Me.ClearClipboardToolStripMenuItem.Name = "ClearClipboardToolStripMenuItem"
+        Me.ClearClipboardToolStripMenuItem.Text = "C&lear Clipboard"
+        Me.menuEdit.DropDownItems.Add(Me.ClearClipboardToolStripMenuItem)
+        '
+        'RemoveEmptyLinesToolStripMenuItem
+        '
+        Me.RemoveEmptyLinesToolStripMenuItem.Name = "RemoveEmptyLinesToolStripMenuItem"
+        Me.RemoveEmptyLinesToolStripMenuItem.Text = "Remove &Empty Lines"
+        Me.menuEdit.DropDownItems.Add(Me.RemoveEmptyLinesToolStripMenuItem)
+        '
+        'SplitWordsToolStripMenuItem
+        '
+        Me.SplitWordsToolStripMenuItem.Name = "SplitWordsToolStripMenuItem"
+        Me.SplitWordsToolStripMenuItem.Text = "S&plit Words"
+        Me.menuEdit.DropDownItems.Add(Me.SplitWordsToolStripMenuItem)
+        '
+        'GoToStartToolStripMenuItem
+        '
+        Me.GoToStartToolStripMenuItem.Name = "GoToStartToolStripMenuItem"
+        Me.GoToStartToolStripMenuItem.Text = "Go To &Start"
+        Me.menuEdit.DropDownItems.Add(Me.GoToStartToolStripMenuItem)
+        '
+        'GoToMiddleToolStripMenuItem
+        '
+        Me.GoToMiddleToolStripMenuItem.Name = "GoToMiddleToolStripMenuItem"
+        Me.GoToMiddleToolStripMenuItem.Text = "Go To &Middle"
+        Me.menuEdit.DropDownItems.Add(Me.GoToMiddleToolStripMenuItem)
+        '
+        'GoToEndToolStripMenuItem
+        '
+        Me.GoToEndToolStripMenuItem.Name = "GoToEndToolStripMenuItem"
+        Me.GoToEndToolStripMenuItem.Text = "Go To E&nd"
+        Me.menuEdit.DropDownItems.Add(Me.GoToEndToolStripMenuItem)
+        '
+        'RestoreViewToolStripMenuItem
+        '
+        Me.RestoreViewToolStripMenuItem.Name = "RestoreViewToolStripMenuItem"
+        Me.RestoreViewToolStripMenuItem.Text = "Restore &View"
+        Me.menuSearch.DropDownItems.Add(Me.RestoreViewToolStripMenuItem)
+        '
+        'ZoomToolStripMenuItem
+        '
+        Me.ZoomToolStripMenuItem.Name = "ZoomToolStripMenuItem"
+        Me.ZoomToolStripMenuItem.Text = "&Zoom..."
+        Me.menuSearch.DropDownItems.Add(Me.ZoomToolStripMenuItem)
+        '
+        'DetectUrlsToolStripMenuItem
+        '
+        Me.DetectUrlsToolStripMenuItem.Checked = True
+        Me.DetectUrlsToolStripMenuItem.CheckOnClick = True
+        Me.DetectUrlsToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.DetectUrlsToolStripMenuItem.Name = "DetectUrlsToolStripMenuItem"
+        Me.DetectUrlsToolStripMenuItem.Text = "Detect &URLs"
+        Me.menuTools.DropDownItems.Add(Me.DetectUrlsToolStripMenuItem)
+        '
+        'AcceptsTabsToolStripMenuItem
+        '
+        Me.AcceptsTabsToolStripMenuItem.CheckOnClick = True
+        Me.AcceptsTabsToolStripMenuItem.Name = "AcceptsTabsToolStripMenuItem"
+        Me.AcceptsTabsToolStripMenuItem.Text = "Accepts &Tabs"
+        Me.menuTools.DropDownItems.Add(Me.AcceptsTabsToolStripMenuItem)
+        '
+        'EnableAutoWordSelectionToolStripMenuItem
+        '
+        Me.EnableAutoWordSelectionToolStripMenuItem.CheckOnClick = True
+        Me.EnableAutoWordSelectionToolStripMenuItem.Name = "EnableAutoWordSelectionToolStripMenuItem"
+        Me.EnableAutoWordSelectionToolStripMenuItem.Text = "Enable Auto &Word Selection"
+        Me.menuTools.DropDownItems.Add(Me.EnableAutoWordSelectionToolStripMenuItem)
+        '
+        'ShowSelectionMarginToolStripMenuItem
+        '
+        Me.ShowSelectionMarginToolStripMenuItem.CheckOnClick = True
+        Me.ShowSelectionMarginToolStripMenuItem.Name = "ShowSelectionMarginToolStripMenuItem"
+        Me.ShowSelectionMarginToolStripMenuItem.Text = "Show Selection &Margin"
+        Me.menuTools.DropDownItems.Add(Me.ShowSelectionMarginToolStripMenuItem)
+        '
+        'CursorToolStripMenuItem
+        '
+        Me.CursorToolStripMenuItem.Name = "CursorToolStripMenuItem"
+        Me.CursorToolStripMenuItem.Text = "&Cursor"
+        Me.menuTools.DropDownItems.Add(Me.CursorToolStripMenuItem)
+        '
+        'ActivatedToolStripMenuItem1
+        '
+        Me.ActivatedToolStripMenuItem1.Checked = True
+        Me.ActivatedToolStripMenuItem1.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.ActivatedToolStripMenuItem1.Name = "ActivatedToolStripMenuItem1"
+        Me.ActivatedToolStripMenuItem1.Text = "&Activated"
+        Me.CursorToolStripMenuItem.DropDownItems.Add(Me.ActivatedToolStripMenuItem1)
+        '
+        'DeactivateToolStripMenuItem
+        '
+        Me.DeactivateToolStripMenuItem.Name = "DeactivateToolStripMenuItem"
+        Me.DeactivateToolStripMenuItem.Text = "&Deactivate"
+        Me.CursorToolStripMenuItem.DropDownItems.Add(Me.DeactivateToolStripMenuItem)
+        '
+        'SaveSettingsToolStripMenuItem
+        '
+        Me.SaveSettingsToolStripMenuItem.Name = "SaveSettingsToolStripMenuItem"
+        Me.SaveSettingsToolStripMenuItem.Text = "&Save Settings"
+        Me.menuTools.DropDownItems.Add(Me.SaveSettingsToolStripMenuItem)
+        '
+        'BulletIndentToolStripMenuItem
+        '
+        Me.BulletIndentToolStripMenuItem.Name = "BulletIndentToolStripMenuItem"
+        Me.BulletIndentToolStripMenuItem.Text = "Bullet &Indent"
+        Me.menuFormat.DropDownItems.Add(Me.BulletIndentToolStripMenuItem)
+        '
+        'OneToolStripMenuItem
+        '
+        Me.OneToolStripMenuItem.Checked = True
+        Me.OneToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.OneToolStripMenuItem.Name = "OneToolStripMenuItem"
+        Me.OneToolStripMenuItem.Text = "&One"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.OneToolStripMenuItem)
+        '
+        'TwoToolStripMenuItem
+        '
+        Me.TwoToolStripMenuItem.Name = "TwoToolStripMenuItem"
+        Me.TwoToolStripMenuItem.Text = "&Two"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.TwoToolStripMenuItem)
+        '
+        'ThreeToolStripMenuItem
+        '
+        Me.ThreeToolStripMenuItem.Name = "ThreeToolStripMenuItem"
+        Me.ThreeToolStripMenuItem.Text = "T&hree"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.ThreeToolStripMenuItem)
+        '
+        'FoudToolStripMenuItem
+        '
+        Me.FoudToolStripMenuItem.Name = "FoudToolStripMenuItem"
+        Me.FoudToolStripMenuItem.Text = "&Four"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.FoudToolStripMenuItem)
+        '
+        'FiveToolStripMenuItem
+        '
+        Me.FiveToolStripMenuItem.Name = "FiveToolStripMenuItem"
+        Me.FiveToolStripMenuItem.Text = "Fi&ve"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.FiveToolStripMenuItem)
+        '
+        'SixToolStripMenuItem
+        '
+        Me.SixToolStripMenuItem.Name = "SixToolStripMenuItem"
+        Me.SixToolStripMenuItem.Text = "&Six"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.SixToolStripMenuItem)
+        '
+        'AboveButton
+        '
+        Me.AboveButton.Name = "AboveButton"
+        Me.AboveButton.Text = "Above"
+        Me.statusStripTopPanel.Items.Add(Me.AboveButton)
+        '
         'ToolStripPanel1
         '
         Me.ToolStripPanel1.Location = New System.Drawing.Point(0, 0)
@@ -3347,6 +3525,30 @@ Partial Class Notepad
     Friend WithEvents AlignRightButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SuperToolStrip As System.Windows.Forms.ToolStripButton
     Friend WithEvents SubToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ClearClipboardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveEmptyLinesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitWordsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoToStartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoToMiddleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoToEndToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RestoreViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZoomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DetectUrlsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcceptsTabsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnableAutoWordSelectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowSelectionMarginToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CursorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ActivatedToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeactivateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BulletIndentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TwoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThreeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FoudToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FiveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboveButton As System.Windows.Forms.ToolStripButton
     Private Const menuItemWidth As Integer = 250
     Private Const menuSeparatorWidth As Integer = 187
 End Class
