@@ -31,6 +31,7 @@ Partial Public Class Funcs
                     .Multiselect = False
 
                     If (.ShowDialog() = DialogResult.OK) Then
+                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.RichText)
                         Tordalor.Notepad.DocumentPath = .FileName
                         Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = FileDialog.SafeFileName
                         Tordalor.Notepad.mruList.AddItem(FileDialog.FileName)
@@ -40,8 +41,6 @@ Partial Public Class Funcs
                         FIN.mdiPath.Text = directoryName
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-
-                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.RichText)
                     End If
                 End With
             Catch ex As Exception

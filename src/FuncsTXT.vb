@@ -45,6 +45,9 @@ Public Class FuncsTXT
                     .Multiselect = False
 
                     If (.ShowDialog() = DialogResult.OK) Then
+                        ' The stream type is PlainText, not UnicodePlainText; FuncsUniTXT reads
+                        ' Unicode files.
+                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.PlainText)
                         Tordalor.Notepad.DocumentPath = .FileName
                         ' SafeFileName has no folder part, so the tab shows "a.txt" for
                         ' "C:\docs\a.txt".
@@ -57,10 +60,6 @@ Public Class FuncsTXT
                         FIN.mdiPath.Text = directoryName
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-
-                        ' The stream type is PlainText, not UnicodePlainText; FuncsUniTXT reads
-                        ' Unicode files.
-                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.PlainText)
                     End If
                 End With
             Catch ex As Exception

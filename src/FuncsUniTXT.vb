@@ -44,6 +44,9 @@ Public Class FuncsUniTXT
                     .Multiselect = False
 
                     If (.ShowDialog() = DialogResult.OK) Then
+                        ' UnicodePlainText reads the file as Unicode text. FuncsTXT loads the same
+                        ' way with PlainText.
+                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.UnicodePlainText)
                         Tordalor.Notepad.DocumentPath = .FileName
                         ' SafeFileName is the bare file name, for example "notes.txt" from
                         ' "D:\work\notes.txt".
@@ -56,10 +59,6 @@ Public Class FuncsUniTXT
                         FIN.mdiPath.Text = directoryName
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-
-                        ' UnicodePlainText reads the file as Unicode text. FuncsTXT loads the same
-                        ' way with PlainText.
-                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.UnicodePlainText)
                     End If
                 End With
             Catch ex As Exception
