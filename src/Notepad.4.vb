@@ -13,48 +13,48 @@ Partial Public Class Notepad
     ''' Every handler here expects a selected tab whose first control is a RichTextBoxPrintCtrl; the
     ''' DirectCast throws otherwise.
     ''' </summary>
-    Private Sub TimeDateMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimeDateMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimeDateMenuItem.Click
 
        My.Forms.TimeDate.ShowDialog()
        ' Each action adds a row to the logger list: the operation name, the current time, and a
        ' description, with both texts looked up by key in Vikon.lang.txt.
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op10"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op10"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act35"))
 
     End Sub
 
-    Private Sub StatusBarMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatusBarMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusBarMenuItem.Click
 
        ' Checked is taken as the wanted visibility of the status panel.
        If StatusBarMenuItem.Checked = True Then
-          StatusPanel.Visible = True
+          StatusStrip1.Visible = True
        Else
-          StatusPanel.Visible = False
+          StatusStrip1.Visible = False
        End If
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op11"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op11"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act36"))
 
     End Sub
 
-    Private Sub SaveMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmSave.Click
 
        Try
           ' The checked format item picks the saver; if none of the three is checked nothing is
           ' saved, but the action is still logged.
-          If RtfFormatMenuItem.Checked = True Then
-             Funcs.FileManipulation.Save(DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
-          ElseIf TxtFormatMenuItem.Checked = True Then
-             FuncsTXT.FileManipulation.Save(DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
-          ElseIf UnicodeTxtFormatMenuItem.Checked = True Then
-             FuncsUniTXT.FileManipulation.Save(DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
+          If RTFToolStripMenuItem.Checked = True Then
+             Funcs.FileManipulation.Save(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
+          ElseIf TXTToolStripMenuItem.Checked = True Then
+             FuncsTXT.FileManipulation.Save(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
+          ElseIf UniTXTToolStripMenuItem.Checked = True Then
+             FuncsUniTXT.FileManipulation.Save(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
           End If
 
           ' An exception in the save jumps to the Catch, so a failed save shows its message and
           ' writes no log entry.
-          Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op12"))
+          Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op12"))
           item.SubItems.Add(Date.Now)
           item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act37"))
        Catch Ex As Exception
@@ -63,18 +63,18 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub SaveAsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveAsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmSaveAs.Click
 
        Try
-          If RtfFormatMenuItem.Checked = True Then
-             Funcs.FileManipulation.SaveAs(DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
-          ElseIf TxtFormatMenuItem.Checked = True Then
-             FuncsTXT.FileManipulation.SaveAs(DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
-          ElseIf UnicodeTxtFormatMenuItem.Checked = True Then
-             FuncsUniTXT.FileManipulation.SaveAs(DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
+          If RTFToolStripMenuItem.Checked = True Then
+             Funcs.FileManipulation.SaveAs(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
+          ElseIf TXTToolStripMenuItem.Checked = True Then
+             FuncsTXT.FileManipulation.SaveAs(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
+          ElseIf UniTXTToolStripMenuItem.Checked = True Then
+             FuncsUniTXT.FileManipulation.SaveAs(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
           End If
 
-          Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op13"))
+          Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op13"))
           item.SubItems.Add(Date.Now)
           item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act38"))
        Catch Ex As Exception
@@ -83,40 +83,40 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub OpenMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmOpen.Click
 
        ' Opening always goes through Funcs, whatever format item is checked.
-       Funcs.FileManipulation.Open(DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
+       Funcs.FileManipulation.Open(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op14"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op14"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act39"))
 
     End Sub
 
-    Private Sub WordWrapMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WordWrapMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmWordWrap.Click
 
        ' Checked is taken as the wanted state; the toolbar button is kept in step, and the no-wrap
        ' options are usable only while wrapping is off.
-       If WordWrapMenuItem.Checked = True Then
-          DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).WordWrap = True
+       If itmWordWrap.Checked = True Then
+          DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).WordWrap = True
           WordWrapButton.Checked = True
           NoWrapOption1.Enabled = False
           NoWrapOption2.Enabled = False
        Else
-          DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).WordWrap = False
+          DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).WordWrap = False
           WordWrapButton.Checked = False
           NoWrapOption1.Enabled = True
           NoWrapOption2.Enabled = True
        End If
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op15"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op15"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act40"))
 
     End Sub
 
-    Private Sub LanguageEditorMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LanguageEditorMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LanguageEditorMenuItem.Click
 
        ' The editor form is shown only if langwrite.exe sits in the startup folder; otherwise a
        ' warning appears, and the action is logged in both cases.
@@ -126,25 +126,25 @@ Partial Public Class Notepad
           MsgBox((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("wnds29"), MsgBoxStyle.Exclamation, (New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("wnds30"))
        End If
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op16"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op16"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act41"))
 
     End Sub
 
-    Private Sub BulletsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BulletsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BulletsMenuItem.Click
 
        ' Bullets apply to the paragraphs of the current selection, and the toolbar button mirrors
        ' the menu state.
        If BulletsMenuItem.Checked = True Then
-          DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionBullet = True
-          BulletsButton.Checked = True
+          DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionBullet = True
+          toolsbuttonBulletRichText.Checked = True
        Else
-          DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionBullet = False
-          BulletsButton.Checked = False
+          DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionBullet = False
+          toolsbuttonBulletRichText.Checked = False
        End If
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op17"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op17"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act42"))
 
@@ -153,23 +153,23 @@ Partial Public Class Notepad
     ''' <summary>
     ''' Only the Find form is shown here; no log entry is written.
     ''' </summary>
-    Private Sub FindMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FindMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmFind.Click
 
        My.Forms.Find.Show()
 
     End Sub
 
-    Private Sub RedoMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RedoMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmRedo.Click
 
-       DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Redo()
+       DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Redo()
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op18"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op18"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act43"))
 
     End Sub
 
-    Private Sub AlwaysOnTopMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AlwaysOnTopMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlwaysOnTopMenuItem.Click
 
        ' The menu item and the toolbar button must stay in step, so each handler sets the other's
        ' check; the two log under different keys.
@@ -181,80 +181,80 @@ Partial Public Class Notepad
           AlwaysOnTopButton.Checked = False
        End If
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op19"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op19"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act44"))
 
     End Sub
 
-    Private Sub LowerCaseMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LowerCaseMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmSelectionLowerCase.Click
 
-       Dim lowerText As String = DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToLower()
+       Dim lowerText As String = DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToLower()
 
        ' Only the selected text changes; with no selection an empty string replaces nothing.
-       DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToLower()
+       DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToLower()
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op31"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op31"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act52"))
 
     End Sub
 
-    Private Sub PrintPreviewMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintPreviewMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmPrintPreview.Click
 
        ' The document is attached on each call before the dialog opens.
-       PrintPreviewDialog1.Document = PrintDocument1
-       PrintPreviewDialog1.ShowDialog()
+       PrintPreviewDialog.Document = PrintDocument1
+       PrintPreviewDialog.ShowDialog()
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op32"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op32"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act53"))
 
     End Sub
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage2(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
        ' The whole text of the selected tab is drawn in the control's single Font at 100,100, so
        ' per-run formatting is not shown; HasMorePages is never set, so output is one page.
-       e.Graphics.DrawString(DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text, DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Font, Brushes.Black, 100, 100)
+       e.Graphics.DrawString(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text, DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Font, Brushes.Black, 100, 100)
 
     End Sub
 
-    Private Sub CharCountMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CharCountMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CharCountMenuItem.Click
 
        ' TextLength counts every character, line breaks included.
-       MsgBox((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act54") & DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).TextLength, MsgBoxStyle.Information, (New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act55"))
+       MsgBox((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act54") & DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).TextLength, MsgBoxStyle.Information, (New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act55"))
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op33"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op33"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act56"))
 
     End Sub
 
-    Private Sub LineCountMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LineCountMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LineCountMenuItem.Click
 
        ' An empty document has no lines and reports 0; a trailing line break adds one empty line
        ' to the count.
-       MsgBox((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act251") & DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Lines.Count, MsgBoxStyle.Information, (New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act252"))
+       MsgBox((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act251") & DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Lines.Count, MsgBoxStyle.Information, (New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act252"))
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op34"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op34"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act57"))
 
     End Sub
 
-    Private Sub GoToLineMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GoToLineMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmGoTo.Click
 
-       Dim lineText As String = InputBox((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act253") & DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Lines.Length & (New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act254"))
+       Dim lineText As String = InputBox((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act253") & DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Lines.Length & (New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act254"))
 
        ' The parse runs only for numeric text, and the value must lie between 1 and the line
        ' count, so a blank, cancelled or non-numeric entry just leaves the caret where it was.
-       If IsNumeric(lineText) AndAlso CDbl(lineText) <= DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Lines.Length AndAlso CDbl(lineText) > 0 Then
+       If IsNumeric(lineText) AndAlso CDbl(lineText) <= DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Lines.Length AndAlso CDbl(lineText) > 0 Then
           ' The prompt counts lines from 1 but GetFirstCharIndexFromLine counts from 0, hence the
           ' minus one: with 10 lines, entering 3 moves the caret to the first character of index
           ' 2.
-          DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart = DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).GetFirstCharIndexFromLine(lineText - 1)
-          DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).ScrollToCaret()
+          DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart = DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).GetFirstCharIndexFromLine(lineText - 1)
+          DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).ScrollToCaret()
        End If
 
     End Sub
@@ -262,7 +262,7 @@ Partial Public Class Notepad
     ''' <summary>
     ''' Mirror of the menu handler: the button's check drives TopMost and the menu item's check.
     ''' </summary>
-    Private Sub AlwaysOnTopButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AlwaysOnTopButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlwaysOnTopButton.Click
 
        If AlwaysOnTopButton.Checked = True Then
           Me.TopMost = True
@@ -272,146 +272,146 @@ Partial Public Class Notepad
           AlwaysOnTopMenuItem.Checked = False
        End If
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op30"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op30"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act51"))
 
     End Sub
 
-    Private Sub TextColorButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextColorButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextColorButton.Click
 
         Dim dialog As New ColorDialog()
-        dialog.Color = DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor
+        dialog.Color = DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor
 
         ' The colour is set only when the dialog returns OK and the picked colour differs from the
         ' selection's current colour.
-        If dialog.ShowDialog() = DialogResult.OK And Not dialog.Color.Equals(DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor) Then
-           DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor = dialog.Color
+        If dialog.ShowDialog() = DialogResult.OK And Not dialog.Color.Equals(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor) Then
+           DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor = dialog.Color
         End If
 
     End Sub
 
-    Private Sub FontButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FontButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontButton.Click
 
-       FontDialog1.ShowDialog()
+       FontDialog.ShowDialog()
        ' The font is applied whatever button closes the dialog, and this handler writes no log
        ' entry.
-       Dim selectedFont As Font = FontDialog1.Font
-       DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionFont = selectedFont
+       Dim selectedFont As Font = FontDialog.Font
+       DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionFont = selectedFont
 
     End Sub
 
-    Private Sub TextColorMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextColorMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextColorMenuItem.Click
 
        Dim dialog As New ColorDialog()
-       dialog.Color = DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor
+       dialog.Color = DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor
 
-       If dialog.ShowDialog() = DialogResult.OK And Not dialog.Color.Equals(DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor) Then
-          DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor = dialog.Color
+       If dialog.ShowDialog() = DialogResult.OK And Not dialog.Color.Equals(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor) Then
+          DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor = dialog.Color
        End If
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op20"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op20"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act45"))
 
     End Sub
 
-    Private Sub FontMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FontMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmFont.Click
 
        ' SelectionFont is Nothing when the selection mixes fonts; then the dialog starts from its
        ' default font instead of the selection's.
-       If Not DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionFont Is Nothing Then
-          FontDialog1.Font = DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionFont
+       If Not DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionFont Is Nothing Then
+          FontDialog.Font = DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionFont
        Else
-          FontDialog1.Font = Nothing
+          FontDialog.Font = Nothing
        End If
 
-       FontDialog1.ShowApply = True
+       FontDialog.ShowApply = True
        ' The font changes only when the dialog returns OK.
-       If FontDialog1.ShowDialog() = DialogResult.OK Then
-          DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionFont = FontDialog1.Font
+       If FontDialog.ShowDialog() = DialogResult.OK Then
+          DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionFont = FontDialog.Font
        End If
 
-       Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op21"))
+       Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op21"))
        item.SubItems.Add(Date.Now)
        item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act46"))
 
     End Sub
 
-    Private Sub InsertDateTimeMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InsertDateTimeMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertDateTimeMenuItem.Click
 
         ' Now is converted to a string in the current culture's format with both date and time,
         ' and it replaces the selection or is inserted at the caret.
-        DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = Now
+        DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = Now
 
     End Sub
 
-    Private Sub InsertTodayMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InsertTodayMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertTodayMenuItem.Click
 
         ' Today carries no time of day, so the inserted text holds the date alone, in the current
         ' culture's short format.
-        DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = DateTime.Today
+        DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = DateTime.Today
 
     End Sub
 
-    Private Sub InsertTimeMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InsertTimeMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertTimeMenuItem.Click
 
         ' TimeValue keeps only the time of day on the minimum date, and converting such a Date to
         ' a string drops the date part, so only the time is inserted.
         Dim time As DateTime = TimeValue(Now)
-        DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = time
+        DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = time
 
     End Sub
 
-    Private Sub InsertDateMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InsertDateMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertDateMenuItem.Click
 
         ' DateValue keeps only the date at midnight, and converting a midnight Date to a string
         ' drops the time part, so only the date is inserted.
         Dim today As DateTime = DateValue(Now)
-        DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = today
+        DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = today
 
     End Sub
 
-    Private Sub NewLineMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NewLineMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewLineMenuItem.Click
 
         ' AppendText adds the line break at the end of the document, not at the caret.
-        DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).AppendText(Environment.NewLine)
+        DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).AppendText(Environment.NewLine)
 
-        Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op23"))
+        Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op23"))
         item.SubItems.Add(Date.Now)
         item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act48"))
 
     End Sub
 
-    Private Sub HighlightColorMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HighlightColorMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HighlightColorMenuItem.Click
 
         Dim dialog As New ColorDialog()
-        dialog.Color = DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionBackColor
+        dialog.Color = DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionBackColor
 
         ' The highlight is set only when the dialog returns OK and the colour differs from the
         ' selection's current back colour.
-        If dialog.ShowDialog() = DialogResult.OK And Not dialog.Color.Equals(DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionBackColor) Then
-            DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionBackColor = dialog.Color
+        If dialog.ShowDialog() = DialogResult.OK And Not dialog.Color.Equals(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionBackColor) Then
+            DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionBackColor = dialog.Color
         End If
 
-        Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op24"))
+        Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op24"))
         item.SubItems.Add(Date.Now)
         item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act49"))
 
     End Sub
 
-    Private Sub InsertImageMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InsertImageMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertImageMenuItem.Click
 
-        OpenImageDialog.Title = (New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act219")
-        OpenImageDialog.DefaultExt = ".jpg"
-        OpenImageDialog.Filter = "BMP Images|*.bmp|GIF Images|*.gif|JPEG Images|*.jpeg|JPEG Images|*.jpg|PNG Images|*.png|TIFF Images|*.tiff|TIFF Images|*.tif|WMF Images|*.wmf|All Bitmap Files|(*.bmp;*.gif;*.jpg;*.jpeg;*.png;*.tif;*.tiff;*.wmf)|*.bmp;*.gif;*.jpg;*.jpeg;*.png;*.tif;*.tiff;*.wmf|All files (*.*)|*.*"
-        OpenImageDialog.FilterIndex = 1
+        NotepadOpenFileNonText.Title = (New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act219")
+        NotepadOpenFileNonText.DefaultExt = ".jpg"
+        NotepadOpenFileNonText.Filter = "BMP Images|*.bmp|GIF Images|*.gif|JPEG Images|*.jpeg|JPEG Images|*.jpg|PNG Images|*.png|TIFF Images|*.tiff|TIFF Images|*.tif|WMF Images|*.wmf|All Bitmap Files (*.bmp;*.gif;*.jpg;*.jpeg;*.png;*.tif;*.tiff;*.wmf)|*.bmp;*.gif;*.jpg;*.jpeg;*.png;*.tif;*.tiff;*.wmf|All files (*.*)|*.*"
+        NotepadOpenFileNonText.FilterIndex = 1
         ' Clearing the name first means a cancelled dialog leaves it empty, which the next test
         ' relies on to stop without inserting or logging.
-        OpenImageDialog.FileName = ""
-        OpenImageDialog.ShowDialog()
+        NotepadOpenFileNonText.FileName = ""
+        NotepadOpenFileNonText.ShowDialog()
 
-        If OpenImageDialog.FileName = "" Then
+        If NotepadOpenFileNonText.FileName = "" Then
             Exit Sub
         Else
             Try
@@ -419,7 +419,7 @@ Partial Public Class Notepad
                 Dim path As String
                 Dim format As DataFormats.Format
 
-                path = OpenImageDialog.FileName
+                path = NotepadOpenFileNonText.FileName
                 picture = Image.FromFile(path)
                 ' The image reaches the editor through the clipboard, so whatever the clipboard
                 ' held before is replaced.
@@ -428,8 +428,8 @@ Partial Public Class Notepad
 
                 ' Pasting happens only if the control accepts the bitmap format; otherwise nothing
                 ' is inserted, yet the action is still logged below.
-                If DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).CanPaste(format) Then
-                    DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Paste(format)
+                If DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).CanPaste(format) Then
+                    DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Paste(format)
                 End If
 
             Catch ex As Exception
@@ -440,46 +440,46 @@ Partial Public Class Notepad
 
             ' This entry is written whenever a file was chosen, whether or not the image was
             ' inserted.
-            Dim item As ListViewItem = My.Forms.Logger.LV.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op29"))
+            Dim item As ListViewItem = My.Forms.Logger.ListView1.Items.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("op29"))
             item.SubItems.Add(Date.Now)
             item.SubItems.Add((New [Resource].ResManager("Vikon.lang.txt", Assembly.GetExecutingAssembly())).GetString("act50"))
         End If
 
     End Sub
 
-    Private Sub AlignLeftMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AlignLeftMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlignLeftMenuItem.Click
 
         ' The three alignment buttons act as one group: exactly one is checked, matching the
         ' alignment set below.
         AlignLeftButton.Checked = True
         AlignCenterButton.Checked = False
         AlignRightButton.Checked = False
-        DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Left
+        DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Left
 
     End Sub
 
-    Private Sub AlignCenterMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AlignCenterMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlignCenterMenuItem.Click
 
         AlignLeftButton.Checked = False
         AlignCenterButton.Checked = True
         AlignRightButton.Checked = False
-        DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Center
+        DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Center
 
     End Sub
 
-    Private Sub AlignRightMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AlignRightMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlignRightMenuItem.Click
 
         AlignLeftButton.Checked = False
         AlignCenterButton.Checked = False
         AlignRightButton.Checked = True
-        DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Right
+        DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Right
 
     End Sub
 
-    Private Sub IndentNoneMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IndentNoneMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndentOption1.Click
 
         ' SelectionIndent is in pixels and applies to the paragraphs of the current selection.
-        DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionIndent = 0
+        DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionIndent = 0
 
         ' The indent options act as one group, so only the option for the indent just set stays
         ' checked.
@@ -492,10 +492,10 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub Indent5MenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Indent5MenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndentOption2.Click
 
         ' Five pixels of indent for the selected paragraphs.
-        DirectCast(MultiDoc.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionIndent = 5
+        DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionIndent = 5
 
         IndentOption1.Checked = False
         IndentOption2.Checked = True

@@ -336,6 +336,28 @@ Partial Class Notepad
         Me.ToolStripVert = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripPanel4 = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripContentPanel1 = New System.Windows.Forms.ToolStripContentPanel
+        Me.TimeDateMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertDateTimeMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertTodayMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertTimeMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertDateMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewLineMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertImageMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NoWrapOption1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.NoWrapOption2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CharCountMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LineCountMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AlwaysOnTopMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TextColorMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HighlightColorMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AlignLeftMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AlignCenterMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AlignRightMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LanguageEditorMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.WordWrapButton = New System.Windows.Forms.ToolStripButton
+        Me.AlwaysOnTopButton = New System.Windows.Forms.ToolStripButton
+        Me.TextColorButton = New System.Windows.Forms.ToolStripButton
+        Me.FontButton = New System.Windows.Forms.ToolStripButton
         Me.EditorContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.menuLanguage = New System.Windows.Forms.ToolStripMenuItem
         Me.LanguageItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -2919,6 +2941,140 @@ Partial Class Notepad
         Me.SubToolStrip.Name = "SubToolStrip"
         Me.SubToolStrip.Text = "Subscript"
         '
+        'TimeDateMenuItem
+        '
+        Me.TimeDateMenuItem.Name = "TimeDateMenuItem"
+        Me.TimeDateMenuItem.Text = "Time and &Date..."
+        Me.itmRow.DropDownItems.Add(Me.TimeDateMenuItem)
+        '
+        'InsertDateTimeMenuItem
+        '
+        Me.InsertDateTimeMenuItem.Name = "InsertDateTimeMenuItem"
+        Me.InsertDateTimeMenuItem.Text = "Insert Date and Time"
+        Me.itmRow.DropDownItems.Add(Me.InsertDateTimeMenuItem)
+        '
+        'InsertTodayMenuItem
+        '
+        Me.InsertTodayMenuItem.Name = "InsertTodayMenuItem"
+        Me.InsertTodayMenuItem.Text = "Insert Today"
+        Me.itmRow.DropDownItems.Add(Me.InsertTodayMenuItem)
+        '
+        'InsertTimeMenuItem
+        '
+        Me.InsertTimeMenuItem.Name = "InsertTimeMenuItem"
+        Me.InsertTimeMenuItem.Text = "Insert Time"
+        Me.itmRow.DropDownItems.Add(Me.InsertTimeMenuItem)
+        '
+        'InsertDateMenuItem
+        '
+        Me.InsertDateMenuItem.Name = "InsertDateMenuItem"
+        Me.InsertDateMenuItem.Text = "Insert Date"
+        Me.itmRow.DropDownItems.Add(Me.InsertDateMenuItem)
+        '
+        'NewLineMenuItem
+        '
+        Me.NewLineMenuItem.Name = "NewLineMenuItem"
+        Me.NewLineMenuItem.Text = "New Line"
+        Me.itmRow.DropDownItems.Add(Me.NewLineMenuItem)
+        '
+        'InsertImageMenuItem
+        '
+        Me.InsertImageMenuItem.Name = "InsertImageMenuItem"
+        Me.InsertImageMenuItem.Text = "Insert &Image..."
+        Me.itmRow.DropDownItems.Add(Me.InsertImageMenuItem)
+        '
+        'NoWrapOption1
+        '
+        Me.NoWrapOption1.Name = "NoWrapOption1"
+        Me.NoWrapOption1.Text = "No Wrap Option 1"
+        Me.menuEdit.DropDownItems.Add(Me.NoWrapOption1)
+        '
+        'NoWrapOption2
+        '
+        Me.NoWrapOption2.Name = "NoWrapOption2"
+        Me.NoWrapOption2.Text = "No Wrap Option 2"
+        Me.menuEdit.DropDownItems.Add(Me.NoWrapOption2)
+        '
+        'CharCountMenuItem
+        '
+        Me.CharCountMenuItem.Name = "CharCountMenuItem"
+        Me.CharCountMenuItem.Text = "&Character Count"
+        Me.menuEdit.DropDownItems.Add(Me.CharCountMenuItem)
+        '
+        'LineCountMenuItem
+        '
+        Me.LineCountMenuItem.Name = "LineCountMenuItem"
+        Me.LineCountMenuItem.Text = "&Line Count"
+        Me.menuEdit.DropDownItems.Add(Me.LineCountMenuItem)
+        '
+        'AlwaysOnTopMenuItem
+        '
+        Me.AlwaysOnTopMenuItem.CheckOnClick = True
+        Me.AlwaysOnTopMenuItem.Name = "AlwaysOnTopMenuItem"
+        Me.AlwaysOnTopMenuItem.Text = "Always on &Top"
+        Me.menuSearch.DropDownItems.Add(Me.AlwaysOnTopMenuItem)
+        '
+        'TextColorMenuItem
+        '
+        Me.TextColorMenuItem.Name = "TextColorMenuItem"
+        Me.TextColorMenuItem.Text = "Text &Color..."
+        Me.menuFormat.DropDownItems.Add(Me.TextColorMenuItem)
+        '
+        'HighlightColorMenuItem
+        '
+        Me.HighlightColorMenuItem.Name = "HighlightColorMenuItem"
+        Me.HighlightColorMenuItem.Text = "&Highlight Color..."
+        Me.menuFormat.DropDownItems.Add(Me.HighlightColorMenuItem)
+        '
+        'AlignLeftMenuItem
+        '
+        Me.AlignLeftMenuItem.Name = "AlignLeftMenuItem"
+        Me.AlignLeftMenuItem.Text = "Align &Left"
+        Me.menuFormat.DropDownItems.Add(Me.AlignLeftMenuItem)
+        '
+        'AlignCenterMenuItem
+        '
+        Me.AlignCenterMenuItem.Name = "AlignCenterMenuItem"
+        Me.AlignCenterMenuItem.Text = "Align C&enter"
+        Me.menuFormat.DropDownItems.Add(Me.AlignCenterMenuItem)
+        '
+        'AlignRightMenuItem
+        '
+        Me.AlignRightMenuItem.Name = "AlignRightMenuItem"
+        Me.AlignRightMenuItem.Text = "Align &Right"
+        Me.menuFormat.DropDownItems.Add(Me.AlignRightMenuItem)
+        '
+        'LanguageEditorMenuItem
+        '
+        Me.LanguageEditorMenuItem.Name = "LanguageEditorMenuItem"
+        Me.LanguageEditorMenuItem.Text = "&Language Editor"
+        Me.menuTools.DropDownItems.Add(Me.LanguageEditorMenuItem)
+        '
+        'WordWrapButton
+        '
+        Me.WordWrapButton.Name = "WordWrapButton"
+        Me.WordWrapButton.Text = "Word Wrap"
+        Me.statusStripTopPanel.Items.Add(Me.WordWrapButton)
+        '
+        'AlwaysOnTopButton
+        '
+        Me.AlwaysOnTopButton.CheckOnClick = True
+        Me.AlwaysOnTopButton.Name = "AlwaysOnTopButton"
+        Me.AlwaysOnTopButton.Text = "Always on Top"
+        Me.statusStripTopPanel.Items.Add(Me.AlwaysOnTopButton)
+        '
+        'TextColorButton
+        '
+        Me.TextColorButton.Name = "TextColorButton"
+        Me.TextColorButton.Text = "Text Color"
+        Me.statusStripTopPanel.Items.Add(Me.TextColorButton)
+        '
+        'FontButton
+        '
+        Me.FontButton.Name = "FontButton"
+        Me.FontButton.Text = "Font"
+        Me.statusStripTopPanel.Items.Add(Me.FontButton)
+        '
         'ToolStripPanel1
         '
         Me.ToolStripPanel1.Location = New System.Drawing.Point(0, 0)
@@ -3347,6 +3503,28 @@ Partial Class Notepad
     Friend WithEvents AlignRightButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SuperToolStrip As System.Windows.Forms.ToolStripButton
     Friend WithEvents SubToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TimeDateMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertDateTimeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertTodayMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertTimeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertDateMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewLineMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertImageMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoWrapOption1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoWrapOption2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CharCountMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LineCountMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlwaysOnTopMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextColorMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HighlightColorMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignLeftMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignCenterMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignRightMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanguageEditorMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WordWrapButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AlwaysOnTopButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TextColorButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FontButton As System.Windows.Forms.ToolStripButton
     Private Const menuItemWidth As Integer = 250
     Private Const menuSeparatorWidth As Integer = 187
 End Class

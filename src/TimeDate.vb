@@ -44,28 +44,28 @@ Public Class TimeDate
         End Try
         'Changing texts for different types of documents
         'Notepad
-        If Notepad.NotepadToolStripMenuItem.Checked = True Then
+        If Notepad.LanguageItem1.Checked = True Then
             Me.Text = "Time and Date"
             btnSelect.Text = "Select"
             btnCancel.Text = "Cancel"
             chkCloseSelect.Text = "Close after selection"
             Label1.Location = New System.Drawing.Point(9, 9)
             Label1.Text = "Available formats:"
-        ElseIf Notepad.SumToolStripMenuItem.Checked = True Then
+        ElseIf Notepad.LanguageItem2.Checked = True Then
             Me.Text = "Date- Sum"
             btnSelect.Text = "Select"
             btnCancel.Text = "Cancel"
             chkCloseSelect.Text = "Close after selection"
             Label1.Location = New System.Drawing.Point(9, 9)
             Label1.Text = "Available formats:"
-        ElseIf Notepad.TimeSecantToolStripMenuItem.Checked = True Then
+        ElseIf Notepad.LanguageItem3.Checked = True Then
             Me.Text = "Time - Secant"
             btnSelect.Text = "Select"
             btnCancel.Text = "Cancel"
             chkCloseSelect.Text = "Close after selection"
             Label1.Location = New System.Drawing.Point(9, 9)
             Label1.Text = "Available formats:"
-        ElseIf Notepad.DateSecantToolStripMenuItem.Checked = True Then
+        ElseIf Notepad.LanguageItem4.Checked = True Then
             Me.Text = "Date- Secant"
             btnSelect.Text = "Select"
             btnCancel.Text = "Cancel"
@@ -79,7 +79,7 @@ Public Class TimeDate
     Private Sub Selected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         ' The editor is taken to be the first control on the selected tab. If another control sits
         ' at index 0, the cast fails.
-        Dim oRichEditBox As RichTextBoxPrintCtrl = Notepad.TabControls.SelectedTab.Controls(0)
+        Dim oRichEditBox As RichTextBoxPrintCtrl = Notepad.DisplayTabControl.SelectedTab.Controls(0)
         ' AppendText adds the text at the end of the document, not at the caret.
         oRichEditBox.AppendText(lstFormats.SelectedItem.ToString)
         If chkCloseSelect.Checked = True Then
