@@ -232,7 +232,7 @@ Partial Public Class Notepad
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectedText.ToUpper
     End Sub
-    Private Sub LowerCaseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmSelectionLowerCase.Click
+    Private Sub LowerCaseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim InHand As String = CType(DisplayTabControl.SelectedTab.Controls.Item(0),
         RichTextBoxPrintCtrl).SelectedText.ToLower
         ' ToLower follows the current culture's casing rules, and the result replaces the
