@@ -9,33 +9,33 @@ Imports System.Drawing.Imaging
 Partial Public Class LangWrite
     Inherits System.Windows.Forms.Form
     ''' <summary>
-    ''' Every handler in this class works on TabControl.SelectedTab. With no tab selected,
+    ''' Every handler in this class works on Tabz1.SelectedTab. With no tab selected,
     ''' SelectedTab is Nothing and the Controls(0) access throws. TABS holds each editor NewTab
     ''' creates, in creation order.
     ''' </summary>
-    Dim TABS As ArrayList
+    Dim TABS As New ArrayList
     ''' <summary>
     ''' Puts the selected tab into Lua mode. Among the language items only lua ends up checked, and
     ''' the editor gets a one-line template. An empty editor switches at once; otherwise the user
     ''' must accept losing the current text.
     ''' </summary>
-    Private Sub pilihc(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub pilihc(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lua.Click
         ' In Visual Basic, comparing a String to Nothing with = treats Nothing as the empty
         ' string. So this branch runs for an empty editor as well as a null Text.
-        If CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
-            C.Checked = False
-            C.Checked = False
-            CSHARP_2ToolStripMenuItem.Checked = False
-            TreeToolStripMenuItem.Checked = False
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+            blocnotas.Checked = False
+            blocnotas.Checked = False
+            CSharpToolStripMenuItem.Checked = False
+            VBToolStripMenuItem.Checked = False
             HTMLToolStripMenuItem.Checked = False
             lua.Checked = True
             XMLToolStripMenuItem.Checked = False
-            HtmlToolStripMenuItem.Checked = False
+            PreguntaToolStripMenuItem.Checked = False
             If lua.Checked = True Then
                 ' Lua text is given the SQL highlighter here and in the open handler, so both
                 ' places must change together.
-                CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
-                CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = "-- LUA PROGRAM HERE"
+                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
+                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "-- LUA PROGRAM HERE"
             End If
         Else
 
@@ -43,27 +43,27 @@ Partial Public Class LangWrite
             ' text untouched.
             Dim dr As DialogResult = MessageBox.Show("Warning : If you don't save Current File, it will be deleted", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
             If dr = Windows.Forms.DialogResult.Cancel Then
-                HTMLToolStripMenuItem.Checked = False
+                lua.Checked = False
                 Return
             ElseIf dr = Windows.Forms.DialogResult.OK Then
-                C.Checked = False
-                C.Checked = False
-                CSHARP_2ToolStripMenuItem.Checked = False
-                TreeToolStripMenuItem.Checked = False
+                blocnotas.Checked = False
+                blocnotas.Checked = False
+                CSharpToolStripMenuItem.Checked = False
+                VBToolStripMenuItem.Checked = False
                 HTMLToolStripMenuItem.Checked = False
                 lua.Checked = True
                 XMLToolStripMenuItem.Checked = False
-                HtmlToolStripMenuItem.Checked = False
+                PreguntaToolStripMenuItem.Checked = False
                 If lua.Checked = True Then
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = "-- LUA PROGRAM HERE"
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "-- LUA PROGRAM HERE"
                 End If
 
             End If
         End If
     End Sub
 
-    Private Sub CppTo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CppTo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiscardToolStripMenuItem.Click
         ' Only Yes changes anything, and it clears the selected editor. No and Cancel both leave
         ' the text untouched.
         Dim reslt As MsgBoxResult = MsgBox("Are You want save current file or discard it ?", Microsoft.VisualBasic.MsgBoxStyle.YesNoCancel, "Discard or Save")
@@ -72,100 +72,100 @@ Partial Public Class LangWrite
         ElseIf reslt = MsgBoxResult.Cancel Then
             Return
         ElseIf reslt = MsgBoxResult.Yes Then
-            CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Clear()
+            CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Clear()
         End If
     End Sub
 
-    Private Sub NewToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NewToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
         ' This uses the same Nothing-as-empty comparison, so an empty editor opens a file without
         ' asking.
-        If CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
             ' Filter entries alternate label and pattern, separated by "|". Patterns within one
             ' entry are separated by ";".
             opendf.Filter = "(*.html,*.htm,*.php)|*.xml;*.html;*.htm;*.php|(*.lua)|*.lua|(*.psc)|*.psc|(*.py)|*.py|(*.js)|*.js|All Files|*.*"
             If opendf.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim file As String = opendf.FileName
-                TabControl.SelectedTab.Text = opendf.SafeFileName
+                Tabz1.SelectedTab.Text = opendf.SafeFileName
                 ' Matching uses EndsWith, which is case-sensitive, so "PAGE.HTML" matches no
                 ' branch. The .py and .js files the filter offers match none either. In those
                 ' cases the tab has already been renamed, but the editor keeps its old text and
                 ' language.
                 If file.EndsWith(".cpp") Then
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.CSharp
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.CSharp
                     ' ReadAllText errors such as a missing file or denied access are not caught
                     ' here. They leave the tab renamed and the editor unchanged.
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    C.Checked = False
-                    CSHARP_2ToolStripMenuItem.Checked = True
-                    TreeToolStripMenuItem.Checked = False
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    blocnotas.Checked = False
+                    CSharpToolStripMenuItem.Checked = True
+                    VBToolStripMenuItem.Checked = False
                     HTMLToolStripMenuItem.Checked = False
                     lua.Checked = False
                     XMLToolStripMenuItem.Checked = False
-                    HtmlToolStripMenuItem.Checked = False
+                    PreguntaToolStripMenuItem.Checked = False
                 ElseIf file.EndsWith(".psc") Then
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.VB
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    C.Checked = False
-                    CSHARP_2ToolStripMenuItem.Checked = False
-                    TreeToolStripMenuItem.Checked = True
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.VB
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    blocnotas.Checked = False
+                    CSharpToolStripMenuItem.Checked = False
+                    VBToolStripMenuItem.Checked = True
                     HTMLToolStripMenuItem.Checked = False
                     lua.Checked = False
                     XMLToolStripMenuItem.Checked = False
-                    HtmlToolStripMenuItem.Checked = False
+                    PreguntaToolStripMenuItem.Checked = False
                 ElseIf file.EndsWith(".html") Then
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    C.Checked = False
-                    CSHARP_2ToolStripMenuItem.Checked = False
-                    TreeToolStripMenuItem.Checked = False
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    blocnotas.Checked = False
+                    CSharpToolStripMenuItem.Checked = False
+                    VBToolStripMenuItem.Checked = False
                     HTMLToolStripMenuItem.Checked = True
                     lua.Checked = False
                     XMLToolStripMenuItem.Checked = False
-                    HtmlToolStripMenuItem.Checked = False
+                    PreguntaToolStripMenuItem.Checked = False
                 ElseIf file.EndsWith(".htm") Then
                     ' ".html" does not end in ".htm", so this branch and the .html one never
                     ' overlap. Both give HTML highlighting.
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    C.Checked = False
-                    CSHARP_2ToolStripMenuItem.Checked = False
-                    TreeToolStripMenuItem.Checked = False
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    blocnotas.Checked = False
+                    CSharpToolStripMenuItem.Checked = False
+                    VBToolStripMenuItem.Checked = False
                     HTMLToolStripMenuItem.Checked = True
                     lua.Checked = False
                     XMLToolStripMenuItem.Checked = False
-                    HtmlToolStripMenuItem.Checked = False
+                    PreguntaToolStripMenuItem.Checked = False
                 ElseIf file.EndsWith(".xml") Then
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    C.Checked = False
-                    CSHARP_2ToolStripMenuItem.Checked = False
-                    TreeToolStripMenuItem.Checked = False
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    blocnotas.Checked = False
+                    CSharpToolStripMenuItem.Checked = False
+                    VBToolStripMenuItem.Checked = False
                     HTMLToolStripMenuItem.Checked = False
                     lua.Checked = False
                     XMLToolStripMenuItem.Checked = True
-                    HtmlToolStripMenuItem.Checked = False
+                    PreguntaToolStripMenuItem.Checked = False
                 ElseIf file.EndsWith(".php") Then
-                    ' PHP gets the XML highlighter. Its menu check goes to HtmlToolStripMenuItem,
+                    ' PHP gets the XML highlighter. Its menu check goes to PreguntaToolStripMenuItem,
                     ' a different item from HTMLToolStripMenuItem.
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    C.Checked = False
-                    CSHARP_2ToolStripMenuItem.Checked = False
-                    TreeToolStripMenuItem.Checked = False
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    blocnotas.Checked = False
+                    CSharpToolStripMenuItem.Checked = False
+                    VBToolStripMenuItem.Checked = False
                     HTMLToolStripMenuItem.Checked = False
                     lua.Checked = False
-                    HtmlToolStripMenuItem.Checked = True
+                    PreguntaToolStripMenuItem.Checked = True
                     XMLToolStripMenuItem.Checked = False
                 ElseIf file.EndsWith(".lua") Then
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
-                    CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    C.Checked = False
-                    CSHARP_2ToolStripMenuItem.Checked = False
-                    TreeToolStripMenuItem.Checked = False
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    blocnotas.Checked = False
+                    CSharpToolStripMenuItem.Checked = False
+                    VBToolStripMenuItem.Checked = False
                     HTMLToolStripMenuItem.Checked = False
                     lua.Checked = True
                     XMLToolStripMenuItem.Checked = False
-                    HtmlToolStripMenuItem.Checked = False
+                    PreguntaToolStripMenuItem.Checked = False
                     lua.Checked = True
                 End If
 
@@ -180,104 +180,109 @@ Partial Public Class LangWrite
                 opendf.Filter = "(*.html,*.htm,*.php)|*.xml;*.html;*.htm;*.php|(*.lua)|*.lua|(*.psc)|*.psc|(*.py)|*.py|(*.js)|*.js|All Files|*.*"
                 If opendf.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Dim file As String = opendf.FileName
-                    TabControl.SelectedTab.Text = opendf.SafeFileName
+                    Tabz1.SelectedTab.Text = opendf.SafeFileName
                     If file.EndsWith(".cpp") Then
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.CSharp
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        C.Checked = False
-                        CSHARP_2ToolStripMenuItem.Checked = True
-                        TreeToolStripMenuItem.Checked = False
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.CSharp
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        blocnotas.Checked = False
+                        CSharpToolStripMenuItem.Checked = True
+                        VBToolStripMenuItem.Checked = False
                         HTMLToolStripMenuItem.Checked = False
                         lua.Checked = False
                         XMLToolStripMenuItem.Checked = False
-                        HtmlToolStripMenuItem.Checked = False
+                        PreguntaToolStripMenuItem.Checked = False
                     ElseIf file.EndsWith(".psc") Then
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.VB
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        C.Checked = False
-                        CSHARP_2ToolStripMenuItem.Checked = False
-                        TreeToolStripMenuItem.Checked = True
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.VB
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        blocnotas.Checked = False
+                        CSharpToolStripMenuItem.Checked = False
+                        VBToolStripMenuItem.Checked = True
                         HTMLToolStripMenuItem.Checked = False
                         lua.Checked = False
                         XMLToolStripMenuItem.Checked = False
-                        HtmlToolStripMenuItem.Checked = False
+                        PreguntaToolStripMenuItem.Checked = False
                     ElseIf file.EndsWith(".html") Then
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        C.Checked = False
-                        CSHARP_2ToolStripMenuItem.Checked = False
-                        TreeToolStripMenuItem.Checked = False
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        blocnotas.Checked = False
+                        CSharpToolStripMenuItem.Checked = False
+                        VBToolStripMenuItem.Checked = False
                         HTMLToolStripMenuItem.Checked = True
                         lua.Checked = False
                         XMLToolStripMenuItem.Checked = False
-                        HtmlToolStripMenuItem.Checked = False
+                        PreguntaToolStripMenuItem.Checked = False
                     ElseIf file.EndsWith(".htm") Then
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        C.Checked = False
-                        CSHARP_2ToolStripMenuItem.Checked = False
-                        TreeToolStripMenuItem.Checked = False
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        blocnotas.Checked = False
+                        CSharpToolStripMenuItem.Checked = False
+                        VBToolStripMenuItem.Checked = False
                         HTMLToolStripMenuItem.Checked = True
                         lua.Checked = False
                         XMLToolStripMenuItem.Checked = False
-                        HtmlToolStripMenuItem.Checked = False
+                        PreguntaToolStripMenuItem.Checked = False
                     ElseIf file.EndsWith(".xml") Then
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        C.Checked = False
-                        CSHARP_2ToolStripMenuItem.Checked = False
-                        TreeToolStripMenuItem.Checked = False
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        blocnotas.Checked = False
+                        CSharpToolStripMenuItem.Checked = False
+                        VBToolStripMenuItem.Checked = False
                         HTMLToolStripMenuItem.Checked = False
                         lua.Checked = False
                         XMLToolStripMenuItem.Checked = True
-                        HtmlToolStripMenuItem.Checked = False
+                        PreguntaToolStripMenuItem.Checked = False
                     ElseIf file.EndsWith(".php") Then
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        C.Checked = False
-                        CSHARP_2ToolStripMenuItem.Checked = False
-                        TreeToolStripMenuItem.Checked = False
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        blocnotas.Checked = False
+                        CSharpToolStripMenuItem.Checked = False
+                        VBToolStripMenuItem.Checked = False
                         HTMLToolStripMenuItem.Checked = False
                         lua.Checked = False
                         XMLToolStripMenuItem.Checked = False
-                        HtmlToolStripMenuItem.Checked = True
+                        PreguntaToolStripMenuItem.Checked = True
                     ElseIf file.EndsWith(".lua") Then
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
-                        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        C.Checked = False
-                        CSHARP_2ToolStripMenuItem.Checked = False
-                        TreeToolStripMenuItem.Checked = False
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        blocnotas.Checked = False
+                        CSharpToolStripMenuItem.Checked = False
+                        VBToolStripMenuItem.Checked = False
                         HTMLToolStripMenuItem.Checked = False
                         lua.Checked = True
                         XMLToolStripMenuItem.Checked = False
-                        HtmlToolStripMenuItem.Checked = False
+                        PreguntaToolStripMenuItem.Checked = False
                     End If
                 End If
             End If
         End If
     End Sub
-    Private Sub NewToolStripMenuItem_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NewToolStripMenuItem_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.MouseEnter
         ' Hovering turns these seven items black and leaving turns them gray. Both handlers must
         ' list the same items, or some stay in the hover color.
         Me.OpenToolStripMenuItem1.ForeColor = Color.Black
         Me.UndoToolStripMenuItem.ForeColor = Color.Black
         Me.SelectAllToolStripMenuItem.ForeColor = Color.Black
         Me.RedoToolStripMenuItem.ForeColor = Color.Black
-        Me.ReadOnlyMenu.ForeColor = Color.Black
+        Me.ReadOnlyToolStripMenuItem.ForeColor = Color.Black
         Me.PrintToolStripMenuItem.ForeColor = Color.Black
-        Me.WordWrapToolStripMenuItem.ForeColor = Color.Black
+        Me.WordWrapToolStripMenuItem1.ForeColor = Color.Black
     End Sub
-    Private Sub NewToolStripMenuItem_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NewToolStripMenuItem_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.MouseLeave
         Me.OpenToolStripMenuItem1.ForeColor = Color.Gray
         Me.UndoToolStripMenuItem.ForeColor = Color.Gray
         Me.SelectAllToolStripMenuItem.ForeColor = Color.Gray
         Me.RedoToolStripMenuItem.ForeColor = Color.Gray
-        Me.ReadOnlyMenu.ForeColor = Color.Gray
+        Me.ReadOnlyToolStripMenuItem.ForeColor = Color.Gray
         Me.PrintToolStripMenuItem.ForeColor = Color.Gray
-        Me.WordWrapToolStripMenuItem.ForeColor = Color.Gray
+        Me.WordWrapToolStripMenuItem1.ForeColor = Color.Gray
     End Sub
 
-    Private Sub NewTab(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LangWrite_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The window opens with one sheet, so every handler finds a selected tab.
+        NewTab(sender, e)
+    End Sub
+
+    Private Sub NewTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewZtoolZCsubstripZbutton.Click
         Try
             Dim tabNumber As Integer
             Dim page As TabPage
@@ -291,23 +296,23 @@ Partial Public Class LangWrite
             editor.Dock = DockStyle.Fill
             ' This is counted before the page is added, so with two tabs open the new one is
             ' titled "3".
-            tabNumber = TabControl.TabPages.Count + 1
+            tabNumber = Tabz1.TabPages.Count + 1
             page.Text = "" & CStr(tabNumber) & ""
-            TabControl.Controls.Add(page)
-            TabControl.SelectedTab = page
+            Tabz1.Controls.Add(page)
+            Tabz1.SelectedTab = page
             editor.BorderStyle = Windows.Forms.BorderStyle.Fixed3D
             editor.PreferredLineWidth = 0
             editor.LineNumberColor = Color.Gray
             editor.ContextMenuStrip = EditorContextMenu
             ' SelectedTab was set to the new page just above, so this reaches the same editor as
             ' the local variable.
-            CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).CurrentLineColor = Color.Silver
+            CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).CurrentLineColor = Color.Silver
         Catch ex As Exception
             MsgBox("", MsgBoxStyle.Exclamation, "")
         End Try
     End Sub
 
-    Private Sub DiscardCurrent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DiscardCurrent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiscardToolStripButton.Click
         ' Only Yes clears the selected editor. No and Cancel leave it as is. The prompt and
         ' caption are empty.
         Dim reslt As MsgBoxResult = MsgBox("", Microsoft.VisualBasic.MsgBoxStyle.YesNoCancel, "")
@@ -315,56 +320,56 @@ Partial Public Class LangWrite
         ElseIf reslt = MsgBoxResult.Cancel Then
             Return
         ElseIf reslt = MsgBoxResult.Yes Then
-            CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Clear()
+            CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Clear()
         End If
     End Sub
 
-    Private Sub ForwardClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ForwardClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem1.Click
         ' This forwards the click so this entry runs whatever handlers LinkedMenuItem has.
-        LinkedMenuItem.PerformClick()
+        NewToolStripMenuItem.PerformClick()
     End Sub
 
-    Private Sub ShowSaveDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowSaveDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
         ' Writing happens in savedf_FileOk, so cancelling this dialog writes nothing.
         savedf.ShowDialog()
     End Sub
 
-    Private Sub savedf_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub savedf_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles savedf.FileOk
         Dim fileName As String = savedf.FileName
         ' StreamWriter given a path replaces any existing file and writes UTF-8. An IO error here
         ' propagates out of the handler. FileOk runs only after the user confirms a name, and
         ' e.Cancel stays False, so the dialog closes once writing is done.
         Dim writer As New StreamWriter(fileName)
-        writer.Write(CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text)
+        writer.Write(CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text)
         writer.Close()
     End Sub
 
-    Private Sub PrintCurrent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintCurrent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         ' An empty document only shows a warning box and never opens the print dialog.
-        If CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = "" Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "" Then
             MsgBox("", MsgBoxStyle.Exclamation, "")
         Else
             ' The print dialog comes from the default instance of the Notepad form, which My.Forms
             ' creates on first access. PrintDocument1 belongs to this form.
-            If My.Forms.Notepad.PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If My.Forms.Notepad.PrintDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.Print()
             End If
         End If
     End Sub
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' The text is drawn at (100, 100) in the default page unit of hundredths of an inch, which
         ' is one inch from the top-left corner. HasMorePages is never set, so exactly one page
         ' prints and text past its bottom edge does not appear.
-        e.Graphics.DrawString(CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text, CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Font, Brushes.Black, 100.0F, 100.0F)
+        e.Graphics.DrawString(CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text, CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Font, Brushes.Black, 100.0F, 100.0F)
     End Sub
 
-    Private Sub ShowPageSetup(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowPageSetup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageSetupToolStripMenuItem.Click
         ' Page setup also uses the dialog on Notepad's default instance.
-        My.Forms.Notepad.PageSetupDialog1.ShowDialog()
+        My.Forms.Notepad.PageSetupDialog.ShowDialog()
     End Sub
 
-    Private Sub UpdateMenuState(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateMenuState(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditMenu.DropDownOpening, ToolsMenu.DropDownOpening, EditDropDownButton.DropDownOpening, EditorContextMenu.Opening, TabsContextMenu.Opening
         ' Preview follows the HTML item, which the open handler checks for .html and .htm files.
         If HTMLToolStripMenuItem.Checked Then
             PreviewToolStripMenuItem.Enabled = True
@@ -375,7 +380,7 @@ Partial Public Class LangWrite
         End If
         ' Only a positive length enables the eight selection items. Zero, meaning a bare caret,
         ' and any negative value both disable them.
-        If CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).SelectionLength < 0 Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).SelectionLength < 0 Then
             SelectionMenuItem1.Enabled = False
             SelectionMenuItem2.Enabled = False
             SelectionMenuItem3.Enabled = False
@@ -384,7 +389,7 @@ Partial Public Class LangWrite
             SelectionMenuItem6.Enabled = False
             SelectionMenuItem7.Enabled = False
             SelectionMenuItem8.Enabled = False
-        ElseIf CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).SelectionLength > 0 Then
+        ElseIf CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).SelectionLength > 0 Then
             SelectionMenuItem1.Enabled = True
             SelectionMenuItem2.Enabled = True
             SelectionMenuItem3.Enabled = True
@@ -403,13 +408,14 @@ Partial Public Class LangWrite
             SelectionMenuItem7.Enabled = False
             SelectionMenuItem8.Enabled = False
         End If
-        If CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
             SelectAllToolStripMenuItem1.Enabled = False
         Else
             SelectAllToolStripMenuItem1.Enabled = True
         End If
         If Clipboard.ContainsText() Then
             PasteToolStripMenuItem.Enabled = True
+            PasteToolStripMenuItem1.Enabled = True
             PasteToolStripMenuItem2.Enabled = True
         Else
             PasteToolStripMenuItem.Enabled = False
@@ -423,70 +429,70 @@ Partial Public Class LangWrite
         End If
         ' The Undo, Redo, Read-only and Word-wrap items are read back from the selected editor
         ' each time. They therefore show that editor's state rather than any stored flag.
-        If CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).UndoEnabled Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).UndoEnabled Then
             UndoToolStripMenuItem1.Enabled = True
             UndoToolStripMenuItem2.Enabled = True
         Else
             UndoToolStripMenuItem1.Enabled = False
             UndoToolStripMenuItem2.Enabled = False
         End If
-        If CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).RedoEnabled Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).RedoEnabled Then
             RedoToolStripMenuItem1.Enabled = True
             RedoToolStripMenuItem2.Enabled = True
         Else
             RedoToolStripMenuItem1.Enabled = False
             RedoToolStripMenuItem2.Enabled = False
         End If
-        If CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).ReadOnly Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).ReadOnly Then
             ReadOnlyToolStripMenuItem.Checked = True
             ReadOnlyToolStripMenuItem1.Checked = True
         Else
             ReadOnlyToolStripMenuItem.Checked = False
             ReadOnlyToolStripMenuItem1.Checked = False
         End If
-        If CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).WordWrap Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).WordWrap Then
             WordWrapToolStripMenuItem1.Checked = True
         Else
             WordWrapToolStripMenuItem1.Checked = False
         End If
     End Sub
 
-    Private Sub CutText(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Cut()
+    Private Sub CutText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectionMenuItem1.Click, Cut2Tool1.Click, SelectionMenuItem7.Click
+        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Cut()
     End Sub
 
-    Private Sub CopyText(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Copy()
+    Private Sub CopyText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectionMenuItem2.Click, Copy2Tool1.Click, SelectionMenuItem8.Click
+        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Copy()
     End Sub
 
-    Private Sub PasteText(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Paste()
+    Private Sub PasteText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click, PasteToolStripMenuItem1.Click, PasteToolStripMenuItem2.Click, PasteToolStripMenuItem3.Click
+        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Paste()
     End Sub
 
-    Private Sub ReadOnlyToggle(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReadOnlyToggle(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadOnlyToolStripMenuItem.Click
         ' The item's Checked value is taken as the wanted state, and the second read-only item is
         ' kept in step with it.
         If ReadOnlyToolStripMenuItem.Checked Then
-            CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).ReadOnly = True
+            CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).ReadOnly = True
             ReadOnlyToolStripMenuItem1.Checked = True
         Else
-            CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).ReadOnly = False
+            CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).ReadOnly = False
             ReadOnlyToolStripMenuItem1.Checked = False
         End If
     End Sub
 
-    Private Sub ShowSaveDialog2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowSaveDialog2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripButton.Click
         ' This is the same as ShowSaveDialog: the file is written only in savedf_FileOk.
         savedf.ShowDialog()
     End Sub
 
-    Private Sub PrintCurrent2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintCurrent2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
         ' This follows PrintCurrent: empty text shows a warning box, otherwise printing goes
         ' through Notepad's print dialog.
-        If CType(TabControl.SelectedTab.Controls(0), FastColoredTextBox).Text = "" Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "" Then
             MsgBox("", MsgBoxStyle.Exclamation, "")
         Else
-            If My.Forms.Notepad.PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If My.Forms.Notepad.PrintDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.Print()
             End If
         End If

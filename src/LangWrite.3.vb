@@ -8,12 +8,12 @@ Partial Public Class LangWrite
     ''' <summary>
     ''' Every editor created by the new-tab handlers is added here.
     ''' </summary>
-    Dim fastTabs As ArrayList
+    Dim fastTabs As New ArrayList
     Dim wwTabN As Integer
-    Private Sub BlocNotesToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
-        Notepad.ShowDialog()
+    Private Sub BlocNotesToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles BlocNotesToolStripMenuItem.Click
+        Notepad.Show()
     End Sub
-    Private Sub ExitnToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub ExitnToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ExitnToolStripMenuItem.Click
         ' Choosing No closes nothing.
         Select Case MsgBox(JSWriteClass.JSMessages.ExitQuestion, _
        MsgBoxStyle.YesNo, JSWriteClass.JSMessages.Quit)
@@ -22,7 +22,7 @@ Partial Public Class LangWrite
                 Me.Close()
         End Select
     End Sub
-    Private Sub LClecturetoolstripmenuitem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub LClecturetoolstripmenuitem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles Readerbtn1.Click
         ' Read-only is set only on the selected tab's editor; other tabs keep their own setting.
         ' EditorYo1 mirrors the state.
         If Readerbtn1.Checked Then
@@ -35,9 +35,9 @@ Partial Public Class LangWrite
             EditorYo1.Checked = False
         End If
     End Sub
-    Private Sub AllowWordWrap_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub AllowWordWrap_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles WordWrapToolStripMenuItem1.Click
         ' Word wrap applies only to the selected tab's editor.
-        If Altpdf2.Checked = True Then
+        If WordWrapToolStripMenuItem1.Checked = True Then
             DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).WordWrap = True
         Else
             DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).WordWrap = False
@@ -46,12 +46,12 @@ Partial Public Class LangWrite
     ''' <summary>
     ''' Opens an independent editor window with its own tabs.
     ''' </summary>
-    Private Sub NewWindowToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub NewWindowToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles NewWindowToolStripMenuItem.Click
         Dim norm As Form
         norm = New LangWrite
         norm.Show()
     End Sub
-    Private Sub NewDistanceToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub NewDistanceToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles NewDistanceToolStripMenuItem.Click
         Dim until As New FastColoredTextBoxNS.FastColoredTextBox
         Dim marker As New TabPage
         marker.Controls.Add(until)
@@ -73,7 +73,7 @@ Partial Public Class LangWrite
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).CurrentLineColor _
         = System.Drawing.Color.Silver
     End Sub
-    Private Sub CloseTabToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub CloseTabToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseTabToolStripMenuItem.Click
         ' At least one tab is always kept, so the Controls(0) casts in other handlers have a tab
         ' to work on.
         If Tabz1.TabCount = 1 Then
@@ -85,11 +85,11 @@ Partial Public Class LangWrite
             wwTabN = wwTabN - 1
         End If
     End Sub
-    Private Sub PasteToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub PasteToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PasteToolStripButton.Click
         ' Forwards to Cut2Tool1's click handler.
         Cut2Tool1.PerformClick()
     End Sub
-    Private Sub AToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub AToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles AToolStripButton.Click
         ' Forwards to Copy2Tool1's click handler.
         Copy2Tool1.PerformClick()
     End Sub
@@ -105,39 +105,39 @@ Partial Public Class LangWrite
         writer.Write(DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Text)
         ' The writer must be closed before Navigate so the browser reads the complete file.
         writer.Close()
-        HTMDebug.WBXToolstripmenuitem.Navigate(pathName)
+        HTMDebug.WebBrowser1.Navigate(pathName)
     End Sub
-    Private Sub TImerabd1_Tick(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub TImerabd1_Tick(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PreviewToolStripMenuItem.Click, PreviewToolStripMenuItem1.Click
         Timer1.Start()
     End Sub
-    Private Sub StopTimerz2_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub StopTimerz2_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles Timer1.Tick
         ' The timer is stopped first so it does not trigger another preview.
         Timer1.Enabled = False
         startdebug()
     End Sub
-    Private Sub CutToolGlobalStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub CutToolGlobalStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CutToolGlobalStripButton.Click
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
     End Sub
-    Private Sub CopyToolGlobalStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub CopyToolGlobalStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CopyToolGlobalStripButton.Click
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Copy()
     End Sub
-    Private Sub PasteGlobalToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub PasteGlobalToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PasteGlobalToolStripButton.Click
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Paste()
     End Sub
-    Private Sub DeleteToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub DeleteToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DeleteToolStripButton.Click
         ' Assigning "" deletes the selection; with an empty selection the text is unchanged.
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectedText = ""
     End Sub
-    Private Sub selectAllToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub selectAllToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles selectAllToolStripButton.Click, SelectAllToolStripMenuItem.Click, SelectAllToolStripMenuItem1.Click
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectAll()
     End Sub
-    Private Sub RefreshToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub RefreshToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles RefreshToolStripButton.Click
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Refresh()
     End Sub
-    Private Sub TableToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub TableToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles TableToolStripButton.Click
         HTMLTable.Show()
     End Sub
-    Private Sub HtmlToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub HtmlToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles HtmlToolStripButton.Click
         ' VB compares strings with Nothing as if it were "", so this branch runs for an empty
         ' editor as well as an unset text.
         If DirectCast(Tabz1.SelectedTab.Controls(0), _
@@ -184,10 +184,10 @@ Partial Public Class LangWrite
         End If
 
     End Sub
-    Private Sub ModeSable_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub ModeSable_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ModeSable.Click
         SES.Show()
     End Sub
-    Private Sub CloseAllToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub CloseAllToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllToolStripMenuItem.Click
         Dim yo As Integer
         ' Walking backward keeps the indexes of pages not yet visited valid while pages are
         ' removed; the selected tab is the one kept.
@@ -198,10 +198,10 @@ Partial Public Class LangWrite
             End If
         Next
     End Sub
-    Private Sub CloseAllButThisToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
-        CloseatoolZmenuItem.PerformClick()
+    Private Sub CloseAllButThisToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllButThisToolStripMenuItem.Click
+        CloseAllToolStripMenuItem.PerformClick()
     End Sub
-    Private Sub CloseAllToolStripMenuItem1_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub CloseAllToolStripMenuItem1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllToolStripMenuItem1.Click
         ' Clearing leaves no tab, so a fresh one is created right away; handlers that cast
         ' SelectedTab.Controls(0) need a tab to exist.
         Tabz1.TabPages.Clear()
@@ -221,9 +221,9 @@ Partial Public Class LangWrite
         until.PreferredLineWidth = 0
         until.LineNumberColor = System.Drawing.Color.Gray
         ' This handler attaches ContextTabs to the new editor; the other new-tab handler does not.
-        until.ContextMenuStrip = ContextTabs
+        until.ContextMenuStrip = EditorContextMenu
     End Sub
-    Private Sub NewCtoolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub NewCtoolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles NewCtoolStripButton.Click
         NewZtoolZCsubstripZbutton.PerformClick()
     End Sub
     ''' <summary>
@@ -268,27 +268,27 @@ Partial Public Class LangWrite
         ' The list is rebuilt so the check mark moves to the newly selected tab.
         UpdateWindowList()
     End Sub
-    Private Sub OpenTabsmyMenuItem_DropDownOpened(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub OpenTabsmyMenuItem_DropDownOpened(ByVal e As System.Object, ByVal l As System.EventArgs) Handles OpenTabsmyMenuItem.DropDownOpened
         ' The list is refreshed on every open, so it reflects tabs added or closed since the last
         ' time.
         UpdateWindowList()
     End Sub
-    Private Sub UndoToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub UndoToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles UndoToolStripButton.Click, UndoToolStripMenuItem.Click, UndoToolStripMenuItem1.Click, UndoToolStripMenuItem2.Click
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Undo()
     End Sub
-    Private Sub cutsab_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub cutsab_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles cutsab.Click
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
     End Sub
-    Private Sub CopyToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub CopyToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CopyToolStripButton.Click
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Copy()
     End Sub
-    Private Sub PasteToolStripButto_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub PasteToolStripButto_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PasteToolStripButto.Click
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Paste()
     End Sub
-    Private Sub DeleteToolStripButton_Click2(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub DeleteToolStripButton_Click2(ByVal e As System.Object, ByVal l As System.EventArgs) Handles SelectionMenuItem3.Click, SelectionMenuItem4.Click
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectedText = ""
     End Sub
-    Private Sub DoublespaceToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub DoublespaceToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DoublespaceToolStripMenuItem.Click
         ' Only the first checked mode in this chain applies; if none is checked, nothing happens.
         If DoublespaceToolStripMenuItem.Checked Then
             ' Begin/EndAutoUndo group the prefix and the inserted copy into a single undo step.
@@ -379,7 +379,7 @@ Partial Public Class LangWrite
             DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
         End If
     End Sub
-    Private Sub DuplicateLineToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub DuplicateLineToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DuplicateLineToolStripButton.Click, SelectionMenuItem6.Click
         ' Same duplicate-below pattern as the mode handler, but with no prefix and no auto-undo
         ' grouping.
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
@@ -389,11 +389,11 @@ Partial Public Class LangWrite
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection7)
     End Sub
-    Private Sub DeleteAclipboardToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub DeleteAclipboardToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DeleteAclipboardToolStripButton.Click
         ' This clears the system clipboard, which other applications share.
         Clipboard.Clear()
     End Sub
-    Private Sub PasteToolStripButton_Click2(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub PasteToolStripButton_Click2(ByVal e As System.Object, ByVal l As System.EventArgs) Handles SelectionMenuItem5.Click
         ' In this mode a message is shown instead of a prefix; in the other modes the prefix goes
         ' on each line of the current selection.
         If DoublespaceToolStripMenuItem.Checked Then
@@ -422,18 +422,18 @@ Partial Public Class LangWrite
         End If
 
     End Sub
-    Private Sub RepeatToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub RepeatToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles RepeatToolStripButton.Click, RedoToolStripMenuItem.Click, RedoToolStripMenuItem1.Click, RedoToolStripMenuItem2.Click
         DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Redo()
     End Sub
-    Private Sub GotolanguetoolGbutton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
-        MozToolstripButton.PerformClick()
+    Private Sub GotolanguetoolGbutton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles GotolanguetoolGbutton.Click
+        PreviewToolStripMenuItem.PerformClick()
 
     End Sub
-    Private Sub GotohtmlandsaveToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
-        GorunbackToolStripButton.PerformClick()
+    Private Sub GotohtmlandsaveToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles GotohtmlandsaveToolStripButton.Click
+        PreviewToolStripMenuItem1.PerformClick()
 
     End Sub
-    Private Sub BookmarkToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
+    Private Sub BookmarkToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles BookmarkToolStripButton.Click
         ' The bookmark goes on the line where the selection starts; iLine is zero-based.
         DirectCast(Tabz1.SelectedTab.Controls(0), _
        FastColoredTextBoxNS.FastColoredTextBox).Bookmarks.Add(DirectCast(Tabz1.SelectedTab.Controls(0), _

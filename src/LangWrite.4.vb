@@ -5,38 +5,38 @@ Partial Class LangWrite
     ''' Each handler treats the first control of the selected tab as its editor; any other control
     ''' there makes the cast throw.
     ''' </summary>
-    Private Sub increaseIndentMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
-        CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).IncreaseIndent()
+    Private Sub increaseIndentMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles increaseIndentMenuItem.Click
+        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).IncreaseIndent()
     End Sub
 
-    Private Sub decreaseIndentMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
-        CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).DecreaseIndent()
+    Private Sub decreaseIndentMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles decreaseIndentMenuItem.Click
+        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).DecreaseIndent()
     End Sub
 
-    Private Sub clearBookmarksMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub clearBookmarksMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles clearBookmarksMenuItem.Click
         ' Removes only the bookmark on the line where the selection starts, not every bookmark.
-        CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Bookmarks.Remove(CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start.iLine)
+        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Bookmarks.Remove(CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start.iLine)
     End Sub
 
-    Private Sub autoIndentSelectedTextMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
-        CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).DoAutoIndent()
+    Private Sub autoIndentSelectedTextMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles autoIndentSelectedTextMenuItem.Click
+        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).DoAutoIndent()
     End Sub
 
-    Private Sub toggleMacroRecordingMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
-        CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).MacrosManager.IsRecording = Not CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).MacrosManager.IsRecording
+    Private Sub toggleMacroRecordingMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles toggleMacroRecordingMenuItem.Click
+        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).MacrosManager.IsRecording = Not CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).MacrosManager.IsRecording
     End Sub
 
-    Private Sub executeMacroMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub executeMacroMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles executeMacroMenuItem.Click
         ' Each editor has its own macro manager, so this replays what was recorded in the current
         ' tab.
-        CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).MacrosManager.ExecuteMacros()
+        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).MacrosManager.ExecuteMacros()
     End Sub
 
-    Private Sub assignMacroToHotkeyMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
-        Dim fm As New FastColoredTextBoxNS.HotkeysEditorForm(CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).HotkeysMapping)
+    Private Sub assignMacroToHotkeyMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles assignMacroToHotkeyMenuItem.Click
+        Dim fm As New FastColoredTextBoxNS.HotkeysEditorForm(CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).HotkeysMapping)
         If fm.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' A cancelled dialog keeps the existing mapping.
-            CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).HotkeysMapping = fm.GetHotkeys()
+            CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).HotkeysMapping = fm.GetHotkeys()
         End If
     End Sub
 End Class

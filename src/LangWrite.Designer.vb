@@ -1,7 +1,801 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class LangWrite
     Inherits System.Windows.Forms.Form
 
-#Region "Windows-Formularmodul-Designercode "
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
+        Me.FileMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewDistanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DiscardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FileSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.PrintToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PageSetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FileSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.CloseTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CloseAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CloseAllToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.FileSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.BlocNotesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExitnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EditMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.UndoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.RedoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.EditSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.SelectionMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelectionMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.PasteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelectionMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.EditSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.SelectAllToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.EditSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.ReadOnlyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.WordWrapToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.LanguageMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.blocnotas = New System.Windows.Forms.ToolStripMenuItem
+        Me.CSharpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.VBToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HTMLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PreguntaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.XMLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.lua = New System.Windows.Forms.ToolStripMenuItem
+        Me.ModeMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.DoublespaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewhtmlToolStripMenuItm = New System.Windows.Forms.ToolStripMenuItem
+        Me.DebugoutToolstripmenuitem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpaceOTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpeedhtmToolGStripMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.OtherModeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FiveToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolsMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.PreviewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolsSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.increaseIndentMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.decreaseIndentMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.autoIndentSelectedTextMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolsSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.clearBookmarksMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolsSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.toggleMacroRecordingMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.executeMacroMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.assignMacroToHotkeyMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OpenTabsmyMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewWindowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RecenttoolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.HelpMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.ModeSable = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
+        Me.NewCtoolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.SaveAsToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.DiscardToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.PrintToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ToolBarSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.UndoToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.RepeatToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ToolBarSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.cutsab = New System.Windows.Forms.ToolStripButton
+        Me.CopyToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.PasteToolStripButto = New System.Windows.Forms.ToolStripButton
+        Me.DeleteToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.selectAllToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.EditDropDownButton = New System.Windows.Forms.ToolStripDropDownButton
+        Me.UndoToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.RedoToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelectionMenuItem7 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelectionMenuItem8 = New System.Windows.Forms.ToolStripMenuItem
+        Me.PasteToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.EditorYo1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolBarSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.Readerbtn1 = New System.Windows.Forms.ToolStripButton
+        Me.RefreshToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.DeleteAclipboardToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ToolStrip2 = New System.Windows.Forms.ToolStrip
+        Me.CutToolGlobalStripButton = New System.Windows.Forms.ToolStripButton
+        Me.CopyToolGlobalStripButton = New System.Windows.Forms.ToolStripButton
+        Me.PasteGlobalToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.PasteToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.AToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ToolBarSeparator4 = New System.Windows.Forms.ToolStripSeparator
+        Me.DuplicateLineToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.BookmarkToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ToolBarSeparator5 = New System.Windows.Forms.ToolStripSeparator
+        Me.HtmlToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.TableToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.GotolanguetoolGbutton = New System.Windows.Forms.ToolStripButton
+        Me.GotohtmlandsaveToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.EditorContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.OpenToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContextSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.UndoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RedoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContextSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.Cut2Tool1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.Copy2Tool1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.PasteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelectionMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContextSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.SelectionMenuItem5 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelectionMenuItem6 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContextSeparator4 = New System.Windows.Forms.ToolStripSeparator
+        Me.ReadOnlyToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.PreviewToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.TabsContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.NewZtoolZCsubstripZbutton = New System.Windows.Forms.ToolStripMenuItem
+        Me.CloseAllButThisToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PasteToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.Tabz1 = New System.Windows.Forms.TabControl
+        Me.opendf = New System.Windows.Forms.OpenFileDialog
+        Me.savedf = New System.Windows.Forms.SaveFileDialog
+        Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.MenuStrip1.SuspendLayout()
+        Me.ToolStrip1.SuspendLayout()
+        Me.ToolStrip2.SuspendLayout()
+        Me.EditorContextMenu.SuspendLayout()
+        Me.TabsContextMenu.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.EditMenu, Me.LanguageMenu, Me.ModeMenu, Me.ToolsMenu, Me.OpenTabsmyMenuItem, Me.HelpMenu})
+        Me.MenuStrip1.Name = "MenuStrip1"
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewCtoolStripButton, Me.SaveAsToolStripButton, Me.DiscardToolStripButton, Me.PrintToolStripButton, Me.ToolBarSeparator1, Me.UndoToolStripButton, Me.RepeatToolStripButton, Me.ToolBarSeparator2, Me.cutsab, Me.CopyToolStripButton, Me.PasteToolStripButto, Me.DeleteToolStripButton, Me.selectAllToolStripButton, Me.EditDropDownButton, Me.ToolBarSeparator3, Me.Readerbtn1, Me.RefreshToolStripButton, Me.DeleteAclipboardToolStripButton})
+        Me.ToolStrip1.Name = "ToolStrip1"
+        '
+        'ToolStrip2
+        '
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolGlobalStripButton, Me.CopyToolGlobalStripButton, Me.PasteGlobalToolStripButton, Me.PasteToolStripButton, Me.AToolStripButton, Me.ToolBarSeparator4, Me.DuplicateLineToolStripButton, Me.BookmarkToolStripButton, Me.ToolBarSeparator5, Me.HtmlToolStripButton, Me.TableToolStripButton, Me.GotolanguetoolGbutton, Me.GotohtmlandsaveToolStripButton})
+        Me.ToolStrip2.Name = "ToolStrip2"
+        '
+        'EditorContextMenu
+        '
+        Me.EditorContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem1, Me.ContextSeparator1, Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ContextSeparator2, Me.Cut2Tool1, Me.Copy2Tool1, Me.PasteToolStripMenuItem1, Me.SelectionMenuItem4, Me.SelectAllToolStripMenuItem, Me.ContextSeparator3, Me.SelectionMenuItem5, Me.SelectionMenuItem6, Me.ContextSeparator4, Me.ReadOnlyToolStripMenuItem1, Me.PreviewToolStripMenuItem1})
+        Me.EditorContextMenu.Name = "EditorContextMenu"
+        '
+        'TabsContextMenu
+        '
+        Me.TabsContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewZtoolZCsubstripZbutton, Me.CloseAllButThisToolStripMenuItem, Me.PasteToolStripMenuItem3})
+        Me.TabsContextMenu.Name = "TabsContextMenu"
+        '
+        'NewDistanceToolStripMenuItem
+        '
+        Me.NewDistanceToolStripMenuItem.Name = "NewDistanceToolStripMenuItem"
+        Me.NewDistanceToolStripMenuItem.Text = "New &tab"
+        '
+        'NewToolStripMenuItem
+        '
+        Me.NewToolStripMenuItem.Name = "NewToolStripMenuItem"
+        Me.NewToolStripMenuItem.Text = "&Open..."
+        '
+        'SaveAsToolStripMenuItem
+        '
+        Me.SaveAsToolStripMenuItem.Name = "SaveAsToolStripMenuItem"
+        Me.SaveAsToolStripMenuItem.Text = "Save &as..."
+        '
+        'DiscardToolStripMenuItem
+        '
+        Me.DiscardToolStripMenuItem.Name = "DiscardToolStripMenuItem"
+        Me.DiscardToolStripMenuItem.Text = "&Discard..."
+        '
+        'FileSeparator1
+        '
+        Me.FileSeparator1.Name = "FileSeparator1"
+        '
+        'PrintToolStripMenuItem
+        '
+        Me.PrintToolStripMenuItem.Name = "PrintToolStripMenuItem"
+        Me.PrintToolStripMenuItem.Text = "&Print..."
+        '
+        'PageSetupToolStripMenuItem
+        '
+        Me.PageSetupToolStripMenuItem.Name = "PageSetupToolStripMenuItem"
+        Me.PageSetupToolStripMenuItem.Text = "Page set&up..."
+        '
+        'FileSeparator2
+        '
+        Me.FileSeparator2.Name = "FileSeparator2"
+        '
+        'CloseTabToolStripMenuItem
+        '
+        Me.CloseTabToolStripMenuItem.Name = "CloseTabToolStripMenuItem"
+        Me.CloseTabToolStripMenuItem.Text = "&Close tab"
+        '
+        'CloseAllToolStripMenuItem
+        '
+        Me.CloseAllToolStripMenuItem.Name = "CloseAllToolStripMenuItem"
+        Me.CloseAllToolStripMenuItem.Text = "Close all &but this"
+        '
+        'CloseAllToolStripMenuItem1
+        '
+        Me.CloseAllToolStripMenuItem1.Name = "CloseAllToolStripMenuItem1"
+        Me.CloseAllToolStripMenuItem1.Text = "Close a&ll"
+        '
+        'FileSeparator3
+        '
+        Me.FileSeparator3.Name = "FileSeparator3"
+        '
+        'BlocNotesToolStripMenuItem
+        '
+        Me.BlocNotesToolStripMenuItem.Name = "BlocNotesToolStripMenuItem"
+        Me.BlocNotesToolStripMenuItem.Text = "&Notepad"
+        '
+        'ExitnToolStripMenuItem
+        '
+        Me.ExitnToolStripMenuItem.Name = "ExitnToolStripMenuItem"
+        Me.ExitnToolStripMenuItem.Text = "E&xit"
+        '
+        'FileMenu
+        '
+        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewDistanceToolStripMenuItem, Me.NewToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.DiscardToolStripMenuItem, Me.FileSeparator1, Me.PrintToolStripMenuItem, Me.PageSetupToolStripMenuItem, Me.FileSeparator2, Me.CloseTabToolStripMenuItem, Me.CloseAllToolStripMenuItem, Me.CloseAllToolStripMenuItem1, Me.FileSeparator3, Me.BlocNotesToolStripMenuItem, Me.ExitnToolStripMenuItem})
+        Me.FileMenu.Name = "FileMenu"
+        Me.FileMenu.Text = "&File"
+        '
+        'UndoToolStripMenuItem1
+        '
+        Me.UndoToolStripMenuItem1.Name = "UndoToolStripMenuItem1"
+        Me.UndoToolStripMenuItem1.Text = "&Undo"
+        '
+        'RedoToolStripMenuItem1
+        '
+        Me.RedoToolStripMenuItem1.Name = "RedoToolStripMenuItem1"
+        Me.RedoToolStripMenuItem1.Text = "&Redo"
+        '
+        'EditSeparator1
+        '
+        Me.EditSeparator1.Name = "EditSeparator1"
+        '
+        'SelectionMenuItem1
+        '
+        Me.SelectionMenuItem1.Name = "SelectionMenuItem1"
+        Me.SelectionMenuItem1.Text = "Cu&t"
+        '
+        'SelectionMenuItem2
+        '
+        Me.SelectionMenuItem2.Name = "SelectionMenuItem2"
+        Me.SelectionMenuItem2.Text = "&Copy"
+        '
+        'PasteToolStripMenuItem
+        '
+        Me.PasteToolStripMenuItem.Name = "PasteToolStripMenuItem"
+        Me.PasteToolStripMenuItem.Text = "&Paste"
+        '
+        'SelectionMenuItem3
+        '
+        Me.SelectionMenuItem3.Name = "SelectionMenuItem3"
+        Me.SelectionMenuItem3.Text = "&Delete"
+        '
+        'EditSeparator2
+        '
+        Me.EditSeparator2.Name = "EditSeparator2"
+        '
+        'SelectAllToolStripMenuItem1
+        '
+        Me.SelectAllToolStripMenuItem1.Name = "SelectAllToolStripMenuItem1"
+        Me.SelectAllToolStripMenuItem1.Text = "Select &all"
+        '
+        'EditSeparator3
+        '
+        Me.EditSeparator3.Name = "EditSeparator3"
+        '
+        'ReadOnlyToolStripMenuItem
+        '
+        Me.ReadOnlyToolStripMenuItem.CheckOnClick = True
+        Me.ReadOnlyToolStripMenuItem.Name = "ReadOnlyToolStripMenuItem"
+        Me.ReadOnlyToolStripMenuItem.Text = "Read &only"
+        '
+        'WordWrapToolStripMenuItem1
+        '
+        Me.WordWrapToolStripMenuItem1.CheckOnClick = True
+        Me.WordWrapToolStripMenuItem1.Name = "WordWrapToolStripMenuItem1"
+        Me.WordWrapToolStripMenuItem1.Text = "&Word wrap"
+        '
+        'EditMenu
+        '
+        Me.EditMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem1, Me.RedoToolStripMenuItem1, Me.EditSeparator1, Me.SelectionMenuItem1, Me.SelectionMenuItem2, Me.PasteToolStripMenuItem, Me.SelectionMenuItem3, Me.EditSeparator2, Me.SelectAllToolStripMenuItem1, Me.EditSeparator3, Me.ReadOnlyToolStripMenuItem, Me.WordWrapToolStripMenuItem1})
+        Me.EditMenu.Name = "EditMenu"
+        Me.EditMenu.Text = "&Edit"
+        '
+        'blocnotas
+        '
+        Me.blocnotas.Checked = True
+        Me.blocnotas.Name = "blocnotas"
+        Me.blocnotas.Text = "&Plain text"
+        '
+        'CSharpToolStripMenuItem
+        '
+        Me.CSharpToolStripMenuItem.Name = "CSharpToolStripMenuItem"
+        Me.CSharpToolStripMenuItem.Text = "&C#"
+        '
+        'VBToolStripMenuItem
+        '
+        Me.VBToolStripMenuItem.Name = "VBToolStripMenuItem"
+        Me.VBToolStripMenuItem.Text = "&VB"
+        '
+        'HTMLToolStripMenuItem
+        '
+        Me.HTMLToolStripMenuItem.Name = "HTMLToolStripMenuItem"
+        Me.HTMLToolStripMenuItem.Text = "&HTML"
+        '
+        'PreguntaToolStripMenuItem
+        '
+        Me.PreguntaToolStripMenuItem.Name = "PreguntaToolStripMenuItem"
+        Me.PreguntaToolStripMenuItem.Text = "PH&P"
+        '
+        'XMLToolStripMenuItem
+        '
+        Me.XMLToolStripMenuItem.Name = "XMLToolStripMenuItem"
+        Me.XMLToolStripMenuItem.Text = "&XML"
+        '
+        'lua
+        '
+        Me.lua.Name = "lua"
+        Me.lua.Text = "&Lua"
+        '
+        'LanguageMenu
+        '
+        Me.LanguageMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.blocnotas, Me.CSharpToolStripMenuItem, Me.VBToolStripMenuItem, Me.HTMLToolStripMenuItem, Me.PreguntaToolStripMenuItem, Me.XMLToolStripMenuItem, Me.lua})
+        Me.LanguageMenu.Name = "LanguageMenu"
+        Me.LanguageMenu.Text = "&Language"
+        '
+        'DoublespaceToolStripMenuItem
+        '
+        Me.DoublespaceToolStripMenuItem.CheckOnClick = True
+        Me.DoublespaceToolStripMenuItem.Name = "DoublespaceToolStripMenuItem"
+        Me.DoublespaceToolStripMenuItem.Text = "Double space"
+        '
+        'NewhtmlToolStripMenuItm
+        '
+        Me.NewhtmlToolStripMenuItm.CheckOnClick = True
+        Me.NewhtmlToolStripMenuItm.Name = "NewhtmlToolStripMenuItm"
+        Me.NewhtmlToolStripMenuItm.Text = "New html"
+        '
+        'DebugoutToolstripmenuitem
+        '
+        Me.DebugoutToolstripmenuitem.CheckOnClick = True
+        Me.DebugoutToolstripmenuitem.Name = "DebugoutToolstripmenuitem"
+        Me.DebugoutToolstripmenuitem.Text = "Debug out"
+        '
+        'SpaceOTToolStripMenuItem
+        '
+        Me.SpaceOTToolStripMenuItem.CheckOnClick = True
+        Me.SpaceOTToolStripMenuItem.Name = "SpaceOTToolStripMenuItem"
+        Me.SpaceOTToolStripMenuItem.Text = "Space OT"
+        '
+        'SpeedhtmToolGStripMenu
+        '
+        Me.SpeedhtmToolGStripMenu.CheckOnClick = True
+        Me.SpeedhtmToolGStripMenu.Name = "SpeedhtmToolGStripMenu"
+        Me.SpeedhtmToolGStripMenu.Text = "Speed htm"
+        '
+        'OtherModeToolStripMenuItem
+        '
+        Me.OtherModeToolStripMenuItem.CheckOnClick = True
+        Me.OtherModeToolStripMenuItem.Name = "OtherModeToolStripMenuItem"
+        Me.OtherModeToolStripMenuItem.Text = "Other mode"
+        '
+        'FiveToolStripMenuItem1
+        '
+        Me.FiveToolStripMenuItem1.CheckOnClick = True
+        Me.FiveToolStripMenuItem1.Name = "FiveToolStripMenuItem1"
+        Me.FiveToolStripMenuItem1.Text = "Five"
+        '
+        'ModeMenu
+        '
+        Me.ModeMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DoublespaceToolStripMenuItem, Me.NewhtmlToolStripMenuItm, Me.DebugoutToolstripmenuitem, Me.SpaceOTToolStripMenuItem, Me.SpeedhtmToolGStripMenu, Me.OtherModeToolStripMenuItem, Me.FiveToolStripMenuItem1})
+        Me.ModeMenu.Name = "ModeMenu"
+        Me.ModeMenu.Text = "&Mode"
+        '
+        'PreviewToolStripMenuItem
+        '
+        Me.PreviewToolStripMenuItem.Name = "PreviewToolStripMenuItem"
+        Me.PreviewToolStripMenuItem.Text = "Pre&view"
+        '
+        'ToolsSeparator1
+        '
+        Me.ToolsSeparator1.Name = "ToolsSeparator1"
+        '
+        'increaseIndentMenuItem
+        '
+        Me.increaseIndentMenuItem.Name = "increaseIndentMenuItem"
+        Me.increaseIndentMenuItem.Text = "&Increase indent"
+        '
+        'decreaseIndentMenuItem
+        '
+        Me.decreaseIndentMenuItem.Name = "decreaseIndentMenuItem"
+        Me.decreaseIndentMenuItem.Text = "&Decrease indent"
+        '
+        'autoIndentSelectedTextMenuItem
+        '
+        Me.autoIndentSelectedTextMenuItem.Name = "autoIndentSelectedTextMenuItem"
+        Me.autoIndentSelectedTextMenuItem.Text = "&Auto-indent selected text"
+        '
+        'ToolsSeparator2
+        '
+        Me.ToolsSeparator2.Name = "ToolsSeparator2"
+        '
+        'clearBookmarksMenuItem
+        '
+        Me.clearBookmarksMenuItem.Name = "clearBookmarksMenuItem"
+        Me.clearBookmarksMenuItem.Text = "&Remove bookmark"
+        '
+        'ToolsSeparator3
+        '
+        Me.ToolsSeparator3.Name = "ToolsSeparator3"
+        '
+        'toggleMacroRecordingMenuItem
+        '
+        Me.toggleMacroRecordingMenuItem.Name = "toggleMacroRecordingMenuItem"
+        Me.toggleMacroRecordingMenuItem.Text = "Start/stop &macro recording"
+        '
+        'executeMacroMenuItem
+        '
+        Me.executeMacroMenuItem.Name = "executeMacroMenuItem"
+        Me.executeMacroMenuItem.Text = "E&xecute macro"
+        '
+        'assignMacroToHotkeyMenuItem
+        '
+        Me.assignMacroToHotkeyMenuItem.Name = "assignMacroToHotkeyMenuItem"
+        Me.assignMacroToHotkeyMenuItem.Text = "Assign macro to &hotkey..."
+        '
+        'ToolsMenu
+        '
+        Me.ToolsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PreviewToolStripMenuItem, Me.ToolsSeparator1, Me.increaseIndentMenuItem, Me.decreaseIndentMenuItem, Me.autoIndentSelectedTextMenuItem, Me.ToolsSeparator2, Me.clearBookmarksMenuItem, Me.ToolsSeparator3, Me.toggleMacroRecordingMenuItem, Me.executeMacroMenuItem, Me.assignMacroToHotkeyMenuItem})
+        Me.ToolsMenu.Name = "ToolsMenu"
+        Me.ToolsMenu.Text = "&Tools"
+        '
+        'NewWindowToolStripMenuItem
+        '
+        Me.NewWindowToolStripMenuItem.Name = "NewWindowToolStripMenuItem"
+        Me.NewWindowToolStripMenuItem.Text = "&New window"
+        '
+        'RecenttoolStripSeparator3
+        '
+        Me.RecenttoolStripSeparator3.Name = "RecenttoolStripSeparator3"
+        '
+        'OpenTabsmyMenuItem
+        '
+        Me.OpenTabsmyMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewWindowToolStripMenuItem, Me.RecenttoolStripSeparator3})
+        Me.OpenTabsmyMenuItem.Name = "OpenTabsmyMenuItem"
+        Me.OpenTabsmyMenuItem.Text = "&Window"
+        '
+        'ModeSable
+        '
+        Me.ModeSable.Name = "ModeSable"
+        Me.ModeSable.Text = "&Shortcuts"
+        '
+        'HelpMenu
+        '
+        Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ModeSable})
+        Me.HelpMenu.Name = "HelpMenu"
+        Me.HelpMenu.Text = "&Help"
+        '
+        'NewCtoolStripButton
+        '
+        Me.NewCtoolStripButton.Name = "NewCtoolStripButton"
+        Me.NewCtoolStripButton.Text = "New tab"
+        '
+        'SaveAsToolStripButton
+        '
+        Me.SaveAsToolStripButton.Name = "SaveAsToolStripButton"
+        Me.SaveAsToolStripButton.Text = "Save as"
+        '
+        'DiscardToolStripButton
+        '
+        Me.DiscardToolStripButton.Name = "DiscardToolStripButton"
+        Me.DiscardToolStripButton.Text = "Discard"
+        '
+        'PrintToolStripButton
+        '
+        Me.PrintToolStripButton.Name = "PrintToolStripButton"
+        Me.PrintToolStripButton.Text = "Print"
+        '
+        'ToolBarSeparator1
+        '
+        Me.ToolBarSeparator1.Name = "ToolBarSeparator1"
+        '
+        'UndoToolStripButton
+        '
+        Me.UndoToolStripButton.Name = "UndoToolStripButton"
+        Me.UndoToolStripButton.Text = "Undo"
+        '
+        'RepeatToolStripButton
+        '
+        Me.RepeatToolStripButton.Name = "RepeatToolStripButton"
+        Me.RepeatToolStripButton.Text = "Redo"
+        '
+        'ToolBarSeparator2
+        '
+        Me.ToolBarSeparator2.Name = "ToolBarSeparator2"
+        '
+        'cutsab
+        '
+        Me.cutsab.Name = "cutsab"
+        Me.cutsab.Text = "Cut"
+        '
+        'CopyToolStripButton
+        '
+        Me.CopyToolStripButton.Name = "CopyToolStripButton"
+        Me.CopyToolStripButton.Text = "Copy"
+        '
+        'PasteToolStripButto
+        '
+        Me.PasteToolStripButto.Name = "PasteToolStripButto"
+        Me.PasteToolStripButto.Text = "Paste"
+        '
+        'DeleteToolStripButton
+        '
+        Me.DeleteToolStripButton.Name = "DeleteToolStripButton"
+        Me.DeleteToolStripButton.Text = "Delete"
+        '
+        'selectAllToolStripButton
+        '
+        Me.selectAllToolStripButton.Name = "selectAllToolStripButton"
+        Me.selectAllToolStripButton.Text = "Select all"
+        '
+        'UndoToolStripMenuItem2
+        '
+        Me.UndoToolStripMenuItem2.Name = "UndoToolStripMenuItem2"
+        Me.UndoToolStripMenuItem2.Text = "Undo"
+        '
+        'RedoToolStripMenuItem2
+        '
+        Me.RedoToolStripMenuItem2.Name = "RedoToolStripMenuItem2"
+        Me.RedoToolStripMenuItem2.Text = "Redo"
+        '
+        'SelectionMenuItem7
+        '
+        Me.SelectionMenuItem7.Name = "SelectionMenuItem7"
+        Me.SelectionMenuItem7.Text = "Cut"
+        '
+        'SelectionMenuItem8
+        '
+        Me.SelectionMenuItem8.Name = "SelectionMenuItem8"
+        Me.SelectionMenuItem8.Text = "Copy"
+        '
+        'PasteToolStripMenuItem2
+        '
+        Me.PasteToolStripMenuItem2.Name = "PasteToolStripMenuItem2"
+        Me.PasteToolStripMenuItem2.Text = "Paste"
+        '
+        'EditorYo1
+        '
+        Me.EditorYo1.Name = "EditorYo1"
+        Me.EditorYo1.Text = "Read only"
+        '
+        'EditDropDownButton
+        '
+        Me.EditDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem2, Me.RedoToolStripMenuItem2, Me.SelectionMenuItem7, Me.SelectionMenuItem8, Me.PasteToolStripMenuItem2, Me.EditorYo1})
+        Me.EditDropDownButton.Name = "EditDropDownButton"
+        Me.EditDropDownButton.Text = "Edit"
+        '
+        'ToolBarSeparator3
+        '
+        Me.ToolBarSeparator3.Name = "ToolBarSeparator3"
+        '
+        'Readerbtn1
+        '
+        Me.Readerbtn1.CheckOnClick = True
+        Me.Readerbtn1.Name = "Readerbtn1"
+        Me.Readerbtn1.Text = "Read only"
+        '
+        'RefreshToolStripButton
+        '
+        Me.RefreshToolStripButton.Name = "RefreshToolStripButton"
+        Me.RefreshToolStripButton.Text = "Refresh"
+        '
+        'DeleteAclipboardToolStripButton
+        '
+        Me.DeleteAclipboardToolStripButton.Name = "DeleteAclipboardToolStripButton"
+        Me.DeleteAclipboardToolStripButton.Text = "Clear clipboard"
+        '
+        'CutToolGlobalStripButton
+        '
+        Me.CutToolGlobalStripButton.Name = "CutToolGlobalStripButton"
+        Me.CutToolGlobalStripButton.Text = "Cut"
+        '
+        'CopyToolGlobalStripButton
+        '
+        Me.CopyToolGlobalStripButton.Name = "CopyToolGlobalStripButton"
+        Me.CopyToolGlobalStripButton.Text = "Copy"
+        '
+        'PasteGlobalToolStripButton
+        '
+        Me.PasteGlobalToolStripButton.Name = "PasteGlobalToolStripButton"
+        Me.PasteGlobalToolStripButton.Text = "Paste"
+        '
+        'PasteToolStripButton
+        '
+        Me.PasteToolStripButton.Name = "PasteToolStripButton"
+        Me.PasteToolStripButton.Text = "Cut"
+        '
+        'AToolStripButton
+        '
+        Me.AToolStripButton.Name = "AToolStripButton"
+        Me.AToolStripButton.Text = "Copy"
+        '
+        'ToolBarSeparator4
+        '
+        Me.ToolBarSeparator4.Name = "ToolBarSeparator4"
+        '
+        'DuplicateLineToolStripButton
+        '
+        Me.DuplicateLineToolStripButton.Name = "DuplicateLineToolStripButton"
+        Me.DuplicateLineToolStripButton.Text = "Duplicate lines"
+        '
+        'BookmarkToolStripButton
+        '
+        Me.BookmarkToolStripButton.Name = "BookmarkToolStripButton"
+        Me.BookmarkToolStripButton.Text = "Bookmark"
+        '
+        'ToolBarSeparator5
+        '
+        Me.ToolBarSeparator5.Name = "ToolBarSeparator5"
+        '
+        'HtmlToolStripButton
+        '
+        Me.HtmlToolStripButton.Name = "HtmlToolStripButton"
+        Me.HtmlToolStripButton.Text = "PHP"
+        '
+        'TableToolStripButton
+        '
+        Me.TableToolStripButton.Name = "TableToolStripButton"
+        Me.TableToolStripButton.Text = "Table"
+        '
+        'GotolanguetoolGbutton
+        '
+        Me.GotolanguetoolGbutton.Name = "GotolanguetoolGbutton"
+        Me.GotolanguetoolGbutton.Text = "Preview"
+        '
+        'GotohtmlandsaveToolStripButton
+        '
+        Me.GotohtmlandsaveToolStripButton.Name = "GotohtmlandsaveToolStripButton"
+        Me.GotohtmlandsaveToolStripButton.Text = "Save and preview"
+        '
+        'OpenToolStripMenuItem1
+        '
+        Me.OpenToolStripMenuItem1.Name = "OpenToolStripMenuItem1"
+        Me.OpenToolStripMenuItem1.Text = "Open..."
+        '
+        'ContextSeparator1
+        '
+        Me.ContextSeparator1.Name = "ContextSeparator1"
+        '
+        'UndoToolStripMenuItem
+        '
+        Me.UndoToolStripMenuItem.Name = "UndoToolStripMenuItem"
+        Me.UndoToolStripMenuItem.Text = "Undo"
+        '
+        'RedoToolStripMenuItem
+        '
+        Me.RedoToolStripMenuItem.Name = "RedoToolStripMenuItem"
+        Me.RedoToolStripMenuItem.Text = "Redo"
+        '
+        'ContextSeparator2
+        '
+        Me.ContextSeparator2.Name = "ContextSeparator2"
+        '
+        'Cut2Tool1
+        '
+        Me.Cut2Tool1.Name = "Cut2Tool1"
+        Me.Cut2Tool1.Text = "Cut"
+        '
+        'Copy2Tool1
+        '
+        Me.Copy2Tool1.Name = "Copy2Tool1"
+        Me.Copy2Tool1.Text = "Copy"
+        '
+        'PasteToolStripMenuItem1
+        '
+        Me.PasteToolStripMenuItem1.Name = "PasteToolStripMenuItem1"
+        Me.PasteToolStripMenuItem1.Text = "Paste"
+        '
+        'SelectionMenuItem4
+        '
+        Me.SelectionMenuItem4.Name = "SelectionMenuItem4"
+        Me.SelectionMenuItem4.Text = "Delete"
+        '
+        'SelectAllToolStripMenuItem
+        '
+        Me.SelectAllToolStripMenuItem.Name = "SelectAllToolStripMenuItem"
+        Me.SelectAllToolStripMenuItem.Text = "Select all"
+        '
+        'ContextSeparator3
+        '
+        Me.ContextSeparator3.Name = "ContextSeparator3"
+        '
+        'SelectionMenuItem5
+        '
+        Me.SelectionMenuItem5.Name = "SelectionMenuItem5"
+        Me.SelectionMenuItem5.Text = "Comment lines"
+        '
+        'SelectionMenuItem6
+        '
+        Me.SelectionMenuItem6.Name = "SelectionMenuItem6"
+        Me.SelectionMenuItem6.Text = "Duplicate lines"
+        '
+        'ContextSeparator4
+        '
+        Me.ContextSeparator4.Name = "ContextSeparator4"
+        '
+        'ReadOnlyToolStripMenuItem1
+        '
+        Me.ReadOnlyToolStripMenuItem1.Name = "ReadOnlyToolStripMenuItem1"
+        Me.ReadOnlyToolStripMenuItem1.Text = "Read only"
+        '
+        'PreviewToolStripMenuItem1
+        '
+        Me.PreviewToolStripMenuItem1.Name = "PreviewToolStripMenuItem1"
+        Me.PreviewToolStripMenuItem1.Text = "Preview"
+        '
+        'NewZtoolZCsubstripZbutton
+        '
+        Me.NewZtoolZCsubstripZbutton.Name = "NewZtoolZCsubstripZbutton"
+        Me.NewZtoolZCsubstripZbutton.Text = "New tab"
+        '
+        'CloseAllButThisToolStripMenuItem
+        '
+        Me.CloseAllButThisToolStripMenuItem.Name = "CloseAllButThisToolStripMenuItem"
+        Me.CloseAllButThisToolStripMenuItem.Text = "Close all but this"
+        '
+        'PasteToolStripMenuItem3
+        '
+        Me.PasteToolStripMenuItem3.Name = "PasteToolStripMenuItem3"
+        Me.PasteToolStripMenuItem3.Text = "Paste"
+        '
+        'Tabz1
+        '
+        Me.Tabz1.ContextMenuStrip = Me.TabsContextMenu
+        Me.Tabz1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Tabz1.Name = "Tabz1"
+        Me.Tabz1.SelectedIndex = 0
+        Me.Tabz1.TabIndex = 3
+        '
+        'LangWrite
+        '
+        Me.ClientSize = New System.Drawing.Size(990, 560)
+        Me.Controls.Add(Me.Tabz1)
+        Me.Controls.Add(Me.ToolStrip2)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.Name = "LangWrite"
+        Me.Text = "LangWrite"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ToolStrip2.ResumeLayout(False)
+        Me.ToolStrip2.PerformLayout()
+        Me.EditorContextMenu.ResumeLayout(False)
+        Me.TabsContextMenu.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    #Region "Windows-Formularmodul-Designercode "
 
     Friend WithEvents _24_FarbfeldToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KontextToolStripMenuItem As System.Windows.Forms.ContextMenuStrip
@@ -45,4 +839,131 @@ Partial Class LangWrite
     Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
 #End Region
 
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewDistanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DiscardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PageSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CloseTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BlocNotesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UndoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RedoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SelectionMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectionMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectionMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SelectAllToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ReadOnlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WordWrapToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanguageMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents blocnotas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CSharpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HTMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PreguntaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents XMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lua As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ModeMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DoublespaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewhtmlToolStripMenuItm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DebugoutToolstripmenuitem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpaceOTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpeedhtmToolGStripMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OtherModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FiveToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PreviewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents increaseIndentMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents decreaseIndentMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents autoIndentSelectedTextMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents clearBookmarksMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents toggleMacroRecordingMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents executeMacroMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents assignMacroToHotkeyMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenTabsmyMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewWindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RecenttoolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ModeSable As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents NewCtoolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveAsToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DiscardToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolBarSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents UndoToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents RepeatToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolBarSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cutsab As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CopyToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PasteToolStripButto As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DeleteToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents selectAllToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EditDropDownButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents UndoToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RedoToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectionMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectionMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditorYo1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolBarSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Readerbtn1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents RefreshToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DeleteAclipboardToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents CutToolGlobalStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CopyToolGlobalStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PasteGlobalToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PasteToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolBarSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DuplicateLineToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BookmarkToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolBarSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents HtmlToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TableToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GotolanguetoolGbutton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GotohtmlandsaveToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EditorContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents OpenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RedoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Cut2Tool1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Copy2Tool1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectionMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SelectionMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectionMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ReadOnlyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PreviewToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabsContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents NewZtoolZCsubstripZbutton As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllButThisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Tabz1 As System.Windows.Forms.TabControl
+    Friend WithEvents opendf As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents savedf As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

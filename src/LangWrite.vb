@@ -36,14 +36,14 @@ Partial Public Class LangWrite
     ''' holds text. The other language handlers follow the same pattern. They differ only in the
     ''' item checked, the Language value and the starter text.
     ''' </summary>
-    Private Sub blocnotas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub blocnotas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles blocnotas.Click
 
         ' An empty sheet skips the warning. In Visual Basic, comparing a String with Nothing using
         ' = treats Nothing as "", so a sheet whose Text is "" also takes this branch. The cast
         ' expects the first control on the selected tab to be a FastColoredTextBox. Any other
         ' control type throws InvalidCastException, and having no selected tab throws
         ' NullReferenceException.
-        If CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
             ' The seven language items act as one choice. The clicked one is checked and the other
             ' six are cleared, Pregunta and SQL included.
             blocnotas.Checked = True
@@ -52,12 +52,12 @@ Partial Public Class LangWrite
             HTMLToolStripMenuItem.Checked = False
             PreguntaToolStripMenuItem.Checked = False
             XMLToolStripMenuItem.Checked = False
-            SQLToolStripMenuItem.Checked = False
+            lua.Checked = False
             If blocnotas.Checked = True Then
                 ' Language is set before Text, so the starter text goes in under the new mode.
                 ' Plain text uses Language.Custom with an empty starter.
-                CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.Custom
-                CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = ""
+                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.Custom
+                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = ""
             End If
         Else
             ' With OKCancel the result is only OK or Cancel. Closing the box with Esc or the close
@@ -74,10 +74,10 @@ Partial Public Class LangWrite
                 HTMLToolStripMenuItem.Checked = False
                 PreguntaToolStripMenuItem.Checked = False
                 XMLToolStripMenuItem.Checked = False
-                SQLToolStripMenuItem.Checked = False
+                lua.Checked = False
                 If blocnotas.Checked = True Then
-                    CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.Custom
-                    CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = ""
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.Custom
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = ""
                 End If
             End If
         End If
@@ -88,19 +88,19 @@ Partial Public Class LangWrite
     ''' Switches the sheet to C# and seeds it with a using directive, confirming first if text would
     ''' be erased.
     ''' </summary>
-    Private Sub CSharpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CSharpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSharpToolStripMenuItem.Click
 
-        If CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
             blocnotas.Checked = False
             CSharpToolStripMenuItem.Checked = True
             VBToolStripMenuItem.Checked = False
             HTMLToolStripMenuItem.Checked = False
             PreguntaToolStripMenuItem.Checked = False
             XMLToolStripMenuItem.Checked = False
-            SQLToolStripMenuItem.Checked = False
+            lua.Checked = False
             If CSharpToolStripMenuItem.Checked = True Then
-                CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.CSharp
-                CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = "using System;"
+                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.CSharp
+                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "using System;"
             End If
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
@@ -114,10 +114,10 @@ Partial Public Class LangWrite
                 HTMLToolStripMenuItem.Checked = False
                 PreguntaToolStripMenuItem.Checked = False
                 XMLToolStripMenuItem.Checked = False
-                SQLToolStripMenuItem.Checked = False
+                lua.Checked = False
                 If CSharpToolStripMenuItem.Checked = True Then
-                    CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.CSharp
-                    CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = "using System;"
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.CSharp
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "using System;"
                 End If
             End If
         End If
@@ -128,19 +128,19 @@ Partial Public Class LangWrite
     ''' Switches the sheet to VB and seeds it with an Imports line, confirming first if text would
     ''' be erased.
     ''' </summary>
-    Private Sub VBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VBToolStripMenuItem.Click
 
-        If CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
             blocnotas.Checked = False
             CSharpToolStripMenuItem.Checked = False
             VBToolStripMenuItem.Checked = True
             HTMLToolStripMenuItem.Checked = False
             PreguntaToolStripMenuItem.Checked = False
             XMLToolStripMenuItem.Checked = False
-            SQLToolStripMenuItem.Checked = False
+            lua.Checked = False
             If VBToolStripMenuItem.Checked = True Then
-                CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.VB
-                CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = "Imports System"
+                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.VB
+                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "Imports System"
             End If
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
@@ -153,10 +153,10 @@ Partial Public Class LangWrite
                 HTMLToolStripMenuItem.Checked = False
                 PreguntaToolStripMenuItem.Checked = False
                 XMLToolStripMenuItem.Checked = False
-                SQLToolStripMenuItem.Checked = False
+                lua.Checked = False
                 If VBToolStripMenuItem.Checked = True Then
-                    CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.VB
-                    CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = "Imports System"
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.VB
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "Imports System"
                 End If
             End If
         End If
@@ -167,20 +167,20 @@ Partial Public Class LangWrite
     ''' Switches the sheet to HTML and seeds it with an empty html element, confirming first if text
     ''' would be erased.
     ''' </summary>
-    Private Sub HTMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HTMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HTMLToolStripMenuItem.Click
 
-        If CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
             blocnotas.Checked = False
             CSharpToolStripMenuItem.Checked = False
             VBToolStripMenuItem.Checked = False
             HTMLToolStripMenuItem.Checked = True
             PreguntaToolStripMenuItem.Checked = False
             XMLToolStripMenuItem.Checked = False
-            SQLToolStripMenuItem.Checked = False
+            lua.Checked = False
             If HTMLToolStripMenuItem.Checked = True Then
-                CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.HTML
+                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.HTML
                 ' vbNewLine splits the starter into two lines, "<html>" and then "</html>".
-                CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = "<html>" & vbNewLine & "</html>"
+                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "<html>" & vbNewLine & "</html>"
             End If
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
@@ -193,10 +193,10 @@ Partial Public Class LangWrite
                 HTMLToolStripMenuItem.Checked = True
                 PreguntaToolStripMenuItem.Checked = False
                 XMLToolStripMenuItem.Checked = False
-                SQLToolStripMenuItem.Checked = False
+                lua.Checked = False
                 If HTMLToolStripMenuItem.Checked = True Then
-                    CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.HTML
-                    CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = "<html>" & vbNewLine & "</html>"
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.HTML
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "<html>" & vbNewLine & "</html>"
                 End If
             End If
         End If
@@ -207,21 +207,21 @@ Partial Public Class LangWrite
     ''' Switches the sheet to XML and seeds it with one option tag, confirming first if text would
     ''' be erased.
     ''' </summary>
-    Private Sub XMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub XMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XMLToolStripMenuItem.Click
 
-        If CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
             blocnotas.Checked = False
             CSharpToolStripMenuItem.Checked = False
             VBToolStripMenuItem.Checked = False
             HTMLToolStripMenuItem.Checked = False
             PreguntaToolStripMenuItem.Checked = False
             XMLToolStripMenuItem.Checked = True
-            SQLToolStripMenuItem.Checked = False
+            lua.Checked = False
             If XMLToolStripMenuItem.Checked = True Then
-                CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.XML
+                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.XML
                 ' The doubled quotes are escapes, so the sheet receives <option value=""> with an
                 ' empty attribute value.
-                CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = "<option value="""">"
+                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "<option value="""">"
             End If
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
@@ -234,10 +234,10 @@ Partial Public Class LangWrite
                 HTMLToolStripMenuItem.Checked = False
                 PreguntaToolStripMenuItem.Checked = False
                 XMLToolStripMenuItem.Checked = True
-                SQLToolStripMenuItem.Checked = False
+                lua.Checked = False
                 If XMLToolStripMenuItem.Checked = True Then
-                    CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.XML
-                    CType(TabControl1.SelectedTab.Controls(0), FastColoredTextBox).Text = "<option value="""">"
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.XML
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "<option value="""">"
                 End If
             End If
         End If
