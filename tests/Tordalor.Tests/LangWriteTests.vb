@@ -11,6 +11,7 @@ Public Class LangWriteTests
     Private ReadOnly f As Tordalor.LangWrite = App.Forms.LangWrite
 
     Public Sub New()
+        Dialogs.Clear()
         f.Show()
     End Sub
 
@@ -69,6 +70,8 @@ Public Class LangWriteTests
     Public Sub OpenPicksTheLanguageByExtensionAndSaveAsWritesTheSheet()
         Dim dir = Path.Combine(Path.GetTempPath(), "lw" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
+        f.opendf.InitialDirectory = dir ' Mono's dialogs otherwise start in the last folder any run used
+        f.savedf.InitialDirectory = dir
         Try
             For Each name In {"a.html", "b.php", "c.lua"}
                 File.WriteAllText(Path.Combine(dir, name), "<p>" & name)
