@@ -31,10 +31,10 @@ Public Class AppendFile
         strText = txt1.Text & ControlChars.NewLine
         ' This assumes the selected tab's first control is a RichTextBoxPrintCtrl. Any other
         ' control throws InvalidCastException.
-        strText &= CType(Notepad.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text
+        strText &= CType(Notepad.DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text
 
         ' Assigning Text replaces the whole document rather than inserting at the caret.
-        CType(Notepad.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = strText
+        CType(Notepad.DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = strText
 
         Me.Close()
 
@@ -46,10 +46,10 @@ Public Class AppendFile
         Dim strText As String
 
         ' The existing content stays in front, followed by a CrLf and then the file text.
-        strText = CType(Notepad.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text & ControlChars.NewLine
+        strText = CType(Notepad.DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text & ControlChars.NewLine
         strText &= txt1.Text
 
-        CType(Notepad.TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = strText
+        CType(Notepad.DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = strText
 
         Me.Close()
 
@@ -87,7 +87,7 @@ Public Class AppendFile
         rdBtnEnd.Checked = My.Settings.RadAddToEnd
 
         ' The first checked mode wins. With none checked, the designer labels stay.
-        If Notepad.CaptioningToolStripMenuItem.Checked = True Then
+        If Notepad.LanguageItem1.Checked = True Then
 
             btnCancel.Text = AppStringsResource.Captioning_Btn_CancelCptn
             btnAdd.Text = AppStringsResource.Captioning_Btn_AddCptn
@@ -98,7 +98,7 @@ Public Class AppendFile
             rdBtnBegining.Text = AppStringsResource.Captioning_BeginCPTN
             rdBtnEnd.Text = AppStringsResource.Captioning_EndCPTN
 
-        ElseIf Notepad.SummarizingToolStripMenuItem.Checked = True Then
+        ElseIf Notepad.LanguageItem2.Checked = True Then
 
             btnCancel.Text = AppStringsResource.Summarizing_Btn_Cancel
             btnAdd.Text = AppStringsResource.Summarizing_Btn_Add
@@ -110,7 +110,7 @@ Public Class AppendFile
             rdBtnEnd.Text = AppStringsResource.Summarizing_End
 
 
-        ElseIf Notepad.InterpretationToolStripMenuItem.Checked = True Then
+        ElseIf Notepad.LanguageItem3.Checked = True Then
 
             btnCancel.Text = AppStringsResource.Interpretation_Btn_Cancel
             btnAdd.Text = AppStringsResource.Interpretation_Btn_Add
@@ -121,7 +121,7 @@ Public Class AppendFile
             rdBtnBegining.Text = AppStringsResource.Interpretation_Begin
             rdBtnEnd.Text = AppStringsResource.Interpretation_End
 
-        ElseIf Notepad.TranscriptionToolStripMenuItem.Checked = True Then
+        ElseIf Notepad.LanguageItem4.Checked = True Then
 
             btnCancel.Text = AppStringsResource.Transcription_Btn_Cancel
             btnAdd.Text = AppStringsResource.Transcription_Btn_Add

@@ -26,10 +26,9 @@ Imports Microsoft.VisualBasic.FileIO.FileSystem
 Partial Public Class Notepad
 	Inherits System.Windows.Forms.Form
 
-	Private arrayText As ArrayList
 	Private intIndex As Integer
 
-	Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub ThanksToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThanksToolStripMenuItem.Click
 		Thanks.ShowDialog()
 		' Each log row has three columns: the action, the time, and a category.
 		With Logger.ListView1.Items.Add("Showed Credits")
@@ -38,7 +37,7 @@ Partial Public Class Notepad
 		End With
 	End Sub
 
-	Private Sub UpdatesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub UpdatesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UpdatesToolStripMenuItem.Click
 		If My.Computer.Network.IsAvailable Then
 			Updater.ShowDialog()
 		Else
@@ -52,51 +51,51 @@ Partial Public Class Notepad
 		End With
 	End Sub
 
-	Private Sub CloseAllTabsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub CloseAllTabsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmCloseOtherTabs.Click, CloseToolStripMenuItem1.Click
 		Dim i As Integer
 		' Runs from the end because RemoveAt shifts the later indices down. The selected tab is
 		' the only one kept.
-		For i = TabControl1.TabPages.Count - 1 To 0 Step -1
-			If TabControl1.TabPages(i) IsNot TabControl1.SelectedTab Then
-				TabControl1.TabPages.RemoveAt(i)
+		For i = DisplayTabControl.TabPages.Count - 1 To 0 Step -1
+			If DisplayTabControl.TabPages(i) IsNot DisplayTabControl.SelectedTab Then
+				DisplayTabControl.TabPages.RemoveAt(i)
 			End If
 		Next
 	End Sub
 
-	Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-		CloseCorToolStripMenuItem.PerformClick()
+	Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmCloseAll.Click
+		CloseToolStripMenuItem1.PerformClick()
 		With Logger.ListView1.Items.Add("Closing all Tabs")
 			.SubItems.Add(Date.Now)
 			.SubItems.Add("Close All Tabs")
 		End With
 	End Sub
 
-	Private Sub MaximizeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub MaximizeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaximizeToolStripMenuItem.Click
 		Me.FormBorderStyle = FormBorderStyle.None
 	End Sub
 
-	Private Sub CreateTabToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub CreateTabToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CreateTabToolStripMenuItem.Click
 		' The count is read after Clear and before the new page is added. This makes TabCount 0 +
 		' 1, so the title is "Tab 1*".
-		TabControl1.TabPages.Clear()
+		DisplayTabControl.TabPages.Clear()
 		Dim NewRCTB As New RichTextBoxPrintCtrl()
 		Dim NewTabPage As New TabPage
 		NewTabPage.Controls.Add(NewRCTB)
-		arrayText.Add(NewRCTB)
+		lgDgMcKoDB.Add(NewRCTB)
 		NewRCTB.Dock = DockStyle.Fill
 		Dim TabCount As Integer
-		TabCount = (TabControl1.TabPages.Count) + 1
+		TabCount = (DisplayTabControl.TabPages.Count) + 1
 		NewTabPage.Text = ("Tab ") & TabCount & ("*")
-		TabControl1.Controls.Add(NewTabPage)
-		TabControl1.SelectedTab = NewTabPage
+		DisplayTabControl.Controls.Add(NewTabPage)
+		DisplayTabControl.SelectedTab = NewTabPage
 		NewRCTB.SelectionFont = New Font("Roboto", 8, FontStyle.Regular)
 		NewRCTB.BorderStyle = BorderStyle.Fixed3D
 		' The new box is the only control on its page, so Controls(0) is it. Every handler that
 		' casts SelectedTab.Controls(0) to RichTextBoxPrintCtrl depends on this.
-		CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).ContextMenuStrip = RichTextBoxContextMenuStrip1
+		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).ContextMenuStrip = EditorContextMenu
 	End Sub
 
-	Private Sub CreateCorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub CreateCorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CreateCorToolStripMenuItem.Click
 		CreateTabToolStripMenuItem.PerformClick()
 		With Logger.ListView1.Items.Add("Creating Tab")
 			.SubItems.Add(Date.Now)
@@ -104,7 +103,7 @@ Partial Public Class Notepad
 		End With
 	End Sub
 
-	Private Sub NewCToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub NewCToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewCToolStripMenuItem.Click
 		CreateTabToolStripMenuItem.PerformClick()
 		With Logger.ListView1.Items.Add("Creating Tab")
 			.SubItems.Add(Date.Now)
@@ -124,12 +123,12 @@ Partial Public Class Notepad
 		For i = nNbItems - 1 To 3 Step -1
 			WindowToolStripMenuItem.DropDownItems.RemoveAt(i)
 		Next
-		If TabControl1.TabPages.Count = 0 Then
+		If DisplayTabControl.TabPages.Count = 0 Then
 			CloseToolStripMenuItem1.Visible = False
 		Else
 			CloseToolStripMenuItem1.Visible = True
 			Dim wnd As TabPage
-			For Each wnd In TabControl1.TabPages
+			For Each wnd In DisplayTabControl.TabPages
 				windowlist.Add(wnd)
 			Next
 			Dim tmp As System.Windows.Forms.ToolStripMenuItem
@@ -141,7 +140,7 @@ Partial Public Class Notepad
 				tmp.Text = CStr(i) & " " & doc.Text
 				tmp.Tag = doc
 				' Only the entry for the selected tab is checked.
-				tmp.Checked = (doc Is TabControl1.SelectedTab)
+				tmp.Checked = (doc Is DisplayTabControl.SelectedTab)
 				AddHandler tmp.Click, AddressOf tabSelectionHandler
 				WindowToolStripMenuItem.DropDownItems.Add(tmp)
 			Next
@@ -153,33 +152,33 @@ Partial Public Class Notepad
 		tm = CType(sender, ToolStripItem)
 		Dim wnd As TabPage
 		wnd = CType(tm.Tag, TabPage)
-		TabControl1.SelectedTab = wnd
+		DisplayTabControl.SelectedTab = wnd
 		' Rebuilds the list so the check mark moves to the newly selected tab.
 		UpdateWindowList()
 	End Sub
 
 
-	Private Sub WindowToolStripMenuItem_DropDownOpening(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub WindowToolStripMenuItem_DropDownOpening(ByVal sender As Object, ByVal e As System.EventArgs) Handles WindowToolStripMenuItem.DropDownOpening
 		UpdateWindowList()
 	End Sub
 
-	Private Sub TestSaveOutPutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub TestSaveOutPutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TestSaveOutPutToolStripMenuItem.Click
 		Dim sOutPut As String
 		sOutPut = TEXT_edit.Text
 		Dim y = System.Text.Encoding.UTF32.GetBytes(sOutPut)
 	End Sub
 
-	Private Sub DateToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub DateToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateToolStripMenuItem.Click
 		' Assigning Text replaces the whole content with plain text. The date is written in the
 		' current culture's format, between two line breaks.
-		CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text & System.Environment.NewLine & Date.Now() & System.Environment.NewLine
+		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text & System.Environment.NewLine & Date.Now() & System.Environment.NewLine
 		With Logger.ListView1.Items.Add("Date")
 			.SubItems.Add(Date.Now)
 			.SubItems.Add("Date Added")
 		End With
 	End Sub
 
-	Private Sub ePubToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub ePubToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ePubToolStripMenuItem.Click
 		Dim PDFpath = Application.StartupPath & ("\temp.pdf")
 		If My.Computer.FileSystem.FileExists(PDFpath) Then
 			ETPDF.Show()
@@ -193,7 +192,7 @@ Partial Public Class Notepad
 		End With
 	End Sub
 
-	Private Sub ImportPDFToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub ImportPDFToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImportPDFToolStripMenuItem.Click
 		Try
 			' Pointer size in bits: 4 * 8 = 32 in an x86 process and 8 * 8 = 64 in an x64 process.
 			Dim bits As Integer = Marshal.SizeOf(GetType(IntPtr)) * 8
@@ -218,24 +217,24 @@ Partial Public Class Notepad
 		End Try
 	End Sub
 
-	Private Sub toolDeSApply_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-		CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).DeselectAll()
+	Private Sub toolDeSApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toolDeSApply.Click
+		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).DeselectAll()
 		With Logger.ListView1.Items.Add("Deselected All Text")
 			.SubItems.Add(Date.Now)
 			.SubItems.Add("Deselect All")
 		End With
 	End Sub
 
-	Private Sub TryFinallySaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub TryFinallySaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TryFinallySaveToolStripMenuItem.Click
 		Try
 			' Only the first checked format is used. If none is checked, nothing is saved but the
 			' entry is still logged. An exception skips the log and shows its message.
-			If Me.SaveAsBinaryToolStripMenuItem.Checked Then
-				Funcs.FileManipulation.SaveAndExit(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
-			ElseIf Me.SaveAsPlainTextToolStripMenuItem.Checked Then
-				FuncsTXT.FileManipulation.SaveAndExit(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
-			ElseIf Me.UTF32ToolStripMenuItem.Checked Then
-				FuncsUniTXT.FileManipulation.SaveAndExit(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
+			If Me.RTFToolStripMenuItem.Checked Then
+				Funcs.FileManipulation.SaveAndExit(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
+			ElseIf Me.TXTToolStripMenuItem.Checked Then
+				FuncsTXT.FileManipulation.SaveAndExit(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
+			ElseIf Me.UniTXTToolStripMenuItem.Checked Then
+				FuncsUniTXT.FileManipulation.SaveAndExit(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
 			End If
 			With Logger.ListView1.Items.Add("Finally: Saving")
 				.SubItems.Add(Date.Now)
@@ -269,21 +268,21 @@ Partial Public Class Notepad
 
 	End Function
 
-	Private Sub toolSntnceCase_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-		CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = _
-	SentenceCase(CType(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText, Char()))
+	Private Sub toolSntnceCase_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toolSntnceCase.Click
+		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = _
+	SentenceCase(CType(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText, Char()))
 		With Logger.ListView1.Items.Add("Sentence Case")
 			.SubItems.Add(Date.Now)
 			.SubItems.Add("Sentence Case")
 		End With
 	End Sub
 
-	Private Sub TransformToUppermostToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-		toSentCase.PerformClick()
+	Private Sub TransformToUppermostToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TransformToUppermostToolStripMenuItem.Click
+		toolSntnceCase.PerformClick()
 	End Sub
 
-	Private Sub TestToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-		toAlterCase.PerformClick()
+	Private Sub TestToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TestToolStripMenuItem.Click
+		toolAltrnCase.PerformClick()
 	End Sub
 
 	''' <summary>
@@ -307,33 +306,33 @@ Partial Public Class Notepad
 		Return sOutput
 	End Function
 
-	Private Sub toolAltrnCase_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-		CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = AlternateCaseString(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText)
+	Private Sub toolAltrnCase_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toolAltrnCase.Click
+		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = AlternateCaseString(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText)
 		With Logger.ListView1.Items.Add("Alternate Case")
 			.SubItems.Add(Date.Now)
 			.SubItems.Add("Alternate Case")
 		End With
 	End Sub
 
-	Private Sub toUpperMost_2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-		toUpperMost.PerformClick()
+	Private Sub toUpperMost_2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toUpperMost_2.Click
+		toUpper.PerformClick()
 	End Sub
 
-	Private Sub toUpper_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-		Dim newStr As String = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToUpper()
-		CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToUpper()
+	Private Sub toUpper_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toUpper.Click
+		Dim newStr As String = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToUpper()
+		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToUpper()
 		With Logger.ListView1.Items.Add("To UpperCase")
 			.SubItems.Add(Date.Now)
 			.SubItems.Add("Upper Case")
 		End With
 	End Sub
 
-	Private Sub mnuBinTXT_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub mnuBinTXT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RTFToolStripMenuItem.Click
 		' The three save formats are kept mutually exclusive. The binary-only options are enabled
 		' only in this mode.
-		SaveAsBinaryToolStripMenuItem.Checked = True
-		SaveAsPlainTextToolStripMenuItem.Checked = False
-		UTF32ToolStripMenuItem.Checked = False
+		RTFToolStripMenuItem.Checked = True
+		TXTToolStripMenuItem.Checked = False
+		UniTXTToolStripMenuItem.Checked = False
 		IncludeBASEYToolStripMenuItem.Enabled = True
 		CompressOutPutToolStripMenuItem.Enabled = True
 		GZipToolStripMenuItem.Enabled = True
@@ -346,18 +345,19 @@ Partial Public Class Notepad
 		BinaryOption1ToolStripMenuItem.Enabled = True
 		BinaryOption2ToolStripMenuItem.Enabled = True
 		' DetectUrls is set only on the box in the currently selected tab.
-		CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).DetectUrls = True
+		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).DetectUrls = True
 		With Logger.ListView1.Items.Add("Binary")
 			.SubItems.Add(Date.Now)
 			.SubItems.Add("Binary Change")
 		End With
 	End Sub
 
-	Private Sub mnuPlainTxt_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-		SaveAsBinaryToolStripMenuItem.Checked = False
-		UTF32ToolStripMenuItem.Checked = False
-		SaveAsPlainTextToolStripMenuItem.Checked = True
+	Private Sub mnuPlainTxt_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXTToolStripMenuItem.Click
+		RTFToolStripMenuItem.Checked = False
+		UniTXTToolStripMenuItem.Checked = False
+		TXTToolStripMenuItem.Checked = True
 		IncludeBASEYToolStripMenuItem.Enabled = False
+		CompressOutPutToolStripMenuItem.Enabled = False
 		GZipToolStripMenuItem.Enabled = False
 		GZipToolStripMenuItem1.Enabled = False
 		Ftp32CompressToolStripMenuItem.Enabled = False
@@ -368,14 +368,14 @@ Partial Public Class Notepad
 		BinaryOption1ToolStripMenuItem.Enabled = False
 		BinaryOption2ToolStripMenuItem.Enabled = False
 		' Turns off link detection for the selected tab only. Other tabs keep their setting.
-		CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).DetectUrls = False
+		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).DetectUrls = False
 		With Logger.ListView1.Items.Add("Plain Text")
 			.SubItems.Add(Date.Now)
 			.SubItems.Add("Plain Text Change")
 		End With
 	End Sub
 
-	Private Sub AppendFileToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub AppendFileToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmMergeFiles.Click
 		AppendFile.ShowDialog()
 		With Logger.ListView1.Items.Add("Appending New File")
 			.SubItems.Add(Date.Now)
@@ -383,7 +383,7 @@ Partial Public Class Notepad
 		End With
 	End Sub
 
-	Private Sub dtblclcki(ByVal path As String)
+	Private Sub dtblclcki(ByVal path As String) Handles mruList.mruItemClick
 		Try
 			' Opens the path with its associated program. Focus is then returned to this form.
 			Call Process.Start(path)
@@ -393,7 +393,7 @@ Partial Public Class Notepad
 		End Try
 	End Sub
 
-	Private Sub FsSs_MruException(ByVal e As Tordalor.BrariLio.MRUMenu.MruException)
+	Private Sub FsSs_MruException(ByVal e As Tordalor.BrariLio.MRUMenu.MruException) Handles mruList.MruError
 		' ChrW(13) separates the error type, message and inner exception in the box.
 		Dim msg As String = "Most recently used Fle Error:" & ChrW(13) & e.ErrorType.ToString() & ChrW(13)
 		msg &= ("Error Message:" & ChrW(13) & e.message & ChrW(13))
@@ -401,7 +401,7 @@ Partial Public Class Notepad
 		MsgBox(msg, MsgBoxStyle.Critical, "Most recently File Error")
 	End Sub
 
-	Private Sub InsertURLToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub InsertURLToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InsertURLToolStripMenuItem.Click
 		InsURL.ShowDialog()
 		With Logger.ListView1.Items.Add("Insert URL")
 			.SubItems.Add(Date.Now)
@@ -409,7 +409,7 @@ Partial Public Class Notepad
 		End With
 	End Sub
 
-	Private Sub RemoveURLsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub RemoveURLsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveURLsToolStripMenuItem.Click
 		' The pattern is case-insensitive. It matches a scheme such as "http:", or "www" with up
 		' to three digits and a dot, or a host ending in a 2–4 letter suffix and a slash. It
 		' allows one level of nested parentheses inside the link. The last character may not be a
@@ -419,10 +419,10 @@ Partial Public Class Notepad
 
 		' Only the selected text is searched and rewritten. If there is no link in it, the
 		' selection is collapsed and the text is left unchanged.
-		If msg.IsMatch(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText) Then
-			CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = msg.Replace(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText, "")
+		If msg.IsMatch(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText) Then
+			CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = msg.Replace(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText, "")
 		Else
-			CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength = 0
+			CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength = 0
 		End If
 		With Logger.ListView1.Items.Add("Remove URL")
 			.SubItems.Add(Date.Now)

@@ -336,6 +336,38 @@ Partial Class Notepad
         Me.ToolStripVert = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripPanel4 = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripContentPanel1 = New System.Windows.Forms.ToolStripContentPanel
+        Me.ThanksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.UpdatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MaximizeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.WindowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CreateTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CreateCorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CloseToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TestSaveOutPutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ImportPDFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TryFinallySaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.IncludeBASEYToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CompressOutPutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.GZipToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.Ftp32CompressToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.IncludeBASEYToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.GZipToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HexaFactorial64FormatToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FileLoadTestToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SetUpAJsonMessageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.BinaryOption1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.BinaryOption2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertURLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RemoveURLsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TransformToUppermostToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TestToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.toUpperMost_2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.toolDeSApply = New System.Windows.Forms.ToolStripButton
+        Me.toolSntnceCase = New System.Windows.Forms.ToolStripButton
+        Me.toolAltrnCase = New System.Windows.Forms.ToolStripButton
+        Me.toUpper = New System.Windows.Forms.ToolStripButton
         Me.creatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.dateCreatedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.copyrightToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -3560,6 +3592,198 @@ Partial Class Notepad
         Me.AboveButton.Text = "Above"
         Me.statusStripTopPanel.Items.Add(Me.AboveButton)
         '
+        'ThanksToolStripMenuItem
+        '
+        Me.ThanksToolStripMenuItem.Name = "ThanksToolStripMenuItem"
+        Me.ThanksToolStripMenuItem.Text = "&Thanks..."
+        Me.menuHelp.DropDownItems.Add(Me.ThanksToolStripMenuItem)
+        '
+        'UpdatesToolStripMenuItem
+        '
+        Me.UpdatesToolStripMenuItem.Name = "UpdatesToolStripMenuItem"
+        Me.UpdatesToolStripMenuItem.Text = "Check for &Updates..."
+        Me.menuHelp.DropDownItems.Add(Me.UpdatesToolStripMenuItem)
+        '
+        'MaximizeToolStripMenuItem
+        '
+        Me.MaximizeToolStripMenuItem.Name = "MaximizeToolStripMenuItem"
+        Me.MaximizeToolStripMenuItem.Text = "Ma&ximize"
+        Me.menuSearch.DropDownItems.Add(Me.MaximizeToolStripMenuItem)
+        '
+        'WindowToolStripMenuItem
+        '
+        Me.WindowToolStripMenuItem.Name = "WindowToolStripMenuItem"
+        Me.WindowToolStripMenuItem.Text = "&Window"
+        Me.frmNotepadMenu.Items.Add(Me.WindowToolStripMenuItem)
+        '
+        'CreateTabToolStripMenuItem
+        '
+        Me.CreateTabToolStripMenuItem.Name = "CreateTabToolStripMenuItem"
+        Me.CreateTabToolStripMenuItem.Text = "&Create Tab"
+        Me.WindowToolStripMenuItem.DropDownItems.Add(Me.CreateTabToolStripMenuItem)
+        '
+        'CreateCorToolStripMenuItem
+        '
+        Me.CreateCorToolStripMenuItem.Name = "CreateCorToolStripMenuItem"
+        Me.CreateCorToolStripMenuItem.Text = "&New Tab"
+        Me.WindowToolStripMenuItem.DropDownItems.Add(Me.CreateCorToolStripMenuItem)
+        '
+        'CloseToolStripMenuItem1
+        '
+        Me.CloseToolStripMenuItem1.Name = "CloseToolStripMenuItem1"
+        Me.CloseToolStripMenuItem1.Text = "C&lose Other Tabs"
+        Me.WindowToolStripMenuItem.DropDownItems.Add(Me.CloseToolStripMenuItem1)
+        '
+        'NewCToolStripMenuItem
+        '
+        Me.NewCToolStripMenuItem.Name = "NewCToolStripMenuItem"
+        Me.NewCToolStripMenuItem.Text = "&New Tab"
+        Me.EditorContextMenu.Items.Add(Me.NewCToolStripMenuItem)
+        '
+        'TestSaveOutPutToolStripMenuItem
+        '
+        Me.TestSaveOutPutToolStripMenuItem.Name = "TestSaveOutPutToolStripMenuItem"
+        Me.TestSaveOutPutToolStripMenuItem.Text = "&Test Save Output"
+        Me.menuTools.DropDownItems.Add(Me.TestSaveOutPutToolStripMenuItem)
+        '
+        'DateToolStripMenuItem
+        '
+        Me.DateToolStripMenuItem.Name = "DateToolStripMenuItem"
+        Me.DateToolStripMenuItem.Text = "&Date"
+        Me.itmRow.DropDownItems.Add(Me.DateToolStripMenuItem)
+        '
+        'ImportPDFToolStripMenuItem
+        '
+        Me.ImportPDFToolStripMenuItem.Name = "ImportPDFToolStripMenuItem"
+        Me.ImportPDFToolStripMenuItem.Text = "&Import PDF..."
+        Me.menuTools.DropDownItems.Add(Me.ImportPDFToolStripMenuItem)
+        '
+        'TryFinallySaveToolStripMenuItem
+        '
+        Me.TryFinallySaveToolStripMenuItem.Name = "TryFinallySaveToolStripMenuItem"
+        Me.TryFinallySaveToolStripMenuItem.Text = "Save and E&xit"
+        Me.itmFile.DropDownItems.Add(Me.TryFinallySaveToolStripMenuItem)
+        '
+        'IncludeBASEYToolStripMenuItem
+        '
+        Me.IncludeBASEYToolStripMenuItem.Name = "IncludeBASEYToolStripMenuItem"
+        Me.IncludeBASEYToolStripMenuItem.Text = "Include &BASEY"
+        Me.itmFile.DropDownItems.Add(Me.IncludeBASEYToolStripMenuItem)
+        '
+        'CompressOutPutToolStripMenuItem
+        '
+        Me.CompressOutPutToolStripMenuItem.Name = "CompressOutPutToolStripMenuItem"
+        Me.CompressOutPutToolStripMenuItem.Text = "&Compress Output"
+        Me.itmFile.DropDownItems.Add(Me.CompressOutPutToolStripMenuItem)
+        '
+        'GZipToolStripMenuItem1
+        '
+        Me.GZipToolStripMenuItem1.Name = "GZipToolStripMenuItem1"
+        Me.GZipToolStripMenuItem1.Text = "&GZip"
+        Me.CompressOutPutToolStripMenuItem.DropDownItems.Add(Me.GZipToolStripMenuItem1)
+        '
+        'Ftp32CompressToolStripMenuItem
+        '
+        Me.Ftp32CompressToolStripMenuItem.Name = "Ftp32CompressToolStripMenuItem"
+        Me.Ftp32CompressToolStripMenuItem.Text = "&Ftp32 Compress"
+        Me.CompressOutPutToolStripMenuItem.DropDownItems.Add(Me.Ftp32CompressToolStripMenuItem)
+        '
+        'IncludeBASEYToolStripMenuItem1
+        '
+        Me.IncludeBASEYToolStripMenuItem1.Name = "IncludeBASEYToolStripMenuItem1"
+        Me.IncludeBASEYToolStripMenuItem1.Text = "Include &BASEY"
+        Me.CompressOutPutToolStripMenuItem.DropDownItems.Add(Me.IncludeBASEYToolStripMenuItem1)
+        '
+        'GZipToolStripMenuItem
+        '
+        Me.GZipToolStripMenuItem.Name = "GZipToolStripMenuItem"
+        Me.GZipToolStripMenuItem.Text = "&GZip"
+        Me.itmFile.DropDownItems.Add(Me.GZipToolStripMenuItem)
+        '
+        'HexaFactorial64FormatToolStripMenuItem
+        '
+        Me.HexaFactorial64FormatToolStripMenuItem.Name = "HexaFactorial64FormatToolStripMenuItem"
+        Me.HexaFactorial64FormatToolStripMenuItem.Text = "&HexaFactorial64 Format"
+        Me.itmFile.DropDownItems.Add(Me.HexaFactorial64FormatToolStripMenuItem)
+        '
+        'FileLoadTestToolStripMenuItem
+        '
+        Me.FileLoadTestToolStripMenuItem.Name = "FileLoadTestToolStripMenuItem"
+        Me.FileLoadTestToolStripMenuItem.Text = "File &Load Test"
+        Me.itmFile.DropDownItems.Add(Me.FileLoadTestToolStripMenuItem)
+        '
+        'SetUpAJsonMessageToolStripMenuItem
+        '
+        Me.SetUpAJsonMessageToolStripMenuItem.Name = "SetUpAJsonMessageToolStripMenuItem"
+        Me.SetUpAJsonMessageToolStripMenuItem.Text = "Set Up a &JSON Message"
+        Me.itmFile.DropDownItems.Add(Me.SetUpAJsonMessageToolStripMenuItem)
+        '
+        'BinaryOption1ToolStripMenuItem
+        '
+        Me.BinaryOption1ToolStripMenuItem.Name = "BinaryOption1ToolStripMenuItem"
+        Me.BinaryOption1ToolStripMenuItem.Text = "Binary Option &1"
+        Me.itmFile.DropDownItems.Add(Me.BinaryOption1ToolStripMenuItem)
+        '
+        'BinaryOption2ToolStripMenuItem
+        '
+        Me.BinaryOption2ToolStripMenuItem.Name = "BinaryOption2ToolStripMenuItem"
+        Me.BinaryOption2ToolStripMenuItem.Text = "Binary Option &2"
+        Me.itmFile.DropDownItems.Add(Me.BinaryOption2ToolStripMenuItem)
+        '
+        'InsertURLToolStripMenuItem
+        '
+        Me.InsertURLToolStripMenuItem.Name = "InsertURLToolStripMenuItem"
+        Me.InsertURLToolStripMenuItem.Text = "Insert &URL..."
+        Me.menuEdit.DropDownItems.Add(Me.InsertURLToolStripMenuItem)
+        '
+        'RemoveURLsToolStripMenuItem
+        '
+        Me.RemoveURLsToolStripMenuItem.Name = "RemoveURLsToolStripMenuItem"
+        Me.RemoveURLsToolStripMenuItem.Text = "Remove U&RLs"
+        Me.menuEdit.DropDownItems.Add(Me.RemoveURLsToolStripMenuItem)
+        '
+        'TransformToUppermostToolStripMenuItem
+        '
+        Me.TransformToUppermostToolStripMenuItem.Name = "TransformToUppermostToolStripMenuItem"
+        Me.TransformToUppermostToolStripMenuItem.Text = "&Sentence Case"
+        Me.toolsmenuCaseChange.DropDownItems.Add(Me.TransformToUppermostToolStripMenuItem)
+        '
+        'TestToolStripMenuItem
+        '
+        Me.TestToolStripMenuItem.Name = "TestToolStripMenuItem"
+        Me.TestToolStripMenuItem.Text = "&Alternate Case"
+        Me.toolsmenuCaseChange.DropDownItems.Add(Me.TestToolStripMenuItem)
+        '
+        'toUpperMost_2
+        '
+        Me.toUpperMost_2.Name = "toUpperMost_2"
+        Me.toUpperMost_2.Text = "&UPPER CASE"
+        Me.toolsmenuCaseChange.DropDownItems.Add(Me.toUpperMost_2)
+        '
+        'toolDeSApply
+        '
+        Me.toolDeSApply.Name = "toolDeSApply"
+        Me.toolDeSApply.Text = "Deselect All"
+        Me.statusStripTopPanel.Items.Add(Me.toolDeSApply)
+        '
+        'toolSntnceCase
+        '
+        Me.toolSntnceCase.Name = "toolSntnceCase"
+        Me.toolSntnceCase.Text = "Sentence Case"
+        Me.statusStripTopPanel.Items.Add(Me.toolSntnceCase)
+        '
+        'toolAltrnCase
+        '
+        Me.toolAltrnCase.Name = "toolAltrnCase"
+        Me.toolAltrnCase.Text = "Alternate Case"
+        Me.statusStripTopPanel.Items.Add(Me.toolAltrnCase)
+        '
+        'toUpper
+        '
+        Me.toUpper.Name = "toUpper"
+        Me.toUpper.Text = "Upper Case"
+        Me.statusStripTopPanel.Items.Add(Me.toUpper)
+        '
         'ToolStripPanel1
         '
         Me.ToolStripPanel1.Location = New System.Drawing.Point(0, 0)
@@ -4203,6 +4427,38 @@ Partial Class Notepad
     Friend WithEvents FiveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboveButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ThanksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaximizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateCorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestSaveOutPutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportPDFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TryFinallySaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IncludeBASEYToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompressOutPutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GZipToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Ftp32CompressToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IncludeBASEYToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GZipToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HexaFactorial64FormatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileLoadTestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetUpAJsonMessageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BinaryOption1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BinaryOption2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertURLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveURLsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TransformToUppermostToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toUpperMost_2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolDeSApply As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolSntnceCase As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolAltrnCase As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toUpper As System.Windows.Forms.ToolStripButton
     Private Const menuItemWidth As Integer = 250
     Private Const menuSeparatorWidth As Integer = 187
 End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' The credits.
+''' </summary>
+Public Class Thanks
+
+End Class
