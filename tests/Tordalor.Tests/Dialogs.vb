@@ -50,6 +50,17 @@ Public Class Dialogs
         Next
     End Sub
 
+    ''' <summary>Runs the action once the form shows (for a dialog whose own buttons the test presses).</summary>
+    Public Shared Sub WhenShown(ByVal f As Form, ByVal action As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               If Not f.Visible Then Return
+                               t.Stop()
+                               action()
+                           End Sub
+        t.Start()
+    End Sub
+
     Private Shared Function Answers(ByVal result As DialogResult) As String()
         If result = DialogResult.OK Then Return New String() {"OK", "Open", "Save", "Print"}
         Return New String() {result.ToString()}

@@ -3,7 +3,7 @@ Imports App = Tordalor.My
 <Collection("Program")>
 Public Class UpdaterTests
 
-    ''' <summary>Checks for an update against the stand-in server that names the given newest version.</summary>
+    ''' <summary>Checks for an update from the Help menu, against the stand-in server that names the given newest version.</summary>
     Private Shared Function Check(ByVal newest As String) As String
         Dim port = 18000 + New Random().Next(1000)
         Dim server = Process.Start(New ProcessStartInfo("python3", String.Format("../../../../../stubs/UpdateServer/update_server.py {0} {1}", port, newest)) With {.UseShellExecute = False})
@@ -11,12 +11,17 @@ Public Class UpdaterTests
             Threading.Thread.Sleep(1500)
             App.Settings.UpdateAddress = String.Format("http://127.0.0.1:{0}/res/version.html", port)
             Dim updater = App.Forms.Updater
-            updater.Show()
-            updater.Button1.PerformClick()
-            Return updater.Label1.Text & If(updater.Button2.Enabled, " +website", "")
+            Dim seen As String = Nothing
+            Dialogs.WhenShown(updater, Sub()
+                                           updater.Button1.PerformClick()
+                                           seen = updater.Label1.Text & If(updater.Button2.Enabled, " +website", "")
+                                           updater.Close()
+                                       End Sub)
+            App.Forms.Notepad.Show()
+            App.Forms.Notepad.UpdatesToolStripMenuItem.PerformClick()
+            Return seen
         Finally
             server.Kill()
-            App.Forms.Updater.Close()
         End Try
     End Function
 
@@ -24,6 +29,8 @@ Public Class UpdaterTests
     Public Sub UpdateCheckTellsSameVersionFromNewer()
         Assert.Equal("У вас последняя версия.", Check(Application.ProductVersion))
         Assert.Equal("У вас не последняя версия. +website", Check("9.9.9.9"))
+        Dim rows = App.Forms.Logger.ListView1.Items
+        Assert.Equal("Checking for Updates", rows(rows.Count - 1).Text)
     End Sub
 
 End Class
