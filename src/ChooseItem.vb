@@ -13,20 +13,20 @@ Public Class ChooseItem
     End Sub
 
     Private Sub ChooseItem_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        If Notepad.x6.Checked = True Then
+        If Notepad.LanguageItem2.Checked = True Then
             Text = "Šta želite zaštititi lozinkom?"
             ' The ampersand marks the following letter as the Alt access key and is not shown.
             Button1.Text = "Fasc&ikla"
             Button2.Text = "&Datoteku"
-        ElseIf Notepad.x7.Checked = True Then
+        ElseIf Notepad.LanguageItem3.Checked = True Then
             Text = "¿Qué quieres proteger por contraseña?"
             Button1.Text = "Car&peta"
             Button2.Text = "A&rchivo"
-        ElseIf Notepad.x5.Checked = True Then
+        ElseIf Notepad.LanguageItem1.Checked = True Then
             Text = "What do you want to lock with a password?"
             Button1.Text = "Fol&der"
             Button2.Text = "Fil&e"
-        ElseIf Notepad.x8.Checked = True Then
+        ElseIf Notepad.LanguageItem4.Checked = True Then
             Text = "Šta želite zaštititi lozinkom?"
             Button1.Text = "Folder"
             Button2.Text = "Datoteka"

@@ -75,25 +75,25 @@ Public Class FileLock
 
     Private Sub FileLock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The first checked language item wins. With none checked, the designer captions stay.
-        If Notepad.NoordToolStripMenuItem.Checked = True Then
+        If Notepad.LanguageItem1.Checked = True Then
             Me.Text = "Vergrendel een bestand"
             Label1.Text = "Pad: "
             Button1.Text = "Bladeren"
             Button2.Text = "Acces Weigeren"
             Button3.Text = "Acces Aloƫt"
-        ElseIf Notepad.ElsassToolStripMenuItem.Checked = True Then
+        ElseIf Notepad.LanguageItem2.Checked = True Then
             Me.Text = "Verrigele en Datei"
             Label1.Text = "Weg: "
             Button1.Text = "Duersuch"
             Button2.Text = "Zougriff verwehre"
             Button3.Text = "Zougriff erlaube"
-        ElseIf Notepad.ChineseToolStripMenuItem.Checked = True Then
+        ElseIf Notepad.LanguageItem3.Checked = True Then
             Me.Text = "φ?_ο½¹ Ο»Ķ½ο?£έΊ"
             Label1.Text = "μ·?έΊ£║"
             Button1.Text = "??°"
             Button2.Text = "ľάw?άΊ"
             Button3.Text = "α½³u?ο·±"
-        ElseIf Notepad.DutchToolStripMenuItem.Checked = True Then
+        ElseIf Notepad.LanguageItem4.Checked = True Then
             Me.Text = "Vergrendel een bestand"
             Label1.Text = "Pad: "
             Button1.Text = "Bladeren"

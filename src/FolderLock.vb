@@ -61,25 +61,25 @@ Public Class FolderLock
 
   Private Sub FolderLock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     ' The first checked mode wins; with none checked the default captions stay.
-    If Notepad.Green_Tea_Text.Checked Then
+    If Notepad.LanguageItem1.Checked Then
       Me.Text = "folderlockhdr"
       Label1.Text = "folderlockfolder"
       Button1.Text = "folderlockbrow"
       Button2.Text = "folderlocklck"
       Button3.Text = "folderlockunlock"
-    ElseIf Notepad.Red_Text.Checked Then
+    ElseIf Notepad.LanguageItem2.Checked Then
       Me.Text = "comonhdr"
       Label1.Text = "comonfolder"
       Button1.Text = "comonbrow"
       Button2.Text = "comonlock"
       Button3.Text = "comonunlock"
-    ElseIf Notepad.Text_Blue.Checked Then
+    ElseIf Notepad.LanguageItem3.Checked Then
       Me.Text = "asphdr"
       Label1.Text = "aspfolder"
       Button1.Text = "aspbrow"
       Button2.Text = "asplock"
       Button3.Text = "aspunlock"
-    ElseIf Notepad.Text_Pink.Checked Then
+    ElseIf Notepad.LanguageItem4.Checked Then
       Me.Text = "cpphdr"
       Label1.Text = "cppfolder"
       Button1.Text = "cppbrow"

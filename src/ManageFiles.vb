@@ -74,7 +74,7 @@ Public Class ManageFiles
         Button7.Visible = True
     End Sub
 
-    Private Sub Cancel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub Cancel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Me.Size = New Point(465, 121)
         TextBox2.Visible = False
         Label3.Visible = False
@@ -84,7 +84,7 @@ Public Class ManageFiles
         Button7.Visible = False
     End Sub
 
-    Private Sub Browse1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub Browse1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Try
             appDoc.odd = New FolderBrowserDialog
             If appDoc.odd.ShowDialog = DialogResult.OK Then
@@ -116,56 +116,56 @@ Public Class ManageFiles
 
         ' The first checked language item wins, in the order English, German, French, RTLayout; if
         ' none is checked the designer captions stay.
-        If Notepad.EnglishToolStripMenuItem.Checked Then
+        If Notepad.LanguageItem1.Checked Then
             Me.Text = "Manage Files"
             Label1.Text = "Location:"
             Label2.Text = "Files"
             Label3.Text = "To:"
             Button7.Text = "OK"
             Button6.Text = "Cancel"
-            Button5.Text = "Move to"
+            Button4.Text = "Move to"
             Button1.Text = "Copy to"
             Button3.Text = "Delete"
-            Button4.Text = "Browse"
+            Button5.Text = "Browse"
             Button8.Text = "Folder/File Seletion Continue"
             Button2.Text = "Browse"
-        ElseIf Notepad.GermanToolStripMenuItem.Checked Then
+        ElseIf Notepad.LanguageItem2.Checked Then
             Me.Text = "Verwalten Sie Ihre Dateien"
             Label1.Text = "Standort:"
             Label2.Text = "Dateien"
             Label3.Text = "Zu:"
             Button7.Text = "Okay"
             Button6.Text = "Stornieren"
-            Button5.Text = "Verschieben nach"
+            Button4.Text = "Verschieben nach"
             Button1.Text = "Kopieren in"
             Button3.Text = "Löschen"
-            Button4.Text = "Durchsuchen"
+            Button5.Text = "Durchsuchen"
             Button8.Text = "Ordner / Datei Seletion Weitermachen"
             Button2.Text = "Durchsuchen"
-        ElseIf Notepad.FrenchToolStripMenuItem.Checked Then
+        ElseIf Notepad.LanguageItem3.Checked Then
             Me.Text = "Gérer les fichiers"
             Label1.Text = "Emplacement:"
             Label2.Text = "Fichiers"
             Label3.Text = "Pour:"
             Button7.Text = "D'accord"
             Button6.Text = "Annuler"
-            Button5.Text = "Déplacer à"
+            Button4.Text = "Déplacer à"
             Button1.Text = "copier à"
             Button3.Text = "supprimer"
-            Button4.Text = "Sélectionner"
+            Button5.Text = "Sélectionner"
             Button8.Text = "Dossier / Fichier Seletion Continuer"
             Button2.Text = "Sélectionner"
-        ElseIf Notepad.RTLayoutToolStripMenuItem.Checked Then
+        ElseIf Notepad.LanguageItem4.Checked Then
             Me.Text = "إدارة الملفات"
             Label1.Text = "موقع:"
             Label2.Text = "ملفات"
             Label3.Text = ":به"
             Button7.Text = "شحذ"
             Button6.Text = "إلغاء"
-            Button5.Text = "نسخ إلى"
+            Button4.Text = "نسخ إلى"
             Button1.Text = "إلى نسخ"
             Button3.Text = "حذف"
-            Button4.Text = "تصفح"
+            Button5.Text = "تصفح"
             Button8.Text = "دليل/الملف تحديد متابعة كوي"
             Button2.Text = "تصفح"
         End If

@@ -18,9 +18,9 @@ Partial Public Class Notepad
             ' shows the invalid-type message.
             Select Case Path.GetExtension(x)
                 Case(".4pck"), (".bxt"), (".nxraes"), (".rtf")
-                    Tabs.SelectedTab.Text = Path.GetFileName(x)
+                    DisplayTabControl.SelectedTab.Text = Path.GetFileName(x)
 
-                    For Each y As Object In Tabs.SelectedTab.Controls
+                    For Each y As Object In DisplayTabControl.SelectedTab.Controls
                         If TypeOf y Is RichTextBoxPrintCtrl Then
                             Dim rtb As New StreamReader(x)
                             Dim enc As System.Text.UTF7Encoding = New System.Text.UTF7Encoding
@@ -29,8 +29,8 @@ Partial Public Class Notepad
                             ' names another encoding.
                             Using Parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(x, enc, detectEncodingFromByteOrderMarks)
                                 Dim Lines = Parser.ReadToEnd()
-                                ' y is typed Object, so LoadFile is resolved late, at run time.
-                                y.LoadFile = Lines
+                                ' y is typed Object, so Text is resolved late, at run time.
+                                y.Text = Lines
                                 rtb.Close()
                                 Parser.Close()
                             End Using
@@ -38,16 +38,16 @@ Partial Public Class Notepad
                     Next
 
                 Case(".xvcf")
-                    Tabs.SelectedTab.Text = Path.GetFileName(x)
+                    DisplayTabControl.SelectedTab.Text = Path.GetFileName(x)
 
-                    For Each y As Object In Tabs.SelectedTab.Controls
+                    For Each y As Object In DisplayTabControl.SelectedTab.Controls
                         If TypeOf y Is RichTextBoxPrintCtrl Then
                             Dim rtb As New StreamReader(x)
                             Dim enc As System.Text.UTF7Encoding = New System.Text.UTF7Encoding
                             Dim detectEncodingFromByteOrderMarks As Boolean = True
                             Using Parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(x, enc, detectEncodingFromByteOrderMarks)
                                 Dim Lines = Parser.ReadToEnd()
-                                y.LoadFile = Lines
+                                y.Text = Lines
                                 rtb.Close()
                                 Parser.Close()
                             End Using
@@ -63,7 +63,7 @@ Partial Public Class Notepad
 
                     Dim format As DataFormats.Format = DataFormats.GetFormat(DataFormats.Bitmap)
 
-                    For Each y As Object In Tabs.SelectedTab.Controls
+                    For Each y As Object In DisplayTabControl.SelectedTab.Controls
                         If TypeOf y Is RichTextBoxPrintCtrl Then
                             ' Pasting happens only if the editor reports that it can accept Bitmap
                             ' data.
@@ -78,17 +78,17 @@ Partial Public Class Notepad
         Next
     End Sub
 
-    Private Sub ShowWindowList_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub ShowWindowList_Click(ByVal e As Object, ByVal l As EventArgs) Handles ShowWindowListMenuItem.Click
         ' ShowDialog blocks, so the log row is added only after the list window closes.
-        WindowList.ShowDialog()
+        My.Forms.WindowList.ShowDialog()
         ' Every log row is built as message, then time, then the kind "Event"; keep this order so
         ' rows match the rest of the log.
-        Dim log = Logger.ListView.Items.Add("Viewed complete document list")
+        Dim log = Logger.ListView1.Items.Add("Viewed complete document list")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub ViewHelp_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub ViewHelp_Click(ByVal e As Object, ByVal l As EventArgs) Handles ViewHelpMenuItem.Click
         Try
             ' Every "Debug" in the path becomes "help", so "C:\app\bin\Debug" becomes
             ' "C:\app\bin\help". A path without "Debug" stays unchanged.
@@ -99,12 +99,12 @@ Partial Public Class Notepad
         End Try
 
         ' This row is written even when the help file failed to open.
-        Dim log = Logger.ListView.Items.Add("Viewed Vikon help")
+        Dim log = Logger.ListView1.Items.Add("Viewed Vikon help")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub Open7ZipGui_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub Open7ZipGui_Click(ByVal e As Object, ByVal l As EventArgs) Handles Open7ZipGuiMenuItem.Click
         ' Only the file's presence next to the program is checked before the dialog opens.
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\7zip.exe") = True Then
             _7Zip.ShowDialog()
@@ -113,26 +113,26 @@ Partial Public Class Notepad
                        & vbNewLine & "If you recieved the program from a distributor, please email the distributor's support. Otherwise, email support.", MsgBoxStyle.Exclamation, "7zip not found")
         End If
 
-        Dim log = Logger.ListView.Items.Add("Viewed 7zip GUI")
+        Dim log = Logger.ListView1.Items.Add("Viewed 7zip GUI")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub LabDraftsHelp_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub LabDraftsHelp_Click(ByVal e As Object, ByVal l As EventArgs) Handles LabDraftsHelpMenuItem.Click
         Try
             Dim rep As String = Application.StartupPath.Replace("Debug", "help")
             Process.Start(rep & "\sh.dal")
         Catch ex As Exception
             MsgBox("Failed to open the program's help files." & vbNewLine & "Please try to reinstall Vikon to try to fix this error." & vbCrLf & "If you got the program from a distributor, please email support or the distributor's support.", MsgBoxStyle.Exclamation, "Help file deleted")
         End Try
-        Dim log = Logger.ListView.Items.Add("Viewed lab drafts help")
+        Dim log = Logger.ListView1.Items.Add("Viewed lab drafts help")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub FileDeleter_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub FileDeleter_Click(ByVal e As Object, ByVal l As EventArgs) Handles FileDeleterMenuItem.Click
         ' This row is written before the dialog, so it appears even if the user cancels.
-        Dim log = Logger.ListView.Items.Add("Initialized file deleter")
+        Dim log = Logger.ListView1.Items.Add("Initialized file deleter")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
         Try
@@ -154,7 +154,7 @@ Partial Public Class Notepad
                         System.IO.File.Delete(File)
                     Next
                     MsgBox("Files deleted successfully", MsgBoxStyle.Information, "Vikon file deleter|Deletion complete")
-                    Dim log2 = Logger.ListView.Items.Add("Deleted file(s)")
+                    Dim log2 = Logger.ListView1.Items.Add("Deleted file(s)")
                     log2.SubItems.Add(DateTime.Now)
                     log2.SubItems.Add("Event")
                 End If
@@ -165,99 +165,99 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub ViewEvents_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub ViewEvents_Click(ByVal e As Object, ByVal l As EventArgs) Handles ViewEventsMenuItem.Click
         Logger.ShowDialog()
-        Dim log = Logger.ListView.Items.Add("Viewed events list")
+        Dim log = Logger.ListView1.Items.Add("Viewed events list")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub LogPrint_Click(ByVal e As Object, ByVal l As EventArgs)
-        Dim log = Logger.ListView.Items.Add("Printed Vikon document")
+    Private Sub LogPrint_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmPrint.Click, PrintButton.Click
+        Dim log = Logger.ListView1.Items.Add("Printed Vikon document")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub LogSave_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub LogSave_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmSave.Click, SaveFileButton.Click
 
-        Dim log = Logger.ListView.Items.Add("Saved Vikon document")
+        Dim log = Logger.ListView1.Items.Add("Saved Vikon document")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub LogOpen_Click(ByVal e As Object, ByVal l As EventArgs)
-        Dim log = Logger.ListView.Items.Add("Opened Vikon document")
+    Private Sub LogOpen_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmOpen.Click
+        Dim log = Logger.ListView1.Items.Add("Opened Vikon document")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub FileManager_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub FileManager_Click(ByVal e As Object, ByVal l As EventArgs) Handles FileManagerMenuItem.Click
         ' Show does not block, so the log row is added while the file manager is open.
         ManageFiles.Show()
-        Dim log = Logger.ListView.Items.Add("Opened Vikon file manager")
+        Dim log = Logger.ListView1.Items.Add("Opened Vikon file manager")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub CleanDocument_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub CleanDocument_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmClearAllFormatting.Click
         ' The first control of the tab is taken to be the document editor.
-        Funcs.FileManipulation.Clean(Tabs.SelectedTab.Controls(0))
-        Dim log = Logger.ListView.Items.Add("Cleaned Vikon document")
+        Funcs.FileManipulation.Clean(DisplayTabControl.SelectedTab.Controls(0))
+        Dim log = Logger.ListView1.Items.Add("Cleaned Vikon document")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub InsertDateTime_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub InsertDateTime_Click(ByVal e As Object, ByVal l As EventArgs) Handles InsertDateLabelsMenuItem.Click
         ' This cast throws if the tab's first control is not a RichTextBoxPrintCtrl.
-        Dim rtb As RichTextBoxPrintCtrl = Tabs.SelectedTab.Controls(0)
+        Dim rtb As RichTextBoxPrintCtrl = DisplayTabControl.SelectedTab.Controls(0)
         rtb.AppendText(WeekdayLabel.Text & ", " & DateLabel.Text & ", " & YearLabel.Text & ", " & TimeLabel.Text)
-        Dim log = Logger.ListView.Items.Add("Inserted current date and time")
+        Dim log = Logger.ListView1.Items.Add("Inserted current date and time")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub HelpAndContact_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub HelpAndContact_Click(ByVal e As Object, ByVal l As EventArgs) Handles HelpAndContactMenuItem.Click
         ' The relative name resolves against the current working directory, not the startup path.
         Process.Start("help.html")
 
-        Dim log = Logger.ListView.Items.Add("Viewed help and contact dialog box")
+        Dim log = Logger.ListView1.Items.Add("Viewed help and contact dialog box")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub CommandPrompt_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub CommandPrompt_Click(ByVal e As Object, ByVal l As EventArgs) Handles CommandPromptMenuItem.Click
         ' The row is logged before the modal window opens, so it is present while the window is
         ' shown.
-        Dim log = Logger.ListView.Items.Add("Viewed Command Prompt")
+        Dim log = Logger.ListView1.Items.Add("Viewed Command Prompt")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
         CommandPrompt.ShowDialog()
     End Sub
 
 
-    Private Sub DefaultColours_Click(ByVal e As Object, ByVal l As EventArgs)
-        Tabs.SelectedTab.Controls(0).ForeColor = Color.Black
-        Tabs.SelectedTab.Controls(0).BackColor = Color.White
+    Private Sub DefaultColours_Click(ByVal e As Object, ByVal l As EventArgs) Handles DefaultColoursMenuItem.Click
+        DisplayTabControl.SelectedTab.Controls(0).ForeColor = Color.Black
+        DisplayTabControl.SelectedTab.Controls(0).BackColor = Color.White
 
-        Dim log = Logger.ListView.Items.Add("Changed colours")
+        Dim log = Logger.ListView1.Items.Add("Changed colours")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub AppInfo_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub AppInfo_Click(ByVal e As Object, ByVal l As EventArgs) Handles AppInfoMenuItem.Click
         AppInfo.ShowDialog()
     End Sub
 
-    Private Sub ReturnToNewDocumentView_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub ReturnToNewDocumentView_Click(ByVal e As Object, ByVal l As EventArgs) Handles ReturnToNewDocumentViewMenuItem.Click
         ' The Point converts to a Size of 268 wide by 286 high. The resize handler tests these
         ' same numbers, so change them together.
         Size = New Point(268, 286)
-        Dim log = Logger.ListView.Items.Add("Returned to new document view")
+        Dim log = Logger.ListView1.Items.Add("Returned to new document view")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub Notepad_Resize(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub Notepad_Resize(ByVal e As Object, ByVal l As EventArgs) Handles Me.Resize
         ' The menu item is turned off only when the window is at exactly 268 by 286.
         If Me.Size.Height = 286 And Me.Size.Width = 268 Then
             ReturnToNewDocumentViewMenuItem.Enabled = False

@@ -336,6 +336,23 @@ Partial Class Notepad
         Me.ToolStripVert = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripPanel4 = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripContentPanel1 = New System.Windows.Forms.ToolStripContentPanel
+        Me.ShowWindowListMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ReturnToNewDocumentViewMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertDateLabelsMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DefaultColoursMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FileManagerMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FileDeleterMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.Open7ZipGuiMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CommandPromptMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ViewEventsMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ViewHelpMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LabDraftsHelpMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HelpAndContactMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AppInfoMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.WeekdayLabel = New System.Windows.Forms.ToolStripStatusLabel
+        Me.DateLabel = New System.Windows.Forms.ToolStripStatusLabel
+        Me.YearLabel = New System.Windows.Forms.ToolStripStatusLabel
+        Me.TimeLabel = New System.Windows.Forms.ToolStripStatusLabel
         Me.creatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.dateCreatedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.copyrightToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -3383,6 +3400,108 @@ Partial Class Notepad
         Me.viewListToolStripMenuItem.Text = "View List"
         Me.menuSearch.DropDownItems.Add(Me.viewListToolStripMenuItem)
         '
+        'ShowWindowListMenuItem
+        '
+        Me.ShowWindowListMenuItem.Name = "ShowWindowListMenuItem"
+        Me.ShowWindowListMenuItem.Text = "Window &List"
+        Me.menuSearch.DropDownItems.Add(Me.ShowWindowListMenuItem)
+        '
+        'ReturnToNewDocumentViewMenuItem
+        '
+        Me.ReturnToNewDocumentViewMenuItem.Name = "ReturnToNewDocumentViewMenuItem"
+        Me.ReturnToNewDocumentViewMenuItem.Text = "&Return to New Document View"
+        Me.menuSearch.DropDownItems.Add(Me.ReturnToNewDocumentViewMenuItem)
+        '
+        'InsertDateLabelsMenuItem
+        '
+        Me.InsertDateLabelsMenuItem.Name = "InsertDateLabelsMenuItem"
+        Me.InsertDateLabelsMenuItem.Text = "Insert &Date Labels"
+        Me.menuEdit.DropDownItems.Add(Me.InsertDateLabelsMenuItem)
+        '
+        'DefaultColoursMenuItem
+        '
+        Me.DefaultColoursMenuItem.Name = "DefaultColoursMenuItem"
+        Me.DefaultColoursMenuItem.Text = "Default &Colours"
+        Me.menuFormat.DropDownItems.Add(Me.DefaultColoursMenuItem)
+        '
+        'FileManagerMenuItem
+        '
+        Me.FileManagerMenuItem.Name = "FileManagerMenuItem"
+        Me.FileManagerMenuItem.Text = "File &Manager"
+        Me.menuTools.DropDownItems.Add(Me.FileManagerMenuItem)
+        '
+        'FileDeleterMenuItem
+        '
+        Me.FileDeleterMenuItem.Name = "FileDeleterMenuItem"
+        Me.FileDeleterMenuItem.Text = "File &Deleter"
+        Me.menuTools.DropDownItems.Add(Me.FileDeleterMenuItem)
+        '
+        'Open7ZipGuiMenuItem
+        '
+        Me.Open7ZipGuiMenuItem.Name = "Open7ZipGuiMenuItem"
+        Me.Open7ZipGuiMenuItem.Text = "&7-Zip GUI"
+        Me.menuTools.DropDownItems.Add(Me.Open7ZipGuiMenuItem)
+        '
+        'CommandPromptMenuItem
+        '
+        Me.CommandPromptMenuItem.Name = "CommandPromptMenuItem"
+        Me.CommandPromptMenuItem.Text = "Command &Prompt"
+        Me.menuTools.DropDownItems.Add(Me.CommandPromptMenuItem)
+        '
+        'ViewEventsMenuItem
+        '
+        Me.ViewEventsMenuItem.Name = "ViewEventsMenuItem"
+        Me.ViewEventsMenuItem.Text = "View &Events"
+        Me.menuTools.DropDownItems.Add(Me.ViewEventsMenuItem)
+        '
+        'ViewHelpMenuItem
+        '
+        Me.ViewHelpMenuItem.Name = "ViewHelpMenuItem"
+        Me.ViewHelpMenuItem.Text = "View &Help"
+        Me.menuHelp.DropDownItems.Add(Me.ViewHelpMenuItem)
+        '
+        'LabDraftsHelpMenuItem
+        '
+        Me.LabDraftsHelpMenuItem.Name = "LabDraftsHelpMenuItem"
+        Me.LabDraftsHelpMenuItem.Text = "&Lab Drafts Help"
+        Me.menuHelp.DropDownItems.Add(Me.LabDraftsHelpMenuItem)
+        '
+        'HelpAndContactMenuItem
+        '
+        Me.HelpAndContactMenuItem.Name = "HelpAndContactMenuItem"
+        Me.HelpAndContactMenuItem.Text = "Help and &Contact"
+        Me.menuHelp.DropDownItems.Add(Me.HelpAndContactMenuItem)
+        '
+        'AppInfoMenuItem
+        '
+        Me.AppInfoMenuItem.Name = "AppInfoMenuItem"
+        Me.AppInfoMenuItem.Text = "Application &Info"
+        Me.menuHelp.DropDownItems.Add(Me.AppInfoMenuItem)
+        '
+        'WeekdayLabel
+        '
+        Me.WeekdayLabel.Name = "WeekdayLabel"
+        Me.WeekdayLabel.Text = "Weekday"
+        Me.StatusStrip1.Items.Add(Me.WeekdayLabel)
+        '
+        'DateLabel
+        '
+        Me.DateLabel.Name = "DateLabel"
+        Me.DateLabel.Text = "Date"
+        Me.StatusStrip1.Items.Add(Me.DateLabel)
+        '
+        'YearLabel
+        '
+        Me.YearLabel.Name = "YearLabel"
+        Me.YearLabel.Text = "Year"
+        Me.StatusStrip1.Items.Add(Me.YearLabel)
+        '
+        'TimeLabel
+        '
+        Me.TimeLabel.Name = "TimeLabel"
+        Me.TimeLabel.Text = "Time"
+        Me.StatusStrip1.Items.Add(Me.TimeLabel)
+        '
         'ToolStripPanel1
         '
         Me.ToolStripPanel1.Location = New System.Drawing.Point(0, 0)
@@ -4002,6 +4121,23 @@ Partial Class Notepad
     Friend WithEvents localizedItem145 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents localizedItem146 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents localizedItem147 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowWindowListMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReturnToNewDocumentViewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertDateLabelsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DefaultColoursMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileManagerMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileDeleterMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Open7ZipGuiMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommandPromptMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewEventsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabDraftsHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpAndContactMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AppInfoMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WeekdayLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents DateLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents YearLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TimeLabel As System.Windows.Forms.ToolStripStatusLabel
     Private Const menuItemWidth As Integer = 250
     Private Const menuSeparatorWidth As Integer = 187
 End Class
