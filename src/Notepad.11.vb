@@ -140,7 +140,7 @@ Partial Public Class Notepad
             dir.Multiselect = True
             ' The filter is description and pattern pairs separated by "|", and the first pair is
             ' the default.
-            dir.Filter = "All Types|*.*|Rich-text files|*.rtf|Vikon key|*.tmt|7zip archives|*.7z|Vikon cipher|*.dat|Vikon binary cipher|*.bdat|Vikon encoded text file|*.235|Vikon compressed archive|.cmp|Vikon heirarchy archive|*arhc|Vikon safe text|*.vst"
+            dir.Filter = "All Types|*.*|Rich-text files|*.rtf|Vikon key|*.tmt|7zip archives|*.7z|Vikon cipher|*.dat|Vikon binary cipher|*.bdat|Vikon encoded text file|*.235|Vikon compressed archive|*.cmp|Vikon heirarchy archive|*arhc|Vikon safe text|*.vst"
             dir.Title = "Vikon File deleter|Please select the files you wish to delete."
             If dir.ShowDialog() = DialogResult.OK Then
                 ' A YesNo box returns only Yes or No, so the two branches cover every answer.
