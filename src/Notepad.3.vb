@@ -216,7 +216,7 @@ Partial Public Class Notepad
         ' These handlers are attached once per Load call. Running Load again would attach them a
         ' second time.
         'AddHandler TEXT_edit.DragEnter, AddressOf Me.RichText_DragEnter
-        'AddHandler TEXT_edit.DragDrop, AddressOf Me.FileDragDrop
+        AddHandler TEXT_edit.DragDrop, AddressOf Me.FileDragDrop
 
         Dim lvi As System.Windows.Forms.ListViewItem
         lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118788))
