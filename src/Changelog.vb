@@ -9,16 +9,16 @@ Public Class Changelog
     ''' designer's English text stays.
     ''' </summary>
     Private Sub Changelog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If Notepad.x6.Checked = True Then
+        If Notepad.LanguageItem2.Checked = True Then
             Text = "Yenilikler"
             Button1.Text = "Devam et"
-        ElseIf Notepad.x7.Checked = True Then
+        ElseIf Notepad.LanguageItem3.Checked = True Then
             Text = "Novedades"
             Button1.Text = "Continuar"
-        ElseIf Notepad.x5.Checked = True Then
+        ElseIf Notepad.LanguageItem1.Checked = True Then
             Text = "New Changes"
             Button1.Text = "Continue"
-        ElseIf Notepad.x8.Checked = True Then
+        ElseIf Notepad.LanguageItem4.Checked = True Then
             Text = "Izmjene u jeziku"
             Button1.Text = "Nastavi"
         End If
