@@ -5,12 +5,7 @@ Partial Public Class Notepad
     Dim SymbolCount As String
     Dim MatchCount As String
 
-    ''' <summary>
-    ''' Every box created by InsertNewTab is added here.
-    ''' </summary>
-    Private TextBoxes As ArrayList
-
-    Private Sub ShowChangelog(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub ShowChangelog(ByVal e As Object, ByVal l As EventArgs) Handles ChangelogToolStripMenuItem.Click
 
         Changelog.ShowDialog()
         ' Each log row holds a label, the current time converted to text and a description.
@@ -19,19 +14,18 @@ Partial Public Class Notepad
             .SubItems.Add(StringTable.Decode(123976))
         End With
     End Sub
-    Dim Speaker As System.Speech.Synthesis.SpeechSynthesizer
-    Private Sub InsertNewTab(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub InsertNewTab(ByVal e As Object, ByVal l As EventArgs) Handles NewTabToolStripMenuItem.Click
         Dim newBox As New RichTextBoxPrintCtrl
         Dim newPage As New TabPage
         newPage.Controls.Add(newBox)
-        TextBoxes.Add(newBox)
+        lgDgMcKoDB.Add(newBox)
         newBox.Dock = DockStyle.Fill
         ' The number is taken before the page is added, so with two tabs open the new one is
         ' labelled with 3.
-        Dim tabNumber As Integer = TabControl1.TabPages.Count + 1
+        Dim tabNumber As Integer = DisplayTabControl.TabPages.Count + 1
         newPage.Text = StringTable.Decode(124034) & tabNumber & StringTable.Decode(124040)
-        TabControl1.Controls.Add(newPage)
-        TabControl1.SelectedTab = newPage
+        DisplayTabControl.Controls.Add(newPage)
+        DisplayTabControl.SelectedTab = newPage
         newBox.SelectionFont = New Font(StringTable.Decode(124080), 8.0, FontStyle.Regular)
 
 
@@ -39,25 +33,25 @@ Partial Public Class Notepad
         newBox.BorderStyle = BorderStyle.Fixed3D
         ' Every handler reads the box as Controls(0) of the selected tab. This holds because the
         ' box is the page's first control and the new page was selected above.
-        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).ContextMenuStrip = ContextMenuStrip2
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).ContextMenuStrip = EditorContextMenu
         ' A new tab copies the current menu setting. ToggleAutoDragDrop changes only the selected
         ' tab, so each tab keeps its own value.
         If MicrosoftWriteOptionToolStripMenuItem.Checked = True Then
-            CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = True
+            CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = True
         Else
-            CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = False
+            CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = False
         End If
     End Sub
 
     Private TabCounter As Integer
-    Private Sub CloseTab(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub CloseTab_Click(ByVal e As Object, ByVal l As EventArgs) Handles CloseTab.Click
         ' The last tab cannot be closed, so SelectedTab always has a box for the other handlers to
         ' read.
-        If TabControl1.TabCount = 1 Then
+        If DisplayTabControl.TabCount = 1 Then
             MsgBox(StringTable.Decode(124116), MsgBoxStyle.Exclamation, StringTable.Decode(124182))
             Exit Sub
         Else
-            If CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Modified = True Then
+            If CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Modified = True Then
 
                 ' Yes removes the tab without saving; No leaves it open.
                 Dim answer As MsgBoxResult = MsgBox(StringTable.Decode(124218), MsgBoxStyle.YesNo, StringTable.Decode(124358))
@@ -65,16 +59,16 @@ Partial Public Class Notepad
                     Exit Sub
                 End If
                 If answer = MsgBoxResult.Yes Then
-                    TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
+                    DisplayTabControl.TabPages.RemoveAt(DisplayTabControl.SelectedIndex)
                     ' After a close, the last remaining tab is selected, not the neighbour of the
                     ' closed one.
-                    TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
+                    DisplayTabControl.SelectTab(DisplayTabControl.TabPages.Count - 1)
                     TabCounter -= 1
                     Exit Sub
                 End If
             Else
-                TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
-                TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
+                DisplayTabControl.TabPages.RemoveAt(DisplayTabControl.SelectedIndex)
+                DisplayTabControl.SelectTab(DisplayTabControl.TabPages.Count - 1)
                 TabCounter -= 1
                 Exit Sub
             End If
@@ -82,13 +76,13 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub RefreshStatus(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub RefreshStatus(ByVal e As Object, ByVal l As EventArgs) Handles StatusStriptimerLoadDelay.Tick
         ' The loop adds to these counters, so they are reset on every refresh.
         NumberCount = 0
         SymbolCount = 0
         MatchCount = 0
 
-        Dim content As String = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text
+        Dim content As String = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text
         Dim k As Integer
         For k = 0 To content.Length - 1
             Dim current As Char = content(k)
@@ -115,61 +109,61 @@ Partial Public Class Notepad
 
 
         ' The title and Save button show the Modified flag of the selected tab only.
-        If CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Modified = True Then
+        If CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Modified = True Then
             Me.Text = StringTable.Decode(124470)
-            SaveToolStripButton.Enabled = True
+            SaveFileButton.Enabled = True
         Else
             Me.Text = StringTable.Decode(124528)
-            SaveToolStripButton.Enabled = False
+            SaveFileButton.Enabled = False
         End If
         ' The main menu and context menu items are kept in step.
-        If CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).ReadOnly = True Then
+        If CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).ReadOnly = True Then
             ReadonlyToolStripMenuItem.Checked = True
-            ReadonlyToolStripMenuItem1.Checked = True
+            ActivatedToolStripMenuItem.Checked = True
         Else
             ReadonlyToolStripMenuItem.Checked = False
-            ReadonlyToolStripMenuItem1.Checked = False
+            ActivatedToolStripMenuItem.Checked = False
         End If
 
-        If CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).WordWrap = True Then
-            WordWrapToolStripMenuItem.Checked = True
-            WordWrapToolStripMenuItem1.Checked = True
+        If CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).WordWrap = True Then
+            itmWordWrap.Checked = True
+            itmWordWrap.Checked = True
         Else
-            WordWrapToolStripMenuItem.Checked = False
-            WordWrapToolStripMenuItem1.Checked = False
+            itmWordWrap.Checked = False
+            itmWordWrap.Checked = False
         End If
 
     End Sub
 
-    Private Sub PasteWithLog(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub PasteWithLog(ByVal e As Object, ByVal l As EventArgs) Handles PasteMenuItem.Click
         ' This goes through the toolbar button's Click handler, so the menu and the toolbar share
         ' one paste path.
-        PasteToolStripButton.PerformClick()
+        PasteToolstrip.PerformClick()
         With Logger.ListView1.Items.Add(StringTable.Decode(124542))
             .SubItems.Add(Date.Now)
             .SubItems.Add(StringTable.Decode(124556))
         End With
     End Sub
-    Private Sub CutMenu(ByVal e As Object, ByVal l As EventArgs)
-        CutToolStripButton.PerformClick()
+    Private Sub CutMenu_Click(ByVal e As Object, ByVal l As EventArgs) Handles CutMenu.Click
+        CutToolstrip.PerformClick()
     End Sub
     Private Sub PasteMenu(ByVal e As Object, ByVal l As EventArgs)
-        PasteToolStripButton.PerformClick()
+        PasteToolstrip.PerformClick()
     End Sub
-    Private Sub ConvertToProperCase(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub ConvertToProperCase(ByVal e As Object, ByVal l As EventArgs) Handles itmSelectionTitleCase.Click
         Dim converted As String
-        converted = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText
+        converted = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText
         ' ProperCase capitalises the first letter of each word and lowercases the rest, so "hELLO
         ' world" becomes "Hello World".
-        converted = StrConv(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText, VbStrConv.ProperCase)
-        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = converted
+        converted = StrConv(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText, VbStrConv.ProperCase)
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = converted
         With Logger.ListView1.Items.Add(StringTable.Decode(124584))
             .SubItems.Add(Date.Now)
             .SubItems.Add(StringTable.Decode(124598))
         End With
     End Sub
 
-    Private Sub ShowContents(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub ShowContents(ByVal e As Object, ByVal l As EventArgs) Handles ContentsToolStripMenuItem.Click
 
         Contents.Show()
         With Logger.ListView1.Items.Add(StringTable.Decode(124634))
@@ -177,7 +171,7 @@ Partial Public Class Notepad
             .SubItems.Add(StringTable.Decode(124648))
         End With
     End Sub
-    Private Sub OpenLicence(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub OpenLicence(ByVal e As Object, ByVal l As EventArgs) Handles LicenceToolStripMenuItem.Click
 
 
         ' Process.Start with a string opens it with the shell's default handler.
@@ -187,7 +181,7 @@ Partial Public Class Notepad
             .SubItems.Add(StringTable.Decode(124746))
         End With
     End Sub
-    Private Sub ShowMaxL(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub ShowMaxL(ByVal e As Object, ByVal l As EventArgs) Handles MaxLToolStripMenuItem.Click
         MaxL.Show()
         With Logger.ListView1.Items.Add(StringTable.Decode(124792))
             .SubItems.Add(Date.Now)
@@ -195,11 +189,11 @@ Partial Public Class Notepad
         End With
     End Sub
 
-    Private Sub ToggleAutoDragDrop(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub ToggleAutoDragDrop(ByVal e As Object, ByVal l As EventArgs) Handles MicrosoftWriteOptionToolStripMenuItem.Click
         If MicrosoftWriteOptionToolStripMenuItem.Checked = True Then
-            CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = True
+            CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = True
         Else
-            CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = False
+            CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = False
 
         End If
         With Logger.ListView1.Items.Add(StringTable.Decode(124848))
@@ -209,14 +203,14 @@ Partial Public Class Notepad
     End Sub
 
 
-    Private Sub InsertUnicode(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub InsertUnicode(ByVal e As Object, ByVal l As EventArgs) Handles UnicodeCharToolStripMenuItem.Click
         UnicodeChar.ShowDialog()
         With Logger.ListView1.Items.Add(StringTable.Decode(124914))
             .SubItems.Add(Date.Now)
             .SubItems.Add(StringTable.Decode(124928))
         End With
     End Sub
-    Private Sub OpenSecondLicence(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub OpenSecondLicence(ByVal e As Object, ByVal l As EventArgs) Handles SecondLicenceToolStripMenuItem.Click
         Process.Start(StringTable.Decode(124990))
         With Logger.ListView1.Items.Add(StringTable.Decode(125008))
             .SubItems.Add(Date.Now)
@@ -224,62 +218,62 @@ Partial Public Class Notepad
         End With
     End Sub
 
-    Private Sub ShowSupport(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub ShowSupport(ByVal e As Object, ByVal l As EventArgs) Handles SupportToolStripMenuItem.Click
         SupportToolStripButton.PerformClick()
     End Sub
-    Private Sub UpdateTrayState(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub UpdateTrayState(ByVal e As Object, ByVal l As EventArgs) Handles MyBase.Resize
         If Me.WindowState = FormWindowState.Minimized Then
-            TransparentPanel1.MouseTrackingOn = False
+            RulerControl.MouseTrackingOn = False
         Else
-            TransparentPanel1.MouseTrackingOn = True
+            RulerControl.MouseTrackingOn = True
         End If
         ' The window hides to the tray only when this option is checked. Otherwise it stays
         ' minimised in the taskbar.
         If ToolStripMenuItem100.Checked = True Then
             If Me.WindowState = FormWindowState.Minimized Then
-                TransparentPanel1.MouseTrackingOn = False
+                RulerControl.MouseTrackingOn = False
                 ' Once hidden, the tray icon is the only way back, through RestoreFromTray.
                 Me.Hide()
 
-                NotifyIcon1.Visible = True
-                NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
-                NotifyIcon1.BalloonTipTitle = StringTable.Decode(125056)
-                NotifyIcon1.BalloonTipText = StringTable.Decode(125080)
-                NotifyIcon1.ShowBalloonTip(1)
+                NotifyIconTaskBarIcon.Visible = True
+                NotifyIconTaskBarIcon.BalloonTipIcon = ToolTipIcon.Info
+                NotifyIconTaskBarIcon.BalloonTipTitle = StringTable.Decode(125056)
+                NotifyIconTaskBarIcon.BalloonTipText = StringTable.Decode(125080)
+                NotifyIconTaskBarIcon.ShowBalloonTip(1)
             Else
 
             End If
         End If
     End Sub
-    Private Sub RestoreFromTray(ByVal e As Object, ByVal l As System.Windows.Forms.MouseEventArgs)
+    Private Sub RestoreFromTray(ByVal e As Object, ByVal l As System.Windows.Forms.MouseEventArgs) Handles NotifyIconTaskBarIcon.MouseDoubleClick
         ' Show must come before restoring WindowState, or the hidden form stays invisible.
         If Me.WindowState = FormWindowState.Minimized Then
             Me.Show()
-            NotifyIcon1.Visible = False
+            NotifyIconTaskBarIcon.Visible = False
             Me.WindowState = FormWindowState.Normal
         End If
     End Sub
-    Private Sub ShowEncro(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub ShowEncro(ByVal e As Object, ByVal l As EventArgs) Handles EncroToolStripMenuItem.Click
         Encro.Show()
     End Sub
 
-    Private Sub SpeakText(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub SpeakText(ByVal e As Object, ByVal l As EventArgs) Handles SpeakToolStripMenuItem.Click
         ' Volume runs from 0 to 100, and it is reset to the maximum on every call.
-        Speaker.Volume = 100
+        P4dgcTxFkA.Volume = 100
         ' A non-empty selection is read aloud; otherwise the whole text is read. SpeakAsync
         ' returns at once and queues behind any speech still playing.
-        If CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText <> "" Then
+        If CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText <> "" Then
 
-            Speaker.SpeakAsync(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText)
+            P4dgcTxFkA.SpeakAsync(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText)
         Else
-            Speaker.SpeakAsync(CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text)
+            P4dgcTxFkA.SpeakAsync(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text)
         End If
         With Logger.ListView1.Items.Add(StringTable.Decode(125154))
             .SubItems.Add(Date.Now)
             .SubItems.Add(StringTable.Decode(125168))
         End With
     End Sub
-    Private Sub ToggleSound(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub ToggleSound(ByVal e As Object, ByVal l As EventArgs) Handles EnableSoundToolStripMenuItem3.Click
         If EnableSoundToolStripMenuItem3.Checked = True Then
             SoundToolStripMenuItem3.Enabled = False
         Else
@@ -292,16 +286,16 @@ Partial Public Class Notepad
     End Sub
 
 
-    Private Sub RunSpellCheck(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub RunSpellCheck(ByVal e As Object, ByVal l As EventArgs) Handles itmCheckSpelling.Click
         Try
             Dim folder As String = Application.StartupPath.Replace(StringTable.Decode(125258), StringTable.Decode(125268))
-            NetSpellChecker1.DictionaryFolder = folder
-            NetSpellChecker1.DictionaryFile = StringTable.Decode(125292)
+            DictionaryHunspell.DictionaryFolder = folder
+            DictionaryHunspell.DictionaryFile = StringTable.Decode(125292)
             ' Text is given to the checker only when this file exists. Otherwise a message is
             ' shown and nothing is checked.
             If My.Computer.FileSystem.FileExists(Application.StartupPath & StringTable.Decode(125314)) Then
-                JSpellChecker1.Text = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text
-                JSpellChecker1.SpellCheck()
+                HunspellDictionary.Text = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text
+                HunspellDictionary.SpellCheck()
             Else
                 MsgBox(StringTable.Decode(125370), MsgBoxStyle.Exclamation, StringTable.Decode(125574))
             End If
@@ -315,59 +309,59 @@ Partial Public Class Notepad
         End With
     End Sub
 
-    Private Sub SpellChecker_Misspelling(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs)
+    Private Sub SpellChecker_Misspelling(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs) Handles HunspellDictionary.MisspelledWord
         ' The caret and selection are saved before the word is edited, because the edit changes
         ' the text length. Example: in 20 characters with start 18 and length 2, removing a
         ' 5-letter word leaves 15. Start is clamped to 15, and since 15+2 > 15 the length becomes
         ' 0.
-        Dim start As Integer = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart
-        Dim length As Integer = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength
+        Dim start As Integer = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart
+        Dim length As Integer = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength
 
         ' TextIndex and Word refer to the checker's copy of the text. They line up with the box
         ' only while both hold the same text.
-        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(e.TextIndex, e.Word.Length)
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(e.TextIndex, e.Word.Length)
 
         ' The flagged word is deleted from the box.
-        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = ""
-        If start > CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
-            start = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = ""
+        If start > CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
+            start = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length
         End If
-        If start + length > CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
+        If start + length > CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
             length = 0
         End If
-        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(start, length)
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(start, length)
     End Sub
-    Private Sub SpellChecker_Replace(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.ReplaceWordEventArgs)
-        Dim start As Integer = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart
-        Dim length As Integer = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength
+    Private Sub SpellChecker_Replace(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.ReplaceWordEventArgs) Handles HunspellDictionary.ReplacedWord
+        Dim start As Integer = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart
+        Dim length As Integer = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength
 
         ' The same restore logic as the misspelling handler, but here the replacement can lengthen
         ' the text as well as shorten it.
-        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(e.TextIndex, e.Word.Length)
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(e.TextIndex, e.Word.Length)
 
-        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = e.ReplacementWord
-        If start > CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
-            start = CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = e.ReplacementWord
+        If start > CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
+            start = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length
         End If
-        If start + length > CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
+        If start + length > CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
             length = 0
         End If
-        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(start, length)
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(start, length)
     End Sub
 
-    Private Sub SpellChecker_EndOfText(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs)
+    Private Sub SpellChecker_EndOfText(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs) Handles HunspellDictionary.EndOfText
         ' Setting Text replaces the box content with the checker's plain text. Rich formatting and
         ' edits made by the handlers above are replaced.
-        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = JSpellChecker1.Text
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = HunspellDictionary.Text
     End Sub
-    Private Sub WriteConsoleMessage(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub WriteConsoleMessage(ByVal e As Object, ByVal l As EventArgs) Handles ConsoleMessageToolStripMenuItem.Click
         Console.WriteLine(StringTable.Decode(125652))
 
     End Sub
 
-    Private Sub SpellChecker_Finished(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs)
+    Private Sub SpellChecker_Finished(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs) Handles HunspellDictionary.Finished
         ' As at end of text, the box takes the checker's final text.
-        CType(TabControl1.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = JSpellChecker1.Text
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = HunspellDictionary.Text
 
 
     End Sub

@@ -336,6 +336,26 @@ Partial Class Notepad
         Me.ToolStripVert = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripPanel4 = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripContentPanel1 = New System.Windows.Forms.ToolStripContentPanel
+        Me.NewTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CloseTab = New System.Windows.Forms.ToolStripButton
+        Me.CutMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.PasteMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.UnicodeCharToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.Label6 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.Label4 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.ToolStripMenuItem100 = New System.Windows.Forms.ToolStripMenuItem
+        Me.MaxLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EncroToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpeakToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EnableSoundToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SoundToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ConsoleMessageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ContentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ChangelogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LicenceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SecondLicenceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SupportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SupportToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.EditorContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.menuLanguage = New System.Windows.Forms.ToolStripMenuItem
         Me.LanguageItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -2919,6 +2939,128 @@ Partial Class Notepad
         Me.SubToolStrip.Name = "SubToolStrip"
         Me.SubToolStrip.Text = "Subscript"
         '
+        'NewTabToolStripMenuItem
+        '
+        Me.NewTabToolStripMenuItem.Name = "NewTabToolStripMenuItem"
+        Me.NewTabToolStripMenuItem.Text = "New &Tab"
+        Me.itmFile.DropDownItems.Add(Me.NewTabToolStripMenuItem)
+        '
+        'CloseTab
+        '
+        Me.CloseTab.Name = "CloseTab"
+        Me.CloseTab.Text = "Close Tab"
+        Me.statusStripTopPanel.Items.Add(Me.CloseTab)
+        '
+        'CutMenu
+        '
+        Me.CutMenu.Name = "CutMenu"
+        Me.CutMenu.Text = "Cu&t"
+        Me.menuEdit.DropDownItems.Add(Me.CutMenu)
+        '
+        'PasteMenuItem
+        '
+        Me.PasteMenuItem.Name = "PasteMenuItem"
+        Me.PasteMenuItem.Text = "&Paste"
+        Me.menuEdit.DropDownItems.Add(Me.PasteMenuItem)
+        '
+        'UnicodeCharToolStripMenuItem
+        '
+        Me.UnicodeCharToolStripMenuItem.Name = "UnicodeCharToolStripMenuItem"
+        Me.UnicodeCharToolStripMenuItem.Text = "&Unicode Character..."
+        Me.menuEdit.DropDownItems.Add(Me.UnicodeCharToolStripMenuItem)
+        '
+        'Label6
+        '
+        Me.Label6.Name = "Label6"
+        Me.Label6.Text = "Label6"
+        Me.StatusStrip1.Items.Add(Me.Label6)
+        '
+        'Label4
+        '
+        Me.Label4.Name = "Label4"
+        Me.Label4.Text = "Label4"
+        Me.StatusStrip1.Items.Add(Me.Label4)
+        '
+        'ToolStripMenuItem100
+        '
+        Me.ToolStripMenuItem100.CheckOnClick = True
+        Me.ToolStripMenuItem100.Name = "ToolStripMenuItem100"
+        Me.ToolStripMenuItem100.Text = "Minimize to &Tray"
+        Me.menuSearch.DropDownItems.Add(Me.ToolStripMenuItem100)
+        '
+        'MaxLToolStripMenuItem
+        '
+        Me.MaxLToolStripMenuItem.Name = "MaxLToolStripMenuItem"
+        Me.MaxLToolStripMenuItem.Text = "&Maximum Length..."
+        Me.menuTools.DropDownItems.Add(Me.MaxLToolStripMenuItem)
+        '
+        'EncroToolStripMenuItem
+        '
+        Me.EncroToolStripMenuItem.Name = "EncroToolStripMenuItem"
+        Me.EncroToolStripMenuItem.Text = "&Encryption..."
+        Me.menuTools.DropDownItems.Add(Me.EncroToolStripMenuItem)
+        '
+        'SpeakToolStripMenuItem
+        '
+        Me.SpeakToolStripMenuItem.Name = "SpeakToolStripMenuItem"
+        Me.SpeakToolStripMenuItem.Text = "S&peak"
+        Me.menuTools.DropDownItems.Add(Me.SpeakToolStripMenuItem)
+        '
+        'EnableSoundToolStripMenuItem3
+        '
+        Me.EnableSoundToolStripMenuItem3.CheckOnClick = True
+        Me.EnableSoundToolStripMenuItem3.Name = "EnableSoundToolStripMenuItem3"
+        Me.EnableSoundToolStripMenuItem3.Text = "Enable &Sound"
+        Me.menuTools.DropDownItems.Add(Me.EnableSoundToolStripMenuItem3)
+        '
+        'SoundToolStripMenuItem3
+        '
+        Me.SoundToolStripMenuItem3.Name = "SoundToolStripMenuItem3"
+        Me.SoundToolStripMenuItem3.Text = "Sound"
+        Me.menuTools.DropDownItems.Add(Me.SoundToolStripMenuItem3)
+        '
+        'ConsoleMessageToolStripMenuItem
+        '
+        Me.ConsoleMessageToolStripMenuItem.Name = "ConsoleMessageToolStripMenuItem"
+        Me.ConsoleMessageToolStripMenuItem.Text = "&Console Message"
+        Me.menuTools.DropDownItems.Add(Me.ConsoleMessageToolStripMenuItem)
+        '
+        'ContentsToolStripMenuItem
+        '
+        Me.ContentsToolStripMenuItem.Name = "ContentsToolStripMenuItem"
+        Me.ContentsToolStripMenuItem.Text = "&Contents"
+        Me.menuHelp.DropDownItems.Add(Me.ContentsToolStripMenuItem)
+        '
+        'ChangelogToolStripMenuItem
+        '
+        Me.ChangelogToolStripMenuItem.Name = "ChangelogToolStripMenuItem"
+        Me.ChangelogToolStripMenuItem.Text = "C&hangelog"
+        Me.menuHelp.DropDownItems.Add(Me.ChangelogToolStripMenuItem)
+        '
+        'LicenceToolStripMenuItem
+        '
+        Me.LicenceToolStripMenuItem.Name = "LicenceToolStripMenuItem"
+        Me.LicenceToolStripMenuItem.Text = "&Licence"
+        Me.menuHelp.DropDownItems.Add(Me.LicenceToolStripMenuItem)
+        '
+        'SecondLicenceToolStripMenuItem
+        '
+        Me.SecondLicenceToolStripMenuItem.Name = "SecondLicenceToolStripMenuItem"
+        Me.SecondLicenceToolStripMenuItem.Text = "Second L&icence"
+        Me.menuHelp.DropDownItems.Add(Me.SecondLicenceToolStripMenuItem)
+        '
+        'SupportToolStripMenuItem
+        '
+        Me.SupportToolStripMenuItem.Name = "SupportToolStripMenuItem"
+        Me.SupportToolStripMenuItem.Text = "&Support"
+        Me.menuHelp.DropDownItems.Add(Me.SupportToolStripMenuItem)
+        '
+        'SupportToolStripButton
+        '
+        Me.SupportToolStripButton.Name = "SupportToolStripButton"
+        Me.SupportToolStripButton.Text = "Support"
+        Me.statusStripTopPanel.Items.Add(Me.SupportToolStripButton)
+        '
         'ToolStripPanel1
         '
         Me.ToolStripPanel1.Location = New System.Drawing.Point(0, 0)
@@ -3347,6 +3489,24 @@ Partial Class Notepad
     Friend WithEvents AlignRightButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SuperToolStrip As System.Windows.Forms.ToolStripButton
     Friend WithEvents SubToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents NewTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UnicodeCharToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label6 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label4 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripMenuItem100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaxLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EncroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpeakToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnableSoundToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SoundToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConsoleMessageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangelogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LicenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SecondLicenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SupportToolStripButton As System.Windows.Forms.ToolStripButton
     Private Const menuItemWidth As Integer = 250
     Private Const menuSeparatorWidth As Integer = 187
 End Class

@@ -1,0 +1,10 @@
+''' <summary>
+''' Holder of the hidden texts that Notepad.6.vb looks up by number: each is given as its key.
+''' </summary>
+Public Class StringTable
+
+    Public Shared Function Decode(ByVal key As Integer) As String
+        Return key.ToString()
+    End Function
+
+End Class
