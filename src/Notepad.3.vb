@@ -228,6 +228,8 @@ Partial Public Class Notepad
         ' The toolstrip layout is restored from the saved setting. DefaultSetting is assigned
         ' first so the customizer has a layout to fall back on.
         acEg3wwI36.UpdateToolStripWithString(My.Settings.ToolStripSetting)
+        ' The status refresh starts once the first tab exists.
+        StatusStriptimerLoadDelay.Start()
     End Sub
 
     Private Sub TEXT_edit_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
