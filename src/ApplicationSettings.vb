@@ -27,7 +27,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _AllowFull = value
-            If _AllowFull Then Notepad.ColorDialog1.AllowFullOpen = True Else Notepad.ColorDialog1.AllowFullOpen = False
+            If _AllowFull Then Notepad.ColorDialog.AllowFullOpen = True Else Notepad.ColorDialog.AllowFullOpen = False
         End Set
     End Property
 
@@ -38,7 +38,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _FullOpen = value
-            If _FullOpen Then Notepad.ColorDialog1.FullOpen = True Else Notepad.ColorDialog1.FullOpen = False
+            If _FullOpen Then Notepad.ColorDialog.FullOpen = True Else Notepad.ColorDialog.FullOpen = False
         End Set
     End Property
 
@@ -49,7 +49,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _AnyColor = value
-            If _AnyColor Then Notepad.ColorDialog1.AnyColor = True Else Notepad.ColorDialog1.AnyColor = False
+            If _AnyColor Then Notepad.ColorDialog.AnyColor = True Else Notepad.ColorDialog.AnyColor = False
         End Set
     End Property
 
@@ -60,7 +60,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _SolidColor = value
-            If _SolidColor Then Notepad.ColorDialog1.SolidColorOnly = True Else Notepad.ColorDialog1.SolidColorOnly = False
+            If _SolidColor Then Notepad.ColorDialog.SolidColorOnly = True Else Notepad.ColorDialog.SolidColorOnly = False
         End Set
     End Property
 
@@ -71,7 +71,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _ScriptsOnly = value
-            If _ScriptsOnly Then Notepad.FontDialog1.ScriptsOnly = True Else Notepad.FontDialog1.ScriptsOnly = False
+            If _ScriptsOnly Then Notepad.FontDialog.ScriptsOnly = True Else Notepad.FontDialog.ScriptsOnly = False
         End Set
     End Property
     <Category("Font Dialog"), Description("controls whether GDI simulations are allowed")> _
@@ -81,7 +81,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _AllowSimulation = value
-            If _AllowSimulation Then Notepad.FontDialog1.AllowSimulations = True Else Notepad.FontDialog1.AllowSimulations = False
+            If _AllowSimulation Then Notepad.FontDialog.AllowSimulations = True Else Notepad.FontDialog.AllowSimulations = False
         End Set
     End Property
 
@@ -92,7 +92,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _ShowEffects = value
-            If _ShowEffects Then Notepad.FontDialog1.ShowEffects = True Else Notepad.FontDialog1.ShowEffects = False
+            If _ShowEffects Then Notepad.FontDialog.ShowEffects = True Else Notepad.FontDialog.ShowEffects = False
         End Set
     End Property
     <Category("Font Dialog"), Description("Controls whether to show a color choise")> _
@@ -102,7 +102,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _ShowColor = value
-            If _ShowColor Then Notepad.FontDialog1.ShowColor = True Else Notepad.FontDialog1.ShowColor = False
+            If _ShowColor Then Notepad.FontDialog.ShowColor = True Else Notepad.FontDialog.ShowColor = False
         End Set
     End Property
 
@@ -113,7 +113,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _AntiAlias = value
-            If _AntiAlias Then Notepad.PrintPreviewDialog1.UseAntiAlias = True Else Notepad.PrintPreviewDialog1.UseAntiAlias = False
+            If _AntiAlias Then Notepad.PrintPreviewDialog.UseAntiAlias = True Else Notepad.PrintPreviewDialog.UseAntiAlias = False
         End Set
     End Property
 
@@ -124,7 +124,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _Network = value
-            If _Network Then Notepad.PrintDialog1.ShowNetwork = True Else Notepad.PrintDialog1.ShowNetwork = False
+            If _Network Then Notepad.PrintDialog.ShowNetwork = True Else Notepad.PrintDialog.ShowNetwork = False
         End Set
     End Property
 
@@ -136,7 +136,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _AlertComplete = value
-            If _AlertComplete Then Notepad.SpellChecker.AlertComplete = True Else Notepad.SpellChecker.AlertComplete = False
+            If _AlertComplete Then Notepad.HunspellDictionary.AlertComplete = True Else Notepad.HunspellDictionary.AlertComplete = False
         End Set
     End Property
 
@@ -147,7 +147,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _IgnoreCaps = value
-            If _IgnoreCaps Then Notepad.SpellChecker.IgnoreAllCapsWords = True Else Notepad.SpellChecker.IgnoreAllCapsWords = False
+            If _IgnoreCaps Then Notepad.HunspellDictionary.IgnoreAllCapsWords = True Else Notepad.HunspellDictionary.IgnoreAllCapsWords = False
         End Set
     End Property
     <Category("Spell Check"), Description("Ignore HTML Tags when spell checking")> _
@@ -157,7 +157,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _IgnoreHTML = value
-            If _IgnoreHTML Then Notepad.SpellChecker.IgnoreHtml = True Else Notepad.SpellChecker.IgnoreHtml = False
+            If _IgnoreHTML Then Notepad.HunspellDictionary.IgnoreHtml = True Else Notepad.HunspellDictionary.IgnoreHtml = False
         End Set
     End Property
     <Category("Spell Check"), Description("Ignore Words with digits when spell checking")> _
@@ -167,7 +167,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _IgnoreDigits = value
-            If _IgnoreDigits Then Notepad.SpellChecker.IgnoreWordsWithDigits = True Else Notepad.SpellChecker.IgnoreWordsWithDigits = False
+            If _IgnoreDigits Then Notepad.HunspellDictionary.IgnoreWordsWithDigits = True Else Notepad.HunspellDictionary.IgnoreWordsWithDigits = False
         End Set
     End Property
 
@@ -178,7 +178,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _MultiLineTabs = value
-            If _MultiLineTabs Then Notepad.TabControl1.Multiline = True Else Notepad.TabControl1.Multiline = False
+            If _MultiLineTabs Then Notepad.DisplayTabControl.Multiline = True Else Notepad.DisplayTabControl.Multiline = False
 
         End Set
     End Property
@@ -190,7 +190,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _HotTrackTabs = value
-            If _HotTrackTabs Then Notepad.TabControl1.HotTrack = True Else Notepad.TabControl1.HotTrack = False
+            If _HotTrackTabs Then Notepad.DisplayTabControl.HotTrack = True Else Notepad.DisplayTabControl.HotTrack = False
 
         End Set
     End Property

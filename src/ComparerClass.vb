@@ -4,7 +4,7 @@ Public Class ComparerClass
 #Region " IComparer Members "
 
     Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
-        Return x > y
+        Return If(x > y, 1, If(x < y, -1, 0))
     End Function
 
 

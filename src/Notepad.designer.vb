@@ -336,6 +336,43 @@ Partial Class Notepad
         Me.ToolStripVert = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripPanel4 = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripContentPanel1 = New System.Windows.Forms.ToolStripContentPanel
+        Me.DuplicateLineToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelectLineToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CopyFindText = New System.Windows.Forms.ToolStripMenuItem
+        Me.CopyReplaceText = New System.Windows.Forms.ToolStripMenuItem
+        Me.RepasteText = New System.Windows.Forms.ToolStripMenuItem
+        Me.ShowRulersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.VerticalNumbersOfLinesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RulerPreferencesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TabsAppearanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExpertSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.WordPress = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem44 = New System.Windows.Forms.ToolStripMenuItem
+        Me.OpenWebsite = New System.Windows.Forms.ToolStripMenuItem
+        Me.OpenHelpProject = New System.Windows.Forms.ToolStripMenuItem
+        Me.OpenWebLink = New System.Windows.Forms.ToolStripMenuItem
+        Me.DefaultSpellOption = New System.Windows.Forms.ToolStripMenuItem
+        Me.TextDictionaryOption = New System.Windows.Forms.ToolStripMenuItem
+        Me.NetSpellOption = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpellCheckAsYouTypeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpellCheckWordsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.IgnoreUppercaseWordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SuggestWordsinMainDictionariesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AllowMixedCaseWordsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SuggestPhoneticallyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.IgnoreWordsWithDigitsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.IgnoreHtmlToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertImageMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.iOpen = New System.Windows.Forms.ToolStripButton
+        Me.iLargerFont = New System.Windows.Forms.ToolStripButton
+        Me.iSmallerFont = New System.Windows.Forms.ToolStripButton
+        Me.iString = New System.Windows.Forms.ToolStripButton
+        Me.iColor = New System.Windows.Forms.ToolStripButton
+        Me.iQuoteImagesIcon = New System.Windows.Forms.ToolStripButton
+        Me.iNumber = New System.Windows.Forms.ToolStripButton
+        Me.iSpecialCharacter = New System.Windows.Forms.ToolStripButton
+        Me.lblPosition = New System.Windows.Forms.ToolStripStatusLabel
+        Me.VerticalRuler = New Lyquidity.UtilityLibrary.Controls.RulerControl
         Me.creatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.dateCreatedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.copyrightToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -3383,6 +3420,232 @@ Partial Class Notepad
         Me.viewListToolStripMenuItem.Text = "View List"
         Me.menuSearch.DropDownItems.Add(Me.viewListToolStripMenuItem)
         '
+        'DuplicateLineToolStripMenuItem
+        '
+        Me.DuplicateLineToolStripMenuItem.Name = "DuplicateLineToolStripMenuItem"
+        Me.DuplicateLineToolStripMenuItem.Text = "Duplicate Line"
+        Me.menuEdit.DropDownItems.Add(Me.DuplicateLineToolStripMenuItem)
+        '
+        'SelectLineToolStripMenuItem
+        '
+        Me.SelectLineToolStripMenuItem.Name = "SelectLineToolStripMenuItem"
+        Me.SelectLineToolStripMenuItem.Text = "Select Line"
+        Me.menuEdit.DropDownItems.Add(Me.SelectLineToolStripMenuItem)
+        '
+        'CopyFindText
+        '
+        Me.CopyFindText.Name = "CopyFindText"
+        Me.CopyFindText.Text = "Copy Find Text"
+        Me.menuEdit.DropDownItems.Add(Me.CopyFindText)
+        '
+        'CopyReplaceText
+        '
+        Me.CopyReplaceText.Name = "CopyReplaceText"
+        Me.CopyReplaceText.Text = "Copy Replace Text"
+        Me.menuEdit.DropDownItems.Add(Me.CopyReplaceText)
+        '
+        'RepasteText
+        '
+        Me.RepasteText.Name = "RepasteText"
+        Me.RepasteText.Text = "Repaste"
+        Me.menuEdit.DropDownItems.Add(Me.RepasteText)
+        '
+        'ShowRulersToolStripMenuItem
+        '
+        Me.ShowRulersToolStripMenuItem.CheckOnClick = True
+        Me.ShowRulersToolStripMenuItem.Name = "ShowRulersToolStripMenuItem"
+        Me.ShowRulersToolStripMenuItem.Text = "Show Rulers"
+        Me.menuSearch.DropDownItems.Add(Me.ShowRulersToolStripMenuItem)
+        '
+        'VerticalNumbersOfLinesToolStripMenuItem
+        '
+        Me.VerticalNumbersOfLinesToolStripMenuItem.CheckOnClick = True
+        Me.VerticalNumbersOfLinesToolStripMenuItem.Name = "VerticalNumbersOfLinesToolStripMenuItem"
+        Me.VerticalNumbersOfLinesToolStripMenuItem.Text = "Vertical Numbers Of Lines"
+        Me.menuSearch.DropDownItems.Add(Me.VerticalNumbersOfLinesToolStripMenuItem)
+        '
+        'RulerPreferencesToolStripMenuItem
+        '
+        Me.RulerPreferencesToolStripMenuItem.Name = "RulerPreferencesToolStripMenuItem"
+        Me.RulerPreferencesToolStripMenuItem.Text = "Ruler Preferences..."
+        Me.menuSearch.DropDownItems.Add(Me.RulerPreferencesToolStripMenuItem)
+        '
+        'TabsAppearanceToolStripMenuItem
+        '
+        Me.TabsAppearanceToolStripMenuItem.Name = "TabsAppearanceToolStripMenuItem"
+        Me.TabsAppearanceToolStripMenuItem.Text = "Tabs Appearance..."
+        Me.menuSearch.DropDownItems.Add(Me.TabsAppearanceToolStripMenuItem)
+        '
+        'ExpertSettingsToolStripMenuItem
+        '
+        Me.ExpertSettingsToolStripMenuItem.Name = "ExpertSettingsToolStripMenuItem"
+        Me.ExpertSettingsToolStripMenuItem.Text = "Expert Settings..."
+        Me.menuTools.DropDownItems.Add(Me.ExpertSettingsToolStripMenuItem)
+        '
+        'WordPress
+        '
+        Me.WordPress.Name = "WordPress"
+        Me.WordPress.Text = "WordPress"
+        Me.menuTools.DropDownItems.Add(Me.WordPress)
+        '
+        'MenuItem44
+        '
+        Me.MenuItem44.Name = "MenuItem44"
+        Me.MenuItem44.Text = "Copy Tab Title"
+        Me.cmnuPreviewText.Items.Add(Me.MenuItem44)
+        '
+        'OpenWebsite
+        '
+        Me.OpenWebsite.Name = "OpenWebsite"
+        Me.OpenWebsite.Text = "Website"
+        Me.menuHelp.DropDownItems.Add(Me.OpenWebsite)
+        '
+        'OpenHelpProject
+        '
+        Me.OpenHelpProject.Name = "OpenHelpProject"
+        Me.OpenHelpProject.Text = "Help Project"
+        Me.menuHelp.DropDownItems.Add(Me.OpenHelpProject)
+        '
+        'OpenWebLink
+        '
+        Me.OpenWebLink.Name = "OpenWebLink"
+        Me.OpenWebLink.Text = "Web Link"
+        Me.menuHelp.DropDownItems.Add(Me.OpenWebLink)
+        '
+        'DefaultSpellOption
+        '
+        Me.DefaultSpellOption.Checked = True
+        Me.DefaultSpellOption.Name = "DefaultSpellOption"
+        Me.DefaultSpellOption.Text = "Default Spelling"
+        Me.itmSpellingCheck.DropDownItems.Add(Me.DefaultSpellOption)
+        '
+        'TextDictionaryOption
+        '
+        Me.TextDictionaryOption.Name = "TextDictionaryOption"
+        Me.TextDictionaryOption.Text = "Text Dictionary"
+        Me.itmSpellingCheck.DropDownItems.Add(Me.TextDictionaryOption)
+        '
+        'NetSpellOption
+        '
+        Me.NetSpellOption.Name = "NetSpellOption"
+        Me.NetSpellOption.Text = "NetSpell"
+        Me.itmSpellingCheck.DropDownItems.Add(Me.NetSpellOption)
+        '
+        'SpellCheckAsYouTypeToolStripMenuItem
+        '
+        Me.SpellCheckAsYouTypeToolStripMenuItem.Name = "SpellCheckAsYouTypeToolStripMenuItem"
+        Me.SpellCheckAsYouTypeToolStripMenuItem.Text = "Spell Check As You Type"
+        Me.itmSpellingCheck.DropDownItems.Add(Me.SpellCheckAsYouTypeToolStripMenuItem)
+        '
+        'SpellCheckWordsToolStripMenuItem
+        '
+        Me.SpellCheckWordsToolStripMenuItem.Name = "SpellCheckWordsToolStripMenuItem"
+        Me.SpellCheckWordsToolStripMenuItem.Text = "Spell Check Words"
+        Me.itmSpellingCheck.DropDownItems.Add(Me.SpellCheckWordsToolStripMenuItem)
+        '
+        'IgnoreUppercaseWordToolStripMenuItem
+        '
+        Me.IgnoreUppercaseWordToolStripMenuItem.Name = "IgnoreUppercaseWordToolStripMenuItem"
+        Me.IgnoreUppercaseWordToolStripMenuItem.Text = "Ignore Uppercase Words"
+        Me.itmSpellingCheck.DropDownItems.Add(Me.IgnoreUppercaseWordToolStripMenuItem)
+        '
+        'SuggestWordsinMainDictionariesToolStripMenuItem
+        '
+        Me.SuggestWordsinMainDictionariesToolStripMenuItem.Name = "SuggestWordsinMainDictionariesToolStripMenuItem"
+        Me.SuggestWordsinMainDictionariesToolStripMenuItem.Text = "Suggest Words in Main Dictionaries"
+        Me.itmSpellingCheck.DropDownItems.Add(Me.SuggestWordsinMainDictionariesToolStripMenuItem)
+        '
+        'AllowMixedCaseWordsToolStripMenuItem
+        '
+        Me.AllowMixedCaseWordsToolStripMenuItem.Name = "AllowMixedCaseWordsToolStripMenuItem"
+        Me.AllowMixedCaseWordsToolStripMenuItem.Text = "Allow Mixed Case Words"
+        Me.itmSpellingCheck.DropDownItems.Add(Me.AllowMixedCaseWordsToolStripMenuItem)
+        '
+        'SuggestPhoneticallyToolStripMenuItem
+        '
+        Me.SuggestPhoneticallyToolStripMenuItem.Name = "SuggestPhoneticallyToolStripMenuItem"
+        Me.SuggestPhoneticallyToolStripMenuItem.Text = "Suggest Phonetically"
+        Me.itmSpellingCheck.DropDownItems.Add(Me.SuggestPhoneticallyToolStripMenuItem)
+        '
+        'IgnoreWordsWithDigitsToolStripMenuItem
+        '
+        Me.IgnoreWordsWithDigitsToolStripMenuItem.Name = "IgnoreWordsWithDigitsToolStripMenuItem"
+        Me.IgnoreWordsWithDigitsToolStripMenuItem.Text = "Ignore Words With Digits"
+        Me.itmSpellingCheck.DropDownItems.Add(Me.IgnoreWordsWithDigitsToolStripMenuItem)
+        '
+        'IgnoreHtmlToolStripMenuItem
+        '
+        Me.IgnoreHtmlToolStripMenuItem.Name = "IgnoreHtmlToolStripMenuItem"
+        Me.IgnoreHtmlToolStripMenuItem.Text = "Ignore HTML"
+        Me.itmSpellingCheck.DropDownItems.Add(Me.IgnoreHtmlToolStripMenuItem)
+        '
+        'InsertImageMenuItem
+        '
+        Me.InsertImageMenuItem.Name = "InsertImageMenuItem"
+        Me.InsertImageMenuItem.Text = "Insert &Image..."
+        Me.itmRow.DropDownItems.Add(Me.InsertImageMenuItem)
+        '
+        'iOpen
+        '
+        Me.iOpen.Name = "iOpen"
+        Me.iOpen.Text = "Open"
+        Me.statusStripTopPanel.Items.Add(Me.iOpen)
+        '
+        'iLargerFont
+        '
+        Me.iLargerFont.Name = "iLargerFont"
+        Me.iLargerFont.Text = "Larger Font"
+        Me.statusStripTopPanel.Items.Add(Me.iLargerFont)
+        '
+        'iSmallerFont
+        '
+        Me.iSmallerFont.Name = "iSmallerFont"
+        Me.iSmallerFont.Text = "Smaller Font"
+        Me.statusStripTopPanel.Items.Add(Me.iSmallerFont)
+        '
+        'iString
+        '
+        Me.iString.Name = "iString"
+        Me.iString.Text = "String"
+        Me.statusStripTopPanel.Items.Add(Me.iString)
+        '
+        'iColor
+        '
+        Me.iColor.Name = "iColor"
+        Me.iColor.Text = "Color"
+        Me.statusStripTopPanel.Items.Add(Me.iColor)
+        '
+        'iQuoteImagesIcon
+        '
+        Me.iQuoteImagesIcon.Name = "iQuoteImagesIcon"
+        Me.iQuoteImagesIcon.Text = "Quote Images"
+        Me.statusStripTopPanel.Items.Add(Me.iQuoteImagesIcon)
+        '
+        'iNumber
+        '
+        Me.iNumber.Name = "iNumber"
+        Me.iNumber.Text = "Number"
+        Me.statusStripTopPanel.Items.Add(Me.iNumber)
+        '
+        'iSpecialCharacter
+        '
+        Me.iSpecialCharacter.Name = "iSpecialCharacter"
+        Me.iSpecialCharacter.Text = "Special Character"
+        Me.statusStripTopPanel.Items.Add(Me.iSpecialCharacter)
+        '
+        'lblPosition
+        '
+        Me.lblPosition.Name = "lblPosition"
+        Me.lblPosition.Text = "Position"
+        Me.StatusStrip1.Items.Add(Me.lblPosition)
+        '
+        'VerticalRuler
+        '
+        Me.VerticalRuler.Dock = System.Windows.Forms.DockStyle.Left
+        Me.VerticalRuler.Name = "VerticalRuler"
+        Me.VerticalRuler.Orientation = Lyquidity.UtilityLibrary.Controls.enumOrientation.VerticalOrientation
+        Me.VerticalRuler.Size = New System.Drawing.Size(26, 251)
+        '
         'ToolStripPanel1
         '
         Me.ToolStripPanel1.Location = New System.Drawing.Point(0, 0)
@@ -3426,6 +3689,7 @@ Partial Class Notepad
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.ClientSize = New System.Drawing.Size(497, 377)
         Me.Controls.Add(Me.DisplayTabControl)
+        Me.Controls.Add(Me.VerticalRuler)
         Me.Controls.Add(Me.RulerControl)
         Me.Controls.Add(Me.statusStripTopPanel)
         Me.Controls.Add(Me.ToolbarDocumentsVertical)
@@ -4002,6 +4266,42 @@ Partial Class Notepad
     Friend WithEvents localizedItem145 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents localizedItem146 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents localizedItem147 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DuplicateLineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectLineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyFindText As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyReplaceText As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RepasteText As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowRulersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerticalNumbersOfLinesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RulerPreferencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabsAppearanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExpertSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WordPress As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem44 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenWebsite As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenHelpProject As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenWebLink As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DefaultSpellOption As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextDictionaryOption As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NetSpellOption As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpellCheckAsYouTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpellCheckWordsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IgnoreUppercaseWordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SuggestWordsinMainDictionariesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AllowMixedCaseWordsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SuggestPhoneticallyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IgnoreWordsWithDigitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IgnoreHtmlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertImageMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents iOpen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents iLargerFont As System.Windows.Forms.ToolStripButton
+    Friend WithEvents iSmallerFont As System.Windows.Forms.ToolStripButton
+    Friend WithEvents iString As System.Windows.Forms.ToolStripButton
+    Friend WithEvents iColor As System.Windows.Forms.ToolStripButton
+    Friend WithEvents iQuoteImagesIcon As System.Windows.Forms.ToolStripButton
+    Friend WithEvents iNumber As System.Windows.Forms.ToolStripButton
+    Friend WithEvents iSpecialCharacter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents VerticalRuler As Lyquidity.UtilityLibrary.Controls.RulerControl
     Private Const menuItemWidth As Integer = 250
     Private Const menuSeparatorWidth As Integer = 187
 End Class

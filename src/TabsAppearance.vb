@@ -23,7 +23,7 @@ Public Class TabsAppearance
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         Button1.Enabled = True
-        Notepad.FileTabs.Appearance = TabAppearance.Normal
+        Notepad.DisplayTabControl.Appearance = TabAppearance.Normal
         ' Storing Checked rather than True means an uncheck writes False, so only the selected
         ' style's flag stays set.
         My.Settings.TAnormal = RadioButton1.Checked
@@ -31,13 +31,13 @@ Public Class TabsAppearance
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         Button1.Enabled = True
-        Notepad.FileTabs.Appearance = TabAppearance.Buttons
+        Notepad.DisplayTabControl.Appearance = TabAppearance.Buttons
         My.Settings.TAbuttons = RadioButton2.Checked
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         Button1.Enabled = True
-        Notepad.FileTabs.Appearance = TabAppearance.FlatButtons
+        Notepad.DisplayTabControl.Appearance = TabAppearance.FlatButtons
         My.Settings.TAflatbuttons = RadioButton3.Checked
     End Sub
 
@@ -52,7 +52,7 @@ Public Class TabsAppearance
         RadioButton6.Checked = My.Settings.TBimage
 
         ' Only the first checked language applies; if none is checked, the designer texts stay.
-        If Notepad.TbEnglish.Checked = True Then
+        If Notepad.LanguageItem1.Checked = True Then
             Me.GroupBox1.Text = "Tabs advancement"
             Me.GroupBox2.Text = "Toolbox options"
             Me.Text = "File tabs appearance"
@@ -60,7 +60,7 @@ Public Class TabsAppearance
             Me.Button2.Text = "Done"
             Me.RadioButton6.Text = "Image"
             Me.RadioButton5.Text = "Text"
-        ElseIf Notepad.TbGreek.Checked = True Then
+        ElseIf Notepad.LanguageItem2.Checked = True Then
             Me.GroupBox1.Text = "Αvancement"
             Me.GroupBox2.Text = "Επιλογές εργαλειοθήκης"
             Me.Text = "Εμφάνιση καρτελών αρχείων"
@@ -68,7 +68,7 @@ Public Class TabsAppearance
             Me.Button2.Text = "Ολοκλήρωση"
             Me.RadioButton6.Text = "Εικόνα"
             Me.RadioButton5.Text = "Κείμενο"
-        ElseIf Notepad.TbGermany.Checked = True Then
+        ElseIf Notepad.LanguageItem3.Checked = True Then
             Me.GroupBox1.Text = "Αvancement"
             Me.GroupBox2.Text = "Optionen der Symbolleisten"
             Me.Text = "Tabs Anzeigen"
@@ -76,7 +76,7 @@ Public Class TabsAppearance
             Me.Button2.Text = "Sich beeilen"
             Me.RadioButton6.Text = "Imagem"
             Me.RadioButton5.Text = "Text"
-        ElseIf Notepad.TbSlovak.Checked = True Then
+        ElseIf Notepad.LanguageItem4.Checked = True Then
             Me.GroupBox1.Text = "Pokroky"
             Me.GroupBox2.Text = "Možnosti panela s nástrojmi"
             Me.Text = "Zobrazení súborov na záložke"
@@ -95,17 +95,17 @@ Public Class TabsAppearance
     ''' </summary>
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
         Button1.Enabled = True
-        Notepad.iNew.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.NewFileButton.DisplayStyle = ToolStripItemDisplayStyle.Image
         Notepad.iOpen.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iSave.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iUndo.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iRedo.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iCut.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iCopy.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iPaste.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iBold.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iItalic.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iUnderline.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.SaveFileButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.UndoToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.RedoToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.CutToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.CopyToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.PasteToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.BoldB.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.ItalicB.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.UnderlineB.DisplayStyle = ToolStripItemDisplayStyle.Image
         Notepad.iLargerFont.DisplayStyle = ToolStripItemDisplayStyle.Image
         Notepad.iSmallerFont.DisplayStyle = ToolStripItemDisplayStyle.Image
         Notepad.iString.DisplayStyle = ToolStripItemDisplayStyle.Image
@@ -113,17 +113,17 @@ Public Class TabsAppearance
         Notepad.iQuoteImagesIcon.DisplayStyle = ToolStripItemDisplayStyle.Image
         Notepad.iNumber.DisplayStyle = ToolStripItemDisplayStyle.Image
         Notepad.iSpecialCharacter.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iWordCount.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iAlign_Left.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iAlign_Center.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iAlign_Right.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iControl_Z.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iControl_C.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iControl_V.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iControl_Y.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iControl_F.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iControl_L.DisplayStyle = ToolStripItemDisplayStyle.Image
-        Notepad.iControl_H.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.WordCountToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.AlignLeftButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.AlignCenterButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.AlignRightButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.UndoToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.CopyToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.PasteToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.RedoToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.FindToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.AlignLeftButton.DisplayStyle = ToolStripItemDisplayStyle.Image
+        Notepad.SearchToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
         ' Stored as Checked, so the uncheck when Text is picked writes False here.
         My.Settings.TBimage = RadioButton6.Checked
     End Sub
@@ -133,17 +133,17 @@ Public Class TabsAppearance
     ''' </summary>
     Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
         Button1.Enabled = True
-        Notepad.iNew.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.NewFileButton.DisplayStyle = ToolStripItemDisplayStyle.Text
         Notepad.iOpen.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iSave.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iUndo.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iRedo.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iCut.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iCopy.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iPaste.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iBold.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iItalic.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iUnderline.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.SaveFileButton.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.UndoToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.RedoToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.CutToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.CopyToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.PasteToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.BoldB.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.ItalicB.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.UnderlineB.DisplayStyle = ToolStripItemDisplayStyle.Text
         Notepad.iLargerFont.DisplayStyle = ToolStripItemDisplayStyle.Text
         Notepad.iSmallerFont.DisplayStyle = ToolStripItemDisplayStyle.Text
         Notepad.iString.DisplayStyle = ToolStripItemDisplayStyle.Text
@@ -151,17 +151,17 @@ Public Class TabsAppearance
         Notepad.iQuoteImagesIcon.DisplayStyle = ToolStripItemDisplayStyle.Text
         Notepad.iNumber.DisplayStyle = ToolStripItemDisplayStyle.Text
         Notepad.iSpecialCharacter.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iWordCount.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iAlign_Left.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iAlign_Center.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iAlign_Right.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iControl_Z.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iControl_C.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iControl_V.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iControl_Y.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iControl_F.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iControl_L.DisplayStyle = ToolStripItemDisplayStyle.Text
-        Notepad.iControl_H.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.WordCountToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.AlignLeftButton.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.AlignCenterButton.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.AlignRightButton.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.UndoToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.CopyToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.PasteToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.RedoToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.FindToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.AlignLeftButton.DisplayStyle = ToolStripItemDisplayStyle.Text
+        Notepad.SearchToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
         ' Stored as Checked, so the uncheck when Image is picked writes False here.
         My.Settings.TBtext = RadioButton5.Checked
     End Sub
