@@ -45,10 +45,13 @@ Public Class FuncsTXT
                     .Multiselect = False
 
                     If (.ShowDialog() = DialogResult.OK) Then
+                        ' The stream type is PlainText, not UnicodePlainText; FuncsUniTXT reads
+                        ' Unicode files.
+                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.PlainText)
                         Tordalor.Notepad.DocumentPath = .FileName
                         ' SafeFileName has no folder part, so the tab shows "a.txt" for
                         ' "C:\docs\a.txt".
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = FileDialog.SafeFileName
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = FileDialog.SafeFileName
                         Tordalor.Notepad.mruList.AddItem(FileDialog.FileName)
                         FIN.FullPath.Text = FileDialog.FileName
                         Dim openedFileInfo As FileInfo = My.Computer.FileSystem.GetFileInfo(FileDialog.FileName)
@@ -57,10 +60,6 @@ Public Class FuncsTXT
                         FIN.mdiPath.Text = directoryName
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-
-                        ' The stream type is PlainText, not UnicodePlainText; FuncsUniTXT reads
-                        ' Unicode files.
-                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.PlainText)
                     End If
                 End With
             Catch ex As Exception
@@ -137,7 +136,7 @@ Public Class FuncsTXT
                         txtDisplay.Modified = False
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = System.IO.Path.GetFileName(SaveFileDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(SaveFileDialog.FileName)
                         End
                     End If
                 End With
@@ -166,7 +165,7 @@ Public Class FuncsTXT
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
                     End If
                 End With
             Catch ex As Exception
@@ -196,7 +195,7 @@ Public Class FuncsTXT
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
                     End If
                 End With
             Catch ex As Exception

@@ -44,10 +44,13 @@ Public Class FuncsUniTXT
                     .Multiselect = False
 
                     If (.ShowDialog() = DialogResult.OK) Then
+                        ' UnicodePlainText reads the file as Unicode text. FuncsTXT loads the same
+                        ' way with PlainText.
+                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.UnicodePlainText)
                         Tordalor.Notepad.DocumentPath = .FileName
                         ' SafeFileName is the bare file name, for example "notes.txt" from
                         ' "D:\work\notes.txt".
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = FileDialog.SafeFileName
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = FileDialog.SafeFileName
                         Tordalor.Notepad.mruList.AddItem(FileDialog.FileName)
                         FIN.FullPath.Text = FileDialog.FileName
                         Dim openedFileInfo As FileInfo = My.Computer.FileSystem.GetFileInfo(FileDialog.FileName)
@@ -56,10 +59,6 @@ Public Class FuncsUniTXT
                         FIN.mdiPath.Text = directoryName
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-
-                        ' UnicodePlainText reads the file as Unicode text. FuncsTXT loads the same
-                        ' way with PlainText.
-                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.UnicodePlainText)
                     End If
                 End With
             Catch ex As Exception
@@ -135,7 +134,7 @@ Public Class FuncsUniTXT
                         txtDisplay.Modified = False
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = System.IO.Path.GetFileName(SaveFileDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(SaveFileDialog.FileName)
                         End
                     End If
                 End With
@@ -165,7 +164,7 @@ Public Class FuncsUniTXT
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
                     End If
                 End With
             Catch ex As Exception
@@ -195,7 +194,7 @@ Public Class FuncsUniTXT
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.GetForm.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
                     End If
                 End With
             Catch ex As Exception

@@ -362,7 +362,6 @@ Partial Class Notepad
         Me.SuggestPhoneticallyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.IgnoreWordsWithDigitsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.IgnoreHtmlToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.InsertImageMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.iOpen = New System.Windows.Forms.ToolStripButton
         Me.iLargerFont = New System.Windows.Forms.ToolStripButton
         Me.iSmallerFont = New System.Windows.Forms.ToolStripButton
@@ -566,6 +565,52 @@ Partial Class Notepad
         Me.localizedItem145 = New System.Windows.Forms.ToolStripMenuItem
         Me.localizedItem146 = New System.Windows.Forms.ToolStripMenuItem
         Me.localizedItem147 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ClearClipboardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RemoveEmptyLinesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SplitWordsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.GoToStartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.GoToMiddleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.GoToEndToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RestoreViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ZoomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DetectUrlsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AcceptsTabsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EnableAutoWordSelectionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ShowSelectionMarginToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CursorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ActivatedToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.DeactivateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SaveSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.BulletIndentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TwoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ThreeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FoudToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FiveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SixToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AboveButton = New System.Windows.Forms.ToolStripButton
+        Me.TimeDateMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertDateTimeMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertTodayMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertTimeMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertDateMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewLineMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InsertImageMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NoWrapOption1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.NoWrapOption2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CharCountMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LineCountMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AlwaysOnTopMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TextColorMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HighlightColorMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AlignLeftMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AlignCenterMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AlignRightMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LanguageEditorMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.WordWrapButton = New System.Windows.Forms.ToolStripButton
+        Me.AlwaysOnTopButton = New System.Windows.Forms.ToolStripButton
+        Me.TextColorButton = New System.Windows.Forms.ToolStripButton
+        Me.FontButton = New System.Windows.Forms.ToolStripButton
         Me.EditorContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.menuLanguage = New System.Windows.Forms.ToolStripMenuItem
         Me.LanguageItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -3419,6 +3464,292 @@ Partial Class Notepad
         Me.viewListToolStripMenuItem.Name = "viewListToolStripMenuItem"
         Me.viewListToolStripMenuItem.Text = "View List"
         Me.menuSearch.DropDownItems.Add(Me.viewListToolStripMenuItem)
+        'ClearClipboardToolStripMenuItem
+        '
+        Me.ClearClipboardToolStripMenuItem.Name = "ClearClipboardToolStripMenuItem"
+        Me.ClearClipboardToolStripMenuItem.Text = "C&lear Clipboard"
+        Me.menuEdit.DropDownItems.Add(Me.ClearClipboardToolStripMenuItem)
+        '
+        'RemoveEmptyLinesToolStripMenuItem
+        '
+        Me.RemoveEmptyLinesToolStripMenuItem.Name = "RemoveEmptyLinesToolStripMenuItem"
+        Me.RemoveEmptyLinesToolStripMenuItem.Text = "Remove &Empty Lines"
+        Me.menuEdit.DropDownItems.Add(Me.RemoveEmptyLinesToolStripMenuItem)
+        '
+        'SplitWordsToolStripMenuItem
+        '
+        Me.SplitWordsToolStripMenuItem.Name = "SplitWordsToolStripMenuItem"
+        Me.SplitWordsToolStripMenuItem.Text = "S&plit Words"
+        Me.menuEdit.DropDownItems.Add(Me.SplitWordsToolStripMenuItem)
+        '
+        'GoToStartToolStripMenuItem
+        '
+        Me.GoToStartToolStripMenuItem.Name = "GoToStartToolStripMenuItem"
+        Me.GoToStartToolStripMenuItem.Text = "Go To &Start"
+        Me.menuEdit.DropDownItems.Add(Me.GoToStartToolStripMenuItem)
+        '
+        'GoToMiddleToolStripMenuItem
+        '
+        Me.GoToMiddleToolStripMenuItem.Name = "GoToMiddleToolStripMenuItem"
+        Me.GoToMiddleToolStripMenuItem.Text = "Go To &Middle"
+        Me.menuEdit.DropDownItems.Add(Me.GoToMiddleToolStripMenuItem)
+        '
+        'GoToEndToolStripMenuItem
+        '
+        Me.GoToEndToolStripMenuItem.Name = "GoToEndToolStripMenuItem"
+        Me.GoToEndToolStripMenuItem.Text = "Go To E&nd"
+        Me.menuEdit.DropDownItems.Add(Me.GoToEndToolStripMenuItem)
+        '
+        'RestoreViewToolStripMenuItem
+        '
+        Me.RestoreViewToolStripMenuItem.Name = "RestoreViewToolStripMenuItem"
+        Me.RestoreViewToolStripMenuItem.Text = "Restore &View"
+        Me.menuSearch.DropDownItems.Add(Me.RestoreViewToolStripMenuItem)
+        '
+        'ZoomToolStripMenuItem
+        '
+        Me.ZoomToolStripMenuItem.Name = "ZoomToolStripMenuItem"
+        Me.ZoomToolStripMenuItem.Text = "&Zoom..."
+        Me.menuSearch.DropDownItems.Add(Me.ZoomToolStripMenuItem)
+        '
+        'DetectUrlsToolStripMenuItem
+        '
+        Me.DetectUrlsToolStripMenuItem.Checked = True
+        Me.DetectUrlsToolStripMenuItem.CheckOnClick = True
+        Me.DetectUrlsToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.DetectUrlsToolStripMenuItem.Name = "DetectUrlsToolStripMenuItem"
+        Me.DetectUrlsToolStripMenuItem.Text = "Detect &URLs"
+        Me.menuTools.DropDownItems.Add(Me.DetectUrlsToolStripMenuItem)
+        '
+        'AcceptsTabsToolStripMenuItem
+        '
+        Me.AcceptsTabsToolStripMenuItem.CheckOnClick = True
+        Me.AcceptsTabsToolStripMenuItem.Name = "AcceptsTabsToolStripMenuItem"
+        Me.AcceptsTabsToolStripMenuItem.Text = "Accepts &Tabs"
+        Me.menuTools.DropDownItems.Add(Me.AcceptsTabsToolStripMenuItem)
+        '
+        'EnableAutoWordSelectionToolStripMenuItem
+        '
+        Me.EnableAutoWordSelectionToolStripMenuItem.CheckOnClick = True
+        Me.EnableAutoWordSelectionToolStripMenuItem.Name = "EnableAutoWordSelectionToolStripMenuItem"
+        Me.EnableAutoWordSelectionToolStripMenuItem.Text = "Enable Auto &Word Selection"
+        Me.menuTools.DropDownItems.Add(Me.EnableAutoWordSelectionToolStripMenuItem)
+        '
+        'ShowSelectionMarginToolStripMenuItem
+        '
+        Me.ShowSelectionMarginToolStripMenuItem.CheckOnClick = True
+        Me.ShowSelectionMarginToolStripMenuItem.Name = "ShowSelectionMarginToolStripMenuItem"
+        Me.ShowSelectionMarginToolStripMenuItem.Text = "Show Selection &Margin"
+        Me.menuTools.DropDownItems.Add(Me.ShowSelectionMarginToolStripMenuItem)
+        '
+        'CursorToolStripMenuItem
+        '
+        Me.CursorToolStripMenuItem.Name = "CursorToolStripMenuItem"
+        Me.CursorToolStripMenuItem.Text = "&Cursor"
+        Me.menuTools.DropDownItems.Add(Me.CursorToolStripMenuItem)
+        '
+        'ActivatedToolStripMenuItem1
+        '
+        Me.ActivatedToolStripMenuItem1.Checked = True
+        Me.ActivatedToolStripMenuItem1.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.ActivatedToolStripMenuItem1.Name = "ActivatedToolStripMenuItem1"
+        Me.ActivatedToolStripMenuItem1.Text = "&Activated"
+        Me.CursorToolStripMenuItem.DropDownItems.Add(Me.ActivatedToolStripMenuItem1)
+        '
+        'DeactivateToolStripMenuItem
+        '
+        Me.DeactivateToolStripMenuItem.Name = "DeactivateToolStripMenuItem"
+        Me.DeactivateToolStripMenuItem.Text = "&Deactivate"
+        Me.CursorToolStripMenuItem.DropDownItems.Add(Me.DeactivateToolStripMenuItem)
+        '
+        'SaveSettingsToolStripMenuItem
+        '
+        Me.SaveSettingsToolStripMenuItem.Name = "SaveSettingsToolStripMenuItem"
+        Me.SaveSettingsToolStripMenuItem.Text = "&Save Settings"
+        Me.menuTools.DropDownItems.Add(Me.SaveSettingsToolStripMenuItem)
+        '
+        'BulletIndentToolStripMenuItem
+        '
+        Me.BulletIndentToolStripMenuItem.Name = "BulletIndentToolStripMenuItem"
+        Me.BulletIndentToolStripMenuItem.Text = "Bullet &Indent"
+        Me.menuFormat.DropDownItems.Add(Me.BulletIndentToolStripMenuItem)
+        '
+        'OneToolStripMenuItem
+        '
+        Me.OneToolStripMenuItem.Checked = True
+        Me.OneToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.OneToolStripMenuItem.Name = "OneToolStripMenuItem"
+        Me.OneToolStripMenuItem.Text = "&One"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.OneToolStripMenuItem)
+        '
+        'TwoToolStripMenuItem
+        '
+        Me.TwoToolStripMenuItem.Name = "TwoToolStripMenuItem"
+        Me.TwoToolStripMenuItem.Text = "&Two"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.TwoToolStripMenuItem)
+        '
+        'ThreeToolStripMenuItem
+        '
+        Me.ThreeToolStripMenuItem.Name = "ThreeToolStripMenuItem"
+        Me.ThreeToolStripMenuItem.Text = "T&hree"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.ThreeToolStripMenuItem)
+        '
+        'FoudToolStripMenuItem
+        '
+        Me.FoudToolStripMenuItem.Name = "FoudToolStripMenuItem"
+        Me.FoudToolStripMenuItem.Text = "&Four"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.FoudToolStripMenuItem)
+        '
+        'FiveToolStripMenuItem
+        '
+        Me.FiveToolStripMenuItem.Name = "FiveToolStripMenuItem"
+        Me.FiveToolStripMenuItem.Text = "Fi&ve"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.FiveToolStripMenuItem)
+        '
+        'SixToolStripMenuItem
+        '
+        Me.SixToolStripMenuItem.Name = "SixToolStripMenuItem"
+        Me.SixToolStripMenuItem.Text = "&Six"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.SixToolStripMenuItem)
+        '
+        'AboveButton
+        '
+        Me.AboveButton.Name = "AboveButton"
+        Me.AboveButton.Text = "Above"
+        Me.statusStripTopPanel.Items.Add(Me.AboveButton)
+        'TimeDateMenuItem
+        '
+        Me.TimeDateMenuItem.Name = "TimeDateMenuItem"
+        Me.TimeDateMenuItem.Text = "Time and &Date..."
+        Me.itmRow.DropDownItems.Add(Me.TimeDateMenuItem)
+        '
+        'InsertDateTimeMenuItem
+        '
+        Me.InsertDateTimeMenuItem.Name = "InsertDateTimeMenuItem"
+        Me.InsertDateTimeMenuItem.Text = "Insert Date and Time"
+        Me.itmRow.DropDownItems.Add(Me.InsertDateTimeMenuItem)
+        '
+        'InsertTodayMenuItem
+        '
+        Me.InsertTodayMenuItem.Name = "InsertTodayMenuItem"
+        Me.InsertTodayMenuItem.Text = "Insert Today"
+        Me.itmRow.DropDownItems.Add(Me.InsertTodayMenuItem)
+        '
+        'InsertTimeMenuItem
+        '
+        Me.InsertTimeMenuItem.Name = "InsertTimeMenuItem"
+        Me.InsertTimeMenuItem.Text = "Insert Time"
+        Me.itmRow.DropDownItems.Add(Me.InsertTimeMenuItem)
+        '
+        'InsertDateMenuItem
+        '
+        Me.InsertDateMenuItem.Name = "InsertDateMenuItem"
+        Me.InsertDateMenuItem.Text = "Insert Date"
+        Me.itmRow.DropDownItems.Add(Me.InsertDateMenuItem)
+        '
+        'NewLineMenuItem
+        '
+        Me.NewLineMenuItem.Name = "NewLineMenuItem"
+        Me.NewLineMenuItem.Text = "New Line"
+        Me.itmRow.DropDownItems.Add(Me.NewLineMenuItem)
+        '
+        'InsertImageMenuItem
+        '
+        Me.InsertImageMenuItem.Name = "InsertImageMenuItem"
+        Me.InsertImageMenuItem.Text = "Insert &Image..."
+        Me.itmRow.DropDownItems.Add(Me.InsertImageMenuItem)
+        '
+        'NoWrapOption1
+        '
+        Me.NoWrapOption1.Name = "NoWrapOption1"
+        Me.NoWrapOption1.Text = "No Wrap Option 1"
+        Me.menuEdit.DropDownItems.Add(Me.NoWrapOption1)
+        '
+        'NoWrapOption2
+        '
+        Me.NoWrapOption2.Name = "NoWrapOption2"
+        Me.NoWrapOption2.Text = "No Wrap Option 2"
+        Me.menuEdit.DropDownItems.Add(Me.NoWrapOption2)
+        '
+        'CharCountMenuItem
+        '
+        Me.CharCountMenuItem.Name = "CharCountMenuItem"
+        Me.CharCountMenuItem.Text = "&Character Count"
+        Me.menuEdit.DropDownItems.Add(Me.CharCountMenuItem)
+        '
+        'LineCountMenuItem
+        '
+        Me.LineCountMenuItem.Name = "LineCountMenuItem"
+        Me.LineCountMenuItem.Text = "&Line Count"
+        Me.menuEdit.DropDownItems.Add(Me.LineCountMenuItem)
+        '
+        'AlwaysOnTopMenuItem
+        '
+        Me.AlwaysOnTopMenuItem.CheckOnClick = True
+        Me.AlwaysOnTopMenuItem.Name = "AlwaysOnTopMenuItem"
+        Me.AlwaysOnTopMenuItem.Text = "Always on &Top"
+        Me.menuSearch.DropDownItems.Add(Me.AlwaysOnTopMenuItem)
+        '
+        'TextColorMenuItem
+        '
+        Me.TextColorMenuItem.Name = "TextColorMenuItem"
+        Me.TextColorMenuItem.Text = "Text &Color..."
+        Me.menuFormat.DropDownItems.Add(Me.TextColorMenuItem)
+        '
+        'HighlightColorMenuItem
+        '
+        Me.HighlightColorMenuItem.Name = "HighlightColorMenuItem"
+        Me.HighlightColorMenuItem.Text = "&Highlight Color..."
+        Me.menuFormat.DropDownItems.Add(Me.HighlightColorMenuItem)
+        '
+        'AlignLeftMenuItem
+        '
+        Me.AlignLeftMenuItem.Name = "AlignLeftMenuItem"
+        Me.AlignLeftMenuItem.Text = "Align &Left"
+        Me.menuFormat.DropDownItems.Add(Me.AlignLeftMenuItem)
+        '
+        'AlignCenterMenuItem
+        '
+        Me.AlignCenterMenuItem.Name = "AlignCenterMenuItem"
+        Me.AlignCenterMenuItem.Text = "Align C&enter"
+        Me.menuFormat.DropDownItems.Add(Me.AlignCenterMenuItem)
+        '
+        'AlignRightMenuItem
+        '
+        Me.AlignRightMenuItem.Name = "AlignRightMenuItem"
+        Me.AlignRightMenuItem.Text = "Align &Right"
+        Me.menuFormat.DropDownItems.Add(Me.AlignRightMenuItem)
+        '
+        'LanguageEditorMenuItem
+        '
+        Me.LanguageEditorMenuItem.Name = "LanguageEditorMenuItem"
+        Me.LanguageEditorMenuItem.Text = "&Language Editor"
+        Me.menuTools.DropDownItems.Add(Me.LanguageEditorMenuItem)
+        '
+        'WordWrapButton
+        '
+        Me.WordWrapButton.Name = "WordWrapButton"
+        Me.WordWrapButton.Text = "Word Wrap"
+        Me.statusStripTopPanel.Items.Add(Me.WordWrapButton)
+        '
+        'AlwaysOnTopButton
+        '
+        Me.AlwaysOnTopButton.CheckOnClick = True
+        Me.AlwaysOnTopButton.Name = "AlwaysOnTopButton"
+        Me.AlwaysOnTopButton.Text = "Always on Top"
+        Me.statusStripTopPanel.Items.Add(Me.AlwaysOnTopButton)
+        '
+        'TextColorButton
+        '
+        Me.TextColorButton.Name = "TextColorButton"
+        Me.TextColorButton.Text = "Text Color"
+        Me.statusStripTopPanel.Items.Add(Me.TextColorButton)
+        '
+        'FontButton
+        '
+        Me.FontButton.Name = "FontButton"
+        Me.FontButton.Text = "Font"
+        Me.statusStripTopPanel.Items.Add(Me.FontButton)
         '
         'DuplicateLineToolStripMenuItem
         '
@@ -3578,12 +3909,6 @@ Partial Class Notepad
         Me.IgnoreHtmlToolStripMenuItem.Name = "IgnoreHtmlToolStripMenuItem"
         Me.IgnoreHtmlToolStripMenuItem.Text = "Ignore HTML"
         Me.itmSpellingCheck.DropDownItems.Add(Me.IgnoreHtmlToolStripMenuItem)
-        '
-        'InsertImageMenuItem
-        '
-        Me.InsertImageMenuItem.Name = "InsertImageMenuItem"
-        Me.InsertImageMenuItem.Text = "Insert &Image..."
-        Me.itmRow.DropDownItems.Add(Me.InsertImageMenuItem)
         '
         'iOpen
         '
@@ -4266,6 +4591,52 @@ Partial Class Notepad
     Friend WithEvents localizedItem145 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents localizedItem146 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents localizedItem147 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearClipboardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveEmptyLinesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitWordsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoToStartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoToMiddleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoToEndToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RestoreViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZoomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DetectUrlsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcceptsTabsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnableAutoWordSelectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowSelectionMarginToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CursorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ActivatedToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeactivateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BulletIndentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TwoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThreeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FoudToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FiveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboveButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TimeDateMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertDateTimeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertTodayMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertTimeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertDateMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewLineMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertImageMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoWrapOption1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoWrapOption2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CharCountMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LineCountMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlwaysOnTopMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextColorMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HighlightColorMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignLeftMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignCenterMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlignRightMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanguageEditorMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WordWrapButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AlwaysOnTopButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TextColorButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FontButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents DuplicateLineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelectLineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyFindText As System.Windows.Forms.ToolStripMenuItem
@@ -4292,7 +4663,6 @@ Partial Class Notepad
     Friend WithEvents SuggestPhoneticallyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IgnoreWordsWithDigitsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IgnoreHtmlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents InsertImageMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents iOpen As System.Windows.Forms.ToolStripButton
     Friend WithEvents iLargerFont As System.Windows.Forms.ToolStripButton
     Friend WithEvents iSmallerFont As System.Windows.Forms.ToolStripButton

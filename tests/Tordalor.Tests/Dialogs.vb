@@ -33,16 +33,20 @@ Public Class Dialogs
             poller.Stop()
             Return
         End If
-        For Each f As Form In Application.OpenForms
+        ' The last modal form opened is the one on top.
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse()
             If f.Modal AndAlso f.Visible Then
-                Dim a = pending.Dequeue()
+                Dim a = pending.Peek()
+                Dim button = FindControl(Of Button)(f, Function(b) Answers(a.Result).Contains(b.Text.Replace("&", "")))
+                ' A dialog whose buttons are not shown yet is answered at the next tick.
+                If button IsNot Nothing AndAlso Not button.CanSelect Then Return
+                pending.Dequeue()
                 Seen.Add(f.Text)
                 If a.Typed IsNot Nothing Then
                     Dim box As Control = FindControl(Of ComboBox)(f, Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                     If box Is Nothing Then box = FindControl(Of TextBox)(f, Function(c) True)
                     box.Text = a.Typed
                 End If
-                Dim button = FindControl(Of Button)(f, Function(b) Answers(a.Result).Contains(b.Text.Replace("&", "")))
                 If button IsNot Nothing Then button.PerformClick() Else f.DialogResult = a.Result
                 Return
             End If
