@@ -215,7 +215,7 @@ Partial Public Class Notepad
         End If
         ' These handlers are attached once per Load call. Running Load again would attach them a
         ' second time.
-        'AddHandler TEXT_edit.DragEnter, AddressOf Me.RichText_DragEnter
+        AddHandler TEXT_edit.DragEnter, AddressOf Me.RichText_DragEnter
         AddHandler TEXT_edit.DragDrop, AddressOf Me.FileDragDrop
 
         Dim lvi As System.Windows.Forms.ListViewItem
