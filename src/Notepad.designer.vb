@@ -4490,6 +4490,200 @@ Partial Class Notepad
         '
         Me.ToolStripContentPanel1.Size = New System.Drawing.Size(8, 0)
         '
+        'TextItem1 ... TextItem191: Notepad.8.vb's names for the controls Notepad.7.vb captions, in the same order
+        '
+        Me.TextItem1 = Me.creatorToolStripMenuItem
+        Me.TextItem2 = Me.dateCreatedToolStripMenuItem
+        Me.TextItem3 = Me.copyrightToolStripMenuItem
+        Me.TextItem4 = Me.TradeMarkToolStripMenuItem
+        Me.TextItem5 = Me.microsoftToolStripMenuItem
+        Me.TextItem6 = Me.versionMicrosoftToolStripMenuItem
+        Me.TextItem7 = Me.licenseTypeToolStripMenuItem
+        Me.TextItem8 = Me.litiationTypeToolStripMenuItem
+        Me.TextItem9 = Me.extenisionsToolStripMenuItem
+        Me.TextItem10 = Me.legalNoticeToolStripMenuItem
+        Me.TextItem11 = Me.licenseToolStripMenuItem
+        Me.TextItem12 = Me.privacyToolStripMenuItem
+        Me.TextItem13 = Me.legalToolStripMenuItem
+        Me.TextItem14 = Me.visualeVikonToolStripMenuItem
+        Me.TextItem15 = Me.newFileTemplateToolStripMenuItem
+        Me.TextItem16 = Me.debugTextBox
+        Me.TextItem17 = Me.debugCheckBox
+        Me.TextItem18 = Me.batchModeTermsTextBox
+        Me.TextItem19 = Me.cleanUpToolStripMenuItem
+        Me.TextItem20 = Me.languagesToolStripMenuItem
+        Me.TextItem21 = Me.iGLangToolStripMenuItem
+        Me.TextItem22 = Me.dLangToolStripMenuItem
+        Me.TextItem23 = Me.cLangToolStripMenuItem
+        Me.TextItem24 = Me.languagesToolStripMenuItem1
+        Me.TextItem25 = Me.webDeveloperToolStripMenuItem
+        Me.TextItem26 = Me.rToolStripMenuItem
+        Me.TextItem27 = Me.basicToolStripMenuItem
+        Me.TextItem28 = Me.domToolStripMenuItem
+        Me.TextItem29 = Me.adaToolStripMenuItem
+        Me.TextItem30 = Me.polyFileToolStripMenuItem
+        Me.TextItem31 = Me.oBJToolStripMenuItem
+        Me.TextItem32 = Me.mD2ToolStripMenuItem
+        Me.TextItem33 = Me.sTLToolStripMenuItem
+        Me.TextItem34 = Me.machTextToolStripMenuItem
+        Me.TextItem35 = Me.messageQToolStripMenuItem
+        Me.TextItem36 = Me.systemCToolStripMenuItem
+        Me.TextItem37 = Me.cSVToolStripMenuItem
+        Me.TextItem38 = Me.encoingToolStripMenuItem
+        Me.TextItem39 = Me.ePubToolStripMenuItem
+        Me.TextItem40 = Me.dOCXToolStripMenuItem
+        Me.TextItem41 = Me.rELAXToolStripMenuItem
+        Me.TextItem42 = Me.pSTToolStripMenuItem
+        Me.TextItem43 = Me.keepSMCAsToolStripMenuItem
+        Me.TextItem44 = Me.stringTypeToolStripMenuItem
+        Me.TextItem45 = Me.viewBufferToolStripMenuItem
+        Me.TextItem46 = Me.viewListToolStripMenuItem
+        Me.TextItem47 = Me.localizedItem1
+        Me.TextItem48 = Me.localizedItem2
+        Me.TextItem49 = Me.localizedItem3
+        Me.TextItem50 = Me.localizedItem4
+        Me.TextItem51 = Me.localizedItem5
+        Me.TextItem52 = Me.localizedItem6
+        Me.TextItem53 = Me.localizedItem7
+        Me.TextItem54 = Me.localizedItem8
+        Me.TextItem55 = Me.localizedItem9
+        Me.TextItem56 = Me.localizedItem10
+        Me.TextItem57 = Me.localizedItem11
+        Me.TextItem58 = Me.localizedItem12
+        Me.TextItem59 = Me.localizedItem13
+        Me.TextItem60 = Me.localizedItem14
+        Me.TextItem61 = Me.localizedItem15
+        Me.TextItem62 = Me.localizedItem16
+        Me.TextItem63 = Me.localizedItem17
+        Me.TextItem64 = Me.localizedItem18
+        Me.TextItem65 = Me.localizedItem19
+        Me.TextItem66 = Me.localizedItem20
+        Me.TextItem67 = Me.localizedItem21
+        Me.TextItem68 = Me.localizedItem22
+        Me.TextItem69 = Me.localizedItem23
+        Me.TextItem70 = Me.localizedItem24
+        Me.TextItem71 = Me.localizedItem25
+        Me.TextItem72 = Me.localizedItem26
+        Me.TextItem73 = Me.localizedItem27
+        Me.TextItem74 = Me.localizedItem28
+        Me.TextItem75 = Me.localizedItem29
+        Me.TextItem76 = Me.localizedItem30
+        Me.TextItem77 = Me.localizedItem31
+        Me.TextItem78 = Me.localizedItem32
+        Me.TextItem79 = Me.localizedItem33
+        Me.TextItem80 = Me.localizedItem34
+        Me.TextItem81 = Me.localizedItem35
+        Me.TextItem82 = Me.localizedItem36
+        Me.TextItem83 = Me.localizedItem37
+        Me.TextItem84 = Me.localizedItem38
+        Me.TextItem85 = Me.localizedItem39
+        Me.TextItem86 = Me.localizedItem40
+        Me.TextItem87 = Me.localizedItem41
+        Me.TextItem88 = Me.localizedItem42
+        Me.TextItem89 = Me.localizedItem43
+        Me.TextItem90 = Me.localizedItem44
+        Me.TextItem91 = Me.localizedItem45
+        Me.TextItem92 = Me.localizedItem46
+        Me.TextItem93 = Me.localizedItem47
+        Me.TextItem94 = Me.localizedItem48
+        Me.TextItem95 = Me.localizedItem49
+        Me.TextItem96 = Me.localizedItem50
+        Me.TextItem97 = Me.localizedItem51
+        Me.TextItem98 = Me.localizedItem52
+        Me.TextItem99 = Me.localizedItem53
+        Me.TextItem100 = Me.localizedItem54
+        Me.TextItem101 = Me.localizedItem55
+        Me.TextItem102 = Me.localizedItem56
+        Me.TextItem103 = Me.localizedItem57
+        Me.TextItem104 = Me.localizedItem58
+        Me.TextItem105 = Me.localizedItem59
+        Me.TextItem106 = Me.localizedItem60
+        Me.TextItem107 = Me.localizedItem61
+        Me.TextItem108 = Me.localizedItem62
+        Me.TextItem109 = Me.localizedItem63
+        Me.TextItem110 = Me.localizedItem64
+        Me.TextItem111 = Me.localizedItem65
+        Me.TextItem112 = Me.localizedItem66
+        Me.TextItem113 = Me.localizedItem67
+        Me.TextItem114 = Me.localizedItem68
+        Me.TextItem115 = Me.localizedItem69
+        Me.TextItem116 = Me.localizedItem70
+        Me.TextItem117 = Me.localizedItem71
+        Me.TextItem118 = Me.localizedItem72
+        Me.TextItem119 = Me.localizedItem73
+        Me.TextItem120 = Me.localizedItem74
+        Me.TextItem121 = Me.localizedItem75
+        Me.TextItem122 = Me.localizedItem76
+        Me.TextItem123 = Me.localizedItem77
+        Me.TextItem124 = Me.localizedItem78
+        Me.TextItem125 = Me.localizedItem79
+        Me.TextItem126 = Me.localizedItem80
+        Me.TextItem127 = Me.localizedItem81
+        Me.TextItem128 = Me.localizedItem82
+        Me.TextItem129 = Me.localizedItem83
+        Me.TextItem130 = Me.localizedItem84
+        Me.TextItem131 = Me.localizedItem85
+        Me.TextItem132 = Me.localizedItem86
+        Me.TextItem133 = Me.localizedItem87
+        Me.TextItem134 = Me.localizedItem88
+        Me.TextItem135 = Me.localizedItem89
+        Me.TextItem136 = Me.localizedItem90
+        Me.TextItem137 = Me.localizedItem91
+        Me.TextItem138 = Me.localizedItem92
+        Me.TextItem139 = Me.localizedItem93
+        Me.TextItem140 = Me.localizedItem94
+        Me.TextItem141 = Me.localizedItem95
+        Me.TextItem142 = Me.localizedItem96
+        Me.TextItem143 = Me.localizedItem97
+        Me.TextItem144 = Me.localizedItem98
+        Me.TextItem145 = Me.localizedItem99
+        Me.TextItem146 = Me.localizedItem100
+        Me.TextItem147 = Me.localizedItem101
+        Me.TextItem148 = Me.localizedItem102
+        Me.TextItem149 = Me.localizedItem103
+        Me.TextItem150 = Me.localizedItem104
+        Me.TextItem151 = Me.localizedItem105
+        Me.TextItem152 = Me.localizedItem106
+        Me.TextItem153 = Me.localizedItem107
+        Me.TextItem154 = Me.localizedItem108
+        Me.TextItem155 = Me.localizedItem109
+        Me.TextItem156 = Me.localizedItem110
+        Me.TextItem157 = Me.localizedItem111
+        Me.TextItem158 = Me.localizedItem112
+        Me.TextItem159 = Me.localizedItem113
+        Me.TextItem160 = Me.localizedItem114
+        Me.TextItem161 = Me.localizedItem115
+        Me.TextItem162 = Me.localizedItem116
+        Me.TextItem163 = Me.localizedItem117
+        Me.TextItem164 = Me.localizedItem118
+        Me.TextItem165 = Me.localizedItem119
+        Me.TextItem166 = Me.localizedItem120
+        Me.TextItem167 = Me.localizedItem121
+        Me.TextItem168 = Me.localizedItem122
+        Me.TextItem169 = Me.localizedItem123
+        Me.TextItem170 = Me.localizedItem124
+        Me.TextItem171 = Me.localizedItem125
+        Me.TextItem172 = Me.localizedItem126
+        Me.TextItem173 = Me.localizedItem127
+        Me.TextItem174 = Me.localizedItem130
+        Me.TextItem175 = Me.localizedItem131
+        Me.TextItem176 = Me.localizedItem132
+        Me.TextItem177 = Me.localizedItem133
+        Me.TextItem178 = Me.localizedItem134
+        Me.TextItem179 = Me.localizedItem135
+        Me.TextItem180 = Me.localizedItem136
+        Me.TextItem181 = Me.localizedItem137
+        Me.TextItem182 = Me.localizedItem138
+        Me.TextItem183 = Me.localizedItem139
+        Me.TextItem184 = Me.localizedItem140
+        Me.TextItem185 = Me.localizedItem141
+        Me.TextItem186 = Me.localizedItem142
+        Me.TextItem187 = Me.localizedItem143
+        Me.TextItem188 = Me.localizedItem144
+        Me.TextItem189 = Me.localizedItem145
+        Me.TextItem190 = Me.localizedItem146
+        Me.TextItem191 = Me.localizedItem147
+        '
         'Notepad
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -5222,6 +5416,197 @@ Partial Class Notepad
     Friend WithEvents iNumber As System.Windows.Forms.ToolStripButton
     Friend WithEvents iSpecialCharacter As System.Windows.Forms.ToolStripButton
     Friend WithEvents VerticalRuler As Lyquidity.UtilityLibrary.Controls.RulerControl
+    Friend TextItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem16 As System.Windows.Forms.TextBox
+    Friend TextItem17 As System.Windows.Forms.CheckBox
+    Friend TextItem18 As System.Windows.Forms.TextBox
+    Friend TextItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem28 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem29 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem30 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem32 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem33 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem34 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem35 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem36 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem37 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem38 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem39 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem40 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem41 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem42 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem43 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem44 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem45 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem46 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem47 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem48 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem49 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem50 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem51 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem52 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem53 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem54 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem55 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem56 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem57 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem58 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem59 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem60 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem61 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem62 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem63 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem64 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem65 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem66 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem67 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem68 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem69 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem70 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem71 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem72 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem73 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem74 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem75 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem76 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem77 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem78 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem79 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem80 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem81 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem82 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem83 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem84 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem85 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem86 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem87 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem88 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem89 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem90 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem91 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem92 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem93 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem94 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem95 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem96 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem97 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem98 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem99 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem100 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem101 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem102 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem103 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem104 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem105 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem106 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem107 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem108 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem109 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem110 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem111 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem112 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem113 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem114 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem115 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem116 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem117 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem118 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem119 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem120 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem121 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem122 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem123 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem124 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem125 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem126 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem127 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem128 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem129 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem130 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem131 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem132 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem133 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem134 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem135 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem136 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem137 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem138 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem139 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem140 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem141 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem142 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem143 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem144 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem145 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem146 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem147 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem148 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem149 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem150 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem151 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem152 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem153 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem154 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem155 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem156 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem157 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem158 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem159 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem160 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem161 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem162 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem163 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem164 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem165 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem166 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem167 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem168 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem169 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem170 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem171 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem172 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem173 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem174 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem175 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem176 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem177 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem178 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem179 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem180 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem181 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem182 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem183 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem184 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem185 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem186 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem187 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem188 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem189 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem190 As System.Windows.Forms.ToolStripMenuItem
+    Friend TextItem191 As System.Windows.Forms.ToolStripMenuItem
     Private Const menuItemWidth As Integer = 250
     Private Const menuSeparatorWidth As Integer = 187
 End Class
