@@ -329,7 +329,7 @@ Partial Public Class Notepad
     End Sub
 
     Private Sub PrintPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintPreviewButton.Click
-        'printPreview()
+        showPrintPreview()
         Dim lvi As System.Windows.Forms.ListViewItem
         lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120168))
         lvi.SubItems.Add(CType(DateTime.Now, String))

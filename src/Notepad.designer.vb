@@ -336,6 +336,38 @@ Partial Class Notepad
         Me.ToolStripVert = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripPanel4 = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripContentPanel1 = New System.Windows.Forms.ToolStripContentPanel
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ReplaceAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TextColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.BackgroundColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PagePreview = New System.Windows.Forms.ToolStripMenuItem
+        Me.SaveSettingsOnCloseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LinesCountToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ReadWriteTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelectionColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelectionBackColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpeakSelectionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpellCheckSelectionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TranslateSelectionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HyperLinkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LowerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.UpperToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TitleCaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LineasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ParagraphToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SentenceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LetterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CharacterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelectionTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FramesPanel = New System.Windows.Forms.FlowLayoutPanel
+        Me.QuickAccessFrame = New System.Windows.Forms.GroupBox
+        Me.AccessibilityFrame = New System.Windows.Forms.GroupBox
+        Me.TextFrame = New System.Windows.Forms.GroupBox
+        Me.FormatFrame = New System.Windows.Forms.GroupBox
+        Me.DateFrame = New System.Windows.Forms.GroupBox
+        Me.ColorFrame = New System.Windows.Forms.GroupBox
+        Me.InfoFrame = New System.Windows.Forms.GroupBox
+        Me.RadButton7 = New System.Windows.Forms.Button
         Me.creatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.dateCreatedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.copyrightToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -3560,6 +3592,214 @@ Partial Class Notepad
         Me.AboveButton.Text = "Above"
         Me.statusStripTopPanel.Items.Add(Me.AboveButton)
         '
+        'AboutToolStripMenuItem
+        '
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.Text = "&About"
+        Me.menuHelp.DropDownItems.Add(Me.AboutToolStripMenuItem)
+        '
+        'ReplaceAllToolStripMenuItem
+        '
+        Me.ReplaceAllToolStripMenuItem.Name = "ReplaceAllToolStripMenuItem"
+        Me.ReplaceAllToolStripMenuItem.Text = "Replace &All"
+        Me.menuEdit.DropDownItems.Add(Me.ReplaceAllToolStripMenuItem)
+        '
+        'TextColorToolStripMenuItem
+        '
+        Me.TextColorToolStripMenuItem.Name = "TextColorToolStripMenuItem"
+        Me.TextColorToolStripMenuItem.Text = "Text Color"
+        Me.menuFormat.DropDownItems.Add(Me.TextColorToolStripMenuItem)
+        '
+        'BackgroundColorToolStripMenuItem
+        '
+        Me.BackgroundColorToolStripMenuItem.Name = "BackgroundColorToolStripMenuItem"
+        Me.BackgroundColorToolStripMenuItem.Text = "Background Color"
+        Me.menuFormat.DropDownItems.Add(Me.BackgroundColorToolStripMenuItem)
+        '
+        'PagePreview
+        '
+        Me.PagePreview.Name = "PagePreview"
+        Me.PagePreview.Text = "Page Preview"
+        Me.itmFile.DropDownItems.Add(Me.PagePreview)
+        '
+        'SaveSettingsOnCloseToolStripMenuItem
+        '
+        Me.SaveSettingsOnCloseToolStripMenuItem.CheckOnClick = True
+        Me.SaveSettingsOnCloseToolStripMenuItem.Name = "SaveSettingsOnCloseToolStripMenuItem"
+        Me.SaveSettingsOnCloseToolStripMenuItem.Text = "Save Settings on Close"
+        Me.menuTools.DropDownItems.Add(Me.SaveSettingsOnCloseToolStripMenuItem)
+        '
+        'LinesCountToolStripMenuItem
+        '
+        Me.LinesCountToolStripMenuItem.Name = "LinesCountToolStripMenuItem"
+        Me.LinesCountToolStripMenuItem.Text = "Lines Count"
+        Me.menuEdit.DropDownItems.Add(Me.LinesCountToolStripMenuItem)
+        '
+        'ReadWriteTextToolStripMenuItem
+        '
+        Me.ReadWriteTextToolStripMenuItem.Name = "ReadWriteTextToolStripMenuItem"
+        Me.ReadWriteTextToolStripMenuItem.Text = "Read/Write Text"
+        Me.menuEdit.DropDownItems.Add(Me.ReadWriteTextToolStripMenuItem)
+        '
+        'SelectionColorToolStripMenuItem
+        '
+        Me.SelectionColorToolStripMenuItem.Name = "SelectionColorToolStripMenuItem"
+        Me.SelectionColorToolStripMenuItem.Text = "Selection Color"
+        Me.menuFormat.DropDownItems.Add(Me.SelectionColorToolStripMenuItem)
+        '
+        'SelectionBackColorToolStripMenuItem
+        '
+        Me.SelectionBackColorToolStripMenuItem.Name = "SelectionBackColorToolStripMenuItem"
+        Me.SelectionBackColorToolStripMenuItem.Text = "Selection Back Color"
+        Me.menuFormat.DropDownItems.Add(Me.SelectionBackColorToolStripMenuItem)
+        '
+        'SpeakSelectionToolStripMenuItem
+        '
+        Me.SpeakSelectionToolStripMenuItem.Name = "SpeakSelectionToolStripMenuItem"
+        Me.SpeakSelectionToolStripMenuItem.Text = "Speak Selection"
+        Me.menuTools.DropDownItems.Add(Me.SpeakSelectionToolStripMenuItem)
+        '
+        'SpellCheckSelectionToolStripMenuItem
+        '
+        Me.SpellCheckSelectionToolStripMenuItem.Name = "SpellCheckSelectionToolStripMenuItem"
+        Me.SpellCheckSelectionToolStripMenuItem.Text = "Spell Check Selection"
+        Me.itmSpellingCheck.DropDownItems.Add(Me.SpellCheckSelectionToolStripMenuItem)
+        '
+        'TranslateSelectionToolStripMenuItem
+        '
+        Me.TranslateSelectionToolStripMenuItem.Name = "TranslateSelectionToolStripMenuItem"
+        Me.TranslateSelectionToolStripMenuItem.Text = "Translate Selection"
+        Me.menuTools.DropDownItems.Add(Me.TranslateSelectionToolStripMenuItem)
+        '
+        'HyperLinkToolStripMenuItem
+        '
+        Me.HyperLinkToolStripMenuItem.Name = "HyperLinkToolStripMenuItem"
+        Me.HyperLinkToolStripMenuItem.Text = "HyperLink"
+        Me.menuEdit.DropDownItems.Add(Me.HyperLinkToolStripMenuItem)
+        '
+        'LowerToolStripMenuItem
+        '
+        Me.LowerToolStripMenuItem.Name = "LowerToolStripMenuItem"
+        Me.LowerToolStripMenuItem.Text = "Lower"
+        Me.toolsmenuCaseChange.DropDownItems.Add(Me.LowerToolStripMenuItem)
+        '
+        'UpperToolStripMenuItem
+        '
+        Me.UpperToolStripMenuItem.Name = "UpperToolStripMenuItem"
+        Me.UpperToolStripMenuItem.Text = "Upper"
+        Me.toolsmenuCaseChange.DropDownItems.Add(Me.UpperToolStripMenuItem)
+        '
+        'TitleCaseToolStripMenuItem
+        '
+        Me.TitleCaseToolStripMenuItem.Name = "TitleCaseToolStripMenuItem"
+        Me.TitleCaseToolStripMenuItem.Text = "Title Case"
+        Me.toolsmenuCaseChange.DropDownItems.Add(Me.TitleCaseToolStripMenuItem)
+        '
+        'LineasToolStripMenuItem
+        '
+        Me.LineasToolStripMenuItem.Name = "LineasToolStripMenuItem"
+        Me.LineasToolStripMenuItem.Text = "Lines"
+        Me.menuEdit.DropDownItems.Add(Me.LineasToolStripMenuItem)
+        '
+        'ParagraphToolStripMenuItem
+        '
+        Me.ParagraphToolStripMenuItem.Name = "ParagraphToolStripMenuItem"
+        Me.ParagraphToolStripMenuItem.Text = "Paragraph"
+        Me.menuEdit.DropDownItems.Add(Me.ParagraphToolStripMenuItem)
+        '
+        'SentenceToolStripMenuItem
+        '
+        Me.SentenceToolStripMenuItem.Name = "SentenceToolStripMenuItem"
+        Me.SentenceToolStripMenuItem.Text = "Sentence"
+        Me.menuEdit.DropDownItems.Add(Me.SentenceToolStripMenuItem)
+        '
+        'LetterToolStripMenuItem
+        '
+        Me.LetterToolStripMenuItem.Name = "LetterToolStripMenuItem"
+        Me.LetterToolStripMenuItem.Text = "Letter"
+        Me.menuEdit.DropDownItems.Add(Me.LetterToolStripMenuItem)
+        '
+        'CharacterToolStripMenuItem
+        '
+        Me.CharacterToolStripMenuItem.Name = "CharacterToolStripMenuItem"
+        Me.CharacterToolStripMenuItem.Text = "Character"
+        Me.menuEdit.DropDownItems.Add(Me.CharacterToolStripMenuItem)
+        '
+        'SelectionTextToolStripMenuItem
+        '
+        Me.SelectionTextToolStripMenuItem.Name = "SelectionTextToolStripMenuItem"
+        Me.SelectionTextToolStripMenuItem.Text = "Selection Text"
+        Me.menuEdit.DropDownItems.Add(Me.SelectionTextToolStripMenuItem)
+        '
+        'FramesPanel
+        '
+        Me.FramesPanel.AutoSize = True
+        Me.FramesPanel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.FramesPanel.Name = "FramesPanel"
+        '
+        'QuickAccessFrame
+        '
+        Me.QuickAccessFrame.ForeColor = System.Drawing.Color.Gray
+        Me.QuickAccessFrame.Name = "QuickAccessFrame"
+        Me.QuickAccessFrame.Size = New System.Drawing.Size(80, 20)
+        Me.QuickAccessFrame.Text = "Quick Access"
+        Me.FramesPanel.Controls.Add(Me.QuickAccessFrame)
+        '
+        'AccessibilityFrame
+        '
+        Me.AccessibilityFrame.ForeColor = System.Drawing.Color.Gray
+        Me.AccessibilityFrame.Name = "AccessibilityFrame"
+        Me.AccessibilityFrame.Size = New System.Drawing.Size(80, 20)
+        Me.AccessibilityFrame.Text = "Accessibility"
+        Me.FramesPanel.Controls.Add(Me.AccessibilityFrame)
+        '
+        'TextFrame
+        '
+        Me.TextFrame.ForeColor = System.Drawing.Color.Gray
+        Me.TextFrame.Name = "TextFrame"
+        Me.TextFrame.Size = New System.Drawing.Size(80, 20)
+        Me.TextFrame.Text = "Text"
+        Me.FramesPanel.Controls.Add(Me.TextFrame)
+        '
+        'FormatFrame
+        '
+        Me.FormatFrame.ForeColor = System.Drawing.Color.Gray
+        Me.FormatFrame.Name = "FormatFrame"
+        Me.FormatFrame.Size = New System.Drawing.Size(80, 20)
+        Me.FormatFrame.Text = "Format"
+        Me.FramesPanel.Controls.Add(Me.FormatFrame)
+        '
+        'DateFrame
+        '
+        Me.DateFrame.ForeColor = System.Drawing.Color.Gray
+        Me.DateFrame.Name = "DateFrame"
+        Me.DateFrame.Size = New System.Drawing.Size(80, 20)
+        Me.DateFrame.Text = "Date"
+        Me.FramesPanel.Controls.Add(Me.DateFrame)
+        '
+        'ColorFrame
+        '
+        Me.ColorFrame.ForeColor = System.Drawing.Color.Gray
+        Me.ColorFrame.Name = "ColorFrame"
+        Me.ColorFrame.Size = New System.Drawing.Size(80, 20)
+        Me.ColorFrame.Text = "Color"
+        Me.FramesPanel.Controls.Add(Me.ColorFrame)
+        '
+        'InfoFrame
+        '
+        Me.InfoFrame.ForeColor = System.Drawing.Color.Gray
+        Me.InfoFrame.Name = "InfoFrame"
+        Me.InfoFrame.Size = New System.Drawing.Size(80, 20)
+        Me.InfoFrame.Text = "Info"
+        Me.FramesPanel.Controls.Add(Me.InfoFrame)
+        '
+        'RadButton7
+        '
+        Me.RadButton7.AutoSize = True
+        Me.RadButton7.Name = "RadButton7"
+        Me.RadButton7.Text = "RadButton7"
+        Me.FramesPanel.Controls.Add(Me.RadButton7)
+        '
         'ToolStripPanel1
         '
         Me.ToolStripPanel1.Location = New System.Drawing.Point(0, 0)
@@ -3603,6 +3843,7 @@ Partial Class Notepad
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.ClientSize = New System.Drawing.Size(497, 377)
         Me.Controls.Add(Me.DisplayTabControl)
+        Me.Controls.Add(Me.FramesPanel)
         Me.Controls.Add(Me.RulerControl)
         Me.Controls.Add(Me.statusStripTopPanel)
         Me.Controls.Add(Me.ToolbarDocumentsVertical)
@@ -4203,6 +4444,38 @@ Partial Class Notepad
     Friend WithEvents FiveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboveButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReplaceAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackgroundColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PagePreview As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveSettingsOnCloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LinesCountToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReadWriteTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectionColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectionBackColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpeakSelectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpellCheckSelectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TranslateSelectionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HyperLinkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LowerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpperToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TitleCaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LineasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParagraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SentenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LetterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CharacterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectionTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FramesPanel As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents QuickAccessFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents AccessibilityFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents TextFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents FormatFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents DateFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents ColorFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents InfoFrame As System.Windows.Forms.GroupBox
+    Friend WithEvents RadButton7 As System.Windows.Forms.Button
     Private Const menuItemWidth As Integer = 250
     Private Const menuSeparatorWidth As Integer = 187
 End Class

@@ -23,9 +23,7 @@ Imports PaintDotNet.SystemLayer
 Partial Public Class Notepad
     Inherits System.Windows.Forms.Form
 
-    Private printTitle As String
-
-    Private Sub ReplaceAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ReplaceAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ReplaceAllToolStripMenuItem.Click
 
         Dim linototal As Boolean = False
         Dim TextToReplace As String = InputBox("Set text to replace", "Write text", "")
@@ -36,7 +34,7 @@ Partial Public Class Notepad
 
         ' This only reports whether the text occurs; nothing is replaced. InputBox returns "" on
         ' Cancel, and Contains("") is True, so Cancel or blank input reports that the text exists.
-        Dim ContainsTextToReplace As Boolean = DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text.Contains(TextToReplace)
+        Dim ContainsTextToReplace As Boolean = DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text.Contains(TextToReplace)
         If ContainsTextToReplace = True Then
             MsgBox("The text inserted exists", MsgBoxStyle.OkOnly)
         Else
@@ -44,7 +42,7 @@ Partial Public Class Notepad
         End If
 
     End Sub
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem.Click
         About.ShowDialog()
 
         ' Log rows hold three columns: the action, the time and a description. This runs only
@@ -54,77 +52,77 @@ Partial Public Class Notepad
         item.SubItems.Add(MyLanguage.Viewed + ": " + MyLanguage.FormLog)
 
     End Sub
-    Private Sub TextColorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextColorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextColorToolStripMenuItem.Click
         ' The ShowDialog result is not checked, so the dialog's current Color is applied even on
-        ' Cancel. ColorDialog1 is shared with the background handler, so it holds the last colour
+        ' Cancel. ColorDialog is shared with the background handler, so it holds the last colour
         ' chosen in either.
-        ColorDialog1.ShowDialog()
-        DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).ForeColor = ColorDialog1.Color
+        ColorDialog.ShowDialog()
+        DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).ForeColor = ColorDialog.Color
         Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.ChangeTextColor)
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.ChangeTextColor)
     End Sub
-    Private Sub BackgroundColorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BackgroundColorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BackgroundColorToolStripMenuItem.Click
         ' This uses the same shared dialog as the text colour, so Cancel applies whatever colour
         ' it last held.
-        ColorDialog1.ShowDialog()
-        DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).BackColor = ColorDialog1.Color
+        ColorDialog.ShowDialog()
+        DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).BackColor = ColorDialog.Color
         Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.ChangeBackColor)
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.ChangeBackColor)
     End Sub
-    Private Sub NewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
-        Funcs.FileManipulation.NewDocument(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmNew.Click
+        Funcs.FileManipulation.NewDocument(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
         ' The tab caption returns to the default title because the tab now holds a new document.
-        tabDinamicas.SelectedTab.Text = MyLanguage.Title
+        DisplayTabControl.SelectedTab.Text = MyLanguage.Title
         Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.newd)
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.Created + ": " + MyLanguage.NewDocuments)
 
     End Sub
-    Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
-        DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectAll()
+    Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmSelectAll.Click
+        DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectAll()
         Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.selectAlld)
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.Selected)
 
     End Sub
-    Private Sub ShowToolbarToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowToolbarToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmViewToolbarIcons.Click
         ' Toolbar visibility follows the menu check. The log entry is written for both hiding and
         ' showing.
-        If ShowToolbarToolStripMenuItem.Checked = True = True Then
+        If itmViewToolbarIcons.Checked = True = True Then
 
-            ToolStrip1.Visible = True
+            statusStripTopPanel.Visible = True
         Else
-            ToolStrip1.Visible = False
+            statusStripTopPanel.Visible = False
         End If
         Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.Showtoolbar)
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.Showtoolbar)
     End Sub
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage3(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         ' The whole text is drawn in one call at 100,100 in blue with the editor's font.
         ' HasMorePages is never set, so output is a single page.
-        e.Graphics.DrawString(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text, DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font, Brushes.Blue, 100, 100)
+        e.Graphics.DrawString(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text, DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font, Brushes.Blue, 100, 100)
     End Sub
-    Private Sub OpenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmOpen.Click
 
         ' "Checked = True = True" reads as (Checked = True) = True, the same as Checked. The
         ' format follows the first checked item among RTF, plain and Unicode text. If none is
         ' checked nothing opens, but the log entry is still written.
         If RTFToolStripMenuItem.Checked = True = True Then
 
-            Funcs.FileManipulation.Open(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+            Funcs.FileManipulation.Open(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
 
 
         ElseIf TXTToolStripMenuItem.Checked = True = True Then
 
-            FuncsTXT.FileManipulation.Open(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+            FuncsTXT.FileManipulation.Open(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
 
         ElseIf UniTXTToolStripMenuItem.Checked = True = True Then
 
 
-            FuncsUniTXT.FileManipulation.Open(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+            FuncsUniTXT.FileManipulation.Open(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
 
         End If
 
@@ -135,16 +133,16 @@ Partial Public Class Notepad
     End Sub
 
 
-    Function printPreview()
+    Function showPrintPreview()
         Dim MyPrintPreview As PrintPreviewDialog = New PrintPreviewDialog
         With MyPrintPreview
             ' Empty text shows the printer warning instead of opening the preview.
-            If (DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = "") Then
+            If (DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = "") Then
                 MsgBox(MyLanguage.Printer, MsgBoxStyle.Exclamation, MyLanguage.Definers8)
 
             Else
-                ' printTitle becomes the document name the preview and print job use.
-                PrintDocument1.DocumentName = printTitle
+                ' The document's name becomes the name the preview and print job use.
+                PrintDocument1.DocumentName = DocumentName
                 .Document = PrintDocument1
                 .ShowDialog()
             End If
@@ -153,32 +151,32 @@ Partial Public Class Notepad
         End With
 
         ' The return value is always 0.
-        printPreview = 0
+        showPrintPreview = 0
     End Function
-    Private Sub PagePreview_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PagePreview_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PagePreview.Click
 
         ' Unlike printPreview, there is no empty-text check here; the preview shows whatever
         ' PrintDocument1 draws.
-        PrintPreviewDialog1.Document = PrintDocument1
+        PrintPreviewDialog.Document = PrintDocument1
 
-        PrintPreviewDialog1.ShowDialog()
+        PrintPreviewDialog.ShowDialog()
         Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.Preview)
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.Viewed + " " + MyLanguage.Preview)
     End Sub
 
     'FUNCION PRINTPAGE
-    Private Sub PrintPage_Click(ByVal sender As Object, ByVal e As EventArgs)
-        If (DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = "") Then
+    Private Sub PrintPage_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmPrint.Click
+        If (DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = "") Then
             MsgBox(MyLanguage.Printer, MsgBoxStyle.Exclamation, MyLanguage.Definers8)
 
         Else
 
 
-            PrintDialog1.Document = PrintDocument1
+            PrintDialog.Document = PrintDocument1
 
 
-            If PrintDialog1.ShowDialog() = DialogResult.OK Then
+            If PrintDialog.ShowDialog() = DialogResult.OK Then
                 PrintDocument1.Print()
             End If
         End If
@@ -190,7 +188,7 @@ Partial Public Class Notepad
     End Sub
 
 
-    Private Sub FindToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FindToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmFind.Click
         Find.Show()
 
         Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.FindaString)
@@ -198,14 +196,14 @@ Partial Public Class Notepad
         item.SubItems.Add(MyLanguage.OpenWindow)
     End Sub
 
-    Private Sub FindToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FindToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FindToolstrip.Click
         Find.Show()
 
         Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.FindaString)
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.OpenWindow)
     End Sub
-    Private Sub FindAndReplaceToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FindAndReplaceToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmFindandReplace.Click
         ' This opens the same Find window as plain search; only the log text differs.
         Find.Show()
 
@@ -215,38 +213,38 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TEXT_edit.SelectionChanged
         Dim posColumn As Integer
         Dim posLine As Long
 
         ' Undo and redo availability is refreshed on every selection change, since edits move the
         ' caret.
-        If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).CanUndo = True Then
+        If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).CanUndo = True Then
             UndoToolstrip.Enabled = True
-            UndoEditToolStripMenuItem.Enabled = True
+            itmUndo.Enabled = True
         Else
             UndoToolstrip.Enabled = False
-            UndoEditToolStripMenuItem.Enabled = False
+            itmUndo.Enabled = False
 
         End If
 
-        If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).CanRedo = True Then
+        If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).CanRedo = True Then
             RedoToolstrip.Enabled = True
-            RedoToolStripMenuItem.Enabled = True
+            itmRedo.Enabled = True
         Else
             RedoToolstrip.Enabled = False
-            RedoToolStripMenuItem.Enabled = False
+            itmRedo.Enabled = False
         End If
 
-        posLine = DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).GetLineFromCharIndex(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionStart)
-        posColumn = DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionStart - DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).GetFirstCharIndexFromLine(CInt(posLine))
-        TStripLineCounter.Text = MyLanguage.Line + " " & (posLine + 1)
-        TStripColumnCounter.Text = MyLanguage.Column + " " & posColumn
+        posLine = DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).GetLineFromCharIndex(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionStart)
+        posColumn = DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionStart - DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).GetFirstCharIndexFromLine(CInt(posLine))
+        statusRow.Text = MyLanguage.Line + " " & (posLine + 1)
+        statusCol.Text = MyLanguage.Column + " " & posColumn
 
-        If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionLength < 0 Then
-            BoldTxtToolstrip.Checked = False
-            UnderlineToolstrip.Checked = False
-            ItalicToolstrip.Checked = False
+        If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionLength < 0 Then
+            BoldB.Checked = False
+            UnderlineB.Checked = False
+            ItalicB.Checked = False
             ProtectTxtToolStripMenuItem.Enabled = False
             FindToolstrip.Enabled = False
             SearchToolstrip.Enabled = False
@@ -258,22 +256,22 @@ Partial Public Class Notepad
             ReadWriteTextToolStripMenuItem.Enabled = False
             WordCountToolstrip.Enabled = False
             CutToolstrip.Enabled = False
-            CopyEditToolStripMenuItem.Enabled = False
-            CutEditToolStripMenuItem.Enabled = False
-            CopyToolStripMenuItem.Enabled = False
-            DeleteToolStripMenuItem.Enabled = False
+            itmCopy.Enabled = False
+            itmCut.Enabled = False
+            ContextItem2.Enabled = False
+            itmDelete.Enabled = False
             DeleteToolstrip.Enabled = False
-            UpperSelectionToolStripMenuItem.Enabled = False
-            LowerSelectionToolStripMenuItem.Enabled = False
-            TitleSelectionToolStripMenuItem.Enabled = False
+            itmSelectionUpperCase.Enabled = False
+            itmSelectionLowerCase.Enabled = False
+            itmSelectionTitleCase.Enabled = False
             SelectionColorToolStripMenuItem.Enabled = False
-            SelectionFontToolStripMenuItem.Enabled = False
+            itmFont.Enabled = False
             SelectionBackColorToolStripMenuItem.Enabled = False
             SpeakSelectionToolStripMenuItem.Enabled = False
             SpellCheckSelectionToolStripMenuItem.Enabled = False
             TranslateSelectionToolStripMenuItem.Enabled = False
 
-        ElseIf DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionLength > 0 Then
+        ElseIf DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionLength > 0 Then
 
             ProtectTxtToolStripMenuItem.Enabled = True
             FindToolstrip.Enabled = True
@@ -286,23 +284,23 @@ Partial Public Class Notepad
             ReadWriteTextToolStripMenuItem.Enabled = True
             WordCountToolstrip.Enabled = True
             CutToolstrip.Enabled = True
-            CopyEditToolStripMenuItem.Enabled = True
-            DeleteToolStripMenuItem.Enabled = True
+            itmCopy.Enabled = True
+            itmDelete.Enabled = True
             DeleteToolstrip.Enabled = True
-            CutEditToolStripMenuItem.Enabled = True
-            CopyToolStripMenuItem.Enabled = True
-            UpperSelectionToolStripMenuItem.Enabled = True
-            LowerSelectionToolStripMenuItem.Enabled = True
-            TitleSelectionToolStripMenuItem.Enabled = True
+            itmCut.Enabled = True
+            ContextItem2.Enabled = True
+            itmSelectionUpperCase.Enabled = True
+            itmSelectionLowerCase.Enabled = True
+            itmSelectionTitleCase.Enabled = True
             SelectionColorToolStripMenuItem.Enabled = True
-            SelectionFontToolStripMenuItem.Enabled = True
+            itmFont.Enabled = True
             SelectionBackColorToolStripMenuItem.Enabled = True
             SpeakSelectionToolStripMenuItem.Enabled = True
             SpellCheckSelectionToolStripMenuItem.Enabled = True
             TranslateSelectionToolStripMenuItem.Enabled = True
-        Else : BoldTxtToolstrip.Checked = False
-            UnderlineToolstrip.Checked = False
-            ItalicToolstrip.Checked = False
+        Else : BoldB.Checked = False
+            UnderlineB.Checked = False
+            ItalicB.Checked = False
             ProtectTxtToolStripMenuItem.Enabled = False
             FindToolstrip.Enabled = False
             SearchToolstrip.Enabled = False
@@ -314,16 +312,16 @@ Partial Public Class Notepad
             ReadWriteTextToolStripMenuItem.Enabled = False
             WordCountToolstrip.Enabled = False
             CutToolstrip.Enabled = False
-            CopyEditToolStripMenuItem.Enabled = False
-            DeleteToolStripMenuItem.Enabled = False
+            itmCopy.Enabled = False
+            itmDelete.Enabled = False
             DeleteToolstrip.Enabled = False
-            CutEditToolStripMenuItem.Enabled = False
-            CopyToolStripMenuItem.Enabled = False
-            UpperSelectionToolStripMenuItem.Enabled = False
-            LowerSelectionToolStripMenuItem.Enabled = False
-            TitleSelectionToolStripMenuItem.Enabled = False
+            itmCut.Enabled = False
+            ContextItem2.Enabled = False
+            itmSelectionUpperCase.Enabled = False
+            itmSelectionLowerCase.Enabled = False
+            itmSelectionTitleCase.Enabled = False
             SelectionColorToolStripMenuItem.Enabled = False
-            SelectionFontToolStripMenuItem.Enabled = False
+            itmFont.Enabled = False
             SelectionBackColorToolStripMenuItem.Enabled = False
             SpeakSelectionToolStripMenuItem.Enabled = False
             SpellCheckSelectionToolStripMenuItem.Enabled = False
@@ -333,25 +331,25 @@ Partial Public Class Notepad
         ' Paste items follow whether the clipboard holds text. The check runs only on selection
         ' change, so clipboard changes made elsewhere show after the caret moves.
         If Clipboard.ContainsText() = True = True Then
-            PasteEditToolStripMenuItem.Enabled = True
+            itmPaste.Enabled = True
             PasteToolstrip.Enabled = True
-            PasteToolStripMenuItem.Enabled = True
+            ContextItem3.Enabled = True
         Else
-            PasteEditToolStripMenuItem.Enabled = False
+            itmPaste.Enabled = False
             PasteToolstrip.Enabled = False
-            PasteToolStripMenuItem.Enabled = False
+            ContextItem3.Enabled = False
         End If
 
         ' This item is enabled by clipboard text, not by the selection as the other cut items are.
         If Not Clipboard.ContainsText() Then
-            CutToolStripMenuItem.Enabled = False
+            ContextItem1.Enabled = False
         Else
-            CutToolStripMenuItem.Enabled = True
+            ContextItem1.Enabled = True
         End If
         ' In VB, comparing a String with Nothing is also true for "". An emptied document lands
         ' here and Modified is cleared, so closing does not prompt for it.
-        If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = Nothing Then
-            BulletToolStripMenuItem1.Enabled = False
+        If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = Nothing Then
+            BulletsMenuItem.Enabled = False
             HyperLinkToolStripMenuItem.Enabled = False
             LowerToolStripMenuItem.Enabled = False
             UpperToolStripMenuItem.Enabled = False
@@ -362,11 +360,11 @@ Partial Public Class Notepad
             SentenceToolStripMenuItem.Enabled = False
             LetterToolStripMenuItem.Enabled = False
             CharacterToolStripMenuItem.Enabled = False
-            WordsToolStripMenuItem.Enabled = False
-            GoToLineToolStripMenuItem.Enabled = False
-            DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Modified = False
+            itmWordCount.Enabled = False
+            itmGoTo.Enabled = False
+            DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Modified = False
         Else
-            BulletToolStripMenuItem1.Enabled = True
+            BulletsMenuItem.Enabled = True
             HyperLinkToolStripMenuItem.Enabled = True
             LowerToolStripMenuItem.Enabled = True
             UpperToolStripMenuItem.Enabled = True
@@ -377,80 +375,80 @@ Partial Public Class Notepad
             SentenceToolStripMenuItem.Enabled = True
             LetterToolStripMenuItem.Enabled = True
             CharacterToolStripMenuItem.Enabled = True
-            WordsToolStripMenuItem.Enabled = True
-            GoToLineToolStripMenuItem.Enabled = True
+            itmWordCount.Enabled = True
+            itmGoTo.Enabled = True
         End If
         Try
 
             ' When the selection spans more than one font, SelectionFont is Nothing and this line
             ' throws. The empty Catch then skips every check below for this event, so alignment,
             ' bullet, offset, protection and the mode label keep their previous states.
-            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Bold = True Then
-                BoldTxtToolstrip.Checked = True
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Bold = True Then
+                BoldB.Checked = True
             Else
-                BoldTxtToolstrip.Checked = False
+                BoldB.Checked = False
             End If
-            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Italic = True Then
-                ItalicToolstrip.Checked = True
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Italic = True Then
+                ItalicB.Checked = True
 
 
             Else
-                ItalicToolstrip.Checked = False
+                ItalicB.Checked = False
 
             End If
-            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Underline = True Then
-                UnderlineToolstrip.Checked = True
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Underline = True Then
+                UnderlineB.Checked = True
             Else
-                UnderlineToolstrip.Checked = False
+                UnderlineB.Checked = False
             End If
-            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Strikeout = True Then
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Strikeout = True Then
                 StreakoutToolstrip.Checked = True
             Else
                 StreakoutToolstrip.Checked = False
             End If
 
-            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Left Then
-                AlignLeftToolstrip.Checked = True
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Left Then
+                AlignLeftButton.Checked = True
             Else
-                AlignLeftToolstrip.Checked = False
+                AlignLeftButton.Checked = False
 
             End If
 
-            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Center Then
-                AlignCenterToolstrip.Checked = True
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Center Then
+                AlignCenterButton.Checked = True
 
             Else
-                AlignCenterToolstrip.Checked = False
+                AlignCenterButton.Checked = False
             End If
-            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Right Then
-                AlignRightToolstrip.Checked = True
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Right Then
+                AlignRightButton.Checked = True
 
             Else
-                AlignRightToolstrip.Checked = False
+                AlignRightButton.Checked = False
 
             End If
 
-            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionBullet = True Then
-                BulletToolstrip.Checked = True
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionBullet = True Then
+                toolsbuttonBulletRichText.Checked = True
             Else
-                BulletToolstrip.Checked = False
+                toolsbuttonBulletRichText.Checked = False
             End If
 
             ' Only an offset of exactly 10 counts as superscript and exactly -10 as subscript. Any
             ' other offset leaves both buttons unchecked.
-            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionCharOffset = 10 Then
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionCharOffset = 10 Then
                 SuperToolStrip.Checked = True
             Else
                 SuperToolStrip.Checked = False
             End If
-            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionCharOffset = -10 Then
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionCharOffset = -10 Then
                 SubToolStrip.Checked = True
             Else
                 SubToolStrip.Checked = False
 
             End If
 
-            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionProtected = True Then
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionProtected = True Then
                 ProtectTxtToolStripMenuItem.Checked = True
 
             Else
@@ -459,7 +457,7 @@ Partial Public Class Notepad
 
             ' The label shows the RichTextBoxSelectionTypes value as text, with combined flags
             ' listed by name.
-            SelectionTextToolStripMenuItem.Text = MyLanguage.SelectionMode + ": " + DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionType.ToString
+            SelectionTextToolStripMenuItem.Text = MyLanguage.SelectionMode + ": " + DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionType.ToString
 
 
 
@@ -467,7 +465,7 @@ Partial Public Class Notepad
 
         End Try
     End Sub
-    Private Sub RadButton7_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RadButton7_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles RadButton7.MouseEnter
         ' Frame captions turn black while the pointer is over the button and gray again on leave.
         QuickAccessFrame.ForeColor = System.Drawing.Color.Black
         AccessibilityFrame.ForeColor = System.Drawing.Color.Black
@@ -477,7 +475,7 @@ Partial Public Class Notepad
         ColorFrame.ForeColor = System.Drawing.Color.Black
         InfoFrame.ForeColor = System.Drawing.Color.Black
     End Sub
-    Private Sub RadButton7_MouseleaveWhite(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RadButton7_MouseleaveWhite(ByVal sender As Object, ByVal e As EventArgs) Handles RadButton7.MouseLeave
         QuickAccessFrame.ForeColor = System.Drawing.Color.Gray
         AccessibilityFrame.ForeColor = System.Drawing.Color.Gray
         TextFrame.ForeColor = System.Drawing.Color.Gray
@@ -488,7 +486,7 @@ Partial Public Class Notepad
     End Sub
 
 
-    Private Sub NotepadProClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    Private Sub NotepadProClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         Try
 
             ' The recent-files list is saved before the prompt, so it persists even when the user
@@ -496,7 +494,7 @@ Partial Public Class Notepad
             mruList.Save()
             ' Only the selected tab's Modified flag is checked, so other tabs close without a
             ' prompt.
-            If DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Modified Then
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Modified Then
                 Dim msg As Microsoft.VisualBasic.MsgBoxResult = MsgBox(MyLanguage.SaveAlert + DocumentName + MyLanguage.Extension, MsgBoxStyle.YesNoCancel, MyLanguage.AlertTitle1)
                 If msg = Microsoft.VisualBasic.MsgBoxResult.No Then
 
@@ -507,17 +505,17 @@ Partial Public Class Notepad
                     ' when opening.
                     If RTFToolStripMenuItem.Checked = True = True Then
 
-                        Funcs.FileManipulation.Save(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+                        Funcs.FileManipulation.Save(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
 
 
                     ElseIf TXTToolStripMenuItem.Checked = True = True Then
 
-                        FuncsTXT.FileManipulation.Save(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+                        FuncsTXT.FileManipulation.Save(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
 
                     ElseIf UniTXTToolStripMenuItem.Checked = True = True Then
 
 
-                        FuncsUniTXT.FileManipulation.Save(DirectCast(tabDinamicas.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+                        FuncsUniTXT.FileManipulation.Save(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
 
                     End If
 
