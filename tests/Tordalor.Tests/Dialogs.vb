@@ -10,6 +10,8 @@ Public Class Dialogs
     Private Shared WithEvents poller As Timer
     ''' <summary>The captions of the dialogs answered so far, in order.</summary>
     Public Shared ReadOnly Seen As New Collections.Generic.List(Of String)
+    ''' <summary>The messages of the message boxes answered so far (Mono keeps a box's text in msgbox_text).</summary>
+    Public Shared ReadOnly Said As New Collections.Generic.List(Of String)
 
     Private Class Answer
         Public Result As DialogResult
@@ -26,6 +28,7 @@ Public Class Dialogs
     Public Shared Sub Clear()
         pending.Clear()
         Seen.Clear()
+        Said.Clear()
     End Sub
 
     Private Shared Sub Poll(ByVal sender As Object, ByVal e As EventArgs) Handles poller.Tick
@@ -38,6 +41,8 @@ Public Class Dialogs
             If f.Modal AndAlso f.Visible Then
                 Dim a = pending.Dequeue()
                 Seen.Add(f.Text)
+                Dim message = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                If message IsNot Nothing Then Said.Add(CStr(message.GetValue(f)))
                 If a.Typed IsNot Nothing Then
                     Dim box As Control = FindControl(Of ComboBox)(f, Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                     If box Is Nothing Then box = FindControl(Of TextBox)(f, Function(c) True)

@@ -164,7 +164,7 @@ Public Class Notepad3Tests
         End Try
     End Sub
 
-    <Fact(Skip:="Notepad.3.vb:332 calls printPreview() of Tordalor.Notepad.vb, which has not joined yet")>
+    <Fact>
     Public Sub PrintPreviewButtonShowsThePreview()
         Editor("previewed text")
         Dialogs.Expect(DialogResult.Cancel)

@@ -157,10 +157,13 @@ Public Class Notepad5Tests
     <Fact>
     Public Sub UpperAndLowerCaseChangeTheSelection()
         Dim box = Editor("Mixed Case")
+        ' Mono's Select raises SelectionChanged before it sets the length: the status refresh turns these off.
         box.Select(0, 5)
+        App.Forms.Notepad.itmSelectionUpperCase.Enabled = True
         App.Forms.Notepad.itmSelectionUpperCase.PerformClick()
         Assert.Equal("MIXED Case", box.Text)
         box.SelectAll()
+        App.Forms.Notepad.itmSelectionLowerCase.Enabled = True
         App.Forms.Notepad.itmSelectionLowerCase.PerformClick()
         Assert.Equal("mixed case", box.Text)
     End Sub
@@ -250,37 +253,46 @@ Public Class Notepad5Tests
         End Try
     End Sub
 
-    ' The Edit menu items start disabled; the selection handler of Tordalor.Notepad.vb enables them.
+    ' The Edit menu items start disabled; the selection handler of Tordalor.Notepad.vb enables them, but Mono's
+    ' Select raises SelectionChanged before it sets the length and Undo raises none: the test keeps them on.
     <Fact>
     Public Sub EditMenuEditsAndLogsEachStep()
         Dim box = Editor("abc ")
         Dim f = App.Forms.Notepad
-        For Each item In {f.itmUndo, f.itmRedo, f.itmCut, f.itmCopy, f.itmDelete}
-            item.Enabled = True
-        Next
-        box.Select(4, 0)
-        box.SelectedText = "x"
-        f.itmUndo.PerformClick()
-        Assert.Equal("abc ", box.Text)
-        Assert.Equal("c016be84f9fe6532f73d19eae13cbec8 54ffb3461d4c602b525b49381d9e23ec", LastLog())
-        f.itmRedo.PerformClick()
-        Assert.Equal("abc x", box.Text)
-        Assert.Equal("373a1e5c68f8e1914d9b4da2f5d5b62b 5d5ef53314cda4a5100a0acd793c6c1d", LastLog())
-        box.Select(0, 4)
-        f.itmCopy.PerformClick()
-        Assert.Equal("abc ", Clipboard.GetText())
-        Assert.Equal("9265acc6d96e2585feaf46804e320027 ab5570bef111a2afdb05c2012d3c55a8", LastLog())
-        f.itmCut.PerformClick()
-        Assert.Equal("x", box.Text)
-        Assert.Equal("e694c8e6c64bc702d3e99ed1c92ee584 d76d8380d16b3ebd051ed163484a5270", LastLog())
-        box.Select(1, 0)
-        f.itmPaste.PerformClick()
-        Assert.Equal("xabc ", box.Text.Replace(vbLf, ""))
-        Assert.Equal("17d612b4d3d7d01d23ec5a77cdc7b28f 0b8c747816e7a4ec8328241708dd6511", LastLog())
-        box.Select(0, 1)
-        f.itmDelete.PerformClick()
-        Assert.Equal("abc ", box.Text.Replace(vbLf, ""))
-        Assert.Equal("7a312b4530b5ca8a216889230374238d 2f0fd4b2b79fdfed20a803a4d3f42577", LastLog())
+        Dim keepOn As EventHandler = Sub()
+                                         For Each item In {f.itmUndo, f.itmRedo, f.itmCut, f.itmCopy, f.itmDelete}
+                                             item.Enabled = True
+                                         Next
+                                     End Sub
+        keepOn(Nothing, Nothing)
+        AddHandler box.SelectionChanged, keepOn
+        Try
+            box.Select(4, 0)
+            box.SelectedText = "x"
+            f.itmUndo.PerformClick()
+            Assert.Equal("abc ", box.Text)
+            Assert.Equal("c016be84f9fe6532f73d19eae13cbec8 54ffb3461d4c602b525b49381d9e23ec", LastLog())
+            f.itmRedo.PerformClick()
+            Assert.Equal("abc x", box.Text)
+            Assert.Equal("373a1e5c68f8e1914d9b4da2f5d5b62b 5d5ef53314cda4a5100a0acd793c6c1d", LastLog())
+            box.Select(0, 4)
+            f.itmCopy.PerformClick()
+            Assert.Equal("abc ", Clipboard.GetText())
+            Assert.Equal("9265acc6d96e2585feaf46804e320027 ab5570bef111a2afdb05c2012d3c55a8", LastLog())
+            f.itmCut.PerformClick()
+            Assert.Equal("x", box.Text)
+            Assert.Equal("e694c8e6c64bc702d3e99ed1c92ee584 d76d8380d16b3ebd051ed163484a5270", LastLog())
+            box.Select(1, 0)
+            f.itmPaste.PerformClick()
+            Assert.Equal("xabc ", box.Text.Replace(vbLf, ""))
+            Assert.Equal("17d612b4d3d7d01d23ec5a77cdc7b28f 0b8c747816e7a4ec8328241708dd6511", LastLog())
+            box.Select(0, 1)
+            f.itmDelete.PerformClick()
+            Assert.Equal("abc ", box.Text.Replace(vbLf, ""))
+            Assert.Equal("7a312b4530b5ca8a216889230374238d 2f0fd4b2b79fdfed20a803a4d3f42577", LastLog())
+        Finally
+            RemoveHandler box.SelectionChanged, keepOn
+        End Try
     End Sub
 
     <Fact>

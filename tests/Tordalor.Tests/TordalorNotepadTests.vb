@@ -1,0 +1,291 @@
+Imports System.Drawing
+Imports System.Drawing.Printing
+Imports System.Reflection
+Imports App = Tordalor.My
+
+' The jobs of Tordalor.Notepad.vb, each used from its control in the main window. Its MyLanguage texts are named texts.
+<Collection("Program")>
+Public Class TordalorNotepadTests
+
+    Private Shared ReadOnly Property Window As Tordalor.Notepad
+        Get
+            Return App.Forms.Notepad
+        End Get
+    End Property
+
+    ''' <summary>Shows the main window and gives its current editor the text, unchanged since.</summary>
+    Private Shared Function Editor(ByVal text As String) As Tordalor.RichTextBoxPrintCtrl
+        Window.Show()
+        Dim box = CType(Window.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl)
+        box.ReadOnly = False
+        box.Text = text
+        box.Modified = False
+        Return box
+    End Function
+
+    ''' <summary>Selects as a user does: Mono's Select raises SelectionChanged before it sets the length, so it is raised again.</summary>
+    Private Shared Sub Pick(ByVal box As RichTextBox, ByVal start As Integer, ByVal length As Integer)
+        box.Select(start, length)
+        box.SelectionStart = start
+    End Sub
+
+    Private Shared Function LastLog() As String
+        Dim rows = App.Forms.Logger.ListView1.Items
+        Return rows(rows.Count - 1).Text & " / " & rows(rows.Count - 1).SubItems(2).Text
+    End Function
+
+    ''' <summary>Pages PrintDocument1 gives for the current editor, laid out by its PrintPage handler.</summary>
+    Private Shared Function PreviewPages() As Integer
+        Dim old = Window.PrintDocument1.PrintController
+        Dim preview As New PreviewPrintController
+        Window.PrintDocument1.PrintController = preview
+        Try
+            Window.PrintDocument1.Print()
+            Return preview.GetPreviewPageInfo().Length
+        Finally
+            Window.PrintDocument1.PrintController = old
+        End Try
+    End Function
+
+    Private Shared Function ThreePages() As String
+        Return String.Join(vbLf, Enumerable.Range(1, 190).Select(Function(i) "line " & i))
+    End Function
+
+    <Fact>
+    Public Sub ReplaceAllReportsWhetherTheTextOccurs()
+        Editor("hello world")
+        Dialogs.Expect(DialogResult.OK, "world")
+        Dialogs.Expect(DialogResult.OK)
+        Dialogs.Expect(DialogResult.OK, "moon")
+        Dialogs.Expect(DialogResult.OK)
+        Try
+            Window.ReplaceAllToolStripMenuItem.PerformClick()
+            Window.ReplaceAllToolStripMenuItem.PerformClick()
+            Assert.Equal({"The text inserted exists", "The text inserted not exist"}, Dialogs.Said.ToArray())
+        Finally
+            Dialogs.Clear()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheAboutBoxThenLogs()
+        Editor("")
+        Dialogs.Expect(DialogResult.OK)
+        Try
+            Window.AboutToolStripMenuItem.PerformClick()
+            Assert.Equal({"About"}, Dialogs.Seen.ToArray())
+            Assert.Equal("Form Log / Viewed: Form Log", LastLog())
+        Finally
+            Dialogs.Clear()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ColourItemsColourTheWholeEditor()
+        Dim box = Editor("colours")
+        Dim fore = box.ForeColor, back = box.BackColor
+        Try
+            Window.ColorDialog.Color = Color.Red
+            Dialogs.Expect(DialogResult.OK)
+            Window.TextColorToolStripMenuItem.PerformClick()
+            Assert.Equal(Color.Red.ToArgb(), box.ForeColor.ToArgb())
+            Window.ColorDialog.Color = Color.Yellow
+            Dialogs.Expect(DialogResult.OK)
+            Window.BackgroundColorToolStripMenuItem.PerformClick()
+            Assert.Equal(Color.Yellow.ToArgb(), box.BackColor.ToArgb())
+            Assert.Equal("Change Back Color / Change Back Color", LastLog())
+        Finally
+            Dialogs.Clear()
+            box.ForeColor = fore
+            box.BackColor = back
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NewDocumentEmptiesTheEditorAndRetitlesTheTab()
+        Dim box = Editor("old text")
+        Window.itmNew.PerformClick()
+        Assert.Equal("", box.Text)
+        Assert.Equal("Title", Window.DisplayTabControl.SelectedTab.Text)
+        Assert.Equal("New Document / Created: New Documents", LastLog())
+    End Sub
+
+    <Fact>
+    Public Sub SelectAllSelectsTheWholeText()
+        Dim box = Editor("all of it")
+        Window.itmSelectAll.PerformClick()
+        Assert.Equal("all of it", box.SelectedText)
+    End Sub
+
+    <Fact>
+    Public Sub ToolbarFollowsItsMenuCheck()
+        Editor("")
+        Window.itmViewToolbarIcons.PerformClick()
+        Assert.False(Window.statusStripTopPanel.Visible)
+        Window.itmViewToolbarIcons.PerformClick()
+        Assert.True(Window.statusStripTopPanel.Visible)
+    End Sub
+
+    ' Rich text is read as rich text; the plain-text reader's file filter is a hidden text, so it ends in its message.
+    <Fact>
+    Public Sub OpenReadsTheFileInTheCheckedFormat()
+        Dim box = Editor("")
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tordalor-open.rtf")
+        IO.File.WriteAllText(file, "{\rtf1 rich {\b text}}")
+        Dialogs.Expect(DialogResult.OK, file)
+        Dialogs.Expect(DialogResult.OK)
+        Try
+            Window.itmOpen.PerformClick()
+            Assert.Equal("rich text", box.Text.TrimEnd())
+            Assert.Equal("Open / Opened: Document", LastLog())
+            box.Modified = False
+            Window.RTFToolStripMenuItem.Checked = False
+            Window.TXTToolStripMenuItem.Checked = True
+            Window.itmOpen.PerformClick()
+            Assert.Equal({"9342"}, Dialogs.Seen.Skip(1).ToArray())
+        Finally
+            Dialogs.Clear()
+            Window.TXTToolStripMenuItem.Checked = False
+            Window.RTFToolStripMenuItem.Checked = True
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreviewWarnsOnEmptyTextElseNamesAndShowsTheDocument()
+        Editor("")
+        Dialogs.Expect(DialogResult.OK)
+        Dialogs.Expect(DialogResult.Cancel)
+        Try
+            Window.PrintPreviewButton.PerformClick()
+            Window.DocumentName = "previewed.rtf"
+            Editor("previewed")
+            Window.PrintPreviewButton.PerformClick()
+            Assert.Equal("Definers8", Dialogs.Seen(0))
+            Assert.Equal({"Printer"}, Dialogs.Said.ToArray())
+            Assert.Equal(2, Dialogs.Seen.Count)
+            Assert.Equal("previewed.rtf", Window.PrintDocument1.DocumentName)
+        Finally
+            Dialogs.Clear()
+            Window.DocumentName = "NewDocument"
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PagePreviewShowsThePagesThenLogs()
+        Editor(ThreePages())
+        Dialogs.Expect(DialogResult.Cancel)
+        Try
+            Window.PagePreview.PerformClick()
+            Assert.Equal({Window.PrintPreviewDialog.Text}, Dialogs.Seen.ToArray())
+            Assert.Equal("Preview / Viewed Preview", LastLog())
+        Finally
+            Dialogs.Clear()
+        End Try
+    End Sub
+
+    ' RichTextBoxPrintCtrl.Print fills a page and returns where the next one starts.
+    <Fact>
+    Public Sub LongTextBreaksIntoPages()
+        Editor("one line")
+        Assert.Equal(1, PreviewPages())
+        Editor(ThreePages())
+        Assert.Equal(3, PreviewPages())
+    End Sub
+
+    ' The default printer is CUPS's PDF queue: the printed pages land as a PDF in ~/PDF.
+    <Fact>
+    Public Sub PrintWarnsOnEmptyTextElsePrintsEveryPage()
+        Dim folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        IO.Directory.CreateDirectory(folder)
+        Dim before = IO.Directory.GetFiles(folder, "*.pdf")
+        Dim controller = Window.PrintDocument1.PrintController
+        Editor("")
+        Dialogs.Expect(DialogResult.OK)
+        Dialogs.Expect(DialogResult.OK)
+        Try
+            Window.itmPrint.PerformClick()
+            Assert.Equal({"Printer"}, Dialogs.Said.ToArray())
+            Editor(ThreePages())
+            Window.itmPrint.PerformClick()
+        Finally
+            Dialogs.Clear()
+            ' Mono's print leaves a controller that its later previews would send to the printer.
+            Window.PrintDocument1.PrintController = controller
+        End Try
+        Dim pdf As String = Nothing, content As String = ""
+        For i = 1 To 60
+            pdf = IO.Directory.GetFiles(folder, "*.pdf").Except(before).FirstOrDefault()
+            If pdf IsNot Nothing Then content = IO.File.ReadAllText(pdf, System.Text.Encoding.GetEncoding(28591))
+            If content.Contains("%%EOF") Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Assert.Equal(3, System.Text.RegularExpressions.Regex.Matches(content, "/Type\s*/Page\b").Count)
+    End Sub
+
+    <Fact>
+    Public Sub FindItemsOpenTheFindWindowAndLog()
+        Editor("")
+        Window.itmFind.PerformClick()
+        Assert.Equal("Find a String / Open Window", LastLog())
+        Window.FindToolstrip.PerformClick()
+        Window.itmFindandReplace.PerformClick()
+        Assert.Equal("Find Replace String / Open Window", LastLog())
+        Assert.NotNull(Application.OpenForms("Find"))
+        Application.OpenForms("Find").Close()
+    End Sub
+
+    <Fact>
+    Public Sub CaretMovesRefreshTheItemsAndThePosition()
+        Dim box = Editor("ab" & vbLf & "cd")
+        Pick(box, 3, 2)
+        box.SelectionFont = New Font(box.Font, FontStyle.Bold)
+        box.SelectedText = "CD"
+        Clipboard.SetText("x")
+        Pick(box, 3, 2)
+        Assert.True(Window.itmUndo.Enabled And Window.itmCopy.Enabled And Window.CutToolstrip.Enabled And Window.itmPaste.Enabled)
+        Assert.True(Window.BoldB.Checked)
+        Assert.Equal("Line 2", Window.statusRow.Text)
+        Pick(box, 1, 0)
+        Assert.False(Window.itmCopy.Enabled Or Window.CutToolstrip.Enabled Or Window.BoldB.Checked)
+        Assert.Equal("Column 1", Window.statusCol.Text)
+        Assert.Equal("Selection Mode: Empty", Window.SelectionTextToolStripMenuItem.Text)
+    End Sub
+
+    <Fact>
+    Public Sub HoveringTheButtonDarkensTheFrames()
+        Editor("")
+        Dim raise = Sub(name As String) GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Window.RadButton7, New Object() {EventArgs.Empty})
+        raise("OnMouseEnter")
+        Assert.Equal(Color.Black, Window.QuickAccessFrame.ForeColor)
+        Assert.Equal(Color.Black, Window.InfoFrame.ForeColor)
+        raise("OnMouseLeave")
+        Assert.Equal(Color.Gray, Window.QuickAccessFrame.ForeColor)
+    End Sub
+
+    ' Closing saves the recent files first; here their folder is missing, so that step passes and the save prompt
+    ' comes. Cancel keeps the window open (Yes and No end the program with End).
+    <Fact>
+    Public Sub CancelAtTheSavePromptKeepsTheWindow()
+        Dim box = Editor("changed")
+        box.Modified = True
+        Dim mruFile = Window.mruList.FileName
+        Dim savedFirst = False
+        Dim saving As Tordalor.BrariLio.MRUMenu.MruErrorEventHandler = Sub(er) savedFirst = True
+        AddHandler Window.mruList.MruError, saving
+        Window.mruList.FileName = "/nonexistent/tordalor.mru"
+        Dialogs.Expect(DialogResult.Cancel)
+        Try
+            Window.Close()
+            Assert.True(savedFirst)
+            Assert.Equal({"Alert"}, Dialogs.Seen.ToArray())
+            Assert.Equal({"Save AlertNewDocumentExtension"}, Dialogs.Said.ToArray())
+            Assert.True(Window.Visible)
+        Finally
+            Dialogs.Clear()
+            RemoveHandler Window.mruList.MruError, saving
+            Window.mruList.FileName = mruFile
+            box.Modified = False
+        End Try
+    End Sub
+
+End Class
