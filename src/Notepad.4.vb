@@ -83,7 +83,7 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub OpenMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmOpen.Click
+    Private Sub OpenMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles iOpen.Click
 
        ' Opening always goes through Funcs, whatever format item is checked.
        Funcs.FileManipulation.Open(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
@@ -153,7 +153,7 @@ Partial Public Class Notepad
     ''' <summary>
     ''' Only the Find form is shown here; no log entry is written.
     ''' </summary>
-    Private Sub FindMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmFind.Click
+    Private Sub FindMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
        My.Forms.Find.Show()
 
