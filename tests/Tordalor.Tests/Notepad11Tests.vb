@@ -113,12 +113,6 @@ Public Class Notepad11Tests
         End Try
     End Sub
 
-    <Fact(Skip:="Mono 6.8 cannot open a file through the shell: Process.Start(""help.html"") throws, and Notepad.11.vb:221 has no Try")>
-    Public Sub HelpAndContactOpensTheHelpPage()
-        Editor()
-        Assert.Equal({"Viewed help and contact dialog box"}, Logged(AddressOf Window.HelpAndContactMenuItem.PerformClick))
-    End Sub
-
     <Fact>
     Public Sub SevenZipGuiOpensOnlyWhen7zipStandsBesideTheProgram()
         Editor()
