@@ -4,17 +4,32 @@ Partial Public Class Notepad
     Private Const LINE_INDEX As Integer = &HBB
     Private Const LINE_FROM_CHAR As Integer = &HC9
     Private customizeDialog As CustomizeToolStrip
+    ''' <summary>Holder of the hidden texts this piece looks up by number: each is given as its key.</summary>
+    Private Function Rm(ByVal key As Integer) As String
+        Return key.ToString()
+    End Function
+    ''' <summary>The same edit control messages as SendMessage (LINE_INDEX, LINE_FROM_CHAR), answered by it.</summary>
+    Private Function SendMessageA(ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+        Return SendMessage(hWnd, msg, wParam, lParam)
+    End Function
+    ''' <summary>
+    ''' Stands for user32's LockWindowUpdate, which Mono lacks: the box's selection is hidden while
+    ''' it is locked, so there is nothing more to hold back; it reports success.
+    ''' </summary>
+    Private Function LockWindowUpdate(ByVal hWnd As Integer) As Boolean
+        Return True
+    End Function
 
-    Private Sub SaveCopy_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub SaveCopy_Click(ByVal e As Object, ByVal l As EventArgs) Handles SaveCopyMenuItem.Click
         Try
             Dim Itm As ListViewItem
             ' The checked format item picks which routine writes the copy.
-            If wikstripmenuTextBulletsPointedList.Checked = True Then
-                Funcs.FileManipulation.SaveAsCopy(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl))
-            ElseIf wikstripmenuTextBulletsPlainText.Checked = True Then
-                FuncsTXT.FileManipulation.SaveAsCopy(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl))
-            ElseIf wikstripmenuTextBulletsUnicode.Checked = True Then
-                FuncsUniTXT.FileManipulation.SaveAsCopy(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl))
+            If RTFToolStripMenuItem.Checked = True Then
+                Funcs.FileManipulation.SaveAsCopy(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl))
+            ElseIf TXTToolStripMenuItem.Checked = True Then
+                FuncsTXT.FileManipulation.SaveAsCopy(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl))
+            ElseIf UniTXTToolStripMenuItem.Checked = True Then
+                FuncsUniTXT.FileManipulation.SaveAsCopy(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl))
             End If
             ' If saving throws, the message is shown and no log entry is added.
             Itm = Logger.ListView1.Items.Add(Rm(160044))
@@ -24,113 +39,113 @@ Partial Public Class Notepad
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub DateTimeShort_Click(ByVal e As Object, ByVal l As EventArgs)
-        CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160106)
+    Private Sub DateTimeShort_Click(ByVal e As Object, ByVal l As EventArgs) Handles DateTimeShortMenuItem.Click
+        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160106)
     End Sub
-    Private Sub DateTimeShortReverse_Click(ByVal e As Object, ByVal l As EventArgs)
-        CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160112)
+    Private Sub DateTimeShortReverse_Click(ByVal e As Object, ByVal l As EventArgs) Handles DateTimeShortReverseMenuItem.Click
+        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160112)
     End Sub
-    Private Sub DateTimeNormal_Click(ByVal e As Object, ByVal l As EventArgs)
-        CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160118)
+    Private Sub DateTimeNormal_Click(ByVal e As Object, ByVal l As EventArgs) Handles DateTimeNormalMenuItem.Click
+        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160118)
     End Sub
-    Private Sub Superscript_Click(ByVal e As Object, ByVal l As EventArgs)
-        If SuperscriptMenuStrip11.Checked = True Then
+    Private Sub Superscript_Click(ByVal e As Object, ByVal l As EventArgs) Handles SuperToolStripMenuItem.Click
+        If SuperToolStripMenuItem.Checked = True Then
             ' Setting Checked from code does not raise the other item's Click handler, so only the
             ' menu mark is cleared. The offset below replaces the subscript one.
-            subscriptMenuStrip12.Checked = False
+            SubToolStripMenuItem.Checked = False
             ' The offset is in pixels above the baseline, and 0 restores normal text.
-            CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 10
+            CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 10
         Else
-            CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 0
+            CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 0
         End If
     End Sub
-    Private Sub Subscript_Click(ByVal e As Object, ByVal l As EventArgs)
-        If subscriptMenuStrip12.Checked = True Then
-            SuperscriptMenuStrip11.Checked = False
+    Private Sub Subscript_Click(ByVal e As Object, ByVal l As EventArgs) Handles SubToolStripMenuItem.Click
+        If SubToolStripMenuItem.Checked = True Then
+            SuperToolStripMenuItem.Checked = False
             ' A negative offset lowers the text below the baseline.
-            CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = -10
+            CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = -10
         Else
-            CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 0
+            CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 0
         End If
     End Sub
-    Private Sub InsertLinePrefix_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub InsertLinePrefix_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmIndentSelectedText.Click
         Try
-            If CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).TextLength > 0 Then
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
+            If CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).TextLength > 0 Then
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
 
                 Dim Line_Number As Integer
                 ' With no selection, passing -1 returns the line holding the caret, so the
                 ' selection is collapsed first.
-                Line_Number = SendMessageA(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_FROM_CHAR, -1, 0)
+                Line_Number = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_FROM_CHAR, -1, 0)
 
                 Dim Line_Start As Integer
-                Line_Start = SendMessageA(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_INDEX, Line_Number, 0)
+                Line_Start = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_INDEX, Line_Number, 0)
 
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160124)
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160124)
 
                 ' The caret goes back to the line start, in front of the inserted text. Any
                 ' exception in this handler is swallowed.
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Focus()
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Focus()
             End If
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub RemoveLinePrefix_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub RemoveLinePrefix_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmOutdentSelectedText.Click
         Dim Line_Number, Line_Start As Integer
         Try
             Dim X As IntPtr
-            If CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).TextLength > 0 Then
+            If CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).TextLength > 0 Then
                 ' Hiding the selection and locking window updates keep the temporary one-character
                 ' selection below from being drawn.
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = True
-                X = CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = True
+                X = CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle
                 LockWindowUpdate(X.ToInt32)
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
 
-                Line_Number = SendMessageA(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_FROM_CHAR, -1, 0)
+                Line_Number = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_FROM_CHAR, -1, 0)
 
-                Line_Start = SendMessageA(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_INDEX, Line_Number, 0)
+                Line_Start = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_INDEX, Line_Number, 0)
 
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
                 ' Only one character is taken, so only a one-character prefix can ever match and
                 ' be removed.
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 1
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 1
 
                 ' The comparison ignores case, and the line is left unchanged when its first
                 ' character differs.
-                If String.Compare(CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText, Rm(160134), True) = 0 Then
-                    CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = ""
+                If String.Compare(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText, Rm(160134), True) = 0 Then
+                    CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = ""
                 End If
 
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
 
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = False
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = False
 
                 ' Passing 0 unlocks window updates, so the control repaints again.
                 LockWindowUpdate(0)
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Focus()
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Focus()
             End If
         Catch ex As Exception
             ' After a failure the selection is collapsed and shown again, so the control is not
             ' left with a hidden one-character selection.
-            CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
-            CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = False
+            CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
+            CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = False
         End Try
     End Sub
-    Private Sub SelectionProtect_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub SelectionProtect_Click(ByVal e As Object, ByVal l As EventArgs) Handles ProtectTxtToolStripMenuItem.Click
         Try
-            If CotentttttttttToolStripMenuItem.Checked = True Then
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionProtected = True
+            If ProtectTxtToolStripMenuItem.Checked = True Then
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionProtected = True
             Else
-                CType(Me.TextEditor.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionProtected = False
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionProtected = False
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub TransparentMode_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub TransparentMode_Click(ByVal e As Object, ByVal l As EventArgs) Handles serkVysToolStripMenuItem.Click
         If serkVysToolStripMenuItem.Checked = True Then
             ' The form becomes 80% opaque.
             Me.Opacity = 0.8
@@ -138,8 +153,8 @@ Partial Public Class Notepad
             Me.Opacity = 1
         End If
     End Sub
-    Private Sub CustomizeToolbar_Click(ByVal e As Object, ByVal l As EventArgs)
-        customizeDialog.ShowDialog()
+    Private Sub CustomizeToolbar_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmToolbarsRearrangeToolbars.Click
+        My.Settings.ToolStripSetting = acEg3wwI36.ShowDialog()
     End Sub
     Private Sub Unused_Click(ByVal e As Object, ByVal l As EventArgs)
     End Sub

@@ -336,6 +336,11 @@ Partial Class Notepad
         Me.ToolStripVert = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripPanel4 = New System.Windows.Forms.ToolStripPanel
         Me.ToolStripContentPanel1 = New System.Windows.Forms.ToolStripContentPanel
+        Me.SaveCopyMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DateTimeShortMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DateTimeShortReverseMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DateTimeNormalMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.serkVysToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ThanksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.UpdatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MaximizeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -3094,16 +3099,19 @@ Partial Class Notepad
         '
         'SuperToolStripMenuItem
         '
+        Me.SuperToolStripMenuItem.CheckOnClick = True
         Me.SuperToolStripMenuItem.Name = "SuperToolStripMenuItem"
         Me.SuperToolStripMenuItem.Text = "Su&perscript"
         '
         'SubToolStripMenuItem
         '
+        Me.SubToolStripMenuItem.CheckOnClick = True
         Me.SubToolStripMenuItem.Name = "SubToolStripMenuItem"
         Me.SubToolStripMenuItem.Text = "Su&bscript"
         '
         'ProtectTxtToolStripMenuItem
         '
+        Me.ProtectTxtToolStripMenuItem.CheckOnClick = True
         Me.ProtectTxtToolStripMenuItem.Name = "ProtectTxtToolStripMenuItem"
         Me.ProtectTxtToolStripMenuItem.Text = "Pro&tect"
         '
@@ -4454,6 +4462,37 @@ Partial Class Notepad
         Me.VerticalRuler.Orientation = Lyquidity.UtilityLibrary.Controls.enumOrientation.VerticalOrientation
         Me.VerticalRuler.Size = New System.Drawing.Size(26, 251)
         '
+        'SaveCopyMenuItem
+        '
+        Me.SaveCopyMenuItem.Name = "SaveCopyMenuItem"
+        Me.SaveCopyMenuItem.Text = "Save a &Copy..."
+        Me.itmFile.DropDownItems.Insert(Me.itmFile.DropDownItems.IndexOf(Me.itmSaveAs) + 1, Me.SaveCopyMenuItem)
+        '
+        'DateTimeShortMenuItem
+        '
+        Me.DateTimeShortMenuItem.Name = "DateTimeShortMenuItem"
+        Me.DateTimeShortMenuItem.Text = "Short Date and Time"
+        Me.itmRow.DropDownItems.Insert(Me.itmRow.DropDownItems.IndexOf(Me.InsertDateMenuItem) + 1, Me.DateTimeShortMenuItem)
+        '
+        'DateTimeShortReverseMenuItem
+        '
+        Me.DateTimeShortReverseMenuItem.Name = "DateTimeShortReverseMenuItem"
+        Me.DateTimeShortReverseMenuItem.Text = "Short Date and Time Reversed"
+        Me.itmRow.DropDownItems.Insert(Me.itmRow.DropDownItems.IndexOf(Me.DateTimeShortMenuItem) + 1, Me.DateTimeShortReverseMenuItem)
+        '
+        'DateTimeNormalMenuItem
+        '
+        Me.DateTimeNormalMenuItem.Name = "DateTimeNormalMenuItem"
+        Me.DateTimeNormalMenuItem.Text = "Normal Date and Time"
+        Me.itmRow.DropDownItems.Insert(Me.itmRow.DropDownItems.IndexOf(Me.DateTimeShortReverseMenuItem) + 1, Me.DateTimeNormalMenuItem)
+        '
+        'serkVysToolStripMenuItem
+        '
+        Me.serkVysToolStripMenuItem.CheckOnClick = True
+        Me.serkVysToolStripMenuItem.Name = "serkVysToolStripMenuItem"
+        Me.serkVysToolStripMenuItem.Text = "&Transparent"
+        Me.menuSearch.DropDownItems.Add(Me.serkVysToolStripMenuItem)
+        '
         'ToolStripPanel1
         '
         Me.ToolStripPanel1.Location = New System.Drawing.Point(0, 0)
@@ -5607,6 +5646,11 @@ Partial Class Notepad
     Friend TextItem189 As System.Windows.Forms.ToolStripMenuItem
     Friend TextItem190 As System.Windows.Forms.ToolStripMenuItem
     Friend TextItem191 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveCopyMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DateTimeShortMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DateTimeShortReverseMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DateTimeNormalMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents serkVysToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private Const menuItemWidth As Integer = 250
     Private Const menuSeparatorWidth As Integer = 187
 End Class
