@@ -9,8 +9,8 @@ Partial Public Class Notepad
 #Region "View"
 
     ''' <summary>
-    ''' Runs on every CheckedChanged, whether the item was ticked or unticked, because the new
-    ''' Checked state is never read.
+    ''' Runs on every click of language item 2 and ticks that item itself; the Checked state is
+    ''' never read.
     ''' </summary>
     Private Sub BuildToolStripMenuItem_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LanguageItem2.Click
         ' The new log row's first column is left blank. Sub-items are appended in column order, so
