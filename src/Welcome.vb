@@ -14,10 +14,12 @@ Public Class Welcome
     End Sub
 
     ''' <summary>
-    ''' Hides rather than closes: closing the main form would end the program.
+    ''' Hands the main form over to the editor, as the start does when this dialog is not shown, so
+    ''' that closing the editor ends the program; this dialog then only hides.
     ''' </summary>
     Private Sub OpenEditorButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OpenEditorButton.Click
         My.Forms.Notepad.Show()
+        My.Application.ApplicationContext.MainForm = My.Forms.Notepad
         Me.Hide()
     End Sub
 

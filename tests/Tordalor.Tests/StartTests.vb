@@ -29,4 +29,22 @@ Public Class StartTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TheEditorOpenedFromWelcomeEndsTheProgramAndTheExitKeepsTheSettings()
+        App.Forms.Welcome.Show()
+        App.Forms.Welcome.OpenEditorButton.PerformClick()
+        Assert.Same(App.Forms.Notepad, App.Application.ApplicationContext.MainForm)
+
+        Dim kept = Not App.Settings.ChkAnyColor1
+        App.Settings.ChkAnyColor1 = kept
+        Try
+            GetType(WindowsFormsApplicationBase).GetMethod("OnShutdown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(App.Application, Nothing)
+            App.Settings.Reload()
+            Assert.Equal(kept, App.Settings.ChkAnyColor1)
+        Finally
+            App.Settings.ChkAnyColor1 = Not kept
+            App.Settings.Save()
+        End Try
+    End Sub
+
 End Class
