@@ -481,6 +481,10 @@ Partial Public Class LangWrite
         End If
     End Sub
 
+    Private Sub ReadOnlyToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadOnlyToolStripMenuItem1.Click
+        ReadOnlyToolStripMenuItem.PerformClick()
+    End Sub
+
     Private Sub ShowSaveDialog2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripButton.Click
         ' This is the same as ShowSaveDialog: the file is written only in savedf_FileOk.
         savedf.ShowDialog()

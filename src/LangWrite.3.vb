@@ -35,6 +35,9 @@ Partial Public Class LangWrite
             EditorYo1.Checked = False
         End If
     End Sub
+    Private Sub EditorYo1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles EditorYo1.Click
+        Readerbtn1.PerformClick()
+    End Sub
     Private Sub AllowWordWrap_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles WordWrapToolStripMenuItem1.Click
         ' Word wrap applies only to the selected tab's editor.
         If WordWrapToolStripMenuItem1.Checked = True Then
@@ -137,7 +140,7 @@ Partial Public Class LangWrite
     Private Sub TableToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles TableToolStripButton.Click
         HTMLTable.Show()
     End Sub
-    Private Sub HtmlToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles HtmlToolStripButton.Click
+    Private Sub HtmlToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles HtmlToolStripButton.Click, PreguntaToolStripMenuItem.Click
         ' VB compares strings with Nothing as if it were "", so this branch runs for an empty
         ' editor as well as an unset text.
         If DirectCast(Tabz1.SelectedTab.Controls(0), _

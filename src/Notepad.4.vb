@@ -116,6 +116,10 @@ Partial Public Class Notepad
 
     End Sub
 
+    Private Sub WordWrapButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WordWrapButton.Click
+       itmWordWrap.PerformClick()
+    End Sub
+
     Private Sub LanguageEditorMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LanguageEditorMenuItem.Click
 
        ' The editor form is shown only if langwrite.exe sits in the startup folder; otherwise a
@@ -187,7 +191,7 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub LowerCaseMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmSelectionLowerCase.Click
+    Private Sub LowerCaseMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmSelectionLowerCase.Click, LowerToolStripMenuItem.Click
 
        Dim lowerText As String = DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToLower()
 

@@ -222,7 +222,7 @@ Partial Public Class Notepad
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectAll()
     End Sub
-    Private Sub UpperCaseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmSelectionUpperCase.Click
+    Private Sub UpperCaseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmSelectionUpperCase.Click, UpperToolStripMenuItem.Click
         Dim InHand As String = CType(DisplayTabControl.SelectedTab.Controls.Item(0),
         RichTextBox).SelectedText.ToUpper
         ' ToUpper follows the current culture's casing rules, and the result replaces the

@@ -150,7 +150,7 @@ Partial Public Class Notepad
     Private Sub PasteMenu(ByVal e As Object, ByVal l As EventArgs)
         PasteToolstrip.PerformClick()
     End Sub
-    Private Sub ConvertToProperCase(ByVal e As Object, ByVal l As EventArgs) Handles itmSelectionTitleCase.Click
+    Private Sub ConvertToProperCase(ByVal e As Object, ByVal l As EventArgs) Handles itmSelectionTitleCase.Click, TitleCaseToolStripMenuItem.Click
         Dim converted As String
         converted = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText
         ' ProperCase capitalises the first letter of each word and lowercases the rest, so "hELLO

@@ -19,6 +19,20 @@ Partial Public Class Notepad
     ''' Neither sender nor e is read, so this handler can also be called directly with Nothing for
     ''' both.
     ''' </summary>
+    ''' <summary>
+    ''' Items 1 and 3 have no captions of their own in the code: a click ticks the item alone and
+    ''' logs the change as item 4 does.
+    ''' </summary>
+    Private Sub LanguageItem1_Click(sender As Object, e As EventArgs) Handles LanguageItem1.Click, LanguageItem3.Click
+        Dim logItem As ListViewItem = My.Forms.Logger.ListView1.Items.Add("")
+        logItem.SubItems.Add(CStr(DateTime.Now))
+        logItem.SubItems.Add("")
+        LanguageItem1.Checked = sender Is LanguageItem1
+        LanguageItem2.Checked = False
+        LanguageItem3.Checked = sender Is LanguageItem3
+        LanguageItem4.Checked = False
+    End Sub
+
     Private Sub LanguageItem4_Click(sender As Object, e As EventArgs) Handles LanguageItem4.Click
         ' My.Forms.Logger creates the Logger form's default instance if it does not exist yet, so
         ' this line builds that form even when it has never been shown. The row's columns are

@@ -375,6 +375,17 @@ Partial Public Class Notepad
 		End With
 	End Sub
 
+	Private Sub mnuUniTxt_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UniTXTToolStripMenuItem.Click
+		' Unicode text is a plain-text format: the same switches as TXT, with this item ticked.
+		mnuPlainTxt_Click(sender, e)
+		TXTToolStripMenuItem.Checked = False
+		UniTXTToolStripMenuItem.Checked = True
+	End Sub
+
+	Private Sub CurrentFileInformation_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmCurrentFileInformation.Click
+		FIN.ShowDialog()
+	End Sub
+
 	Private Sub AppendFileToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmMergeFiles.Click
 		AppendFile.ShowDialog()
 		With Logger.ListView1.Items.Add("Appending New File")

@@ -233,6 +233,19 @@ Public Class LangWriteTests
     End Sub
 
     <Fact>
+    Public Sub PhpItemAndTheMirrorReadOnlyItemsDoTheirJobs()
+        Dim s = Sheet("")
+        f.PreguntaToolStripMenuItem.PerformClick()
+        Assert.Equal(Language.PHP, s.Language)
+        f.ReadOnlyToolStripMenuItem.Checked = False
+        f.ReadOnlyToolStripMenuItem1.PerformClick()
+        Assert.True(s.ReadOnly And f.ReadOnlyToolStripMenuItem1.Checked)
+        f.Readerbtn1.Checked = True
+        f.EditorYo1.PerformClick()
+        Assert.False(s.ReadOnly Or f.EditorYo1.Checked)
+    End Sub
+
+    <Fact>
     Public Sub PreviewTableShortcutsNotepadAndExit()
         Try
             Dim s = Sheet("<html><body>hi</body></html>")

@@ -1,11 +1,11 @@
 Imports App = Tordalor.My
 
-' Notepad.7.vb / Notepad.8.vb: the Language menu's items 2 and 4 pick the window's language.
+' Notepad.7.vb / Notepad.8.vb: the Language menu's items pick the window's language.
 <Collection("Program")>
 Public Class LanguageTests
 
-    ''' <summary>Chooses the item as a user does: only it is left ticked, one log row is written, the captions are blanked.</summary>
-    Private Shared Sub Choose(ByVal item As ToolStripMenuItem)
+    ''' <summary>Chooses the item as a user does: only it is left ticked, one log row is written, the captions are blanked where the item sets them.</summary>
+    Private Shared Sub Choose(ByVal item As ToolStripMenuItem, Optional ByVal relabels As Boolean = True)
         Dim n = App.Forms.Notepad
         n.creatorToolStripMenuItem.Text = "Creator"
         Dim rows = App.Forms.Logger.ListView1.Items.Count
@@ -14,7 +14,7 @@ Public Class LanguageTests
             Assert.Equal(i Is item, i.Checked)
         Next
         Assert.Equal(rows + 1, App.Forms.Logger.ListView1.Items.Count)
-        Assert.Equal("", n.creatorToolStripMenuItem.Text)
+        Assert.Equal(If(relabels, "", "Creator"), n.creatorToolStripMenuItem.Text)
     End Sub
 
     <Fact>
@@ -27,6 +27,13 @@ Public Class LanguageTests
     Public Sub Item4IsChosenAlone()
         Choose(App.Forms.Notepad.LanguageItem2)
         Choose(App.Forms.Notepad.LanguageItem4)
+    End Sub
+
+    <Fact>
+    Public Sub Items1And3AreChosenAloneAndKeepTheCaptions()
+        Choose(App.Forms.Notepad.LanguageItem4)
+        Choose(App.Forms.Notepad.LanguageItem3, False)
+        Choose(App.Forms.Notepad.LanguageItem1, False)
     End Sub
 
 End Class

@@ -145,6 +145,16 @@ Public Class Notepad4Tests
         Assert.False(np.NoWrapOption1.Enabled OrElse np.NoWrapOption2.Enabled)
     End Sub
 
+    <Fact>
+    Public Sub WordWrapButtonRunsTheWordWrapItem()
+        Dim box = Editor()
+        np.itmWordWrap.Checked = True
+        np.WordWrapButton.PerformClick()
+        Assert.False(box.WordWrap Or np.itmWordWrap.Checked Or np.WordWrapButton.Checked)
+        np.WordWrapButton.PerformClick()
+        Assert.True(box.WordWrap And np.itmWordWrap.Checked And np.WordWrapButton.Checked)
+    End Sub
+
     ' Mono keeps no SelectionBullet (it reads back False); the button's mirror is what shows.
     <Fact>
     Public Sub BulletsItemChecksTheBulletsButton()
@@ -177,6 +187,17 @@ Public Class Notepad4Tests
         np.AlwaysOnTopButton.PerformClick()
         Assert.False(np.TopMost)
         Assert.False(np.AlwaysOnTopMenuItem.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub ChangeCaseItemsRunTheUpperLowerAndTitleCaseCommands()
+        Dim box = Editor("mixed CASE")
+        For Each change In {Tuple.Create(np.UpperToolStripMenuItem, "MIXED CASE"), Tuple.Create(np.LowerToolStripMenuItem, "mixed case"), Tuple.Create(np.TitleCaseToolStripMenuItem, "Mixed Case")}
+            box.SelectAll()
+            change.Item1.Enabled = True
+            change.Item1.PerformClick()
+            Assert.Equal(change.Item2, box.Text)
+        Next
     End Sub
 
     <Fact>

@@ -295,4 +295,35 @@ Public Class Notepad9Tests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub UnicodeTextItemIsTheFormatTheSaveWrites()
+        Dim file = IO.Path.GetTempFileName()
+        Window.DocumentPath = file
+        Editor("wide words")
+        Try
+            Window.UniTXTToolStripMenuItem.PerformClick()
+            Assert.False(Window.RTFToolStripMenuItem.Checked Or Window.TXTToolStripMenuItem.Checked)
+            Assert.Equal("Plain Text / Plain Text Change", LastLog())
+            Window.itmSave.PerformClick()
+            Assert.Equal("wide words", IO.File.ReadAllText(file, Text.Encoding.Unicode))
+        Finally
+            Window.RTFToolStripMenuItem.PerformClick()
+            Window.DocumentPath = Nothing
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CurrentFileInformationShowsTheOpenedFileUntilItsButtonClosesIt()
+        App.Forms.FIN.FullPath.Text = "/tmp/opened.rtf"
+        Dim shown As String = Nothing
+        Dialogs.WhenShown(App.Forms.FIN, Sub()
+                                             shown = App.Forms.FIN.FullPath.Text
+                                             App.Forms.FIN.Button1.PerformClick()
+                                         End Sub)
+        Window.itmCurrentFileInformation.PerformClick()
+        Assert.Equal("/tmp/opened.rtf", shown)
+        Assert.False(App.Forms.FIN.Visible)
+    End Sub
+
 End Class
