@@ -106,6 +106,11 @@ Partial Public Class Notepad
 
         Label6.Text = StringTable.Decode(124400) & SymbolCount
         Label4.Text = StringTable.Decode(124446) & NumberCount
+        ' The date labels show the current weekday, date, year and time in the current culture.
+        WeekdayLabel.Text = Date.Now.ToString("dddd")
+        DateLabel.Text = Date.Now.ToString("MMMM d")
+        YearLabel.Text = Date.Now.ToString("yyyy")
+        TimeLabel.Text = Date.Now.ToShortTimeString()
 
 
         ' The title and Save button show the Modified flag of the selected tab only.

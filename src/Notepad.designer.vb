@@ -1944,6 +1944,7 @@ Partial Class Notepad
         '
         'itmHorizontalRuler
         '
+        Me.itmHorizontalRuler.Checked = True
         Me.itmHorizontalRuler.CheckOnClick = True
         Me.itmHorizontalRuler.Name = "itmHorizontalRuler"
         Me.itmHorizontalRuler.ShortcutKeys = System.Windows.Forms.Keys.F10
@@ -4306,6 +4307,7 @@ Partial Class Notepad
         '
         'ShowRulersToolStripMenuItem
         '
+        Me.ShowRulersToolStripMenuItem.Checked = True
         Me.ShowRulersToolStripMenuItem.CheckOnClick = True
         Me.ShowRulersToolStripMenuItem.Name = "ShowRulersToolStripMenuItem"
         Me.ShowRulersToolStripMenuItem.Text = "Show Rulers"
@@ -4485,7 +4487,7 @@ Partial Class Notepad
         '
         Me.lblPosition.Name = "lblPosition"
         Me.lblPosition.Text = "Position"
-        Me.StatusStrip1.Items.Add(Me.lblPosition)
+        Me.StatusStrip1.Items.Insert(2, Me.lblPosition)
         '
         'VerticalRuler
         '

@@ -92,15 +92,24 @@ Public Class Notepad10Tests
         Window.VerticalNumbersOfLinesToolStripMenuItem.PerformClick()
         Assert.False(Window.VerticalRuler.VerticalNumbers)
 
-        Window.ShowRulersToolStripMenuItem.PerformClick()
-        Assert.True(Window.RulerControl.Visible And Window.VerticalRuler.Visible)
+        ' Both ruler items start ticked, as the rulers start shown: the first click hides.
         Window.ShowRulersToolStripMenuItem.PerformClick()
         Assert.False(Window.RulerControl.Visible Or Window.VerticalRuler.Visible)
-        Window.itmHorizontalRuler.PerformClick()
-        Assert.True(Window.RulerControl.Visible And Window.lblPosition.Visible)
+        Window.ShowRulersToolStripMenuItem.PerformClick()
+        Assert.True(Window.RulerControl.Visible And Window.VerticalRuler.Visible)
         Window.itmHorizontalRuler.PerformClick()
         Assert.False(Window.RulerControl.Visible Or Window.lblPosition.Visible)
-        Window.ShowRulersToolStripMenuItem.PerformClick()
+        Window.itmHorizontalRuler.PerformClick()
+        Assert.True(Window.RulerControl.Visible And Window.lblPosition.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub PositionLabelIsOnTheStatusBarAtTheWindowsStartSize()
+        Editor("")
+        Window.WindowState = FormWindowState.Normal
+        Window.ClientSize = New Drawing.Size(497, 377)
+        Window.StatusStrip1.PerformLayout()
+        Assert.InRange(Window.lblPosition.Bounds.Right, 1, Window.StatusStrip1.Width)
     End Sub
 
     <Fact>

@@ -276,10 +276,16 @@ Public Class Notepad11Tests
     End Sub
 
     <Fact>
-    Public Sub InsertDateLabelsAppendsTheStatusLabels()
+    Public Sub InsertDateLabelsAppendsTodaysWeekdayDateYearAndTime()
         Dim box = Editor("Now: ")
+        Dim until = Date.Now.AddSeconds(3)
+        While Window.WeekdayLabel.Text = "Weekday" AndAlso Date.Now < until
+            Application.DoEvents()
+        End While
         Assert.Equal({"Inserted current date and time"}, Logged(AddressOf Window.InsertDateLabelsMenuItem.PerformClick))
-        Assert.Equal("Now: Weekday, Date, Year, Time", box.Text)
+        Dim parts = box.Text.Split(New String() {"Now: ", ", "}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal({Date.Now.ToString("dddd"), Date.Now.ToString("MMMM d"), Date.Now.ToString("yyyy")}, parts.Take(3))
+        Assert.InRange((Date.Now - Date.Parse(parts(3))).TotalMinutes, 0, 1)
     End Sub
 
     <Fact>
