@@ -320,6 +320,7 @@ Partial Public Class Notepad
             ' The dialog is bound to the print document before it is shown, so the printer the
             ' user chooses is applied to that document.
             PrintDialog.Document = PrintDocument1
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             If (PrintDialog.ShowDialog() = DialogResult.OK) Then
                 PrintDocument1.Print()
             End If

@@ -93,6 +93,8 @@ Partial Public Class Notepad
                             "11ddfaba74d2d08cfa02b65f7ec69cc0"))
     End Sub
     Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmPrintPreview.Click
+        ' Each preview and print sets its own controller: Mono's preview and print dialog leave theirs on PrintDocument1.
+        PrintDocument1.PrintController = New Printing.PreviewPrintController
         PrintPreviewDialog.Document = PrintDocument1
         ' ShowDialog blocks, so the log row is added only after the preview window closes.
         PrintPreviewDialog.ShowDialog()
@@ -330,6 +332,9 @@ Partial Public Class Notepad
     ''' HasMorePages, and the next call starts at 2100.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' Mono draws a printer's text in points whatever the page unit, so a printer's page is laid out in
+        ' points; a preview's page keeps its hundredths of an inch, the unit Mono measures preview text in.
+        If Not PrintDocument1.PrintController.IsPreview Then e.Graphics.PageUnit = GraphicsUnit.Point
         mPrintPage = CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).Print(mPrintPage,
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 

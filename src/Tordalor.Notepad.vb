@@ -143,6 +143,7 @@ Partial Public Class Notepad
             Else
                 ' The document's name becomes the name the preview and print job use.
                 PrintDocument1.DocumentName = DocumentName
+                PrintDocument1.PrintController = New Printing.PreviewPrintController
                 .Document = PrintDocument1
                 .ShowDialog()
             End If
@@ -157,6 +158,7 @@ Partial Public Class Notepad
 
         ' Unlike printPreview, there is no empty-text check here; the preview shows whatever
         ' PrintDocument1 draws.
+        PrintDocument1.PrintController = New Printing.PreviewPrintController
         PrintPreviewDialog.Document = PrintDocument1
 
         PrintPreviewDialog.ShowDialog()
@@ -174,6 +176,7 @@ Partial Public Class Notepad
 
 
             PrintDialog.Document = PrintDocument1
+            PrintDocument1.PrintController = New Printing.StandardPrintController
 
 
             If PrintDialog.ShowDialog() = DialogResult.OK Then

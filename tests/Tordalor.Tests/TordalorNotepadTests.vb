@@ -192,34 +192,69 @@ Public Class TordalorNotepadTests
         Assert.Equal(3, PreviewPages())
     End Sub
 
-    ' The default printer is CUPS's PDF queue: the printed pages land as a PDF in ~/PDF.
-    <Fact>
-    Public Sub PrintWarnsOnEmptyTextElsePrintsEveryPage()
+    ''' <summary>The PDFs in ~/PDF, where CUPS's PDF queue, the default printer, puts the printed pages.</summary>
+    Private Shared Function Pdfs() As String()
         Dim folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         IO.Directory.CreateDirectory(folder)
-        Dim before = IO.Directory.GetFiles(folder, "*.pdf")
-        Dim controller = Window.PrintDocument1.PrintController
+        Return IO.Directory.GetFiles(folder, "*.pdf")
+    End Function
+
+    ''' <summary>The text (pdftotext's, a form feed after each page) of a PDF printed since before that holds the marker.</summary>
+    Private Shared Function Printed(ByVal before As String(), ByVal marker As String) As String
+        For i = 1 To 60
+            For Each pdf In Pdfs().Except(before).Where(Function(p) IO.File.ReadAllText(p, System.Text.Encoding.GetEncoding(28591)).Contains("%%EOF"))
+                Dim info As New Diagnostics.ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+                Dim text = Diagnostics.Process.Start(info).StandardOutput.ReadToEnd()
+                If text.Contains(marker) Then Return text
+            Next
+            Threading.Thread.Sleep(500)
+        Next
+        Return ""
+    End Function
+
+    <Fact>
+    Public Sub PrintWarnsOnEmptyTextElsePrintsEveryLineOnce()
+        Dim before = Pdfs()
         Editor("")
         Dialogs.Expect(DialogResult.OK)
         Dialogs.Expect(DialogResult.OK)
         Try
             Window.itmPrint.PerformClick()
             Assert.Equal({"Printer"}, Dialogs.Said.ToArray())
-            Editor(ThreePages())
+            Editor(String.Join(vbLf, Enumerable.Range(1, 80).Select(Function(i) "printed line " & i)))
             Window.itmPrint.PerformClick()
         Finally
             Dialogs.Clear()
-            ' Mono's print leaves a controller that its later previews would send to the printer.
-            Window.PrintDocument1.PrintController = controller
         End Try
-        Dim pdf As String = Nothing, content As String = ""
-        For i = 1 To 60
-            pdf = IO.Directory.GetFiles(folder, "*.pdf").Except(before).FirstOrDefault()
-            If pdf IsNot Nothing Then content = IO.File.ReadAllText(pdf, System.Text.Encoding.GetEncoding(28591))
-            If content.Contains("%%EOF") Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
-        Assert.Equal(3, System.Text.RegularExpressions.Regex.Matches(content, "/Type\s*/Page\b").Count)
+        Dim text = Printed(before, "printed line")
+        Assert.Equal(Enumerable.Range(1, 80), System.Text.RegularExpressions.Regex.Matches(text, "\d+").Cast(Of System.Text.RegularExpressions.Match)().Select(Function(m) CInt(m.Value)))
+        Assert.True(text.Count(Function(c) c = vbFormFeed) > 1)
+    End Sub
+
+    ''' <summary>The pages the preview window shows (Mono's PrintPreviewControl keeps them in page_infos).</summary>
+    Private Shared Function Previewed(ByVal preview As ToolStripMenuItem) As Integer
+        Dim pages = 0, dialog = Window.PrintPreviewDialog
+        Dialogs.WhenShown(dialog, Sub()
+                                      Dim infos = GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                      pages = CType(infos.GetValue(dialog.PrintPreviewControl), PreviewPageInfo()).Length
+                                      dialog.Close()
+                                  End Sub)
+        preview.PerformClick()
+        Return pages
+    End Function
+
+    ' Preview and print share PrintDocument1: each runs with its own controller, whatever ran before it.
+    <Fact>
+    Public Sub PreviewPrintPreviewGivePagesAPdfPages()
+        Dim before = Pdfs()
+        Editor(ThreePages())
+        Assert.Equal(3, Previewed(Window.PagePreview))
+        Editor("preview, print, preview")
+        Dialogs.Expect(DialogResult.OK)
+        Window.itmPrint.PerformClick()
+        Dialogs.Clear()
+        Assert.NotEmpty(Printed(before, "preview, print, preview"))
+        Assert.Equal(1, Previewed(Window.itmPrintPreview))
     End Sub
 
     <Fact>
