@@ -152,6 +152,16 @@ Public Class DocumentsTests
     End Sub
 
     <Fact>
+    Public Sub NewKeepsTheTextWhenItsSaveIsCancelled()
+        Dim editor = Typed("unsaved")
+        Dialogs.Expect(DialogResult.Yes)
+        Dialogs.Expect(DialogResult.Cancel)
+        App.Forms.Notepad.itmNew.PerformClick()
+        Assert.Equal(New String() {"Save changes", "Save As"}, Dialogs.Seen.ToArray())
+        Assert.Equal("unsaved", editor.Text)
+    End Sub
+
+    <Fact>
     Public Sub CleanKeepsTheTextAndDropsItsFormatting()
         Dim editor = Typed("bold words")
         editor.SelectAll()
