@@ -27,7 +27,7 @@ Public Class UpdaterTests
 
     <Fact>
     Public Sub UpdateCheckTellsSameVersionFromNewer()
-        Assert.Equal("У вас последняя версия.", Check(Application.ProductVersion))
+        Assert.Equal("У вас последняя версия.", Check("1.0.0"))
         Assert.Equal("У вас не последняя версия. +website", Check("9.9.9.9"))
         Dim rows = App.Forms.Logger.ListView1.Items
         Assert.Equal("Checking for Updates", rows(rows.Count - 1).Text)
