@@ -26,7 +26,7 @@ Public Class _7Zip
 
     Private Sub Run(ByVal arguments As String)
         Try
-            Process.Start(Application.StartupPath & "\7zip.exe", arguments)
+            Process.Start(IO.Path.Combine(Application.StartupPath, "7zip.exe"), arguments)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -131,6 +131,31 @@ Public Class Notepad11Tests
     End Sub
 
     <Fact>
+    Public Sub SevenZipCompressRuns7zipBesideTheProgram()
+        Dim exe = Path.Combine(Application.StartupPath, "7zip.exe")
+        Dim args = Path.GetTempFileName()
+        File.WriteAllText(exe, "#!/bin/sh" & vbLf & "echo ""$@"" > " & args & vbLf)
+        Process.Start("chmod", "+x " & exe).WaitForExit()
+        Dim zip = App.Forms._7Zip
+        Try
+            zip.Show()
+            zip.TextBox1.Text = "/tmp/notes.txt"
+            Dialogs.Expect(DialogResult.OK) ' a failed start is reported
+            zip.Button2.PerformClick()
+            For i = 1 To 50
+                If New FileInfo(args).Length > 0 Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Equal("a /tmp/notes.txt.7z /tmp/notes.txt", File.ReadAllText(args).Trim())
+        Finally
+            Dialogs.Clear()
+            zip.Close()
+            File.Delete(exe)
+            File.Delete(args)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FileDeleterDeletesTheChosenFileAfterAsking()
         Editor()
         Dim doomed = TempFile("doomed.tmt")
