@@ -37,7 +37,6 @@ Partial Class Zoom
         '
         'Button1
         '
-        Me.Button1.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Button1.Location = New System.Drawing.Point(12, 42)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(119, 24)

@@ -190,6 +190,25 @@ Public Class Notepad5Tests
     End Sub
 
     <Fact>
+    Public Sub ZoomDialogSaysWhenTheValueIsNoNumberAndStaysOpen()
+        Dim box = Editor("text")
+        Dim zoom = App.Forms.Zoom
+        Dialogs.WhenShown(zoom, Sub()
+                                    zoom.ComboBox1.Text = "abc"
+                                    Dialogs.Expect(DialogResult.OK)
+                                    zoom.Button1.PerformClick()
+                                    Dialogs.Expect(DialogResult.Cancel) ' taken only if the window is still open
+                                End Sub)
+        Try
+            App.Forms.Notepad.ZoomToolStripMenuItem.PerformClick()
+            Assert.Equal({"Zoom (%)", "Zoom (%)"}, Dialogs.Seen)
+            Assert.Equal(1.0F, box.ZoomFactor)
+        Finally
+            Dialogs.Clear()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RemoveEmptyLinesKeepsTheOthers()
         Dim box = Editor("a" & vbLf & vbLf & "b" & vbLf)
         App.Forms.Notepad.RemoveEmptyLinesToolStripMenuItem.PerformClick()
