@@ -11,7 +11,7 @@ Namespace FastColoredTextBoxNS
         Private Const IndentText As String = "    "
         Private Const MaxUndo As Integer = 500
 
-        Private ReadOnly marks As New Global.FastColoredTextBoxNS.Bookmarks()
+        Private ReadOnly marks As New Global.FastColoredTextBoxNS.Bookmarks(Me)
         Private ReadOnly selectionRange As Global.FastColoredTextBoxNS.Range
         Private ReadOnly macros As Global.FastColoredTextBoxNS.MacrosManager
         Private hotkeys As Global.FastColoredTextBoxNS.HotkeysMapping = Global.FastColoredTextBoxNS.HotkeysMapping.CreateDefault()
@@ -319,6 +319,15 @@ Namespace FastColoredTextBoxNS
             If lineEnd < 0 Then lineEnd = t.Length
             Return start + Math.Max(0, Math.Min(p.iChar, lineEnd - start))
         End Function
+
+        ''' <summary>Colours the text of one line; the selection stays where it was.</summary>
+        Friend Sub ColorLine(line As Integer, color As Color)
+            Dim s As Integer = SelectionStart, l As Integer = SelectionLength
+            Dim first As Integer = IndexOfPlace(New Place(0, line))
+            Me.Select(first, IndexOfPlace(New Place(Integer.MaxValue, line)) - first)
+            SelectionColor = color
+            Me.Select(s, l)
+        End Sub
 
         ''' <summary>Rewrites each line the selection touches, in one edit. A selection then covers the whole
         ''' rewritten lines; a bare caret stays by its character.</summary>

@@ -295,8 +295,12 @@ Public Class LangWriteTests
         s.Select(2, 0)
         f.BookmarkToolStripButton.PerformClick()
         Assert.Equal({1}, marks.ToArray())
+        Assert.Equal(2, s.SelectionStart)
+        s.Select(2, 1)
+        Assert.Equal(Drawing.Color.Blue, s.SelectionColor)
         f.clearBookmarksMenuItem.PerformClick()
         Assert.Empty(marks)
+        Assert.Equal(s.ForeColor, s.SelectionColor)
 
         s = Sheet("{" & vbLf & "x" & vbLf & "}", 0, 5)
         f.increaseIndentMenuItem.PerformClick()
