@@ -16,10 +16,6 @@ Partial Public Class Notepad
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Neither sender nor e is read, so this handler can also be called directly with Nothing for
-    ''' both.
-    ''' </summary>
-    ''' <summary>
     ''' Items 1 and 3 have no captions of their own in the code: a click ticks the item alone and
     ''' logs the change as item 4 does.
     ''' </summary>
@@ -33,6 +29,10 @@ Partial Public Class Notepad
         LanguageItem4.Checked = False
     End Sub
 
+    ''' <summary>
+    ''' Neither sender nor e is read, so this handler can also be called directly with Nothing for
+    ''' both.
+    ''' </summary>
     Private Sub LanguageItem4_Click(sender As Object, e As EventArgs) Handles LanguageItem4.Click
         ' My.Forms.Logger creates the Logger form's default instance if it does not exist yet, so
         ' this line builds that form even when it has never been shown. The row's columns are
