@@ -87,9 +87,8 @@ Partial Public Class LangWrite
                 Dim file As String = opendf.FileName
                 Tabz1.SelectedTab.Text = opendf.SafeFileName
                 ' Matching uses EndsWith, which is case-sensitive, so "PAGE.HTML" matches no
-                ' branch. The .py and .js files the filter offers match none either. In those
-                ' cases the tab has already been renamed, but the editor keeps its old text and
-                ' language.
+                ' branch. The .py and .js files the filter offers match none either. Such a file's
+                ' text is loaded as it is, and the editor keeps its language.
                 If file.EndsWith(".cpp") Then
                     CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.CSharp
                     ' ReadAllText errors such as a missing file or denied access are not caught
@@ -167,6 +166,8 @@ Partial Public Class LangWrite
                     XMLToolStripMenuItem.Checked = False
                     PreguntaToolStripMenuItem.Checked = False
                     lua.Checked = True
+                Else
+                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
                 End If
 
             End If
@@ -251,6 +252,8 @@ Partial Public Class LangWrite
                         lua.Checked = True
                         XMLToolStripMenuItem.Checked = False
                         PreguntaToolStripMenuItem.Checked = False
+                    Else
+                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
                     End If
                 End If
             End If

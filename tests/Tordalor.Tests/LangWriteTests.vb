@@ -73,7 +73,7 @@ Public Class LangWriteTests
         f.opendf.InitialDirectory = dir ' Mono's dialogs otherwise start in the last folder any run used
         f.savedf.InitialDirectory = dir
         Try
-            For Each name In {"a.html", "b.php", "c.lua"}
+            For Each name In {"a.html", "b.php", "c.lua", "d.js"}
                 File.WriteAllText(Path.Combine(dir, name), "<p>" & name)
             Next
             Sheet("")
@@ -95,6 +95,10 @@ Public Class LangWriteTests
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "saved.lua"))
             f.SaveAsToolStripMenuItem.PerformClick()
             Assert.Equal("<p>c.lua", File.ReadAllText(Path.Combine(dir, "saved.lua")))
+            Dialogs.Expect(DialogResult.OK)
+            Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "d.js")) ' no language of its own
+            f.NewToolStripMenuItem.PerformClick()
+            Assert.Equal("<p>d.js", Sheet().Text)
         Finally
             Dialogs.Clear()
             Directory.Delete(dir, True)
