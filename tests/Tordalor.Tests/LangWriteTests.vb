@@ -217,6 +217,9 @@ Public Class LangWriteTests
         f.WordWrapToolStripMenuItem1.PerformClick()
         Assert.True(s.WordWrap)
 
+        Clipboard.Clear() ' the paste items go off once and must come back with text
+        f.EditMenu.ShowDropDown()
+        f.EditMenu.HideDropDown()
         Clipboard.SetText("y")
         f.HTMLToolStripMenuItem.Checked = True
         f.EditMenu.ShowDropDown()
