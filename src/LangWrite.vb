@@ -64,9 +64,7 @@ Partial Public Class LangWrite
             ' button also returns Cancel, which leaves the sheet's text and language as they were.
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
-                ' On Cancel only the clicked item is unchecked and the others keep their state. If
-                ' the clicked item was already the current mode, no item is left checked.
-                blocnotas.Checked = False
+                ' On Cancel every item keeps its state, so the current mode stays checked.
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
                 blocnotas.Checked = True
                 CSharpToolStripMenuItem.Checked = False
@@ -105,8 +103,7 @@ Partial Public Class LangWrite
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
-                ' Cancel unchecks only the C# item, as in the plain text handler.
-                CSharpToolStripMenuItem.Checked = False
+                ' Cancel changes no item, as in the plain text handler.
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
                 blocnotas.Checked = False
                 CSharpToolStripMenuItem.Checked = True
@@ -145,7 +142,6 @@ Partial Public Class LangWrite
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
-                VBToolStripMenuItem.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
                 blocnotas.Checked = False
                 CSharpToolStripMenuItem.Checked = False
@@ -185,7 +181,6 @@ Partial Public Class LangWrite
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
-                HTMLToolStripMenuItem.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
                 blocnotas.Checked = False
                 CSharpToolStripMenuItem.Checked = False
@@ -226,7 +221,6 @@ Partial Public Class LangWrite
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
-                XMLToolStripMenuItem.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
                 blocnotas.Checked = False
                 CSharpToolStripMenuItem.Checked = False
