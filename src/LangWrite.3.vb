@@ -82,7 +82,12 @@ Partial Public Class LangWrite
         If Tabz1.TabCount = 1 Then
             MsgBox(JSMessages.FirstTab, MsgBoxStyle.Exclamation, JSMessages.ATten)
         Else
+            ' The closed page's editor leaves the editor lists and is disposed with its page.
+            Dim closed As TabPage = Tabz1.SelectedTab
             Tabz1.TabPages.RemoveAt(Tabz1.SelectedIndex)
+            fastTabs.Remove(closed.Controls(0))
+            TABS.Remove(closed.Controls(0))
+            closed.Dispose()
             ' After a close, the last tab is selected, not the neighbour of the closed one.
             Tabz1.SelectTab(Tabz1.TabPages.Count - 1)
             wwTabN = wwTabN - 1
@@ -196,7 +201,11 @@ Partial Public Class LangWrite
         For yo = Tabz1.TabPages.Count - 1 To 0 Step -1
             If Tabz1.TabPages(yo) Is Tabz1.SelectedTab Then
             Else
+                Dim closed As TabPage = Tabz1.TabPages(yo)
                 Tabz1.TabPages.RemoveAt(yo)
+                fastTabs.Remove(closed.Controls(0))
+                TABS.Remove(closed.Controls(0))
+                closed.Dispose()
             End If
         Next
     End Sub
@@ -205,8 +214,15 @@ Partial Public Class LangWrite
     End Sub
     Private Sub CloseAllToolStripMenuItem1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllToolStripMenuItem1.Click
         ' Clearing leaves no tab, so a fresh one is created right away; handlers that cast
-        ' SelectedTab.Controls(0) need a tab to exist.
+        ' SelectedTab.Controls(0) need a tab to exist. The closed pages and their editors are
+        ' disposed and leave the editor lists.
+        Dim closed() As TabPage = Tabz1.TabPages.Cast(Of TabPage)().ToArray()
         Tabz1.TabPages.Clear()
+        fastTabs.Clear()
+        TABS.Clear()
+        For Each page As TabPage In closed
+            page.Dispose()
+        Next
         Dim until As New FastColoredTextBoxNS.FastColoredTextBox
         Dim playConBarramarker As New TabPage
         playConBarramarker.Controls.Add(until)
