@@ -14,8 +14,8 @@ Partial Class LangWrite
     End Sub
 
     Private Sub clearBookmarksMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles clearBookmarksMenuItem.Click
-        ' Removes only the bookmark on the line where the selection starts, not every bookmark.
-        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Bookmarks.Remove(CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start.iLine)
+        ' Removes every bookmark of the current tab's editor.
+        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Bookmarks.Clear()
     End Sub
 
     Private Sub autoIndentSelectedTextMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles autoIndentSelectedTextMenuItem.Click

@@ -438,7 +438,7 @@ Partial Class LangWrite
         'clearBookmarksMenuItem
         '
         Me.clearBookmarksMenuItem.Name = "clearBookmarksMenuItem"
-        Me.clearBookmarksMenuItem.Text = "&Remove bookmark"
+        Me.clearBookmarksMenuItem.Text = "&Clear bookmarks"
         '
         'ToolsSeparator3
         '

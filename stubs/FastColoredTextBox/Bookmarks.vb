@@ -20,6 +20,12 @@ Namespace FastColoredTextBoxNS
             Lines.Remove(lineIndex)
             tb.ColorLine(lineIndex, tb.ForeColor)
         End Sub
+
+        Public Sub Clear()
+            For Each lineIndex As Integer In Lines.ToArray()
+                Remove(lineIndex)
+            Next
+        End Sub
     End Class
 
 End Namespace
