@@ -38,5 +38,6 @@ Partial Class LangWrite
             ' A cancelled dialog keeps the existing mapping.
             CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).HotkeysMapping = fm.GetHotkeys()
         End If
+        fm.Dispose()
     End Sub
 End Class
