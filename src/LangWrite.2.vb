@@ -40,9 +40,10 @@ Partial Public Class LangWrite
         Else
 
             ' OK replaces the current text with the template without saving it. Cancel leaves the
-            ' text and the language items untouched.
+            ' text untouched.
             Dim dr As DialogResult = MessageBox.Show("Warning : If you don't save Current File, it will be deleted", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
             If dr = Windows.Forms.DialogResult.Cancel Then
+                lua.Checked = False
                 Return
             ElseIf dr = Windows.Forms.DialogResult.OK Then
                 blocnotas.Checked = False

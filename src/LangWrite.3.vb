@@ -167,11 +167,12 @@ Partial Public Class LangWrite
         Else
 
             ' A non-empty editor is replaced in full, so the user must confirm first; Cancel
-            ' leaves the text and the mode items untouched.
+            ' leaves the text untouched and unchecks this mode.
             Dim answ As DialogResult
             answ = MessageBox.Show(JSMessages.registercode, JSMessages.ChangeCode, _
             MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
             If answ = DialogResult.Cancel Then
+                FiveToolStripMenuItem1.Checked = False
                 Exit Sub
             ElseIf answ = DialogResult.OK Then
                 DoublespaceToolStripMenuItem.Checked = False

@@ -64,7 +64,9 @@ Partial Public Class LangWrite
             ' button also returns Cancel, which leaves the sheet's text and language as they were.
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
-                ' On Cancel every item keeps its state, so the current mode stays checked.
+                ' On Cancel only the clicked item is unchecked and the others keep their state. If
+                ' the clicked item was already the current mode, no item is left checked.
+                blocnotas.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
                 blocnotas.Checked = True
                 CSharpToolStripMenuItem.Checked = False
@@ -103,7 +105,8 @@ Partial Public Class LangWrite
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
-                ' Cancel changes no item, as in the plain text handler.
+                ' Cancel unchecks only the C# item, as in the plain text handler.
+                CSharpToolStripMenuItem.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
                 blocnotas.Checked = False
                 CSharpToolStripMenuItem.Checked = True
@@ -142,6 +145,7 @@ Partial Public Class LangWrite
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
+                VBToolStripMenuItem.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
                 blocnotas.Checked = False
                 CSharpToolStripMenuItem.Checked = False
@@ -181,6 +185,7 @@ Partial Public Class LangWrite
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
+                HTMLToolStripMenuItem.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
                 blocnotas.Checked = False
                 CSharpToolStripMenuItem.Checked = False
@@ -221,6 +226,7 @@ Partial Public Class LangWrite
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
+                XMLToolStripMenuItem.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
                 blocnotas.Checked = False
                 CSharpToolStripMenuItem.Checked = False

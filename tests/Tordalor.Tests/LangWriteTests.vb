@@ -48,7 +48,7 @@ Public Class LangWriteTests
             Assert.Equal("<option value="""">", s.Text)
             f.HTMLToolStripMenuItem.PerformClick()
             Assert.Equal("<html>" & vbLf & "</html>", s.Text)
-            f.lua.PerformClick() ' Cancel: the language items stay as they are
+            f.lua.PerformClick() ' Cancel: only the Lua item is unchecked
             Assert.True(f.HTMLToolStripMenuItem.Checked)
             Assert.Equal(Language.HTML, s.Language)
             f.lua.PerformClick()
