@@ -202,11 +202,7 @@ Partial Public Class LangWrite
         For yo = Tabz1.TabPages.Count - 1 To 0 Step -1
             If Tabz1.TabPages(yo) Is Tabz1.SelectedTab Then
             Else
-                Dim closed As TabPage = Tabz1.TabPages(yo)
                 Tabz1.TabPages.RemoveAt(yo)
-                fastTabs.Remove(closed.Controls(0))
-                TABS.Remove(closed.Controls(0))
-                closed.Dispose()
             End If
         Next
     End Sub
@@ -215,15 +211,8 @@ Partial Public Class LangWrite
     End Sub
     Private Sub CloseAllToolStripMenuItem1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllToolStripMenuItem1.Click
         ' Clearing leaves no tab, so a fresh one is created right away; handlers that cast
-        ' SelectedTab.Controls(0) need a tab to exist. The closed pages and their editors are
-        ' disposed and leave the editor lists.
-        Dim closed() As TabPage = Tabz1.TabPages.Cast(Of TabPage)().ToArray()
+        ' SelectedTab.Controls(0) need a tab to exist.
         Tabz1.TabPages.Clear()
-        fastTabs.Clear()
-        TABS.Clear()
-        For Each page As TabPage In closed
-            page.Dispose()
-        Next
         Dim until As New FastColoredTextBoxNS.FastColoredTextBox
         Dim playConBarramarker As New TabPage
         playConBarramarker.Controls.Add(until)
