@@ -82,7 +82,12 @@ Partial Public Class LangWrite
         If Tabz1.TabCount = 1 Then
             MsgBox(JSMessages.FirstTab, MsgBoxStyle.Exclamation, JSMessages.ATten)
         Else
+            ' The closed page's editor leaves the editor lists and is disposed with its page.
+            Dim closed As TabPage = Tabz1.SelectedTab
             Tabz1.TabPages.RemoveAt(Tabz1.SelectedIndex)
+            fastTabs.Remove(closed.Controls(0))
+            TABS.Remove(closed.Controls(0))
+            closed.Dispose()
             ' After a close, the last tab is selected, not the neighbour of the closed one.
             Tabz1.SelectTab(Tabz1.TabPages.Count - 1)
             wwTabN = wwTabN - 1
