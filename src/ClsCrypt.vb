@@ -13,8 +13,10 @@ Public Class ClsCrypt
                                   ByVal msg As String) As String
         enmsg = ""
         If keye.Length > 0 Then
-            strkey = keye.Substring(0, 4)
+            strkey = keye.Substring(0, Math.Min(4, keye.Length))
         End If
+        ' Without a key there is nothing to turn the text with, so it is given back as it is.
+        If strkey Is Nothing Then Return msg
         Me.strmsg = msg
         Me.keye = keyEncDecfun(strkey)
         Me.prime = checkprime(Me.keye)
@@ -24,7 +26,8 @@ Public Class ClsCrypt
         Loop
 
         For cnt As Integer = 0 To Me.strmsg.Length - 1
-            Me.val = Convert.ToInt64((Me.strmsg(cnt))) * Me.keye
+            ' The product is taken modulo 65536, so that every character fits in one character.
+            Me.val = (Convert.ToInt64((Me.strmsg(cnt))) * Me.keye) Mod 65536
             enmsg = enmsg & Convert.ToChar(Me.val)
         Next
         Return enmsg
@@ -34,8 +37,9 @@ Public Class ClsCrypt
                                   ByVal enmsg As String) As String
         delb = ""
         If keye.Length > 0 Then
-            strkey = keye.Substring(0, 4)
+            strkey = keye.Substring(0, Math.Min(4, keye.Length))
         End If
+        If strkey Is Nothing Then Return enmsg
         Me.strmsg = enmsg
         Me.keye = keyEncDecfun(strkey)
         Me.prime = checkprime(Me.keye)
@@ -43,9 +47,14 @@ Public Class ClsCrypt
             Me.keye -= 1
             Me.prime = checkprime(Me.keye)
         Loop
+        ' The key's inverse modulo 65536 turns each character back.
+        Me.keyed = 1
+        Do While (CLng(Me.keyed) * Me.keye) Mod 65536 <> 1
+            Me.keyed += 2
+        Loop
 
         For cnt As Integer = 0 To enmsg.Length - 1
-            Me.val = Convert.ToInt64(Me.strmsg(cnt)) / Me.keye
+            Me.val = (Convert.ToInt64(Me.strmsg(cnt)) * Me.keyed) Mod 65536
             delb = delb & Convert.ToChar(Me.val)
         Next
         Return delb
@@ -53,10 +62,10 @@ Public Class ClsCrypt
 
     Public Function keyEncDecfun(ByVal strkey As String) As Int32
         Try
-            Dim key As Int16
+            Dim key As Int32
             Dim cnt As Int16
             For Each s As Char In strkey
-                key = key + Convert.ToInt16(s)
+                key = key + Convert.ToInt32(s)
                 cnt = cnt + 1
             Next
             Return key

@@ -247,6 +247,20 @@ Public Class Notepad6Tests
         Assert.NotEqual("Hello", box.Text)
         encro.Button2.PerformClick()
         Assert.Equal("Hello", box.Text)
+        ' Short keys, wide letters in the key and an accented letter in the text; no key leaves the text.
+        Dialogs.Expect(DialogResult.OK)
+        Try
+            For Each key In {"abc", "日本語", ""}
+                box.Text = "Hello café"
+                encro.TextBox1.Text = key
+                encro.Button1.PerformClick()
+                Assert.Equal(key = "", box.Text = "Hello café")
+                encro.Button2.PerformClick()
+                Assert.Equal("Hello café", box.Text)
+            Next
+        Finally
+            Dialogs.Clear()
+        End Try
         encro.Close()
     End Sub
 
