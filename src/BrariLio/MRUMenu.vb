@@ -152,7 +152,7 @@ Public Class MRUMenu
                 Next
                 UpdateMenu()
 
-            Catch ex As Xml.XmlException
+            Catch ex As Exception
 
                 Dim me1 As New MruException
                 me1.ErrorType = MruException.MruErrorType.FileWontOpen
@@ -223,10 +223,10 @@ Public Class MRUMenu
             ' save it.
             Try
                 sbs.Save(Me.FileName)
-            Catch XmlEx As Xml.XmlException
+            Catch XmlEx As Exception
                 Dim er As New MruException
                 er.ErrorType = MruException.MruErrorType.NoSave
-                er.innerException = XmlEx.Message & cm.GetString(1255) & XmlEx.InnerException.ToString
+                er.innerException = XmlEx.Message & cm.GetString(1255) & XmlEx.InnerException?.ToString
                 er.message = cm.GetString(1256)
 
                 RaiseEvent MruError(er)

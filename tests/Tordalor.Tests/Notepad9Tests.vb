@@ -286,12 +286,20 @@ Public Class Notepad9Tests
 
         Dialogs.Expect(DialogResult.OK)
         Dialogs.Expect(DialogResult.OK)
+        Dialogs.Expect(DialogResult.OK)
+        Dim mruFile = Window.mruList.FileName
         Try
             Window.itmReopenLastFileClosed.DropDownItems(0).PerformClick()
             Window.mruList.Load()
-            Assert.Equal({"File Loader Error", "Most recently File Error"}, Dialogs.Seen)
+            ' A recent-files file without the list in it is reported too.
+            Window.mruList.FileName = script
+            IO.File.WriteAllText(script, "<list/>")
+            Window.mruList.Load()
+            Assert.Equal({"File Loader Error", "Most recently File Error", "Most recently File Error"}, Dialogs.Seen)
         Finally
             Dialogs.Clear()
+            Window.mruList.FileName = mruFile
+            IO.File.Delete(script)
         End Try
     End Sub
 
