@@ -248,8 +248,8 @@ Public Class MRUMenu
 
     Public Sub showFullList()
 
-        ' A new form and list box are made on each call. The buttons are reused, and adding them
-        ' to the new form moves them out of the previous one.
+        ' A new form and list box are made on each call. The buttons are reused: they are taken
+        ' out of the form before it is released.
         _frm = New Form
         _listbox = New ListBox
 
@@ -305,13 +305,14 @@ Public Class MRUMenu
         mruData.Columns.Add(cm.GetString(1263))
         mruData.Columns.Add(cm.GetString(1264))
         Dim t As Integer = 0
+        Dim g As Graphics = _frm.CreateGraphics
 
         For Each mi As MruItem In mruList
             Dim index As Integer = mruList.IndexOf(mi) + 1 ' it shouldn't be zero based.
 
             Dim s As String = index.ToString & cm.GetString(1265) & mi.Name
 
-            Dim size As Integer = CInt(_frm.CreateGraphics.MeasureString(s, _listbox.Font).Width)
+            Dim size As Integer = CInt(g.MeasureString(s, _listbox.Font).Width)
             If size > t Then
                 t = size
             End If
@@ -322,6 +323,7 @@ Public Class MRUMenu
             mruData.Rows.Add(dr)
 
         Next mi
+        g.Dispose()
 
         _listbox.DataSource = mruData
         _listbox.DisplayMember = cm.GetString(1268)
@@ -341,6 +343,9 @@ Public Class MRUMenu
         _frm.MinimumSize = bounds
 
         _frm.ShowDialog(_owner)
+        _frm.Controls.Remove(_btnClear)
+        _frm.Controls.Remove(_btnOpen)
+        _frm.Dispose()
 
     End Sub
 
@@ -361,14 +366,14 @@ Public Class MRUMenu
         Dim folder As String = My.Application.Info.DirectoryPath
 
         If SaveState Then
-            ' Saving splits on "\" and returns an empty string when the first segment (the drive)
+            ' Saving splits on "\" and returns the path unchanged when the first segment (the drive)
             ' differs from the application folder's. Loading resolves the stored text against the
-            ' application folder, so "..\" segments are collapsed.
+            ' application folder, so "..\" segments are collapsed and a full path stays as it is.
             Dim aL() As String = s.Split(CChar("\"))
             Dim aF() As String = folder.Split(CChar("\"))
             ' if the first part is not the same then there is no real point in relativising it.
             If aL(0) <> aF(0) Then
-                Return r
+                Return s
             End If
 
             ' This for next loop will determine how many directories
@@ -393,7 +398,7 @@ Public Class MRUMenu
             r &= String.Join("\", aL, i, aL.Length - i)
 
         Else
-            r = IO.Path.GetFullPath(IO.Path.Combine(folder, ".\" & s))
+            r = IO.Path.GetFullPath(IO.Path.Combine(folder, s))
         End If
         ' finally return it
         Return r
@@ -422,9 +427,9 @@ Public Class MRUMenu
             mi.ToolTipText = item.FullPath
             mi.DisplayStyle = ToolStripItemDisplayStyle.Text
 
-            ' Stops after MaxItems entries. This and the numbering in showFullList use IndexOf,
-            ' which matches by value, so they assume no path appears twice.
-            If mruList.IndexOf(item) + 1 = MaxItems Then Exit For ' Got it!
+            ' Stops after MaxItems entries. The numbering in showFullList uses IndexOf, which
+            ' matches by value, so it assumes no path appears twice.
+            If recentNumber = MaxItems Then Exit For ' Got it!
 
             recentNumber += 1
         Next
