@@ -248,12 +248,15 @@ Public Class ColorComboBox
 
     Protected Overrides Sub OnFontChanged(ByVal e As System.EventArgs)
         ' The font is held between 8 and 12 points, e.g. 14 pt becomes 12 pt. Setting Font raises
-        ' this handler again, and the new size falls in range, so the recursion stops.
+        ' this handler again, and the new size falls in range, so the recursion stops. The base
+        ' handler runs once, for the font in range.
         Select Case True
             Case Me.Font.SizeInPoints > 12
                 Me.Font = New Font(Me.Font.FontFamily, 12, Me.Font.Style)
             Case Me.Font.SizeInPoints < 8
                 Me.Font = New Font(Me.Font.FontFamily, 8, Me.Font.Style)
+            Case Else
+                MyBase.OnFontChanged(e)
         End Select
     End Sub
 
@@ -270,8 +273,10 @@ Public Class ColorComboBox
             Dim color As System.Drawing.Rectangle = New Rectangle(5, e.Bounds.Top + 2, e.Bounds.Height - 3, e.Bounds.Height - 5)
             Dim foreBrush As Brush = If((e.State And DrawItemState.Selected) = DrawItemState.Selected, Brushes.White, Brushes.Black)
 
-            e.Graphics.DrawRectangle(New Pen(drawColor), color)
-            e.Graphics.FillRectangle(New SolidBrush(drawColor), color)
+            Using p As New Pen(drawColor), b As New SolidBrush(drawColor)
+                e.Graphics.DrawRectangle(p, color)
+                e.Graphics.FillRectangle(b, color)
+            End Using
 
             ' The black outline sits one pixel outside the swatch, so Transparent still shows as a
             ' box.

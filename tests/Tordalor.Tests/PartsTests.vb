@@ -19,6 +19,11 @@ Public Class PartsTests
                 box.DrawToBitmap(bmp, New Rectangle(Point.Empty, box.Size))
                 Assert.Equal(Color.Red.ToArgb(), bmp.GetPixel(10, box.Height \ 2).ToArgb())
             End Using
+            ' A larger font (held at 12 points) makes the items taller.
+            Dim itemHeight = box.ItemHeight
+            box.Font = New Font(box.Font.FontFamily, 14)
+            Assert.Equal(12, box.Font.SizeInPoints)
+            Assert.True(box.ItemHeight > itemHeight)
         End Using
     End Sub
 
