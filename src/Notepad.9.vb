@@ -72,12 +72,12 @@ Partial Public Class Notepad
 
 	Private Sub MaximizeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaximizeToolStripMenuItem.Click
 		Me.FormBorderStyle = FormBorderStyle.None
+		Me.WindowState = FormWindowState.Maximized
 	End Sub
 
 	Private Sub CreateTabToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CreateTabToolStripMenuItem.Click
-		' The count is read after Clear and before the new page is added. This makes TabCount 0 +
-		' 1, so the title is "Tab 1*".
-		DisplayTabControl.TabPages.Clear()
+		' The count is read before the new page is added, so with two tabs open the new one is
+		' titled "Tab 3*". The tabs already open stay as they are.
 		Dim NewRCTB As New RichTextBoxPrintCtrl()
 		Dim NewTabPage As New TabPage
 		NewTabPage.Controls.Add(NewRCTB)
@@ -248,8 +248,8 @@ Partial Public Class Notepad
 
 	''' <summary>
 	''' The whole input is lowercased first. Then the first character is uppercased, and so is each
-	''' character directly after ".", "!" or "?". For example, "a.b c" becomes "A.B c". The loop
-	''' uses the class field intIndex as its counter.
+	''' first character after ".", "!" or "?" that is not blank. For example, "a.b c. d" becomes
+	''' "A.B c. D". The loop uses the class field intIndex as its counter.
 	''' </summary>
 	Public Function SentenceCase(ByVal strString() As Char) As String
 		Dim bCapitalize As Boolean = True
@@ -259,9 +259,10 @@ Partial Public Class Notepad
 
 			If bCapitalize = True Then strString(intIndex) = CType(CType(strString(intIndex), String).ToUpper, Char)
 
-			' If the character is a ".", a "!" or a "?" set the "Capitalize" flag to "True"
+			' If the character is a ".", a "!" or a "?" set the "Capitalize" flag to "True"; a blank
+			' leaves the flag as it is
 
-			If CStr(strString(intIndex)) <> "" Then bCapitalize = InStr(".!?", CStr(strString(intIndex))) <> 0
+			If CStr(strString(intIndex)).Trim <> "" Then bCapitalize = InStr(".!?", CStr(strString(intIndex))) <> 0
 		Next
 
 		Return New String(strString)

@@ -70,12 +70,13 @@ Public Class Notepad9Tests
     End Sub
 
     <Fact>
-    Public Sub NewTabItemsStartOverWithOneFreshTab()
+    Public Sub NewTabItemsAddAFreshTabAfterTheOthers()
         For Each item In {Window.CreateTabToolStripMenuItem, Window.CreateCorToolStripMenuItem, Window.NewCToolStripMenuItem}
             WithTabs(2, Sub(tabs)
+                            Dim open = tabs.TabPages.Cast(Of TabPage)().ToArray()
                             item.PerformClick()
-                            Assert.Equal(1, tabs.TabCount)
-                            Assert.Equal("Tab 1*", tabs.SelectedTab.Text)
+                            Assert.Equal(open, tabs.TabPages.Cast(Of TabPage)().Take(open.Length).ToArray())
+                            Assert.Equal("Tab " & (open.Length + 1) & "*", tabs.SelectedTab.Text)
                             Assert.Same(Window.EditorContextMenu, CType(tabs.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).ContextMenuStrip)
                         End Sub)
         Next
@@ -117,6 +118,7 @@ Public Class Notepad9Tests
             Window.MaximizeToolStripMenuItem.PerformClick()
             Assert.Equal(FormBorderStyle.None, Window.FormBorderStyle)
         Finally
+            Window.WindowState = FormWindowState.Normal
             Window.FormBorderStyle = border
         End Try
     End Sub
@@ -190,7 +192,7 @@ Public Class Notepad9Tests
     <Fact>
     Public Sub CaseItemsAndButtonsChangeTheSelection()
         Dim cases = {
-            Tuple.Create(Window.TransformToUppermostToolStripMenuItem, Window.toolSntnceCase, "Hello world. bye!"),
+            Tuple.Create(Window.TransformToUppermostToolStripMenuItem, Window.toolSntnceCase, "Hello world. Bye!"),
             Tuple.Create(Window.TestToolStripMenuItem, Window.toolAltrnCase, "hElLo wOrLd. ByE!"),
             Tuple.Create(Window.toUpperMost_2, Window.toUpper, "HELLO WORLD. BYE!")}
         For Each c In cases
