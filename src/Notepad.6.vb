@@ -315,10 +315,9 @@ Partial Public Class Notepad
     End Sub
 
     Private Sub SpellChecker_Misspelling(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs) Handles HunspellDictionary.MisspelledWord
-        ' The caret and selection are saved before the word is edited, because the edit changes
-        ' the text length. Example: in 20 characters with start 18 and length 2, removing a
-        ' 5-letter word leaves 15. Start is clamped to 15, and since 15+2 > 15 the length becomes
-        ' 0.
+        ' The caret and selection are saved before the word is selected to be marked, and put
+        ' back after it. Marking keeps the text length, so the checks below leave them as they
+        ' were.
         Dim start As Integer = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart
         Dim length As Integer = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength
 
@@ -326,8 +325,8 @@ Partial Public Class Notepad
         ' only while both hold the same text.
         CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(e.TextIndex, e.Word.Length)
 
-        ' The flagged word is deleted from the box.
-        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = ""
+        ' The flagged word is marked in red; its text stays as it is.
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionColor = Color.Red
         If start > CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length Then
             start = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text.Length
         End If
@@ -355,8 +354,8 @@ Partial Public Class Notepad
     End Sub
 
     Private Sub SpellChecker_EndOfText(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs) Handles HunspellDictionary.EndOfText
-        ' Setting Text replaces the box content with the checker's plain text. Rich formatting and
-        ' edits made by the handlers above are replaced.
+        ' Setting Text replaces the box content with the checker's plain text. When the box
+        ' already holds that text, nothing changes and the marks made above stay.
         CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = HunspellDictionary.Text
     End Sub
     Private Sub WriteConsoleMessage(ByVal e As Object, ByVal l As EventArgs) Handles ConsoleMessageToolStripMenuItem.Click

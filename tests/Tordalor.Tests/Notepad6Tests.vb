@@ -283,7 +283,9 @@ Public Class Notepad6Tests
         Try
             checker.Text = box.Text
             checker.SpellCheck()
-            Assert.Equal("Hello  here", seen)
+            Assert.Equal("Hello wrold here", seen)
+            box.Select(6, 5)
+            Assert.Equal(Drawing.Color.Red, box.SelectionColor)
             box.Text = "Hello"
             checker.Text = "Hello world"
             checker.SpellCheck()
