@@ -297,11 +297,12 @@ Partial Public Class Notepad
 
     Private Sub FontButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontButton.Click
 
-       FontDialog.ShowDialog()
-       ' The font is applied whatever button closes the dialog, and this handler writes no log
+       ' The font is applied only when the dialog returns OK, and this handler writes no log
        ' entry.
-       Dim selectedFont As Font = FontDialog.Font
-       DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionFont = selectedFont
+       If FontDialog.ShowDialog() = DialogResult.OK Then
+          Dim selectedFont As Font = FontDialog.Font
+          DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionFont = selectedFont
+       End If
 
     End Sub
 

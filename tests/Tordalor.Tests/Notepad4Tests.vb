@@ -272,7 +272,10 @@ Public Class Notepad4Tests
         np.FontDialog.Font = New Font(FontFamily.GenericSerif, 15)
         Assert.NotEqual(np.FontDialog.Font.Name, box.SelectionFont.Name)
         Dialogs.Expect(DialogResult.Cancel)
+        Dialogs.Expect(DialogResult.OK)
         Try
+            np.FontButton.PerformClick()
+            Assert.NotEqual(np.FontDialog.Font.Name, box.SelectionFont.Name)
             np.FontButton.PerformClick()
         Finally
             Dialogs.Clear()
