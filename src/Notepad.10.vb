@@ -319,9 +319,9 @@ Partial Public Class Notepad
     Private Sub RepasteText_Click(ByVal e As Object, ByVal l As EventArgs) Handles RepasteText.Click
         For Each ctl As Object In DisplayTabControl.SelectedTab.Controls
             If TypeOf ctl Is RichTextBoxPrintCtrl Then
-                ' Copy puts only the current selection on the clipboard; with nothing selected the
-                ' clipboard keeps what it held. Clear then empties the whole control, not just the
-                ' selection.
+                ' The whole text is selected first, so Copy puts all of it on the clipboard and
+                ' Clear, which empties the whole control, loses nothing.
+                ctl.SelectAll()
                 ctl.Copy()
                 ctl.Paste()
                 ctl.Clear()

@@ -231,11 +231,11 @@ Public Class Notepad10Tests
     End Sub
 
     <Fact>
-    Public Sub RepastePutsTheSelectionBackAsTheWholeText()
+    Public Sub RepastePutsTheWholeTextBackWhateverIsSelected()
         Dim box = Editor("one two")
         box.Select(4, 3)
         Window.RepasteText.PerformClick()
-        Assert.Equal("two", box.Text.TrimEnd(ControlChars.Lf))
+        Assert.Equal("one two", box.Text.TrimEnd(ControlChars.Lf))
     End Sub
 
     <Fact>
