@@ -23,14 +23,16 @@ Partial Public Class Notepad
                     For Each y As Object In DisplayTabControl.SelectedTab.Controls
                         If TypeOf y Is RichTextBoxPrintCtrl Then
                             Dim rtb As New StreamReader(x)
-                            Dim enc As System.Text.UTF7Encoding = New System.Text.UTF7Encoding
+                            Dim enc As System.Text.UTF8Encoding = New System.Text.UTF8Encoding
                             Dim detectEncodingFromByteOrderMarks As Boolean = True
-                            ' The file is read as one string in UTF-7 unless a byte order mark
+                            ' The file is read as one string in UTF-8 unless a byte order mark
                             ' names another encoding.
                             Using Parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(x, enc, detectEncodingFromByteOrderMarks)
                                 Dim Lines = Parser.ReadToEnd()
-                                ' y is typed Object, so Text is resolved late, at run time.
-                                y.Text = Lines
+                                ' y is typed Object, so Rtf and Text are resolved late, at run time.
+                                ' Rich text is loaded as such, so an rtf file shows its document
+                                ' and not its markup.
+                                If InStr(Lines, "{\rtf") = 1 Then y.Rtf = Lines Else y.Text = Lines
                                 rtb.Close()
                                 Parser.Close()
                             End Using
@@ -43,7 +45,7 @@ Partial Public Class Notepad
                     For Each y As Object In DisplayTabControl.SelectedTab.Controls
                         If TypeOf y Is RichTextBoxPrintCtrl Then
                             Dim rtb As New StreamReader(x)
-                            Dim enc As System.Text.UTF7Encoding = New System.Text.UTF7Encoding
+                            Dim enc As System.Text.UTF8Encoding = New System.Text.UTF8Encoding
                             Dim detectEncodingFromByteOrderMarks As Boolean = True
                             Using Parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(x, enc, detectEncodingFromByteOrderMarks)
                                 Dim Lines = Parser.ReadToEnd()
@@ -160,7 +162,7 @@ Partial Public Class Notepad
                 End If
             End If
         Catch ex As Exception
-            MsgBox("An error has occored above." & vbNewLine & "Please fix the above error and check if this error has been fixed. If not, press ctrl+c to copy Vikon's error report, then contact Vikon support.", MsgBoxStyle.Critical, "Error")
+            MsgBox(ex.Message & vbNewLine & "An error has occored above." & vbNewLine & "Please fix the above error and check if this error has been fixed. If not, press ctrl+c to copy Vikon's error report, then contact Vikon support.", MsgBoxStyle.Critical, "Error")
         End Try
 
     End Sub
@@ -217,8 +219,12 @@ Partial Public Class Notepad
     End Sub
 
     Private Sub HelpAndContact_Click(ByVal e As Object, ByVal l As EventArgs) Handles HelpAndContactMenuItem.Click
-        ' The relative name resolves against the current working directory, not the startup path.
-        Process.Start("help.html")
+        ' The name is taken from the startup path, so the working directory does not matter.
+        Try
+            Process.Start(Application.StartupPath & "\help.html")
+        Catch ex As Exception
+            MsgBox("Failed to open the program's help files." & vbNewLine & "Please try to reinstall Vikon to try to fix this error." & vbCrLf & "If you got the program from a distributor, please email support or the distributor's support.", MsgBoxStyle.Exclamation, "Help file deleted")
+        End Try
 
         Dim log = Logger.ListView1.Items.Add("Viewed help and contact dialog box")
         log.SubItems.Add(DateTime.Now)

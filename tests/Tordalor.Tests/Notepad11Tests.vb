@@ -63,12 +63,15 @@ Public Class Notepad11Tests
             bitmap.Save(image, Imaging.ImageFormat.Png)
         End Using
         Try
-            Drop(TempFile("notes.bxt", "dropped text"))
-            Assert.Equal("dropped text", box.Text)
+            Drop(TempFile("notes.bxt", "dropped text + café"))
+            Assert.Equal("dropped text + café", box.Text)
             Assert.Equal("notes.bxt", Window.DisplayTabControl.SelectedTab.Text)
             ' Mono's clipboard keeps no image and its RichTextBox cannot paste one: the text stays.
             Drop(image)
-            Assert.Equal("dropped text", box.Text)
+            Assert.Equal("dropped text + café", box.Text)
+            Dim letter As New Tordalor.RichTextBoxPrintCtrl With {.Text = "dropped letter"}
+            Drop(TempFile("letter.rtf", letter.Rtf))
+            Assert.Equal("dropped letter", box.Text.TrimEnd(ControlChars.Lf))
             Dialogs.Expect(DialogResult.OK)
             Drop(TempFile("plain.txt"))
             Assert.Equal({"Invalid file type"}, Dialogs.Seen)
@@ -102,12 +105,14 @@ Public Class Notepad11Tests
     <Fact>
     Public Sub HelpFilesSayWhenTheyCannotBeOpened()
         Editor()
-        Dialogs.Expect(DialogResult.OK)
-        Dialogs.Expect(DialogResult.OK)
+        For i = 1 To 3
+            Dialogs.Expect(DialogResult.OK)
+        Next
         Try
             Assert.Equal({"Viewed Vikon help"}, Logged(AddressOf Window.ViewHelpMenuItem.PerformClick))
             Assert.Equal({"Viewed lab drafts help"}, Logged(AddressOf Window.LabDraftsHelpMenuItem.PerformClick))
-            Assert.Equal({"Help file deleted", "Help file deleted"}, Dialogs.Seen)
+            Assert.Equal({"Viewed help and contact dialog box"}, Logged(AddressOf Window.HelpAndContactMenuItem.PerformClick))
+            Assert.Equal({"Help file deleted", "Help file deleted", "Help file deleted"}, Dialogs.Seen)
         Finally
             Dialogs.Clear()
         End Try
