@@ -169,9 +169,9 @@ Partial Public Class Notepad
 	End Sub
 
 	Private Sub DateToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateToolStripMenuItem.Click
-		' Assigning Text replaces the whole content with plain text. The date is written in the
-		' current culture's format, between two line breaks.
-		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text & System.Environment.NewLine & Date.Now() & System.Environment.NewLine
+		' AppendText adds the date at the end and keeps the text before it and its formatting. The
+		' date is written in the current culture's format, between two line breaks.
+		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).AppendText(System.Environment.NewLine & Date.Now() & System.Environment.NewLine)
 		With Logger.ListView1.Items.Add("Date")
 			.SubItems.Add(Date.Now)
 			.SubItems.Add("Date Added")

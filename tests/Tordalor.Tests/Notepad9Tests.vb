@@ -136,9 +136,12 @@ Public Class Notepad9Tests
     <Fact>
     Public Sub InsertDateAddsTodayOnALineOfItsOwn()
         Dim box = Editor("abc")
+        box.SelectionFont = New Drawing.Font(box.Font, Drawing.FontStyle.Bold)
         Window.DateToolStripMenuItem.PerformClick()
         Assert.StartsWith("abc" & vbLf & Date.Today.ToShortDateString(), box.Text)
         Assert.EndsWith(vbLf, box.Text)
+        box.Select(0, 3)
+        Assert.True(box.SelectionFont.Bold)
         Assert.Equal("Date / Date Added", LastLog())
     End Sub
 
