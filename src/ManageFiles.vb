@@ -34,8 +34,12 @@ Public Class ManageFiles
             ElseIf dr = MsgBoxResult.Yes Then
                 Dim str As String
                 str = TextBox1.Text
-                File.Delete(str)
-                MsgBox("File was successfully deleted.", MsgBoxStyle.Information, "Success!")
+                Try
+                    File.Delete(str)
+                    MsgBox("File was successfully deleted.", MsgBoxStyle.Information, "Success!")
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Failure!")
+                End Try
             End If
         Else
             MsgBox("File not found.", MsgBoxStyle.Exclamation, "Failure!")

@@ -244,6 +244,13 @@ Public Class Notepad11Tests
             Dialogs.Expect(DialogResult.OK)
             manager.Button3.PerformClick()
             Assert.False(File.Exists(moved))
+            ' A file that may not be deleted (even by root) is reported.
+            Dialogs.Expect(DialogResult.OK, "/proc/version")
+            manager.Button2.PerformClick()
+            Dialogs.Expect(DialogResult.Yes)
+            Dialogs.Expect(DialogResult.OK)
+            manager.Button3.PerformClick()
+            Assert.Equal("Failure!", Dialogs.Seen.Last())
         Finally
             Dialogs.Clear()
             App.Forms.ManageFiles.Close()
