@@ -4,8 +4,8 @@ Imports System.IO
 Public Class Updater
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Both result branches enable it again, so repeated clicks cannot start overlapping
-        ' checks.
+        ' Both result branches, and a failed request, enable it again, so repeated clicks cannot
+        ' start overlapping checks.
         Button1.Enabled = False
         If Notepad.LanguageItem1.Checked = True Then
             Button1.Text = "Скачать"
@@ -20,7 +20,14 @@ Public Class Updater
         Dim DataReader As HttpWebRequest = WebRequest.Create(My.Settings.UpdateAddress)
         ' The request runs on the UI thread, so the window does not respond until the page has
         ' been read.
-        Dim DataResponse As HttpWebResponse = DataReader.GetResponse()
+        Dim DataResponse As HttpWebResponse
+        Try
+            DataResponse = DataReader.GetResponse()
+        Catch ex As WebException
+            Label1.Text = ex.Message
+            Button1.Enabled = True
+            Exit Sub
+        End Try
         Dim DataStream As New StreamReader(DataResponse.GetResponseStream())
         Dim html As String = DataStream.ReadToEnd()
         Dim version As String = Application.ProductVersion

@@ -3,25 +3,31 @@ Imports App = Tordalor.My
 <Collection("Program")>
 Public Class UpdaterTests
 
-    ''' <summary>Checks for an update from the Help menu, against the stand-in server that names the given newest version.</summary>
+    ''' <summary>Checks for an update from the Help menu, against the stand-in server that names the given newest version
+    ''' (with none, no server listens at the address).</summary>
     Private Shared Function Check(ByVal newest As String) As String
         Dim port = 18000 + New Random().Next(1000)
-        Dim server = Process.Start(New ProcessStartInfo("python3", String.Format("../../../../../stubs/UpdateServer/update_server.py {0} {1}", port, newest)) With {.UseShellExecute = False})
+        Dim server = If(newest Is Nothing, Nothing, Process.Start(New ProcessStartInfo("python3", String.Format("../../../../../stubs/UpdateServer/update_server.py {0} {1}", port, newest)) With {.UseShellExecute = False}))
         Try
             Threading.Thread.Sleep(1500)
             App.Settings.UpdateAddress = String.Format("http://127.0.0.1:{0}/res/version.html", port)
             Dim updater = App.Forms.Updater
-            Dim seen As String = Nothing
+            Dim seen As String = Nothing, thrown As Exception = Nothing
             Dialogs.WhenShown(updater, Sub()
-                                           updater.Button1.PerformClick()
-                                           seen = updater.Label1.Text & If(updater.Button2.Enabled, " +website", "")
+                                           Try
+                                               updater.Button1.PerformClick()
+                                               seen = updater.Label1.Text & If(updater.Button2.Enabled, " +website", "") & If(updater.Button1.Enabled, "", " -check")
+                                           Catch ex As Exception
+                                               thrown = ex
+                                           End Try
                                            updater.Close()
                                        End Sub)
             App.Forms.Notepad.Show()
             App.Forms.Notepad.UpdatesToolStripMenuItem.PerformClick()
+            If thrown IsNot Nothing Then Throw thrown
             Return seen
         Finally
-            server.Kill()
+            If server IsNot Nothing Then server.Kill()
         End Try
     End Function
 
@@ -29,6 +35,7 @@ Public Class UpdaterTests
     Public Sub UpdateCheckTellsSameVersionFromNewer()
         Assert.Equal("У вас последняя версия.", Check("1.0.0"))
         Assert.Equal("У вас не последняя версия. +website", Check("9.9.9.9"))
+        Assert.Equal("Error: ConnectFailure (Connection refused)", Check(Nothing))
         Dim rows = App.Forms.Logger.ListView1.Items
         Assert.Equal("Checking for Updates", rows(rows.Count - 1).Text)
     End Sub
