@@ -30,6 +30,8 @@ Public Class Updater
         End Try
         Dim DataStream As New StreamReader(DataResponse.GetResponseStream())
         Dim html As String = DataStream.ReadToEnd()
+        DataStream.Close()
+        DataResponse.Close()
         Dim version As String = Application.ProductVersion
         ' Any occurrence of the product version anywhere in the downloaded page counts as current;
         ' the page is not parsed further.
