@@ -1,5 +1,6 @@
 Imports System.Net
 Imports System.IO
+Imports System.Text.RegularExpressions
 
 Public Class Updater
 
@@ -33,9 +34,9 @@ Public Class Updater
         DataStream.Close()
         DataResponse.Close()
         Dim version As String = Application.ProductVersion
-        ' Any occurrence of the product version anywhere in the downloaded page counts as current;
-        ' the page is not parsed further.
-        If html.Contains(version) Then
+        ' The product version counts as current wherever it stands on its own in the downloaded
+        ' page (not inside a longer one such as 1.0.0.1 or 11.0.0); the page is not parsed further.
+        If Regex.IsMatch(html, "(?<![\d.])" & Regex.Escape(version) & "(?!\.?\d)") Then
             Label1.Text = "У вас последняя версия."
             Button1.Enabled = True
         Else
