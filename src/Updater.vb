@@ -57,11 +57,11 @@ Public Class Updater
             Button1.Text = "Check for an update!"
             Button2.Text = "Cancel"
         ElseIf Notepad.LanguageItem2.Checked = True Then
-            Me.Text = "Оновлення версії RU"
+            Me.Text = "Обновление версии RU"
             Button1.Text = "Перевірити на оновлення!"
             Button2.Text = "Відміна"
         ElseIf Notepad.LanguageItem3.Checked = True Then
-            Me.Text = "Обновление версии UA"
+            Me.Text = "Оновлення версії UA"
             Button1.Text = "Перевірити на оновлення!"
             Button2.Text = "Відміна"
         ElseIf Notepad.LanguageItem4.Checked = True Then
