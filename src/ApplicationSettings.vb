@@ -218,8 +218,8 @@ Public Class ApplicationSettings
 
     End Sub
     Public Sub ReadSettings()
-        _AllowFull = My.Settings.ChkAllowFull
-        _FullOpen = My.Settings.ChkFullOpen
+        AllowFullOpen = My.Settings.ChkAllowFull
+        FullOpen = My.Settings.ChkFullOpen
         AnyColor = My.Settings.ChkAnyColor1
         SolidColorOnly = My.Settings.ChkSolidColor
 
