@@ -42,7 +42,6 @@ Public Class TabsAppearance
     End Sub
 
     Private Sub TabsAppearance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Button1.Enabled = False
         ' Assigning Checked raises CheckedChanged whenever the value differs, so loading reruns
         ' the handlers below and applies the stored look to the main window.
         RadioButton1.Checked = My.Settings.TAnormal
@@ -50,6 +49,8 @@ Public Class TabsAppearance
         RadioButton3.Checked = My.Settings.TAflatbuttons
         RadioButton5.Checked = My.Settings.TBtext
         RadioButton6.Checked = My.Settings.TBimage
+        ' Those handlers enable Apply; nothing has been changed yet.
+        Button1.Enabled = False
 
         ' Only the first checked language applies; if none is checked, the designer texts stay.
         If Notepad.LanguageItem1.Checked = True Then
