@@ -225,6 +225,7 @@ Public Class CustomizeToolStrip
         ElseIf ResetDialog = Windows.Forms.DialogResult.Cancel Then
             Result = CurrentButtonListString
         End If
+        Form.Dispose()
         Return Result
     End Function
 
