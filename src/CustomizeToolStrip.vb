@@ -113,7 +113,15 @@ Public Class CustomizeToolStrip
             Else
                 If Not TypeOf ToolStripItem Is ToolStripSeparator Then
                     Dim ListViewItem As New ListViewItem
-                    ListViewItem.Text = ToolStripItem.Text.Replace("&", "")
+                    If Not ToolStripItem.Text = "" Then
+                        ListViewItem.Text = ToolStripItem.Text.Replace("&", "")
+                    ElseIf Not ToolStripItem.ToolTipText = "" Then
+                        ListViewItem.Text = ToolStripItem.ToolTipText
+                    ElseIf ToolStripItem.Tag <> "" Then
+                        ListViewItem.Text = CStr(ToolStripItem.Tag)
+                    Else
+                        ListViewItem.Text = ToolStripItem.Name
+                    End If
                     ListViewItem.Name = ToolStripItem.Name
                     If Not ToolStripItem.Image Is Nothing Then
                         Form.CurrentImageList.Images.Add(ToolStripItem.Name, ToolStripItem.Image)
