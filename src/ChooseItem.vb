@@ -14,10 +14,10 @@ Public Class ChooseItem
 
     Private Sub ChooseItem_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         If Notepad.LanguageItem2.Checked = True Then
-            Text = "Neyi şifreyle korumak istiyorsunuz?"
+            Text = "Šta želite zaštititi lozinkom?"
             ' The ampersand marks the following letter as the Alt access key and is not shown.
-            Button1.Text = "&Klasör"
-            Button2.Text = "&Dosya"
+            Button1.Text = "Fasc&ikla"
+            Button2.Text = "&Datoteku"
         ElseIf Notepad.LanguageItem3.Checked = True Then
             Text = "¿Qué quieres proteger por contraseña?"
             Button1.Text = "Car&peta"
