@@ -1,11 +1,12 @@
 Imports System.Net
 Imports System.IO
+Imports System.Text.RegularExpressions
 
 Public Class Updater
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Both result branches enable it again, so repeated clicks cannot start overlapping
-        ' checks.
+        ' Both result branches, and a failed request, enable it again, so repeated clicks cannot
+        ' start overlapping checks.
         Button1.Enabled = False
         If Notepad.LanguageItem1.Checked = True Then
             Button1.Text = "Скачать"
@@ -20,13 +21,22 @@ Public Class Updater
         Dim DataReader As HttpWebRequest = WebRequest.Create(My.Settings.UpdateAddress)
         ' The request runs on the UI thread, so the window does not respond until the page has
         ' been read.
-        Dim DataResponse As HttpWebResponse = DataReader.GetResponse()
+        Dim DataResponse As HttpWebResponse
+        Try
+            DataResponse = DataReader.GetResponse()
+        Catch ex As WebException
+            Label1.Text = ex.Message
+            Button1.Enabled = True
+            Exit Sub
+        End Try
         Dim DataStream As New StreamReader(DataResponse.GetResponseStream())
         Dim html As String = DataStream.ReadToEnd()
+        DataStream.Close()
+        DataResponse.Close()
         Dim version As String = Application.ProductVersion
-        ' Any occurrence of the product version anywhere in the downloaded page counts as current;
-        ' the page is not parsed further.
-        If html.Contains(version) Then
+        ' The product version counts as current wherever it stands on its own in the downloaded
+        ' page (not inside a longer one such as 1.0.0.1 or 11.0.0); the page is not parsed further.
+        If Regex.IsMatch(html, "(?<![\d.])" & Regex.Escape(version) & "(?!\.?\d)") Then
             Label1.Text = "У вас последняя версия."
             Button1.Enabled = True
         Else
@@ -47,11 +57,11 @@ Public Class Updater
             Button1.Text = "Check for an update!"
             Button2.Text = "Cancel"
         ElseIf Notepad.LanguageItem2.Checked = True Then
-            Me.Text = "Оновлення версії RU"
+            Me.Text = "Обновление версии RU"
             Button1.Text = "Перевірити на оновлення!"
             Button2.Text = "Відміна"
         ElseIf Notepad.LanguageItem3.Checked = True Then
-            Me.Text = "Обновление версии UA"
+            Me.Text = "Оновлення версії UA"
             Button1.Text = "Перевірити на оновлення!"
             Button2.Text = "Відміна"
         ElseIf Notepad.LanguageItem4.Checked = True Then
