@@ -818,7 +818,7 @@ Partial Class Notepad
         'itmOpen
         '
         Me.itmOpen.Name = "itmOpen"
-        Me.itmOpen.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.T), System.Windows.Forms.Keys)
+        Me.itmOpen.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.O), System.Windows.Forms.Keys)
         Me.itmOpen.Size = New System.Drawing.Size(221, 22)
         Me.itmOpen.Text = "&Open File..."
         '
@@ -891,7 +891,7 @@ Partial Class Notepad
         'itmSave
         '
         Me.itmSave.Name = "itmSave"
-        Me.itmSave.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.O), System.Windows.Forms.Keys)
+        Me.itmSave.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
         Me.itmSave.Size = New System.Drawing.Size(221, 22)
         Me.itmSave.Text = "&Save"
         '
@@ -912,7 +912,8 @@ Partial Class Notepad
         'itmPrint
         '
         Me.itmPrint.Name = "itmPrint"
-        Me.itmPrint.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
+        Me.itmPrint.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+                    Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
         Me.itmPrint.Size = New System.Drawing.Size(221, 22)
         Me.itmPrint.Text = "P&rint..."
         '

@@ -150,6 +150,28 @@ Public Class TordalorNotepadTests
         End Try
     End Sub
 
+    ''' <summary>Presses keys in the editor: it hands a shortcut on to the window, whose menus take it.</summary>
+    Private Shared Sub Press(ByVal box As Control, ByVal keys As Keys)
+        GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {Message.Create(box.Handle, &H100, IntPtr.Zero, IntPtr.Zero), keys})
+    End Sub
+
+    <Fact>
+    Public Sub ShortcutsSaveOpenAndPrint()
+        Dim box = Editor("keys")
+        Window.DocumentName = "NewDocument"
+        Dialogs.Expect(DialogResult.Cancel)
+        Dialogs.Expect(DialogResult.Cancel)
+        Dialogs.Expect(DialogResult.Cancel)
+        Try
+            Press(box, Keys.Control Or Keys.S)
+            Press(box, Keys.Control Or Keys.O)
+            Press(box, Keys.Control Or Keys.Shift Or Keys.P)
+            Assert.Equal({"Save As", "Open", "Print"}, Dialogs.Seen.ToArray())
+        Finally
+            Dialogs.Clear()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PrintPreviewWarnsOnEmptyTextElseNamesAndShowsTheDocument()
         Editor("")
