@@ -18,6 +18,8 @@ Partial Public Class Funcs
                 If result = MsgBoxResult.Yes Then Save(txtDisplay) _
                 Else If result = MsgBoxResult.No Then _
                 Else If result = MsgBoxResult.Cancel Then Exit Sub
+                ' A save that did not happen (a failed write, or Cancel in Save As) keeps the document.
+                If result = MsgBoxResult.Yes AndAlso txtDisplay.Modified Then Exit Sub
 
             End If
             Try

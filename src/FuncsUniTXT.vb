@@ -30,6 +30,8 @@ Public Class FuncsUniTXT
                 If result = MsgBoxResult.Yes Then Save(txtDisplay) _
                 Else If result = MsgBoxResult.No Then _
                 Else If result = MsgBoxResult.Cancel Then Exit Sub
+                ' A save that did not happen (a failed write, or Cancel in Save As) keeps the document.
+                If result = MsgBoxResult.Yes AndAlso txtDisplay.Modified Then Exit Sub
 
             End If
             Try

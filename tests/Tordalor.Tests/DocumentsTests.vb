@@ -162,6 +162,19 @@ Public Class DocumentsTests
     End Sub
 
     <Fact>
+    Public Sub OpenKeepsTheTextWhenItsSaveIsCancelled()
+        Dim file = Path.Combine(folder, "other.rtf")
+        IO.File.WriteAllText(file, "{\rtf1 other}")
+        Dim editor = Typed("unsaved")
+        Dialogs.Expect(DialogResult.Yes)
+        Dialogs.Expect(DialogResult.Cancel)
+        Dialogs.Expect(DialogResult.OK, file)
+        App.Forms.Notepad.itmOpen.PerformClick()
+        Assert.Equal(New String() {"Save changes", "Save As"}, Dialogs.Seen.ToArray())
+        Assert.Equal("unsaved", editor.Text)
+    End Sub
+
+    <Fact>
     Public Sub CleanKeepsTheTextAndDropsItsFormatting()
         Dim editor = Typed("bold words")
         editor.SelectAll()
