@@ -53,20 +53,21 @@ Partial Public Class Notepad
 
     End Sub
     Private Sub TextColorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextColorToolStripMenuItem.Click
-        ' The ShowDialog result is not checked, so the dialog's current Color is applied even on
-        ' Cancel. ColorDialog is shared with the background handler, so it holds the last colour
-        ' chosen in either.
-        ColorDialog.ShowDialog()
-        DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).ForeColor = ColorDialog.Color
+        ' The colour is applied only when the dialog is closed with OK. ColorDialog is shared with
+        ' the background handler, so it opens on the last colour chosen in either.
+        If ColorDialog.ShowDialog() = DialogResult.OK Then
+            DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).ForeColor = ColorDialog.Color
+        End If
         Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.ChangeTextColor)
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.ChangeTextColor)
     End Sub
     Private Sub BackgroundColorToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BackgroundColorToolStripMenuItem.Click
-        ' This uses the same shared dialog as the text colour, so Cancel applies whatever colour
-        ' it last held.
-        ColorDialog.ShowDialog()
-        DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).BackColor = ColorDialog.Color
+        ' This uses the same shared dialog as the text colour; Cancel leaves the background as it
+        ' is.
+        If ColorDialog.ShowDialog() = DialogResult.OK Then
+            DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).BackColor = ColorDialog.Color
+        End If
         Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.ChangeBackColor)
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.ChangeBackColor)
@@ -150,6 +151,7 @@ Partial Public Class Notepad
 
 
         End With
+        MyPrintPreview.Dispose()
 
         ' The return value is always 0.
         showPrintPreview = 0
@@ -171,7 +173,7 @@ Partial Public Class Notepad
     Private Sub PrintPage_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmPrint.Click
         If (DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = "") Then
             MsgBox(MyLanguage.Printer, MsgBoxStyle.Exclamation, MyLanguage.Definers8)
-
+            Exit Sub
         Else
 
 
@@ -181,10 +183,12 @@ Partial Public Class Notepad
 
             If PrintDialog.ShowDialog() = DialogResult.OK Then
                 PrintDocument1.Print()
+            Else
+                Exit Sub
             End If
         End If
 
-        ' The log entry is written even when the text was empty or the print dialog was cancelled.
+        ' The log entry is written only when the document was sent to the printer.
         Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.printDocument)
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.Printed)
@@ -343,14 +347,15 @@ Partial Public Class Notepad
             ContextItem3.Enabled = False
         End If
 
-        ' This item is enabled by clipboard text, not by the selection as the other cut items are.
-        If Not Clipboard.ContainsText() Then
+        ' The context menu's Cut item follows the selection, as the other cut items do.
+        If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionLength <= 0 Then
             ContextItem1.Enabled = False
         Else
             ContextItem1.Enabled = True
         End If
         ' In VB, comparing a String with Nothing is also true for "". An emptied document lands
-        ' here and Modified is cleared, so closing does not prompt for it.
+        ' here; Modified is cleared only for one not opened from or saved to a file, so emptying
+        ' a file's text still prompts at closing.
         If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = Nothing Then
             BulletsMenuItem.Enabled = False
             HyperLinkToolStripMenuItem.Enabled = False
@@ -365,7 +370,7 @@ Partial Public Class Notepad
             CharacterToolStripMenuItem.Enabled = False
             itmWordCount.Enabled = False
             itmGoTo.Enabled = False
-            DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Modified = False
+            If DocumentPath Is Nothing Then DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Modified = False
         Else
             BulletsMenuItem.Enabled = True
             HyperLinkToolStripMenuItem.Enabled = True
@@ -383,31 +388,32 @@ Partial Public Class Notepad
         End If
         Try
 
-            ' When the selection spans more than one font, SelectionFont is Nothing and this line
-            ' throws. The empty Catch then skips every check below for this event, so alignment,
-            ' bullet, offset, protection and the mode label keep their previous states.
-            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Bold = True Then
-                BoldB.Checked = True
-            Else
-                BoldB.Checked = False
-            End If
-            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Italic = True Then
-                ItalicB.Checked = True
+            ' When the selection spans more than one font, SelectionFont is Nothing: the style
+            ' buttons then keep their states, and the checks below them still run.
+            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont IsNot Nothing Then
+                If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Bold = True Then
+                    BoldB.Checked = True
+                Else
+                    BoldB.Checked = False
+                End If
+                If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Italic = True Then
+                    ItalicB.Checked = True
 
 
-            Else
-                ItalicB.Checked = False
+                Else
+                    ItalicB.Checked = False
 
-            End If
-            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Underline = True Then
-                UnderlineB.Checked = True
-            Else
-                UnderlineB.Checked = False
-            End If
-            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Strikeout = True Then
-                StreakoutToolstrip.Checked = True
-            Else
-                StreakoutToolstrip.Checked = False
+                End If
+                If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Underline = True Then
+                    UnderlineB.Checked = True
+                Else
+                    UnderlineB.Checked = False
+                End If
+                If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont.Strikeout = True Then
+                    StreakoutToolstrip.Checked = True
+                Else
+                    StreakoutToolstrip.Checked = False
+                End If
             End If
 
             If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Left Then
