@@ -501,40 +501,49 @@ Partial Public Class Notepad
             ' The recent-files list is saved before the prompt, so it persists even when the user
             ' cancels the close.
             mruList.Save()
-            ' Only the selected tab's Modified flag is checked, so other tabs close without a
-            ' prompt.
-            If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Modified Then
-                Dim msg As Microsoft.VisualBasic.MsgBoxResult = MsgBox(MyLanguage.SaveAlert + DocumentName + MyLanguage.Extension, MsgBoxStyle.YesNoCancel, MyLanguage.AlertTitle1)
-                If msg = Microsoft.VisualBasic.MsgBoxResult.No Then
+            ' Each tab with changes is selected in turn and prompted for, since the saves below
+            ' work on the selected tab.
+            For Each page As TabPage In DisplayTabControl.TabPages
+                If DirectCast(page.Controls.Item(0), RichTextBoxPrintCtrl).Modified Then
+                    DisplayTabControl.SelectedTab = page
+                    Dim msg As Microsoft.VisualBasic.MsgBoxResult = MsgBox(MyLanguage.SaveAlert + DocumentName + MyLanguage.Extension, MsgBoxStyle.YesNoCancel, MyLanguage.AlertTitle1)
+                    If msg = Microsoft.VisualBasic.MsgBoxResult.No Then
 
-                    ' Nothing
-                ElseIf msg = Microsoft.VisualBasic.MsgBoxResult.Yes Then
+                        ' Nothing
+                    ElseIf msg = Microsoft.VisualBasic.MsgBoxResult.Yes Then
 
-                    ' This saves in the format checked on the menu, tested in the same order as
-                    ' when opening.
-                    If RTFToolStripMenuItem.Checked = True = True Then
+                        ' This saves in the format checked on the menu, tested in the same order as
+                        ' when opening.
+                        If RTFToolStripMenuItem.Checked = True = True Then
 
-                        Funcs.FileManipulation.Save(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
-
-
-                    ElseIf TXTToolStripMenuItem.Checked = True = True Then
-
-                        FuncsTXT.FileManipulation.Save(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
-
-                    ElseIf UniTXTToolStripMenuItem.Checked = True = True Then
+                            Funcs.FileManipulation.Save(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
 
 
-                        FuncsUniTXT.FileManipulation.Save(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+                        ElseIf TXTToolStripMenuItem.Checked = True = True Then
+
+                            FuncsTXT.FileManipulation.Save(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+
+                        ElseIf UniTXTToolStripMenuItem.Checked = True = True Then
+
+
+                            FuncsUniTXT.FileManipulation.Save(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
+
+                        End If
+                        ' A save that failed (its message is shown) or was cancelled in Save As keeps
+                        ' the window open with the text.
+                        If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Modified Then
+                            e.Cancel = True
+                            Exit Sub
+                        End If
+
+                    ElseIf msg = Microsoft.VisualBasic.MsgBoxResult.Cancel Then
+                        ' Cancelling leaves before settings are saved or the process ends.
+                        e.Cancel = True
+                        Exit Sub
 
                     End If
-
-                ElseIf msg = Microsoft.VisualBasic.MsgBoxResult.Cancel Then
-                    ' Cancelling leaves before settings are saved or the process ends.
-                    e.Cancel = True
-                    Exit Sub
-
                 End If
-            End If
+            Next
             ' After a Yes or No answer, settings are saved when the option is checked. End then
             ' stops the process at once, without further form events.
             If SaveSettingsOnCloseToolStripMenuItem.Checked = True = True Then
@@ -542,8 +551,8 @@ Partial Public Class Notepad
             End If
             End
         Catch ex As Exception
-            ' A failure while saving shows its message. Cancel stays unset, so the form still
-            ' closes.
+            ' A failure here (the recent-files list or the settings; a document save reports its
+            ' own) shows its message. Cancel stays unset, so the form still closes.
             MsgBox(ex.Message)
         End Try
     End Sub

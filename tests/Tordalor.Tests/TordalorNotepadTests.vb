@@ -320,13 +320,16 @@ Public Class TordalorNotepadTests
     End Sub
 
     ' Closing saves the recent files first; here their folder is missing, so that step passes and the save prompt
-    ' comes. Cancel keeps the window open (Yes and No end the program with End).
+    ' comes, for each changed tab. Cancel, or a save that does not happen, keeps the window open (else End ends the
+    ' program).
     <Fact>
     Public Sub CancelAtTheSavePromptKeepsTheWindow()
         Dim box = Editor("changed")
         box.Modified = True
         Dim mruFile = Window.mruList.FileName
         Window.mruList.FileName = "/nonexistent/tordalor.mru"
+        Dim page As New TabPage, other As New Tordalor.RichTextBoxPrintCtrl With {.Text = "other tab"}
+        page.Controls.Add(other)
         Dialogs.Expect(DialogResult.OK)
         Dialogs.Expect(DialogResult.Cancel)
         Try
@@ -335,10 +338,24 @@ Public Class TordalorNotepadTests
             Assert.Equal({"Most recently File Error", "Alert"}, Dialogs.Seen.ToArray())
             Assert.Equal("Save AlertNewDocumentExtension", Dialogs.Said.Last())
             Assert.True(Window.Visible)
+            ' The changes of a tab other than the selected one; Yes, then Cancel in Save As.
+            box.Modified = False
+            Window.DisplayTabControl.TabPages.Add(page)
+            other.Modified = True
+            Dialogs.Clear()
+            Dialogs.Expect(DialogResult.OK)
+            Dialogs.Expect(DialogResult.Yes)
+            Dialogs.Expect(DialogResult.Cancel)
+            Window.Close()
+            Assert.Equal({"Most recently File Error", "Alert", "Save As"}, Dialogs.Seen.ToArray())
+            Assert.True(Window.Visible)
+            Assert.Same(page, Window.DisplayTabControl.SelectedTab)
         Finally
             Dialogs.Clear()
             Window.mruList.FileName = mruFile
             box.Modified = False
+            Window.DisplayTabControl.TabPages.Remove(page)
+            Window.DisplayTabControl.SelectedIndex = 0
         End Try
     End Sub
 
