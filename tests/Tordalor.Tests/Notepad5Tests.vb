@@ -143,7 +143,9 @@ Public Class Notepad5Tests
         Assert.Equal(7, box.SelectionLength)
         f.ContextItem2.PerformClick()
         Assert.Equal("abc def", Clipboard.GetText())
+        ' Cut follows the selection; Mono's Select raises SelectionChanged before it sets the length, so it is raised again.
         box.Select(0, 4)
+        box.SelectionStart = 0
         f.ContextItem1.PerformClick()
         Assert.Equal("def", box.Text)
         box.Select(3, 0)
