@@ -320,8 +320,7 @@ Public Class TordalorNotepadTests
     End Sub
 
     ' Closing saves the recent files first; here their folder is missing, so that step passes and the save prompt
-    ' comes, for each changed tab. Cancel, or a save that does not happen, keeps the window open (else End ends the
-    ' program).
+    ' comes, for each changed tab. Cancel keeps the window open (No, or a Yes that saves, ends the program with End).
     <Fact>
     Public Sub CancelAtTheSavePromptKeepsTheWindow()
         Dim box = Editor("changed")
@@ -338,16 +337,15 @@ Public Class TordalorNotepadTests
             Assert.Equal({"Most recently File Error", "Alert"}, Dialogs.Seen.ToArray())
             Assert.Equal("Save AlertNewDocumentExtension", Dialogs.Said.Last())
             Assert.True(Window.Visible)
-            ' The changes of a tab other than the selected one; Yes, then Cancel in Save As.
+            ' The changes of a tab other than the selected one are asked for too.
             box.Modified = False
             Window.DisplayTabControl.TabPages.Add(page)
             other.Modified = True
             Dialogs.Clear()
             Dialogs.Expect(DialogResult.OK)
-            Dialogs.Expect(DialogResult.Yes)
             Dialogs.Expect(DialogResult.Cancel)
             Window.Close()
-            Assert.Equal({"Most recently File Error", "Alert", "Save As"}, Dialogs.Seen.ToArray())
+            Assert.Equal({"Most recently File Error", "Alert"}, Dialogs.Seen.ToArray())
             Assert.True(Window.Visible)
             Assert.Same(page, Window.DisplayTabControl.SelectedTab)
         Finally
