@@ -150,6 +150,28 @@ Public Class TordalorNotepadTests
         End Try
     End Sub
 
+    ''' <summary>Presses keys in the editor: it hands a shortcut on to the window, whose menus take it.</summary>
+    Private Shared Sub Press(ByVal box As Control, ByVal keys As Keys)
+        GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {Message.Create(box.Handle, &H100, IntPtr.Zero, IntPtr.Zero), keys})
+    End Sub
+
+    <Fact>
+    Public Sub ShortcutsSaveOpenAndPrint()
+        Dim box = Editor("keys")
+        Window.DocumentName = "NewDocument"
+        Dialogs.Expect(DialogResult.Cancel)
+        Dialogs.Expect(DialogResult.Cancel)
+        Dialogs.Expect(DialogResult.Cancel)
+        Try
+            Press(box, Keys.Control Or Keys.S)
+            Press(box, Keys.Control Or Keys.O)
+            Press(box, Keys.Control Or Keys.Shift Or Keys.P)
+            Assert.Equal({"Save As", "Open", "Print"}, Dialogs.Seen.ToArray())
+        Finally
+            Dialogs.Clear()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PrintPreviewWarnsOnEmptyTextElseNamesAndShowsTheDocument()
         Editor("")
@@ -298,13 +320,15 @@ Public Class TordalorNotepadTests
     End Sub
 
     ' Closing saves the recent files first; here their folder is missing, so that step passes and the save prompt
-    ' comes. Cancel keeps the window open (Yes and No end the program with End).
+    ' comes, for each changed tab. Cancel keeps the window open (No, or a Yes that saves, ends the program with End).
     <Fact>
     Public Sub CancelAtTheSavePromptKeepsTheWindow()
         Dim box = Editor("changed")
         box.Modified = True
         Dim mruFile = Window.mruList.FileName
         Window.mruList.FileName = "/nonexistent/tordalor.mru"
+        Dim page As New TabPage, other As New Tordalor.RichTextBoxPrintCtrl With {.Text = "other tab"}
+        page.Controls.Add(other)
         Dialogs.Expect(DialogResult.OK)
         Dialogs.Expect(DialogResult.Cancel)
         Try
@@ -313,10 +337,23 @@ Public Class TordalorNotepadTests
             Assert.Equal({"Most recently File Error", "Alert"}, Dialogs.Seen.ToArray())
             Assert.Equal("Save AlertNewDocumentExtension", Dialogs.Said.Last())
             Assert.True(Window.Visible)
+            ' The changes of a tab other than the selected one are asked for too.
+            box.Modified = False
+            Window.DisplayTabControl.TabPages.Add(page)
+            other.Modified = True
+            Dialogs.Clear()
+            Dialogs.Expect(DialogResult.OK)
+            Dialogs.Expect(DialogResult.Cancel)
+            Window.Close()
+            Assert.Equal({"Most recently File Error", "Alert"}, Dialogs.Seen.ToArray())
+            Assert.True(Window.Visible)
+            Assert.Same(page, Window.DisplayTabControl.SelectedTab)
         Finally
             Dialogs.Clear()
             Window.mruList.FileName = mruFile
             box.Modified = False
+            Window.DisplayTabControl.TabPages.Remove(page)
+            Window.DisplayTabControl.SelectedIndex = 0
         End Try
     End Sub
 
