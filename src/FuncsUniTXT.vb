@@ -1,8 +1,4 @@
-Imports iTextSharp.text
-Imports iTextSharp.text.pdf
-Imports iTextSharp.text.xml
 Imports System.IO
-Imports System.Windows.Forms
 
 
 ''' <summary>

@@ -1,4 +1,3 @@
-Imports RulerControl
 Namespace My
 Partial Friend Class MyApplication
     ''' <summary>
