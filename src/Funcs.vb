@@ -24,21 +24,21 @@ Partial Public Class Funcs
             End If
             Try
 
-                Dim FileDialog As New OpenFileDialog
+                Dim openDialog As New OpenFileDialog
 
-                With FileDialog
+                With openDialog
                     .DefaultExt = "rtf"
                     .Title = "Open"
                     .Filter = "Rich Text Format (*.rtf)|*.rtf|All Files (*.*)|*.*"
                     .Multiselect = False
 
                     If (.ShowDialog() = DialogResult.OK) Then
-                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.RichText)
+                        txtDisplay.LoadFile(openDialog.FileName, RichTextBoxStreamType.RichText)
                         Tordalor.Notepad.DocumentPath = .FileName
-                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = FileDialog.SafeFileName
-                        Tordalor.Notepad.mruList.AddItem(FileDialog.FileName)
-                        FIN.FullPath.Text = FileDialog.FileName
-                        Dim openedFileInfo As FileInfo = My.Computer.FileSystem.GetFileInfo(FileDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = openDialog.SafeFileName
+                        Tordalor.Notepad.mruList.AddItem(openDialog.FileName)
+                        FIN.FullPath.Text = openDialog.FileName
+                        Dim openedFileInfo As FileInfo = My.Computer.FileSystem.GetFileInfo(openDialog.FileName)
                         Dim directoryName As String = openedFileInfo.DirectoryName
                         FIN.mdiPath.Text = directoryName
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
@@ -89,24 +89,22 @@ Partial Public Class Funcs
 
             Try
 
-                Dim SaveFileDialog As New SaveFileDialog()
+                Dim saveDialog As New SaveFileDialog()
 
-                With SaveFileDialog
+                With saveDialog
                     .Filter = "Rich Text Format (*.rtf)|*.rtf|All Files (*.*)|*.*"
                     .Title = "Save As"
                     .FileName = "NewDocument"
 
                     If (.ShowDialog() = DialogResult.OK) Then
-                        Tordalor.Notepad.DocumentPath = SaveFileDialog.FileName
+                        Tordalor.Notepad.DocumentPath = saveDialog.FileName
 
-                        Dim strFileInfo As String = SaveFileDialog.FileName
-
-                        Tordalor.Notepad.mruList.AddItem(SaveFileDialog.FileName)
-                        txtDisplay.SaveFile(strFileInfo, RichTextBoxStreamType.RichText)
+                        Tordalor.Notepad.mruList.AddItem(saveDialog.FileName)
+                        txtDisplay.SaveFile(saveDialog.FileName, RichTextBoxStreamType.RichText)
                         txtDisplay.Modified = False
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(SaveFileDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
                         End
                     End If
                 End With
@@ -127,10 +125,8 @@ Partial Public Class Funcs
                     If (.ShowDialog() = DialogResult.OK) Then
                         Tordalor.Notepad.DocumentPath = saveDialog.FileName
 
-                        Dim strFileInfo As String = saveDialog.FileName
-
                         Tordalor.Notepad.mruList.AddItem(saveDialog.FileName)
-                        txtDisplay.SaveFile(strFileInfo, RichTextBoxStreamType.RichText)
+                        txtDisplay.SaveFile(saveDialog.FileName, RichTextBoxStreamType.RichText)
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
@@ -153,10 +149,8 @@ Partial Public Class Funcs
                     If (.ShowDialog() = DialogResult.OK) Then
                         Tordalor.Notepad.DocumentPath = saveDialog.FileName
 
-                        Dim strFileInfo As String = saveDialog.FileName
-
                         Tordalor.Notepad.mruList.AddItem(saveDialog.FileName)
-                        txtDisplay.SaveFile(strFileInfo, RichTextBoxStreamType.RichText)
+                        txtDisplay.SaveFile(saveDialog.FileName, RichTextBoxStreamType.RichText)
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
@@ -207,10 +201,10 @@ Partial Public Class Funcs
         ''' </summary>
         Public Shared Sub OpenFileForAdding(ByVal txtDisplay As TextBox)
             Try
-                Dim FileDialog As New OpenFileDialog
+                Dim openDialog As New OpenFileDialog
 
-                If (FileDialog.ShowDialog() = DialogResult.OK) Then
-                    txtDisplay.Text = My.Computer.FileSystem.ReadAllText(FileDialog.FileName)
+                If (openDialog.ShowDialog() = DialogResult.OK) Then
+                    txtDisplay.Text = My.Computer.FileSystem.ReadAllText(openDialog.FileName)
                 End If
             Catch ex As Exception
                 MsgBox("The file could not be opened.", MsgBoxStyle.Exclamation, "Open")

@@ -32,9 +32,9 @@ Public Class FuncsTXT
             End If
             Try
 
-                Dim FileDialog As New OpenFileDialog
+                Dim openDialog As New OpenFileDialog
 
-                With FileDialog
+                With openDialog
                     .DefaultExt = ORMLanguage.GetText(6244)
                     .Title = ORMLanguage.GetText(6254)
                     .Filter = ORMLanguage.GetText(6266)
@@ -45,14 +45,14 @@ Public Class FuncsTXT
                     If (.ShowDialog() = DialogResult.OK) Then
                         ' The stream type is PlainText, not UnicodePlainText; FuncsUniTXT reads
                         ' Unicode files.
-                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.PlainText)
+                        txtDisplay.LoadFile(openDialog.FileName, RichTextBoxStreamType.PlainText)
                         Tordalor.Notepad.DocumentPath = .FileName
                         ' SafeFileName has no folder part, so the tab shows "a.txt" for
                         ' "C:\docs\a.txt".
-                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = FileDialog.SafeFileName
-                        Tordalor.Notepad.mruList.AddItem(FileDialog.FileName)
-                        FIN.FullPath.Text = FileDialog.FileName
-                        Dim openedFileInfo As FileInfo = My.Computer.FileSystem.GetFileInfo(FileDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = openDialog.SafeFileName
+                        Tordalor.Notepad.mruList.AddItem(openDialog.FileName)
+                        FIN.FullPath.Text = openDialog.FileName
+                        Dim openedFileInfo As FileInfo = My.Computer.FileSystem.GetFileInfo(openDialog.FileName)
                         ' For "C:\docs\a.txt" this gives "C:\docs".
                         Dim directoryName As String = openedFileInfo.DirectoryName
                         FIN.mdiPath.Text = directoryName
@@ -113,9 +113,9 @@ Public Class FuncsTXT
 
             Try
 
-                Dim SaveFileDialog As New SaveFileDialog()
+                Dim saveDialog As New SaveFileDialog()
 
-                With SaveFileDialog
+                With saveDialog
                     .Filter = ORMLanguage.GetText(9710)
                     .Title = ORMLanguage.GetText(12736)
                     ' Fills the file name box with a localized default.
@@ -123,18 +123,16 @@ Public Class FuncsTXT
 
                     ' Cancelling returns without saving or exiting.
                     If (.ShowDialog() = DialogResult.OK) Then
-                        Tordalor.Notepad.DocumentPath = SaveFileDialog.FileName
+                        Tordalor.Notepad.DocumentPath = saveDialog.FileName
 
-                        Dim strFileInfo As String = SaveFileDialog.FileName
-
-                        Tordalor.Notepad.mruList.AddItem(SaveFileDialog.FileName)
+                        Tordalor.Notepad.mruList.AddItem(saveDialog.FileName)
                         ' If this write fails, End is skipped and the warning is shown, so the
                         ' editor keeps running.
-                        txtDisplay.SaveFile(strFileInfo, RichTextBoxStreamType.PlainText)
+                        txtDisplay.SaveFile(saveDialog.FileName, RichTextBoxStreamType.PlainText)
                         txtDisplay.Modified = False
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(SaveFileDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
                         End
                     End If
                 End With
@@ -155,10 +153,8 @@ Public Class FuncsTXT
                     If (.ShowDialog() = DialogResult.OK) Then
                         Tordalor.Notepad.DocumentPath = saveDialog.FileName
 
-                        Dim strFileInfo As String = saveDialog.FileName
-
                         Tordalor.Notepad.mruList.AddItem(saveDialog.FileName)
-                        txtDisplay.SaveFile(strFileInfo, RichTextBoxStreamType.PlainText)
+                        txtDisplay.SaveFile(saveDialog.FileName, RichTextBoxStreamType.PlainText)
                         ' The name and tab title below change only after the write succeeds.
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
@@ -186,10 +182,8 @@ Public Class FuncsTXT
                     If (.ShowDialog() = DialogResult.OK) Then
                         Tordalor.Notepad.DocumentPath = saveDialog.FileName
 
-                        Dim strFileInfo As String = saveDialog.FileName
-
                         Tordalor.Notepad.mruList.AddItem(saveDialog.FileName)
-                        txtDisplay.SaveFile(strFileInfo, RichTextBoxStreamType.PlainText)
+                        txtDisplay.SaveFile(saveDialog.FileName, RichTextBoxStreamType.PlainText)
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name

@@ -32,9 +32,9 @@ Public Class FuncsUniTXT
             End If
             Try
 
-                Dim FileDialog As New OpenFileDialog
+                Dim openDialog As New OpenFileDialog
 
-                With FileDialog
+                With openDialog
                     .DefaultExt = ORMLanguage.GetText(19484)
                     .Title = ORMLanguage.GetText(19494)
                     .Filter = ORMLanguage.GetText(19506)
@@ -44,14 +44,14 @@ Public Class FuncsUniTXT
                     If (.ShowDialog() = DialogResult.OK) Then
                         ' UnicodePlainText reads the file as Unicode text. FuncsTXT loads the same
                         ' way with PlainText.
-                        txtDisplay.LoadFile(FileDialog.FileName, RichTextBoxStreamType.UnicodePlainText)
+                        txtDisplay.LoadFile(openDialog.FileName, RichTextBoxStreamType.UnicodePlainText)
                         Tordalor.Notepad.DocumentPath = .FileName
                         ' SafeFileName is the bare file name, for example "notes.txt" from
                         ' "D:\work\notes.txt".
-                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = FileDialog.SafeFileName
-                        Tordalor.Notepad.mruList.AddItem(FileDialog.FileName)
-                        FIN.FullPath.Text = FileDialog.FileName
-                        Dim openedFileInfo As FileInfo = My.Computer.FileSystem.GetFileInfo(FileDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = openDialog.SafeFileName
+                        Tordalor.Notepad.mruList.AddItem(openDialog.FileName)
+                        FIN.FullPath.Text = openDialog.FileName
+                        Dim openedFileInfo As FileInfo = My.Computer.FileSystem.GetFileInfo(openDialog.FileName)
                         ' For "D:\work\notes.txt" this yields "D:\work".
                         Dim directoryName As String = openedFileInfo.DirectoryName
                         FIN.mdiPath.Text = directoryName
@@ -111,9 +111,9 @@ Public Class FuncsUniTXT
 
             Try
 
-                Dim SaveFileDialog As New SaveFileDialog()
+                Dim saveDialog As New SaveFileDialog()
 
-                With SaveFileDialog
+                With saveDialog
                     .Filter = ORMLanguage.GetText(22950)
                     .Title = ORMLanguage.GetText(25976)
                     ' Fills the file name field with a localized default.
@@ -121,18 +121,16 @@ Public Class FuncsUniTXT
 
                     ' Cancel skips both the save and the exit.
                     If (.ShowDialog() = DialogResult.OK) Then
-                        Tordalor.Notepad.DocumentPath = SaveFileDialog.FileName
+                        Tordalor.Notepad.DocumentPath = saveDialog.FileName
 
-                        Dim strFileInfo As String = SaveFileDialog.FileName
-
-                        Tordalor.Notepad.mruList.AddItem(SaveFileDialog.FileName)
+                        Tordalor.Notepad.mruList.AddItem(saveDialog.FileName)
                         ' If this write fails, End is never reached and the warning appears
                         ' instead.
-                        txtDisplay.SaveFile(strFileInfo, RichTextBoxStreamType.UnicodePlainText)
+                        txtDisplay.SaveFile(saveDialog.FileName, RichTextBoxStreamType.UnicodePlainText)
                         txtDisplay.Modified = False
                         Dim fileDetails As FileInfo = New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
-                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(SaveFileDialog.FileName)
+                        Tordalor.Notepad.DisplayTabControl.SelectedTab.Text = System.IO.Path.GetFileName(saveDialog.FileName)
                         End
                     End If
                 End With
@@ -153,10 +151,8 @@ Public Class FuncsUniTXT
                     If (.ShowDialog() = DialogResult.OK) Then
                         Tordalor.Notepad.DocumentPath = saveDialog.FileName
 
-                        Dim strFileInfo As String = saveDialog.FileName
-
                         Tordalor.Notepad.mruList.AddItem(saveDialog.FileName)
-                        txtDisplay.SaveFile(strFileInfo, RichTextBoxStreamType.UnicodePlainText)
+                        txtDisplay.SaveFile(saveDialog.FileName, RichTextBoxStreamType.UnicodePlainText)
                         ' DocumentName and the tab title below update only after the write
                         ' succeeds.
                         txtDisplay.Modified = False
@@ -185,10 +181,8 @@ Public Class FuncsUniTXT
                     If (.ShowDialog() = DialogResult.OK) Then
                         Tordalor.Notepad.DocumentPath = saveDialog.FileName
 
-                        Dim strFileInfo As String = saveDialog.FileName
-
                         Tordalor.Notepad.mruList.AddItem(saveDialog.FileName)
-                        txtDisplay.SaveFile(strFileInfo, RichTextBoxStreamType.UnicodePlainText)
+                        txtDisplay.SaveFile(saveDialog.FileName, RichTextBoxStreamType.UnicodePlainText)
                         txtDisplay.Modified = False
                         Dim fileDetails As New FileInfo(Tordalor.Notepad.DocumentPath)
                         Tordalor.Notepad.DocumentName = fileDetails.Name
