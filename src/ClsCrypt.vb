@@ -1,66 +1,66 @@
 Public Class ClsCrypt
     Private strmsg As String ' This is Original Message
     Private strkey As String
-    Private keye As Int32
-    Private keyed As Int32
+    Private encryptKey As Int32
+    Private decryptKey As Int32
     Private prime As Int32
     Private cnt As Int32
     Private val As Int32
     Private enmsg As String 'This is the Encrypted Message
-    Private delb As String
+    Private demsg As String
 
-    Public Function EncryptbyPass(ByVal keye As String, _
+    Public Function EncryptByPassword(ByVal password As String, _
                                   ByVal msg As String) As String
         enmsg = ""
-        If keye.Length > 0 Then
-            strkey = keye.Substring(0, Math.Min(4, keye.Length))
+        If password.Length > 0 Then
+            strkey = password.Substring(0, Math.Min(4, password.Length))
         End If
         ' Without a key there is nothing to turn the text with, so it is given back as it is.
         If strkey Is Nothing Then Return msg
         Me.strmsg = msg
-        Me.keye = keyEncDecfun(strkey)
-        Me.prime = checkprime(Me.keye)
+        Me.encryptKey = KeyFromPassword(strkey)
+        Me.prime = checkprime(Me.encryptKey)
         Do While prime <> 0
-            Me.keye -= 1
-            Me.prime = checkprime(Me.keye)
+            Me.encryptKey -= 1
+            Me.prime = checkprime(Me.encryptKey)
         Loop
 
         For cnt As Integer = 0 To Me.strmsg.Length - 1
             ' The product is taken modulo 65536, so that every character fits in one character.
-            Me.val = (Convert.ToInt64((Me.strmsg(cnt))) * Me.keye) Mod 65536
+            Me.val = (Convert.ToInt64((Me.strmsg(cnt))) * Me.encryptKey) Mod 65536
             enmsg = enmsg & Convert.ToChar(Me.val)
         Next
         Return enmsg
     End Function
 
-    Public Function DecryptBypass(ByVal keye As String, _
+    Public Function DecryptByPassword(ByVal password As String, _
                                   ByVal enmsg As String) As String
-        delb = ""
-        If keye.Length > 0 Then
-            strkey = keye.Substring(0, Math.Min(4, keye.Length))
+        demsg = ""
+        If password.Length > 0 Then
+            strkey = password.Substring(0, Math.Min(4, password.Length))
         End If
         If strkey Is Nothing Then Return enmsg
         Me.strmsg = enmsg
-        Me.keye = keyEncDecfun(strkey)
-        Me.prime = checkprime(Me.keye)
+        Me.encryptKey = KeyFromPassword(strkey)
+        Me.prime = checkprime(Me.encryptKey)
         Do While prime <> 0
-            Me.keye -= 1
-            Me.prime = checkprime(Me.keye)
+            Me.encryptKey -= 1
+            Me.prime = checkprime(Me.encryptKey)
         Loop
         ' The key's inverse modulo 65536 turns each character back.
-        Me.keyed = 1
-        Do While (CLng(Me.keyed) * Me.keye) Mod 65536 <> 1
-            Me.keyed += 2
+        Me.decryptKey = 1
+        Do While (CLng(Me.decryptKey) * Me.encryptKey) Mod 65536 <> 1
+            Me.decryptKey += 2
         Loop
 
         For cnt As Integer = 0 To enmsg.Length - 1
-            Me.val = (Convert.ToInt64(Me.strmsg(cnt)) * Me.keyed) Mod 65536
-            delb = delb & Convert.ToChar(Me.val)
+            Me.val = (Convert.ToInt64(Me.strmsg(cnt)) * Me.decryptKey) Mod 65536
+            demsg = demsg & Convert.ToChar(Me.val)
         Next
-        Return delb
+        Return demsg
     End Function
 
-    Public Function keyEncDecfun(ByVal strkey As String) As Int32
+    Public Function KeyFromPassword(ByVal strkey As String) As Int32
         Try
             Dim key As Int32
             Dim cnt As Int16

@@ -5,7 +5,7 @@ Public Class Encro
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim box As RichTextBoxPrintCtrl = CType(Notepad.DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl)
-        box.Text = New ClsCrypt().EncryptbyPass(TextBox1.Text, box.Text)
+        box.Text = New ClsCrypt().EncryptByPassword(TextBox1.Text, box.Text)
     End Sub
 
     ''' <summary>
@@ -13,7 +13,7 @@ Public Class Encro
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim box As RichTextBoxPrintCtrl = CType(Notepad.DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl)
-        box.Text = New ClsCrypt().DecryptBypass(TextBox1.Text, box.Text)
+        box.Text = New ClsCrypt().DecryptByPassword(TextBox1.Text, box.Text)
     End Sub
 
 End Class
