@@ -63,10 +63,8 @@ Public Class ClsCrypt
     Public Function KeyFromPassword(ByVal strkey As String) As Int32
         Try
             Dim key As Int32
-            Dim cnt As Int16
             For Each s As Char In strkey
                 key = key + Convert.ToInt32(s)
-                cnt = cnt + 1
             Next
             Return key
         Catch ex As Exception
