@@ -1,5 +1,5 @@
 ''' <summary>
-''' The script editor's texts (LangWrite.3.vb), read as JSMessages.X or JSWriteClass.JSMessages.X. The texts
+''' The script editor's texts (LangWrite.TabsAndToolbar.vb), read as JSMessages.X or JSWriteClass.JSMessages.X. The texts
 ''' are hidden: each gives its own key, except where the key says its text.
 ''' </summary>
 Public Module JSWriteClass

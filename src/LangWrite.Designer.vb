@@ -50,13 +50,13 @@ Partial Class LangWrite
         Me.ReadOnlyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.WordWrapToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.LanguageMenu = New System.Windows.Forms.ToolStripMenuItem
-        Me.blocnotas = New System.Windows.Forms.ToolStripMenuItem
+        Me.PlainTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CSharpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.VBToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HTMLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.PreguntaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PhpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.XMLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.lua = New System.Windows.Forms.ToolStripMenuItem
+        Me.LuaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ModeMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.DoublespaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NewhtmlToolStripMenuItm = New System.Windows.Forms.ToolStripMenuItem
@@ -117,7 +117,7 @@ Partial Class LangWrite
         Me.DuplicateLineToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.BookmarkToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.ToolBarSeparator5 = New System.Windows.Forms.ToolStripSeparator
-        Me.HtmlToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.PhpToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.TableToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.GotolanguetoolGbutton = New System.Windows.Forms.ToolStripButton
         Me.GotohtmlandsaveToolStripButton = New System.Windows.Forms.ToolStripButton
@@ -142,7 +142,7 @@ Partial Class LangWrite
         Me.NewZtoolZCsubstripZbutton = New System.Windows.Forms.ToolStripMenuItem
         Me.CloseAllButThisToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PasteToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
-        Me.Tabz1 = New System.Windows.Forms.TabControl
+        Me.EditorTabs = New System.Windows.Forms.TabControl
         Me.opendf = New System.Windows.Forms.OpenFileDialog
         Me.savedf = New System.Windows.Forms.SaveFileDialog
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
@@ -166,7 +166,7 @@ Partial Class LangWrite
         '
         'ToolStrip2
         '
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolGlobalStripButton, Me.CopyToolGlobalStripButton, Me.PasteGlobalToolStripButton, Me.PasteToolStripButton, Me.AToolStripButton, Me.ToolBarSeparator4, Me.DuplicateLineToolStripButton, Me.BookmarkToolStripButton, Me.ToolBarSeparator5, Me.HtmlToolStripButton, Me.TableToolStripButton, Me.GotolanguetoolGbutton, Me.GotohtmlandsaveToolStripButton})
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolGlobalStripButton, Me.CopyToolGlobalStripButton, Me.PasteGlobalToolStripButton, Me.PasteToolStripButton, Me.AToolStripButton, Me.ToolBarSeparator4, Me.DuplicateLineToolStripButton, Me.BookmarkToolStripButton, Me.ToolBarSeparator5, Me.PhpToolStripButton, Me.TableToolStripButton, Me.GotolanguetoolGbutton, Me.GotohtmlandsaveToolStripButton})
         Me.ToolStrip2.Name = "ToolStrip2"
         '
         'EditorContextMenu
@@ -317,11 +317,11 @@ Partial Class LangWrite
         Me.EditMenu.Name = "EditMenu"
         Me.EditMenu.Text = "&Edit"
         '
-        'blocnotas
+        'PlainTextToolStripMenuItem
         '
-        Me.blocnotas.Checked = True
-        Me.blocnotas.Name = "blocnotas"
-        Me.blocnotas.Text = "&Plain text"
+        Me.PlainTextToolStripMenuItem.Checked = True
+        Me.PlainTextToolStripMenuItem.Name = "PlainTextToolStripMenuItem"
+        Me.PlainTextToolStripMenuItem.Text = "&Plain text"
         '
         'CSharpToolStripMenuItem
         '
@@ -338,24 +338,24 @@ Partial Class LangWrite
         Me.HTMLToolStripMenuItem.Name = "HTMLToolStripMenuItem"
         Me.HTMLToolStripMenuItem.Text = "&HTML"
         '
-        'PreguntaToolStripMenuItem
+        'PhpToolStripMenuItem
         '
-        Me.PreguntaToolStripMenuItem.Name = "PreguntaToolStripMenuItem"
-        Me.PreguntaToolStripMenuItem.Text = "PH&P"
+        Me.PhpToolStripMenuItem.Name = "PhpToolStripMenuItem"
+        Me.PhpToolStripMenuItem.Text = "PH&P"
         '
         'XMLToolStripMenuItem
         '
         Me.XMLToolStripMenuItem.Name = "XMLToolStripMenuItem"
         Me.XMLToolStripMenuItem.Text = "&XML"
         '
-        'lua
+        'LuaToolStripMenuItem
         '
-        Me.lua.Name = "lua"
-        Me.lua.Text = "&Lua"
+        Me.LuaToolStripMenuItem.Name = "LuaToolStripMenuItem"
+        Me.LuaToolStripMenuItem.Text = "&Lua"
         '
         'LanguageMenu
         '
-        Me.LanguageMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.blocnotas, Me.CSharpToolStripMenuItem, Me.VBToolStripMenuItem, Me.HTMLToolStripMenuItem, Me.PreguntaToolStripMenuItem, Me.XMLToolStripMenuItem, Me.lua})
+        Me.LanguageMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PlainTextToolStripMenuItem, Me.CSharpToolStripMenuItem, Me.VBToolStripMenuItem, Me.HTMLToolStripMenuItem, Me.PhpToolStripMenuItem, Me.XMLToolStripMenuItem, Me.LuaToolStripMenuItem})
         Me.LanguageMenu.Name = "LanguageMenu"
         Me.LanguageMenu.Text = "&Language"
         '
@@ -653,10 +653,10 @@ Partial Class LangWrite
         '
         Me.ToolBarSeparator5.Name = "ToolBarSeparator5"
         '
-        'HtmlToolStripButton
+        'PhpToolStripButton
         '
-        Me.HtmlToolStripButton.Name = "HtmlToolStripButton"
-        Me.HtmlToolStripButton.Text = "PHP"
+        Me.PhpToolStripButton.Name = "PhpToolStripButton"
+        Me.PhpToolStripButton.Text = "PHP"
         '
         'TableToolStripButton
         '
@@ -764,18 +764,18 @@ Partial Class LangWrite
         Me.PasteToolStripMenuItem3.Name = "PasteToolStripMenuItem3"
         Me.PasteToolStripMenuItem3.Text = "Paste"
         '
-        'Tabz1
+        'EditorTabs
         '
-        Me.Tabz1.ContextMenuStrip = Me.TabsContextMenu
-        Me.Tabz1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Tabz1.Name = "Tabz1"
-        Me.Tabz1.SelectedIndex = 0
-        Me.Tabz1.TabIndex = 3
+        Me.EditorTabs.ContextMenuStrip = Me.TabsContextMenu
+        Me.EditorTabs.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.EditorTabs.Name = "EditorTabs"
+        Me.EditorTabs.SelectedIndex = 0
+        Me.EditorTabs.TabIndex = 3
         '
         'LangWrite
         '
         Me.ClientSize = New System.Drawing.Size(990, 560)
-        Me.Controls.Add(Me.Tabz1)
+        Me.Controls.Add(Me.EditorTabs)
         Me.Controls.Add(Me.ToolStrip2)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Controls.Add(Me.MenuStrip1)
@@ -869,13 +869,13 @@ Partial Class LangWrite
     Friend WithEvents ReadOnlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WordWrapToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LanguageMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents blocnotas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlainTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CSharpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HTMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PreguntaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PhpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents lua As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LuaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ModeMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DoublespaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewhtmlToolStripMenuItm As System.Windows.Forms.ToolStripMenuItem
@@ -936,7 +936,7 @@ Partial Class LangWrite
     Friend WithEvents DuplicateLineToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents BookmarkToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolBarSeparator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents HtmlToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PhpToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents TableToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents GotolanguetoolGbutton As System.Windows.Forms.ToolStripButton
     Friend WithEvents GotohtmlandsaveToolStripButton As System.Windows.Forms.ToolStripButton
@@ -961,7 +961,7 @@ Partial Class LangWrite
     Friend WithEvents NewZtoolZCsubstripZbutton As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CloseAllButThisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Tabz1 As System.Windows.Forms.TabControl
+    Friend WithEvents EditorTabs As System.Windows.Forms.TabControl
     Friend WithEvents opendf As System.Windows.Forms.OpenFileDialog
     Friend WithEvents savedf As System.Windows.Forms.SaveFileDialog
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument

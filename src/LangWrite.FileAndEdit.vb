@@ -9,33 +9,33 @@ Imports System.Drawing.Imaging
 Partial Public Class LangWrite
     Inherits System.Windows.Forms.Form
     ''' <summary>
-    ''' Every handler in this class works on Tabz1.SelectedTab. With no tab selected,
+    ''' Every handler in this class works on EditorTabs.SelectedTab. With no tab selected,
     ''' SelectedTab is Nothing and the Controls(0) access throws. TABS holds each editor NewTab
     ''' creates, in creation order.
     ''' </summary>
     Dim TABS As New ArrayList
     ''' <summary>
-    ''' Puts the selected tab into Lua mode. Among the language items only lua ends up checked, and
+    ''' Puts the selected tab into Lua mode. Among the language items only LuaToolStripMenuItem ends up checked, and
     ''' the editor gets a one-line template. An empty editor switches at once; otherwise the user
     ''' must accept losing the current text.
     ''' </summary>
-    Private Sub pilihc(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lua.Click
+    Private Sub LuaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LuaToolStripMenuItem.Click
         ' In Visual Basic, comparing a String to Nothing with = treats Nothing as the empty
         ' string. So this branch runs for an empty editor as well as a null Text.
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
-            blocnotas.Checked = False
-            blocnotas.Checked = False
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+            PlainTextToolStripMenuItem.Checked = False
+            PlainTextToolStripMenuItem.Checked = False
             CSharpToolStripMenuItem.Checked = False
             VBToolStripMenuItem.Checked = False
             HTMLToolStripMenuItem.Checked = False
-            lua.Checked = True
+            LuaToolStripMenuItem.Checked = True
             XMLToolStripMenuItem.Checked = False
-            PreguntaToolStripMenuItem.Checked = False
-            If lua.Checked = True Then
+            PhpToolStripMenuItem.Checked = False
+            If LuaToolStripMenuItem.Checked = True Then
                 ' Lua text is given the SQL highlighter here and in the open handler, so both
                 ' places must change together.
-                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
-                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "-- LUA PROGRAM HERE"
+                CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
+                CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = "-- LUA PROGRAM HERE"
             End If
         Else
 
@@ -43,20 +43,20 @@ Partial Public Class LangWrite
             ' text untouched.
             Dim dr As DialogResult = MessageBox.Show("Warning : If you don't save Current File, it will be deleted", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
             If dr = Windows.Forms.DialogResult.Cancel Then
-                lua.Checked = False
+                LuaToolStripMenuItem.Checked = False
                 Return
             ElseIf dr = Windows.Forms.DialogResult.OK Then
-                blocnotas.Checked = False
-                blocnotas.Checked = False
+                PlainTextToolStripMenuItem.Checked = False
+                PlainTextToolStripMenuItem.Checked = False
                 CSharpToolStripMenuItem.Checked = False
                 VBToolStripMenuItem.Checked = False
                 HTMLToolStripMenuItem.Checked = False
-                lua.Checked = True
+                LuaToolStripMenuItem.Checked = True
                 XMLToolStripMenuItem.Checked = False
-                PreguntaToolStripMenuItem.Checked = False
-                If lua.Checked = True Then
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "-- LUA PROGRAM HERE"
+                PhpToolStripMenuItem.Checked = False
+                If LuaToolStripMenuItem.Checked = True Then
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = "-- LUA PROGRAM HERE"
                 End If
 
             End If
@@ -72,102 +72,102 @@ Partial Public Class LangWrite
         ElseIf reslt = MsgBoxResult.Cancel Then
             Return
         ElseIf reslt = MsgBoxResult.Yes Then
-            CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Clear()
+            CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Clear()
         End If
     End Sub
 
     Private Sub NewToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
         ' This uses the same Nothing-as-empty comparison, so an empty editor opens a file without
         ' asking.
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
             ' Filter entries alternate label and pattern, separated by "|". Patterns within one
             ' entry are separated by ";".
             opendf.Filter = "(*.html,*.htm,*.php)|*.xml;*.html;*.htm;*.php|(*.lua)|*.lua|(*.psc)|*.psc|(*.py)|*.py|(*.js)|*.js|All Files|*.*"
             If opendf.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim file As String = opendf.FileName
-                Tabz1.SelectedTab.Text = opendf.SafeFileName
+                EditorTabs.SelectedTab.Text = opendf.SafeFileName
                 ' Matching uses EndsWith, which is case-sensitive, so "PAGE.HTML" matches no
                 ' branch. The .py and .js files the filter offers match none either. Such a file's
                 ' text is loaded as it is, and the editor keeps its language.
                 If file.EndsWith(".cpp") Then
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.CSharp
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.CSharp
                     ' ReadAllText errors such as a missing file or denied access are not caught
                     ' here. They leave the tab renamed and the editor unchanged.
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    blocnotas.Checked = False
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    PlainTextToolStripMenuItem.Checked = False
                     CSharpToolStripMenuItem.Checked = True
                     VBToolStripMenuItem.Checked = False
                     HTMLToolStripMenuItem.Checked = False
-                    lua.Checked = False
+                    LuaToolStripMenuItem.Checked = False
                     XMLToolStripMenuItem.Checked = False
-                    PreguntaToolStripMenuItem.Checked = False
+                    PhpToolStripMenuItem.Checked = False
                 ElseIf file.EndsWith(".psc") Then
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.VB
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    blocnotas.Checked = False
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.VB
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    PlainTextToolStripMenuItem.Checked = False
                     CSharpToolStripMenuItem.Checked = False
                     VBToolStripMenuItem.Checked = True
                     HTMLToolStripMenuItem.Checked = False
-                    lua.Checked = False
+                    LuaToolStripMenuItem.Checked = False
                     XMLToolStripMenuItem.Checked = False
-                    PreguntaToolStripMenuItem.Checked = False
+                    PhpToolStripMenuItem.Checked = False
                 ElseIf file.EndsWith(".html") Then
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    blocnotas.Checked = False
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    PlainTextToolStripMenuItem.Checked = False
                     CSharpToolStripMenuItem.Checked = False
                     VBToolStripMenuItem.Checked = False
                     HTMLToolStripMenuItem.Checked = True
-                    lua.Checked = False
+                    LuaToolStripMenuItem.Checked = False
                     XMLToolStripMenuItem.Checked = False
-                    PreguntaToolStripMenuItem.Checked = False
+                    PhpToolStripMenuItem.Checked = False
                 ElseIf file.EndsWith(".htm") Then
                     ' ".html" does not end in ".htm", so this branch and the .html one never
                     ' overlap. Both give HTML highlighting.
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    blocnotas.Checked = False
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    PlainTextToolStripMenuItem.Checked = False
                     CSharpToolStripMenuItem.Checked = False
                     VBToolStripMenuItem.Checked = False
                     HTMLToolStripMenuItem.Checked = True
-                    lua.Checked = False
+                    LuaToolStripMenuItem.Checked = False
                     XMLToolStripMenuItem.Checked = False
-                    PreguntaToolStripMenuItem.Checked = False
+                    PhpToolStripMenuItem.Checked = False
                 ElseIf file.EndsWith(".xml") Then
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    blocnotas.Checked = False
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    PlainTextToolStripMenuItem.Checked = False
                     CSharpToolStripMenuItem.Checked = False
                     VBToolStripMenuItem.Checked = False
                     HTMLToolStripMenuItem.Checked = False
-                    lua.Checked = False
+                    LuaToolStripMenuItem.Checked = False
                     XMLToolStripMenuItem.Checked = True
-                    PreguntaToolStripMenuItem.Checked = False
+                    PhpToolStripMenuItem.Checked = False
                 ElseIf file.EndsWith(".php") Then
-                    ' PHP gets the XML highlighter. Its menu check goes to PreguntaToolStripMenuItem,
+                    ' PHP gets the XML highlighter. Its menu check goes to PhpToolStripMenuItem,
                     ' a different item from HTMLToolStripMenuItem.
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    blocnotas.Checked = False
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    PlainTextToolStripMenuItem.Checked = False
                     CSharpToolStripMenuItem.Checked = False
                     VBToolStripMenuItem.Checked = False
                     HTMLToolStripMenuItem.Checked = False
-                    lua.Checked = False
-                    PreguntaToolStripMenuItem.Checked = True
+                    LuaToolStripMenuItem.Checked = False
+                    PhpToolStripMenuItem.Checked = True
                     XMLToolStripMenuItem.Checked = False
                 ElseIf file.EndsWith(".lua") Then
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                    blocnotas.Checked = False
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    PlainTextToolStripMenuItem.Checked = False
                     CSharpToolStripMenuItem.Checked = False
                     VBToolStripMenuItem.Checked = False
                     HTMLToolStripMenuItem.Checked = False
-                    lua.Checked = True
+                    LuaToolStripMenuItem.Checked = True
                     XMLToolStripMenuItem.Checked = False
-                    PreguntaToolStripMenuItem.Checked = False
-                    lua.Checked = True
+                    PhpToolStripMenuItem.Checked = False
+                    LuaToolStripMenuItem.Checked = True
                 Else
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
                 End If
 
             End If
@@ -181,79 +181,79 @@ Partial Public Class LangWrite
                 opendf.Filter = "(*.html,*.htm,*.php)|*.xml;*.html;*.htm;*.php|(*.lua)|*.lua|(*.psc)|*.psc|(*.py)|*.py|(*.js)|*.js|All Files|*.*"
                 If opendf.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Dim file As String = opendf.FileName
-                    Tabz1.SelectedTab.Text = opendf.SafeFileName
+                    EditorTabs.SelectedTab.Text = opendf.SafeFileName
                     If file.EndsWith(".cpp") Then
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.CSharp
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        blocnotas.Checked = False
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.CSharp
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        PlainTextToolStripMenuItem.Checked = False
                         CSharpToolStripMenuItem.Checked = True
                         VBToolStripMenuItem.Checked = False
                         HTMLToolStripMenuItem.Checked = False
-                        lua.Checked = False
+                        LuaToolStripMenuItem.Checked = False
                         XMLToolStripMenuItem.Checked = False
-                        PreguntaToolStripMenuItem.Checked = False
+                        PhpToolStripMenuItem.Checked = False
                     ElseIf file.EndsWith(".psc") Then
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.VB
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        blocnotas.Checked = False
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.VB
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        PlainTextToolStripMenuItem.Checked = False
                         CSharpToolStripMenuItem.Checked = False
                         VBToolStripMenuItem.Checked = True
                         HTMLToolStripMenuItem.Checked = False
-                        lua.Checked = False
+                        LuaToolStripMenuItem.Checked = False
                         XMLToolStripMenuItem.Checked = False
-                        PreguntaToolStripMenuItem.Checked = False
+                        PhpToolStripMenuItem.Checked = False
                     ElseIf file.EndsWith(".html") Then
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        blocnotas.Checked = False
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        PlainTextToolStripMenuItem.Checked = False
                         CSharpToolStripMenuItem.Checked = False
                         VBToolStripMenuItem.Checked = False
                         HTMLToolStripMenuItem.Checked = True
-                        lua.Checked = False
+                        LuaToolStripMenuItem.Checked = False
                         XMLToolStripMenuItem.Checked = False
-                        PreguntaToolStripMenuItem.Checked = False
+                        PhpToolStripMenuItem.Checked = False
                     ElseIf file.EndsWith(".htm") Then
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        blocnotas.Checked = False
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.HTML
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        PlainTextToolStripMenuItem.Checked = False
                         CSharpToolStripMenuItem.Checked = False
                         VBToolStripMenuItem.Checked = False
                         HTMLToolStripMenuItem.Checked = True
-                        lua.Checked = False
+                        LuaToolStripMenuItem.Checked = False
                         XMLToolStripMenuItem.Checked = False
-                        PreguntaToolStripMenuItem.Checked = False
+                        PhpToolStripMenuItem.Checked = False
                     ElseIf file.EndsWith(".xml") Then
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        blocnotas.Checked = False
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        PlainTextToolStripMenuItem.Checked = False
                         CSharpToolStripMenuItem.Checked = False
                         VBToolStripMenuItem.Checked = False
                         HTMLToolStripMenuItem.Checked = False
-                        lua.Checked = False
+                        LuaToolStripMenuItem.Checked = False
                         XMLToolStripMenuItem.Checked = True
-                        PreguntaToolStripMenuItem.Checked = False
+                        PhpToolStripMenuItem.Checked = False
                     ElseIf file.EndsWith(".php") Then
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        blocnotas.Checked = False
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.XML
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        PlainTextToolStripMenuItem.Checked = False
                         CSharpToolStripMenuItem.Checked = False
                         VBToolStripMenuItem.Checked = False
                         HTMLToolStripMenuItem.Checked = False
-                        lua.Checked = False
+                        LuaToolStripMenuItem.Checked = False
                         XMLToolStripMenuItem.Checked = False
-                        PreguntaToolStripMenuItem.Checked = True
+                        PhpToolStripMenuItem.Checked = True
                     ElseIf file.EndsWith(".lua") Then
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
-                        blocnotas.Checked = False
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.SQL
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        PlainTextToolStripMenuItem.Checked = False
                         CSharpToolStripMenuItem.Checked = False
                         VBToolStripMenuItem.Checked = False
                         HTMLToolStripMenuItem.Checked = False
-                        lua.Checked = True
+                        LuaToolStripMenuItem.Checked = True
                         XMLToolStripMenuItem.Checked = False
-                        PreguntaToolStripMenuItem.Checked = False
+                        PhpToolStripMenuItem.Checked = False
                     Else
-                        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
+                        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
                     End If
                 End If
             End If
@@ -299,17 +299,17 @@ Partial Public Class LangWrite
             editor.Dock = DockStyle.Fill
             ' This is counted before the page is added, so with two tabs open the new one is
             ' titled "3".
-            tabNumber = Tabz1.TabPages.Count + 1
+            tabNumber = EditorTabs.TabPages.Count + 1
             page.Text = "" & CStr(tabNumber) & ""
-            Tabz1.Controls.Add(page)
-            Tabz1.SelectedTab = page
+            EditorTabs.Controls.Add(page)
+            EditorTabs.SelectedTab = page
             editor.BorderStyle = Windows.Forms.BorderStyle.Fixed3D
             editor.PreferredLineWidth = 0
             editor.LineNumberColor = Color.Gray
             editor.ContextMenuStrip = EditorContextMenu
             ' SelectedTab was set to the new page just above, so this reaches the same editor as
             ' the local variable.
-            CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).CurrentLineColor = Color.Silver
+            CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).CurrentLineColor = Color.Silver
         Catch ex As Exception
             MsgBox("", MsgBoxStyle.Exclamation, "")
         End Try
@@ -323,7 +323,7 @@ Partial Public Class LangWrite
         ElseIf reslt = MsgBoxResult.Cancel Then
             Return
         ElseIf reslt = MsgBoxResult.Yes Then
-            CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Clear()
+            CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Clear()
         End If
     End Sub
 
@@ -343,13 +343,13 @@ Partial Public Class LangWrite
         ' propagates out of the handler. FileOk runs only after the user confirms a name, and
         ' e.Cancel stays False, so the dialog closes once writing is done.
         Dim writer As New StreamWriter(fileName)
-        writer.Write(CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text)
+        writer.Write(CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text)
         writer.Close()
     End Sub
 
     Private Sub PrintCurrent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         ' An empty document only shows a warning box and never opens the print dialog.
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "" Then
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = "" Then
             MsgBox("", MsgBoxStyle.Exclamation, "")
         Else
             ' The print dialog comes from the default instance of the Notepad form, which My.Forms
@@ -364,7 +364,7 @@ Partial Public Class LangWrite
         ' The text is drawn at (100, 100) in the default page unit of hundredths of an inch, which
         ' is one inch from the top-left corner. HasMorePages is never set, so exactly one page
         ' prints and text past its bottom edge does not appear.
-        e.Graphics.DrawString(CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text, CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Font, Brushes.Black, 100.0F, 100.0F)
+        e.Graphics.DrawString(CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text, CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Font, Brushes.Black, 100.0F, 100.0F)
     End Sub
 
     Private Sub ShowPageSetup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageSetupToolStripMenuItem.Click
@@ -383,7 +383,7 @@ Partial Public Class LangWrite
         End If
         ' Only a positive length enables the eight selection items. Zero, meaning a bare caret,
         ' and any negative value both disable them.
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).SelectionLength < 0 Then
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).SelectionLength < 0 Then
             SelectionMenuItem1.Enabled = False
             SelectionMenuItem2.Enabled = False
             SelectionMenuItem3.Enabled = False
@@ -392,7 +392,7 @@ Partial Public Class LangWrite
             SelectionMenuItem6.Enabled = False
             SelectionMenuItem7.Enabled = False
             SelectionMenuItem8.Enabled = False
-        ElseIf CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).SelectionLength > 0 Then
+        ElseIf CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).SelectionLength > 0 Then
             SelectionMenuItem1.Enabled = True
             SelectionMenuItem2.Enabled = True
             SelectionMenuItem3.Enabled = True
@@ -411,7 +411,7 @@ Partial Public Class LangWrite
             SelectionMenuItem7.Enabled = False
             SelectionMenuItem8.Enabled = False
         End If
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
             SelectAllToolStripMenuItem1.Enabled = False
         Else
             SelectAllToolStripMenuItem1.Enabled = True
@@ -432,28 +432,28 @@ Partial Public Class LangWrite
         End If
         ' The Undo, Redo, Read-only and Word-wrap items are read back from the selected editor
         ' each time. They therefore show that editor's state rather than any stored flag.
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).UndoEnabled Then
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).UndoEnabled Then
             UndoToolStripMenuItem1.Enabled = True
             UndoToolStripMenuItem2.Enabled = True
         Else
             UndoToolStripMenuItem1.Enabled = False
             UndoToolStripMenuItem2.Enabled = False
         End If
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).RedoEnabled Then
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).RedoEnabled Then
             RedoToolStripMenuItem1.Enabled = True
             RedoToolStripMenuItem2.Enabled = True
         Else
             RedoToolStripMenuItem1.Enabled = False
             RedoToolStripMenuItem2.Enabled = False
         End If
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).ReadOnly Then
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).ReadOnly Then
             ReadOnlyToolStripMenuItem.Checked = True
             ReadOnlyToolStripMenuItem1.Checked = True
         Else
             ReadOnlyToolStripMenuItem.Checked = False
             ReadOnlyToolStripMenuItem1.Checked = False
         End If
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).WordWrap Then
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).WordWrap Then
             WordWrapToolStripMenuItem1.Checked = True
         Else
             WordWrapToolStripMenuItem1.Checked = False
@@ -461,25 +461,25 @@ Partial Public Class LangWrite
     End Sub
 
     Private Sub CutText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectionMenuItem1.Click, Cut2Tool1.Click, SelectionMenuItem7.Click
-        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Cut()
+        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Cut()
     End Sub
 
     Private Sub CopyText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectionMenuItem2.Click, Copy2Tool1.Click, SelectionMenuItem8.Click
-        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Copy()
+        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Copy()
     End Sub
 
     Private Sub PasteText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click, PasteToolStripMenuItem1.Click, PasteToolStripMenuItem2.Click, PasteToolStripMenuItem3.Click
-        CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Paste()
+        CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Paste()
     End Sub
 
     Private Sub ReadOnlyToggle(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadOnlyToolStripMenuItem.Click
         ' The item's Checked value is taken as the wanted state, and the second read-only item is
         ' kept in step with it.
         If ReadOnlyToolStripMenuItem.Checked Then
-            CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).ReadOnly = True
+            CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).ReadOnly = True
             ReadOnlyToolStripMenuItem1.Checked = True
         Else
-            CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).ReadOnly = False
+            CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).ReadOnly = False
             ReadOnlyToolStripMenuItem1.Checked = False
         End If
     End Sub
@@ -496,7 +496,7 @@ Partial Public Class LangWrite
     Private Sub PrintCurrent2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
         ' This follows PrintCurrent: empty text shows a warning box, otherwise printing goes
         ' through Notepad's print dialog.
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "" Then
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = "" Then
             MsgBox("", MsgBoxStyle.Exclamation, "")
         Else
             If My.Forms.Notepad.PrintDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then

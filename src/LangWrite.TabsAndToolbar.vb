@@ -28,10 +28,10 @@ Partial Public Class LangWrite
         If Readerbtn1.Checked Then
             ' Every tab page must hold its editor as Controls(0); another first control makes this
             ' cast throw InvalidCastException.
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).ReadOnly = True
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).ReadOnly = True
             EditorYo1.Checked = True
         Else
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).ReadOnly = False
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).ReadOnly = False
             EditorYo1.Checked = False
         End If
     End Sub
@@ -41,9 +41,9 @@ Partial Public Class LangWrite
     Private Sub AllowWordWrap_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles WordWrapToolStripMenuItem1.Click
         ' Word wrap applies only to the selected tab's editor.
         If WordWrapToolStripMenuItem1.Checked = True Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).WordWrap = True
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).WordWrap = True
         Else
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).WordWrap = False
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).WordWrap = False
         End If
     End Sub
     ''' <summary>
@@ -62,10 +62,10 @@ Partial Public Class LangWrite
         until.Dock = System.Windows.Forms.DockStyle.Fill
         ' The number is the tab count before adding, plus one: with 2 tabs open the new one is
         ' numbered 3. Numbers can repeat, since closing tab 2 of 3 and adding again gives 3.
-        Dim earlier As Integer = Tabz1.TabPages.Count + 1
+        Dim earlier As Integer = EditorTabs.TabPages.Count + 1
         marker.Text = JSMessages.Anew & CStr(earlier) & JSMessages.AnewString
-        Tabz1.Controls.Add(marker)
-        Tabz1.SelectedTab = marker
+        EditorTabs.Controls.Add(marker)
+        EditorTabs.SelectedTab = marker
 
         until.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 
@@ -73,23 +73,23 @@ Partial Public Class LangWrite
         until.LineNumberColor = System.Drawing.Color.Gray
         until.Language = FastColoredTextBoxNS.Language.Custom
         ' SelectedTab was set to the new page above, so this cast reaches the editor just created.
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).CurrentLineColor _
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).CurrentLineColor _
         = System.Drawing.Color.Silver
     End Sub
     Private Sub CloseTabToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseTabToolStripMenuItem.Click
         ' At least one tab is always kept, so the Controls(0) casts in other handlers have a tab
         ' to work on.
-        If Tabz1.TabCount = 1 Then
+        If EditorTabs.TabCount = 1 Then
             MsgBox(JSMessages.FirstTab, MsgBoxStyle.Exclamation, JSMessages.ATten)
         Else
             ' The closed page's editor leaves the editor lists and is disposed with its page.
-            Dim closed As TabPage = Tabz1.SelectedTab
-            Tabz1.TabPages.RemoveAt(Tabz1.SelectedIndex)
+            Dim closed As TabPage = EditorTabs.SelectedTab
+            EditorTabs.TabPages.RemoveAt(EditorTabs.SelectedIndex)
             fastTabs.Remove(closed.Controls(0))
             TABS.Remove(closed.Controls(0))
             closed.Dispose()
             ' After a close, the last tab is selected, not the neighbour of the closed one.
-            Tabz1.SelectTab(Tabz1.TabPages.Count - 1)
+            EditorTabs.SelectTab(EditorTabs.TabPages.Count - 1)
             wwTabN = wwTabN - 1
         End If
     End Sub
@@ -110,7 +110,7 @@ Partial Public Class LangWrite
         Dim pathName As String = System.IO.Path.Combine(Application.StartupPath, fileName)
         ' FileMode.Create overwrites the previous preview file on every run.
         Dim writer As New IO.StreamWriter(New IO.FileStream(pathName, IO.FileMode.Create))
-        writer.Write(DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Text)
+        writer.Write(DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Text)
         ' The writer must be closed before Navigate so the browser reads the complete file.
         writer.Close()
         HTMDebug.WebBrowser1.Navigate(pathName)
@@ -124,31 +124,31 @@ Partial Public Class LangWrite
         startdebug()
     End Sub
     Private Sub CutToolGlobalStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CutToolGlobalStripButton.Click
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
     End Sub
     Private Sub CopyToolGlobalStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CopyToolGlobalStripButton.Click
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Copy()
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Copy()
     End Sub
     Private Sub PasteGlobalToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PasteGlobalToolStripButton.Click
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Paste()
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Paste()
     End Sub
     Private Sub DeleteToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DeleteToolStripButton.Click
         ' Assigning "" deletes the selection; with an empty selection the text is unchanged.
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectedText = ""
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectedText = ""
     End Sub
     Private Sub selectAllToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles selectAllToolStripButton.Click, SelectAllToolStripMenuItem.Click, SelectAllToolStripMenuItem1.Click
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectAll()
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectAll()
     End Sub
     Private Sub RefreshToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles RefreshToolStripButton.Click
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Refresh()
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Refresh()
     End Sub
     Private Sub TableToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles TableToolStripButton.Click
         HTMLTable.Show()
     End Sub
-    Private Sub HtmlToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles HtmlToolStripButton.Click, PreguntaToolStripMenuItem.Click
+    Private Sub PhpToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PhpToolStripButton.Click, PhpToolStripMenuItem.Click
         ' VB compares strings with Nothing as if it were "", so this branch runs for an empty
         ' editor as well as an unset text.
-        If DirectCast(Tabz1.SelectedTab.Controls(0), _
+        If DirectCast(EditorTabs.SelectedTab.Controls(0), _
         FastColoredTextBoxNS.FastColoredTextBox).Text = Nothing Then
             ' The mode items work as a radio group: every other mode is unchecked so that later
             ' handlers, which take the first checked mode, pick this one.
@@ -160,9 +160,9 @@ Partial Public Class LangWrite
             OtherModeToolStripMenuItem.Checked = False
             FiveToolStripMenuItem1.Checked = True
             If FiveToolStripMenuItem1.Checked Then
-                DirectCast(Tabz1.SelectedTab.Controls(0), _
+                DirectCast(EditorTabs.SelectedTab.Controls(0), _
                 FastColoredTextBoxNS.FastColoredTextBox).Language = FastColoredTextBoxNS.Language.PHP
-                DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Text = JSMessages.EqualsHtml
+                DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Text = JSMessages.EqualsHtml
             End If
         Else
 
@@ -183,10 +183,10 @@ Partial Public Class LangWrite
                 OtherModeToolStripMenuItem.Checked = False
                 FiveToolStripMenuItem1.Checked = True
                 If FiveToolStripMenuItem1.Checked Then
-                    DirectCast(Tabz1.SelectedTab.Controls(0), _
+                    DirectCast(EditorTabs.SelectedTab.Controls(0), _
                     FastColoredTextBoxNS.FastColoredTextBox).Language = FastColoredTextBoxNS.Language.PHP
                     ' The confirmed switch loads a different template from the empty-editor path.
-                    DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Text = JSMessages.EqualsHfrs
+                    DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Text = JSMessages.EqualsHfrs
                 End If
             End If
         End If
@@ -199,10 +199,10 @@ Partial Public Class LangWrite
         Dim yo As Integer
         ' Walking backward keeps the indexes of pages not yet visited valid while pages are
         ' removed; the selected tab is the one kept.
-        For yo = Tabz1.TabPages.Count - 1 To 0 Step -1
-            If Tabz1.TabPages(yo) Is Tabz1.SelectedTab Then
+        For yo = EditorTabs.TabPages.Count - 1 To 0 Step -1
+            If EditorTabs.TabPages(yo) Is EditorTabs.SelectedTab Then
             Else
-                Tabz1.TabPages.RemoveAt(yo)
+                EditorTabs.TabPages.RemoveAt(yo)
             End If
         Next
     End Sub
@@ -212,17 +212,17 @@ Partial Public Class LangWrite
     Private Sub CloseAllToolStripMenuItem1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllToolStripMenuItem1.Click
         ' Clearing leaves no tab, so a fresh one is created right away; handlers that cast
         ' SelectedTab.Controls(0) need a tab to exist.
-        Tabz1.TabPages.Clear()
+        EditorTabs.TabPages.Clear()
         Dim until As New FastColoredTextBoxNS.FastColoredTextBox
         Dim playConBarramarker As New TabPage
         playConBarramarker.Controls.Add(until)
         fastTabs.Add(until)
         until.Dock = System.Windows.Forms.DockStyle.Fill
         ' Count is 0 after Clear, so this tab is always numbered 1.
-        Dim SaberMarker As Integer = Tabz1.TabPages.Count + 1
+        Dim SaberMarker As Integer = EditorTabs.TabPages.Count + 1
         playConBarramarker.Text = JSMessages.FilleName & CStr(SaberMarker) & JSMessages.FilleExt
-        Tabz1.Controls.Add(playConBarramarker)
-        Tabz1.SelectedTab = playConBarramarker
+        EditorTabs.Controls.Add(playConBarramarker)
+        EditorTabs.SelectedTab = playConBarramarker
 
         until.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 
@@ -246,11 +246,11 @@ Partial Public Class LangWrite
         For i As Integer = counter - 1 To 2 Step -1
             OpenTabsmyMenuItem.DropDownItems.RemoveAt(i)
         Next
-        If Tabz1.TabPages.Count = 0 Then
+        If EditorTabs.TabPages.Count = 0 Then
             RecenttoolStripSeparator3.Visible = False
         Else
             RecenttoolStripSeparator3.Visible = True
-            For Each form In Tabz1.TabPages
+            For Each form In EditorTabs.TabPages
                 windowList.Add(form)
             Next
             Dim j As Integer
@@ -263,7 +263,7 @@ Partial Public Class LangWrite
                 ' The tab page is stored in Tag so WindowMenuItem_Click can select it.
                 item.Tag = observarClass
                 ' The check mark shows which tab is selected.
-                item.Checked = observarClass Is Tabz1.SelectedTab
+                item.Checked = observarClass Is EditorTabs.SelectedTab
                 AddHandler item.Click, AddressOf WindowMenuItem_Click
                 OpenTabsmyMenuItem.DropDownItems.Add(item)
             Next
@@ -272,7 +272,7 @@ Partial Public Class LangWrite
     Private Sub WindowMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
         Dim item As ToolStripItem = DirectCast(e, ToolStripItem)
         Dim observarClass As TabPage = DirectCast(item.Tag, TabPage)
-        Tabz1.SelectedTab = observarClass
+        EditorTabs.SelectedTab = observarClass
         ' The list is rebuilt so the check mark moves to the newly selected tab.
         UpdateWindowList()
     End Sub
@@ -282,120 +282,120 @@ Partial Public Class LangWrite
         UpdateWindowList()
     End Sub
     Private Sub UndoToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles UndoToolStripButton.Click, UndoToolStripMenuItem.Click, UndoToolStripMenuItem1.Click, UndoToolStripMenuItem2.Click
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Undo()
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Undo()
     End Sub
     Private Sub cutsab_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles cutsab.Click
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
     End Sub
     Private Sub CopyToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CopyToolStripButton.Click
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Copy()
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Copy()
     End Sub
     Private Sub PasteToolStripButto_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PasteToolStripButto.Click
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Paste()
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Paste()
     End Sub
     Private Sub DeleteToolStripButton_Click2(ByVal e As System.Object, ByVal l As System.EventArgs) Handles SelectionMenuItem3.Click, SelectionMenuItem4.Click
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectedText = ""
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectedText = ""
     End Sub
     Private Sub DoublespaceToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DoublespaceToolStripMenuItem.Click
         ' Only the first checked mode in this chain applies; if none is checked, nothing happens.
         If DoublespaceToolStripMenuItem.Checked Then
             ' Begin/EndAutoUndo group the prefix and the inserted copy into a single undo step.
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
             ' Expand widens the selection to whole lines, so prefix and copy cover complete lines.
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
             Dim selection1 As String
             ' The text is captured before the prefix is inserted, so the copy placed below the
             ' original lines has no prefix.
             selection1 = Environment.NewLine &
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es720)
             ' Collapsing the selection to its end makes InsertText add after the block instead of
             ' replacing it.
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection1)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection1)
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
         ElseIf NewhtmlToolStripMenuItm.Checked Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
             Dim selection2 As String
             selection2 = Environment.NewLine &
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es721)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection2)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection2)
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
         ElseIf DebugoutToolstripmenuitem.Checked Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
             Dim selection3 As String
             selection3 = Environment.NewLine &
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es722)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection3)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection3)
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
         ElseIf SpaceOTToolStripMenuItem.Checked Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
             Dim selection4 As String
             selection4 = Environment.NewLine &
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es723)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection4)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection4)
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
             ' This append runs after EndAutoUndo, so it is a separate undo step, and it goes to
             ' the end of the document rather than after the copy.
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).AppendText _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).AppendText _
             (JSMessages.es724)
         ElseIf FiveToolStripMenuItem1.Checked Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
             Dim selection5 As String
             selection5 = Environment.NewLine &
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es725)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection5)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection5)
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
         ElseIf OtherModeToolStripMenuItem.Checked Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
             Dim selection6 As String
             selection6 = Environment.NewLine &
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es726)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection6)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection6)
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
         ElseIf SpeedhtmToolGStripMenu.Checked Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
             Dim selection7 As String
             selection7 = Environment.NewLine &
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es727)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection7)
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection7)
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
         End If
     End Sub
     Private Sub DuplicateLineToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DuplicateLineToolStripButton.Click, SelectionMenuItem6.Click
         ' Same duplicate-below pattern as the mode handler, but with no prefix and no auto-undo
         ' grouping.
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
         Dim selection7 As String
         selection7 = Environment.NewLine &
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection7)
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Text
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection7)
     End Sub
     Private Sub DeleteAclipboardToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DeleteAclipboardToolStripButton.Click
         ' This clears the system clipboard, which other applications share.
@@ -407,31 +407,31 @@ Partial Public Class LangWrite
         If DoublespaceToolStripMenuItem.Checked Then
             MsgBox(JSMessages.htmepdebug)
         ElseIf NewhtmlToolStripMenuItm.Checked Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es730)
         ElseIf DebugoutToolstripmenuitem.Checked Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es731)
         ElseIf SpaceOTToolStripMenuItem.Checked Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es732)
             ' Appended at the end of the document, not after the selection.
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).AppendText _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).AppendText _
             (JSMessages.es733)
         ElseIf FiveToolStripMenuItem1.Checked Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es734)
         ElseIf OtherModeToolStripMenuItem.Checked Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es735)
         ElseIf SpeedhtmToolGStripMenu.Checked Then
-            DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
+            DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es736)
         End If
 
     End Sub
     Private Sub RepeatToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles RepeatToolStripButton.Click, RedoToolStripMenuItem.Click, RedoToolStripMenuItem1.Click, RedoToolStripMenuItem2.Click
-        DirectCast(Tabz1.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Redo()
+        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Redo()
     End Sub
     Private Sub GotolanguetoolGbutton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles GotolanguetoolGbutton.Click
         PreviewToolStripMenuItem.PerformClick()
@@ -443,8 +443,8 @@ Partial Public Class LangWrite
     End Sub
     Private Sub BookmarkToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles BookmarkToolStripButton.Click
         ' The bookmark goes on the line where the selection starts; iLine is zero-based.
-        DirectCast(Tabz1.SelectedTab.Controls(0), _
-       FastColoredTextBoxNS.FastColoredTextBox).Bookmarks.Add(DirectCast(Tabz1.SelectedTab.Controls(0), _
+        DirectCast(EditorTabs.SelectedTab.Controls(0), _
+       FastColoredTextBoxNS.FastColoredTextBox).Bookmarks.Add(DirectCast(EditorTabs.SelectedTab.Controls(0), _
        FastColoredTextBoxNS.FastColoredTextBox).Selection.Start.iLine)
     End Sub
 End Class

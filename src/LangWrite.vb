@@ -36,28 +36,28 @@ Partial Public Class LangWrite
     ''' holds text. The other language handlers follow the same pattern. They differ only in the
     ''' item checked, the Language value and the starter text.
     ''' </summary>
-    Private Sub blocnotas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles blocnotas.Click
+    Private Sub PlainTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlainTextToolStripMenuItem.Click
 
         ' An empty sheet skips the warning. In Visual Basic, comparing a String with Nothing using
         ' = treats Nothing as "", so a sheet whose Text is "" also takes this branch. The cast
         ' expects the first control on the selected tab to be a FastColoredTextBox. Any other
         ' control type throws InvalidCastException, and having no selected tab throws
         ' NullReferenceException.
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
             ' The seven language items act as one choice. The clicked one is checked and the other
-            ' six are cleared, Pregunta and SQL included.
-            blocnotas.Checked = True
+            ' six are cleared, PHP and Lua included.
+            PlainTextToolStripMenuItem.Checked = True
             CSharpToolStripMenuItem.Checked = False
             VBToolStripMenuItem.Checked = False
             HTMLToolStripMenuItem.Checked = False
-            PreguntaToolStripMenuItem.Checked = False
+            PhpToolStripMenuItem.Checked = False
             XMLToolStripMenuItem.Checked = False
-            lua.Checked = False
-            If blocnotas.Checked = True Then
+            LuaToolStripMenuItem.Checked = False
+            If PlainTextToolStripMenuItem.Checked = True Then
                 ' Language is set before Text, so the starter text goes in under the new mode.
                 ' Plain text uses Language.Custom with an empty starter.
-                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.Custom
-                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = ""
+                CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.Custom
+                CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = ""
             End If
         Else
             ' With OKCancel the result is only OK or Cancel. Closing the box with Esc or the close
@@ -66,18 +66,18 @@ Partial Public Class LangWrite
             If dialresult = Windows.Forms.DialogResult.Cancel Then
                 ' On Cancel only the clicked item is unchecked and the others keep their state. If
                 ' the clicked item was already the current mode, no item is left checked.
-                blocnotas.Checked = False
+                PlainTextToolStripMenuItem.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
-                blocnotas.Checked = True
+                PlainTextToolStripMenuItem.Checked = True
                 CSharpToolStripMenuItem.Checked = False
                 VBToolStripMenuItem.Checked = False
                 HTMLToolStripMenuItem.Checked = False
-                PreguntaToolStripMenuItem.Checked = False
+                PhpToolStripMenuItem.Checked = False
                 XMLToolStripMenuItem.Checked = False
-                lua.Checked = False
-                If blocnotas.Checked = True Then
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.Custom
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = ""
+                LuaToolStripMenuItem.Checked = False
+                If PlainTextToolStripMenuItem.Checked = True Then
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.Custom
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = ""
                 End If
             End If
         End If
@@ -90,17 +90,17 @@ Partial Public Class LangWrite
     ''' </summary>
     Private Sub CSharpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSharpToolStripMenuItem.Click
 
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
-            blocnotas.Checked = False
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+            PlainTextToolStripMenuItem.Checked = False
             CSharpToolStripMenuItem.Checked = True
             VBToolStripMenuItem.Checked = False
             HTMLToolStripMenuItem.Checked = False
-            PreguntaToolStripMenuItem.Checked = False
+            PhpToolStripMenuItem.Checked = False
             XMLToolStripMenuItem.Checked = False
-            lua.Checked = False
+            LuaToolStripMenuItem.Checked = False
             If CSharpToolStripMenuItem.Checked = True Then
-                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.CSharp
-                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "using System;"
+                CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.CSharp
+                CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = "using System;"
             End If
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
@@ -108,16 +108,16 @@ Partial Public Class LangWrite
                 ' Cancel unchecks only the C# item, as in the plain text handler.
                 CSharpToolStripMenuItem.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
-                blocnotas.Checked = False
+                PlainTextToolStripMenuItem.Checked = False
                 CSharpToolStripMenuItem.Checked = True
                 VBToolStripMenuItem.Checked = False
                 HTMLToolStripMenuItem.Checked = False
-                PreguntaToolStripMenuItem.Checked = False
+                PhpToolStripMenuItem.Checked = False
                 XMLToolStripMenuItem.Checked = False
-                lua.Checked = False
+                LuaToolStripMenuItem.Checked = False
                 If CSharpToolStripMenuItem.Checked = True Then
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.CSharp
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "using System;"
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.CSharp
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = "using System;"
                 End If
             End If
         End If
@@ -130,33 +130,33 @@ Partial Public Class LangWrite
     ''' </summary>
     Private Sub VBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VBToolStripMenuItem.Click
 
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
-            blocnotas.Checked = False
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+            PlainTextToolStripMenuItem.Checked = False
             CSharpToolStripMenuItem.Checked = False
             VBToolStripMenuItem.Checked = True
             HTMLToolStripMenuItem.Checked = False
-            PreguntaToolStripMenuItem.Checked = False
+            PhpToolStripMenuItem.Checked = False
             XMLToolStripMenuItem.Checked = False
-            lua.Checked = False
+            LuaToolStripMenuItem.Checked = False
             If VBToolStripMenuItem.Checked = True Then
-                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.VB
-                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "Imports System"
+                CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.VB
+                CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = "Imports System"
             End If
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
                 VBToolStripMenuItem.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
-                blocnotas.Checked = False
+                PlainTextToolStripMenuItem.Checked = False
                 CSharpToolStripMenuItem.Checked = False
                 VBToolStripMenuItem.Checked = True
                 HTMLToolStripMenuItem.Checked = False
-                PreguntaToolStripMenuItem.Checked = False
+                PhpToolStripMenuItem.Checked = False
                 XMLToolStripMenuItem.Checked = False
-                lua.Checked = False
+                LuaToolStripMenuItem.Checked = False
                 If VBToolStripMenuItem.Checked = True Then
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.VB
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "Imports System"
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.VB
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = "Imports System"
                 End If
             End If
         End If
@@ -169,34 +169,34 @@ Partial Public Class LangWrite
     ''' </summary>
     Private Sub HTMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HTMLToolStripMenuItem.Click
 
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
-            blocnotas.Checked = False
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+            PlainTextToolStripMenuItem.Checked = False
             CSharpToolStripMenuItem.Checked = False
             VBToolStripMenuItem.Checked = False
             HTMLToolStripMenuItem.Checked = True
-            PreguntaToolStripMenuItem.Checked = False
+            PhpToolStripMenuItem.Checked = False
             XMLToolStripMenuItem.Checked = False
-            lua.Checked = False
+            LuaToolStripMenuItem.Checked = False
             If HTMLToolStripMenuItem.Checked = True Then
-                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.HTML
+                CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.HTML
                 ' vbNewLine splits the starter into two lines, "<html>" and then "</html>".
-                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "<html>" & vbNewLine & "</html>"
+                CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = "<html>" & vbNewLine & "</html>"
             End If
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
                 HTMLToolStripMenuItem.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
-                blocnotas.Checked = False
+                PlainTextToolStripMenuItem.Checked = False
                 CSharpToolStripMenuItem.Checked = False
                 VBToolStripMenuItem.Checked = False
                 HTMLToolStripMenuItem.Checked = True
-                PreguntaToolStripMenuItem.Checked = False
+                PhpToolStripMenuItem.Checked = False
                 XMLToolStripMenuItem.Checked = False
-                lua.Checked = False
+                LuaToolStripMenuItem.Checked = False
                 If HTMLToolStripMenuItem.Checked = True Then
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.HTML
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "<html>" & vbNewLine & "</html>"
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.HTML
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = "<html>" & vbNewLine & "</html>"
                 End If
             End If
         End If
@@ -209,35 +209,35 @@ Partial Public Class LangWrite
     ''' </summary>
     Private Sub XMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XMLToolStripMenuItem.Click
 
-        If CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
-            blocnotas.Checked = False
+        If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
+            PlainTextToolStripMenuItem.Checked = False
             CSharpToolStripMenuItem.Checked = False
             VBToolStripMenuItem.Checked = False
             HTMLToolStripMenuItem.Checked = False
-            PreguntaToolStripMenuItem.Checked = False
+            PhpToolStripMenuItem.Checked = False
             XMLToolStripMenuItem.Checked = True
-            lua.Checked = False
+            LuaToolStripMenuItem.Checked = False
             If XMLToolStripMenuItem.Checked = True Then
-                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.XML
+                CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.XML
                 ' The doubled quotes are escapes, so the sheet receives <option value=""> with an
                 ' empty attribute value.
-                CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "<option value="""">"
+                CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = "<option value="""">"
             End If
         Else
             Dim dialresult As DialogResult = MessageBox.Show("Text in the 'sheet' below will be erased. Continue?", "Warning", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If dialresult = Windows.Forms.DialogResult.Cancel Then
                 XMLToolStripMenuItem.Checked = False
             ElseIf dialresult = Windows.Forms.DialogResult.OK Then
-                blocnotas.Checked = False
+                PlainTextToolStripMenuItem.Checked = False
                 CSharpToolStripMenuItem.Checked = False
                 VBToolStripMenuItem.Checked = False
                 HTMLToolStripMenuItem.Checked = False
-                PreguntaToolStripMenuItem.Checked = False
+                PhpToolStripMenuItem.Checked = False
                 XMLToolStripMenuItem.Checked = True
-                lua.Checked = False
+                LuaToolStripMenuItem.Checked = False
                 If XMLToolStripMenuItem.Checked = True Then
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.XML
-                    CType(Tabz1.SelectedTab.Controls(0), FastColoredTextBox).Text = "<option value="""">"
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = Language.XML
+                    CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = "<option value="""">"
                 End If
             End If
         End If

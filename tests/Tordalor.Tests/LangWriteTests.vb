@@ -16,7 +16,7 @@ Public Class LangWriteTests
     End Sub
 
     Private Function Sheet() As FastColoredTextBox
-        Return CType(f.Tabz1.SelectedTab.Controls(0), FastColoredTextBox)
+        Return CType(f.EditorTabs.SelectedTab.Controls(0), FastColoredTextBox)
     End Function
 
     ''' <summary>Sets the sheet's text and selects the given part of it.</summary>
@@ -48,16 +48,16 @@ Public Class LangWriteTests
             Assert.Equal("<option value="""">", s.Text)
             f.HTMLToolStripMenuItem.PerformClick()
             Assert.Equal("<html>" & vbLf & "</html>", s.Text)
-            f.lua.PerformClick() ' Cancel: only the Lua item is unchecked
+            f.LuaToolStripMenuItem.PerformClick() ' Cancel: only the Lua item is unchecked
             Assert.True(f.HTMLToolStripMenuItem.Checked)
             Assert.Equal(Language.HTML, s.Language)
-            f.lua.PerformClick()
+            f.LuaToolStripMenuItem.PerformClick()
             Assert.Equal(Language.SQL, s.Language)
             Assert.Equal("-- LUA PROGRAM HERE", s.Text)
             Assert.False(f.HTMLToolStripMenuItem.Checked Or f.VBToolStripMenuItem.Checked)
-            f.blocnotas.PerformClick()
+            f.PlainTextToolStripMenuItem.PerformClick()
             Assert.Equal(Language.Custom, s.Language)
-            f.HtmlToolStripButton.PerformClick()
+            f.PhpToolStripButton.PerformClick()
             Assert.Equal(Language.PHP, s.Language)
             Assert.Equal("EqualsHtml", s.Text)
             Assert.True(f.FiveToolStripMenuItem1.Checked)
@@ -79,18 +79,18 @@ Public Class LangWriteTests
             Sheet("")
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "a.html"))
             f.NewToolStripMenuItem.PerformClick()
-            Assert.Equal("a.html", f.Tabz1.SelectedTab.Text)
+            Assert.Equal("a.html", f.EditorTabs.SelectedTab.Text)
             Assert.Equal("<p>a.html", Sheet().Text)
             Assert.True(f.HTMLToolStripMenuItem.Checked)
             Dialogs.Expect(DialogResult.OK)
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "b.php"))
             f.OpenToolStripMenuItem1.PerformClick()
             Assert.Equal(Language.XML, Sheet().Language)
-            Assert.True(f.PreguntaToolStripMenuItem.Checked And Not f.HTMLToolStripMenuItem.Checked)
+            Assert.True(f.PhpToolStripMenuItem.Checked And Not f.HTMLToolStripMenuItem.Checked)
             Dialogs.Expect(DialogResult.OK)
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "c.lua"))
             f.NewToolStripMenuItem.PerformClick()
-            Assert.True(f.lua.Checked And Not f.PreguntaToolStripMenuItem.Checked)
+            Assert.True(f.LuaToolStripMenuItem.Checked And Not f.PhpToolStripMenuItem.Checked)
 
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "saved.lua"))
             f.SaveAsToolStripMenuItem.PerformClick()
@@ -109,15 +109,15 @@ Public Class LangWriteTests
     Public Sub TabsAreAddedListedClosedAndWindowsOpened()
         Try
             f.CloseAllToolStripMenuItem1.PerformClick()
-            Assert.Equal("FilleName1FilleExt", f.Tabz1.SelectedTab.Text)
+            Assert.Equal("FilleName1FilleExt", f.EditorTabs.SelectedTab.Text)
             Assert.Same(f.EditorContextMenu, Sheet().ContextMenuStrip)
             f.NewZtoolZCsubstripZbutton.PerformClick()
-            Assert.Equal("2", f.Tabz1.SelectedTab.Text)
+            Assert.Equal("2", f.EditorTabs.SelectedTab.Text)
             Assert.Same(f.EditorContextMenu, Sheet().ContextMenuStrip)
             f.NewDistanceToolStripMenuItem.PerformClick()
-            Assert.Equal("Anew3AnewString", f.Tabz1.SelectedTab.Text)
+            Assert.Equal("Anew3AnewString", f.EditorTabs.SelectedTab.Text)
             f.NewCtoolStripButton.PerformClick()
-            Assert.Equal(4, f.Tabz1.TabCount)
+            Assert.Equal(4, f.EditorTabs.TabCount)
 
             f.OpenTabsmyMenuItem.ShowDropDown()
             Dim list = f.OpenTabsmyMenuItem.DropDownItems
@@ -126,22 +126,22 @@ Public Class LangWriteTests
             Assert.True(CType(list(5), ToolStripMenuItem).Checked)
             list(3).PerformClick()
             f.OpenTabsmyMenuItem.HideDropDown()
-            Assert.Equal(1, f.Tabz1.SelectedIndex)
+            Assert.Equal(1, f.EditorTabs.SelectedIndex)
 
             f.CloseTabToolStripMenuItem.PerformClick()
-            Assert.Equal(3, f.Tabz1.TabCount)
+            Assert.Equal(3, f.EditorTabs.TabCount)
             f.CloseAllButThisToolStripMenuItem.PerformClick()
-            Assert.Equal(1, f.Tabz1.TabCount)
+            Assert.Equal(1, f.EditorTabs.TabCount)
             Dialogs.Expect(DialogResult.OK)
             f.CloseTabToolStripMenuItem.PerformClick()
             Assert.Equal({"ATten"}, Dialogs.Seen.ToArray())
-            Assert.Equal(1, f.Tabz1.TabCount)
+            Assert.Equal(1, f.EditorTabs.TabCount)
 
             Dim before = Application.OpenForms.OfType(Of Tordalor.LangWrite).Count()
             f.NewWindowToolStripMenuItem.PerformClick()
             Dim other = Application.OpenForms.OfType(Of Tordalor.LangWrite).Last()
             Assert.Equal(before + 1, Application.OpenForms.OfType(Of Tordalor.LangWrite).Count())
-            Assert.Equal(1, other.Tabz1.TabCount)
+            Assert.Equal(1, other.EditorTabs.TabCount)
             other.Close()
         Finally
             Dialogs.Clear()
@@ -242,7 +242,7 @@ Public Class LangWriteTests
     <Fact>
     Public Sub PhpItemAndTheMirrorReadOnlyItemsDoTheirJobs()
         Dim s = Sheet("")
-        f.PreguntaToolStripMenuItem.PerformClick()
+        f.PhpToolStripMenuItem.PerformClick()
         Assert.Equal(Language.PHP, s.Language)
         f.ReadOnlyToolStripMenuItem.Checked = False
         f.ReadOnlyToolStripMenuItem1.PerformClick()
