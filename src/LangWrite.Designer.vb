@@ -22,8 +22,8 @@ Partial Class LangWrite
         Me.components = New System.ComponentModel.Container
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.FileMenu = New System.Windows.Forms.ToolStripMenuItem
-        Me.NewDistanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DiscardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FileSeparator1 = New System.Windows.Forms.ToolStripSeparator
@@ -31,11 +31,11 @@ Partial Class LangWrite
         Me.PageSetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FileSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.CloseTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CloseAllButThisToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CloseAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.CloseAllToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.FileSeparator3 = New System.Windows.Forms.ToolStripSeparator
-        Me.BlocNotesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ExitnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NotepadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EditMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.UndoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.RedoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -83,7 +83,7 @@ Partial Class LangWrite
         Me.HelpMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.ModeSable = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
-        Me.NewCtoolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.NewTabToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.SaveAsToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.DiscardToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.PrintToolStripButton = New System.Windows.Forms.ToolStripButton
@@ -139,8 +139,8 @@ Partial Class LangWrite
         Me.ReadOnlyToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.PreviewToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.TabsContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.NewZtoolZCsubstripZbutton = New System.Windows.Forms.ToolStripMenuItem
-        Me.CloseAllButThisToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewTabToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CloseAllButThisToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.PasteToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.EditorTabs = New System.Windows.Forms.TabControl
         Me.opendf = New System.Windows.Forms.OpenFileDialog
@@ -161,7 +161,7 @@ Partial Class LangWrite
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewCtoolStripButton, Me.SaveAsToolStripButton, Me.DiscardToolStripButton, Me.PrintToolStripButton, Me.ToolBarSeparator1, Me.UndoToolStripButton, Me.RepeatToolStripButton, Me.ToolBarSeparator2, Me.cutsab, Me.CopyToolStripButton, Me.PasteToolStripButto, Me.DeleteToolStripButton, Me.selectAllToolStripButton, Me.EditDropDownButton, Me.ToolBarSeparator3, Me.Readerbtn1, Me.RefreshToolStripButton, Me.DeleteAclipboardToolStripButton})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewTabToolStripButton, Me.SaveAsToolStripButton, Me.DiscardToolStripButton, Me.PrintToolStripButton, Me.ToolBarSeparator1, Me.UndoToolStripButton, Me.RepeatToolStripButton, Me.ToolBarSeparator2, Me.cutsab, Me.CopyToolStripButton, Me.PasteToolStripButto, Me.DeleteToolStripButton, Me.selectAllToolStripButton, Me.EditDropDownButton, Me.ToolBarSeparator3, Me.Readerbtn1, Me.RefreshToolStripButton, Me.DeleteAclipboardToolStripButton})
         Me.ToolStrip1.Name = "ToolStrip1"
         '
         'ToolStrip2
@@ -176,18 +176,18 @@ Partial Class LangWrite
         '
         'TabsContextMenu
         '
-        Me.TabsContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewZtoolZCsubstripZbutton, Me.CloseAllButThisToolStripMenuItem, Me.PasteToolStripMenuItem3})
+        Me.TabsContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewTabToolStripMenuItem1, Me.CloseAllButThisToolStripMenuItem1, Me.PasteToolStripMenuItem3})
         Me.TabsContextMenu.Name = "TabsContextMenu"
         '
-        'NewDistanceToolStripMenuItem
+        'NewTabToolStripMenuItem
         '
-        Me.NewDistanceToolStripMenuItem.Name = "NewDistanceToolStripMenuItem"
-        Me.NewDistanceToolStripMenuItem.Text = "New &tab"
+        Me.NewTabToolStripMenuItem.Name = "NewTabToolStripMenuItem"
+        Me.NewTabToolStripMenuItem.Text = "New &tab"
         '
-        'NewToolStripMenuItem
+        'OpenToolStripMenuItem
         '
-        Me.NewToolStripMenuItem.Name = "NewToolStripMenuItem"
-        Me.NewToolStripMenuItem.Text = "&Open..."
+        Me.OpenToolStripMenuItem.Name = "OpenToolStripMenuItem"
+        Me.OpenToolStripMenuItem.Text = "&Open..."
         '
         'SaveAsToolStripMenuItem
         '
@@ -222,33 +222,33 @@ Partial Class LangWrite
         Me.CloseTabToolStripMenuItem.Name = "CloseTabToolStripMenuItem"
         Me.CloseTabToolStripMenuItem.Text = "&Close tab"
         '
+        'CloseAllButThisToolStripMenuItem
+        '
+        Me.CloseAllButThisToolStripMenuItem.Name = "CloseAllButThisToolStripMenuItem"
+        Me.CloseAllButThisToolStripMenuItem.Text = "Close all &but this"
+        '
         'CloseAllToolStripMenuItem
         '
         Me.CloseAllToolStripMenuItem.Name = "CloseAllToolStripMenuItem"
-        Me.CloseAllToolStripMenuItem.Text = "Close all &but this"
-        '
-        'CloseAllToolStripMenuItem1
-        '
-        Me.CloseAllToolStripMenuItem1.Name = "CloseAllToolStripMenuItem1"
-        Me.CloseAllToolStripMenuItem1.Text = "Close a&ll"
+        Me.CloseAllToolStripMenuItem.Text = "Close a&ll"
         '
         'FileSeparator3
         '
         Me.FileSeparator3.Name = "FileSeparator3"
         '
-        'BlocNotesToolStripMenuItem
+        'NotepadToolStripMenuItem
         '
-        Me.BlocNotesToolStripMenuItem.Name = "BlocNotesToolStripMenuItem"
-        Me.BlocNotesToolStripMenuItem.Text = "&Notepad"
+        Me.NotepadToolStripMenuItem.Name = "NotepadToolStripMenuItem"
+        Me.NotepadToolStripMenuItem.Text = "&Notepad"
         '
-        'ExitnToolStripMenuItem
+        'ExitToolStripMenuItem
         '
-        Me.ExitnToolStripMenuItem.Name = "ExitnToolStripMenuItem"
-        Me.ExitnToolStripMenuItem.Text = "E&xit"
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.Text = "E&xit"
         '
         'FileMenu
         '
-        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewDistanceToolStripMenuItem, Me.NewToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.DiscardToolStripMenuItem, Me.FileSeparator1, Me.PrintToolStripMenuItem, Me.PageSetupToolStripMenuItem, Me.FileSeparator2, Me.CloseTabToolStripMenuItem, Me.CloseAllToolStripMenuItem, Me.CloseAllToolStripMenuItem1, Me.FileSeparator3, Me.BlocNotesToolStripMenuItem, Me.ExitnToolStripMenuItem})
+        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewTabToolStripMenuItem, Me.OpenToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.DiscardToolStripMenuItem, Me.FileSeparator1, Me.PrintToolStripMenuItem, Me.PageSetupToolStripMenuItem, Me.FileSeparator2, Me.CloseTabToolStripMenuItem, Me.CloseAllButThisToolStripMenuItem, Me.CloseAllToolStripMenuItem, Me.FileSeparator3, Me.NotepadToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.FileMenu.Name = "FileMenu"
         Me.FileMenu.Text = "&File"
         '
@@ -491,10 +491,10 @@ Partial Class LangWrite
         Me.HelpMenu.Name = "HelpMenu"
         Me.HelpMenu.Text = "&Help"
         '
-        'NewCtoolStripButton
+        'NewTabToolStripButton
         '
-        Me.NewCtoolStripButton.Name = "NewCtoolStripButton"
-        Me.NewCtoolStripButton.Text = "New tab"
+        Me.NewTabToolStripButton.Name = "NewTabToolStripButton"
+        Me.NewTabToolStripButton.Text = "New tab"
         '
         'SaveAsToolStripButton
         '
@@ -749,15 +749,15 @@ Partial Class LangWrite
         Me.PreviewToolStripMenuItem1.Name = "PreviewToolStripMenuItem1"
         Me.PreviewToolStripMenuItem1.Text = "Preview"
         '
-        'NewZtoolZCsubstripZbutton
+        'NewTabToolStripMenuItem1
         '
-        Me.NewZtoolZCsubstripZbutton.Name = "NewZtoolZCsubstripZbutton"
-        Me.NewZtoolZCsubstripZbutton.Text = "New tab"
+        Me.NewTabToolStripMenuItem1.Name = "NewTabToolStripMenuItem1"
+        Me.NewTabToolStripMenuItem1.Text = "New tab"
         '
-        'CloseAllButThisToolStripMenuItem
+        'CloseAllButThisToolStripMenuItem1
         '
-        Me.CloseAllButThisToolStripMenuItem.Name = "CloseAllButThisToolStripMenuItem"
-        Me.CloseAllButThisToolStripMenuItem.Text = "Close all but this"
+        Me.CloseAllButThisToolStripMenuItem1.Name = "CloseAllButThisToolStripMenuItem1"
+        Me.CloseAllButThisToolStripMenuItem1.Text = "Close all but this"
         '
         'PasteToolStripMenuItem3
         '
@@ -841,8 +841,8 @@ Partial Class LangWrite
 
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NewDistanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DiscardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileSeparator1 As System.Windows.Forms.ToolStripSeparator
@@ -850,11 +850,11 @@ Partial Class LangWrite
     Friend WithEvents PageSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CloseTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllButThisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CloseAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CloseAllToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents BlocNotesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotepadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UndoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RedoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -902,7 +902,7 @@ Partial Class LangWrite
     Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ModeSable As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    Friend WithEvents NewCtoolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents NewTabToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SaveAsToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents DiscardToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents PrintToolStripButton As System.Windows.Forms.ToolStripButton
@@ -958,8 +958,8 @@ Partial Class LangWrite
     Friend WithEvents ReadOnlyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreviewToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TabsContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents NewZtoolZCsubstripZbutton As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CloseAllButThisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewTabToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllButThisToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditorTabs As System.Windows.Forms.TabControl
     Friend WithEvents opendf As System.Windows.Forms.OpenFileDialog

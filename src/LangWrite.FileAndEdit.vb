@@ -63,7 +63,7 @@ Partial Public Class LangWrite
         End If
     End Sub
 
-    Private Sub CppTo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiscardToolStripMenuItem.Click
+    Private Sub DiscardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiscardToolStripMenuItem.Click
         ' Only Yes changes anything, and it clears the selected editor. No and Cancel both leave
         ' the text untouched.
         Dim reslt As MsgBoxResult = MsgBox("Are You want save current file or discard it ?", Microsoft.VisualBasic.MsgBoxStyle.YesNoCancel, "Discard or Save")
@@ -76,7 +76,7 @@ Partial Public Class LangWrite
         End If
     End Sub
 
-    Private Sub NewToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         ' This uses the same Nothing-as-empty comparison, so an empty editor opens a file without
         ' asking.
         If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
@@ -259,7 +259,7 @@ Partial Public Class LangWrite
             End If
         End If
     End Sub
-    Private Sub NewToolStripMenuItem_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.MouseEnter
+    Private Sub OpenToolStripMenuItem_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.MouseEnter
         ' Hovering turns these seven items black and leaving turns them gray. Both handlers must
         ' list the same items, or some stay in the hover color.
         Me.OpenToolStripMenuItem1.ForeColor = Color.Black
@@ -270,7 +270,7 @@ Partial Public Class LangWrite
         Me.PrintToolStripMenuItem.ForeColor = Color.Black
         Me.WordWrapToolStripMenuItem1.ForeColor = Color.Black
     End Sub
-    Private Sub NewToolStripMenuItem_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.MouseLeave
+    Private Sub OpenToolStripMenuItem_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.MouseLeave
         Me.OpenToolStripMenuItem1.ForeColor = Color.Gray
         Me.UndoToolStripMenuItem.ForeColor = Color.Gray
         Me.SelectAllToolStripMenuItem.ForeColor = Color.Gray
@@ -285,7 +285,7 @@ Partial Public Class LangWrite
         NewTab(sender, e)
     End Sub
 
-    Private Sub NewTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewZtoolZCsubstripZbutton.Click
+    Private Sub NewTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewTabToolStripMenuItem1.Click
         Try
             Dim tabNumber As Integer
             Dim page As TabPage
@@ -328,8 +328,8 @@ Partial Public Class LangWrite
     End Sub
 
     Private Sub ForwardClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem1.Click
-        ' This forwards the click so this entry runs whatever handlers LinkedMenuItem has.
-        NewToolStripMenuItem.PerformClick()
+        ' This forwards the click so this entry runs whatever handlers OpenToolStripMenuItem has.
+        OpenToolStripMenuItem.PerformClick()
     End Sub
 
     Private Sub ShowSaveDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click

@@ -10,10 +10,10 @@ Partial Public Class LangWrite
     ''' </summary>
     Dim fastTabs As New ArrayList
     Dim wwTabN As Integer
-    Private Sub BlocNotesToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles BlocNotesToolStripMenuItem.Click
+    Private Sub NotepadToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles NotepadToolStripMenuItem.Click
         Notepad.Show()
     End Sub
-    Private Sub ExitnToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ExitnToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ExitToolStripMenuItem.Click
         ' Choosing No closes nothing.
         Select Case MsgBox(JSWriteClass.JSMessages.ExitQuestion, _
        MsgBoxStyle.YesNo, JSWriteClass.JSMessages.Quit)
@@ -54,7 +54,7 @@ Partial Public Class LangWrite
         norm = New LangWrite
         norm.Show()
     End Sub
-    Private Sub NewDistanceToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles NewDistanceToolStripMenuItem.Click
+    Private Sub NewTabToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles NewTabToolStripMenuItem.Click
         Dim until As New FastColoredTextBoxNS.FastColoredTextBox
         Dim marker As New TabPage
         marker.Controls.Add(until)
@@ -195,7 +195,7 @@ Partial Public Class LangWrite
     Private Sub ModeSable_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ModeSable.Click
         SES.Show()
     End Sub
-    Private Sub CloseAllToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllToolStripMenuItem.Click
+    Private Sub CloseAllButThisToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllButThisToolStripMenuItem.Click
         Dim yo As Integer
         ' Walking backward keeps the indexes of pages not yet visited valid while pages are
         ' removed; the selected tab is the one kept.
@@ -206,10 +206,10 @@ Partial Public Class LangWrite
             End If
         Next
     End Sub
-    Private Sub CloseAllButThisToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllButThisToolStripMenuItem.Click
-        CloseAllToolStripMenuItem.PerformClick()
+    Private Sub CloseAllButThisToolStripMenuItem1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllButThisToolStripMenuItem1.Click
+        CloseAllButThisToolStripMenuItem.PerformClick()
     End Sub
-    Private Sub CloseAllToolStripMenuItem1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllToolStripMenuItem1.Click
+    Private Sub CloseAllToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllToolStripMenuItem.Click
         ' Clearing leaves no tab, so a fresh one is created right away; handlers that cast
         ' SelectedTab.Controls(0) need a tab to exist.
         EditorTabs.TabPages.Clear()
@@ -228,11 +228,11 @@ Partial Public Class LangWrite
 
         until.PreferredLineWidth = 0
         until.LineNumberColor = System.Drawing.Color.Gray
-        ' This handler attaches ContextTabs to the new editor; the other new-tab handler does not.
+        ' This handler attaches EditorContextMenu to the new editor; the other new-tab handler does not.
         until.ContextMenuStrip = EditorContextMenu
     End Sub
-    Private Sub NewCtoolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles NewCtoolStripButton.Click
-        NewZtoolZCsubstripZbutton.PerformClick()
+    Private Sub NewTabToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles NewTabToolStripButton.Click
+        NewTabToolStripMenuItem1.PerformClick()
     End Sub
     ''' <summary>
     ''' Rebuilds the open-tabs submenu from the current tab pages each time it is called.

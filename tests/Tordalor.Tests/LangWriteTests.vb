@@ -78,7 +78,7 @@ Public Class LangWriteTests
             Next
             Sheet("")
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "a.html"))
-            f.NewToolStripMenuItem.PerformClick()
+            f.OpenToolStripMenuItem.PerformClick()
             Assert.Equal("a.html", f.EditorTabs.SelectedTab.Text)
             Assert.Equal("<p>a.html", Sheet().Text)
             Assert.True(f.HTMLToolStripMenuItem.Checked)
@@ -89,7 +89,7 @@ Public Class LangWriteTests
             Assert.True(f.PhpToolStripMenuItem.Checked And Not f.HTMLToolStripMenuItem.Checked)
             Dialogs.Expect(DialogResult.OK)
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "c.lua"))
-            f.NewToolStripMenuItem.PerformClick()
+            f.OpenToolStripMenuItem.PerformClick()
             Assert.True(f.LuaToolStripMenuItem.Checked And Not f.PhpToolStripMenuItem.Checked)
 
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "saved.lua"))
@@ -97,7 +97,7 @@ Public Class LangWriteTests
             Assert.Equal("<p>c.lua", File.ReadAllText(Path.Combine(dir, "saved.lua")))
             Dialogs.Expect(DialogResult.OK)
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "d.js")) ' no language of its own
-            f.NewToolStripMenuItem.PerformClick()
+            f.OpenToolStripMenuItem.PerformClick()
             Assert.Equal("<p>d.js", Sheet().Text)
         Finally
             Dialogs.Clear()
@@ -108,15 +108,15 @@ Public Class LangWriteTests
     <Fact>
     Public Sub TabsAreAddedListedClosedAndWindowsOpened()
         Try
-            f.CloseAllToolStripMenuItem1.PerformClick()
+            f.CloseAllToolStripMenuItem.PerformClick()
             Assert.Equal("FilleName1FilleExt", f.EditorTabs.SelectedTab.Text)
             Assert.Same(f.EditorContextMenu, Sheet().ContextMenuStrip)
-            f.NewZtoolZCsubstripZbutton.PerformClick()
+            f.NewTabToolStripMenuItem1.PerformClick()
             Assert.Equal("2", f.EditorTabs.SelectedTab.Text)
             Assert.Same(f.EditorContextMenu, Sheet().ContextMenuStrip)
-            f.NewDistanceToolStripMenuItem.PerformClick()
+            f.NewTabToolStripMenuItem.PerformClick()
             Assert.Equal("Anew3AnewString", f.EditorTabs.SelectedTab.Text)
-            f.NewCtoolStripButton.PerformClick()
+            f.NewTabToolStripButton.PerformClick()
             Assert.Equal(4, f.EditorTabs.TabCount)
 
             f.OpenTabsmyMenuItem.ShowDropDown()
@@ -130,7 +130,7 @@ Public Class LangWriteTests
 
             f.CloseTabToolStripMenuItem.PerformClick()
             Assert.Equal(3, f.EditorTabs.TabCount)
-            f.CloseAllButThisToolStripMenuItem.PerformClick()
+            f.CloseAllButThisToolStripMenuItem1.PerformClick()
             Assert.Equal(1, f.EditorTabs.TabCount)
             Dialogs.Expect(DialogResult.OK)
             f.CloseTabToolStripMenuItem.PerformClick()
@@ -233,9 +233,9 @@ Public Class LangWriteTests
         f.EditorContextMenu.Close()
         Assert.False(f.PreviewToolStripMenuItem.Enabled Or f.SelectionMenuItem1.Enabled Or f.PasteToolStripMenuItem3.Enabled)
 
-        Raise(f.NewToolStripMenuItem, "OnMouseEnter")
+        Raise(f.OpenToolStripMenuItem, "OnMouseEnter")
         Assert.Equal(Drawing.Color.Black, f.PrintToolStripMenuItem.ForeColor)
-        Raise(f.NewToolStripMenuItem, "OnMouseLeave")
+        Raise(f.OpenToolStripMenuItem, "OnMouseLeave")
         Assert.Equal(Drawing.Color.Gray, f.WordWrapToolStripMenuItem1.ForeColor)
     End Sub
 
@@ -275,15 +275,15 @@ Public Class LangWriteTests
             f.ModeSable.PerformClick()
             Assert.Equal(22, App.Forms.SES.ListView1.Items.Count)
             App.Forms.SES.Close()
-            f.BlocNotesToolStripMenuItem.PerformClick()
+            f.NotepadToolStripMenuItem.PerformClick()
             Assert.True(App.Forms.Notepad.Visible)
             App.Forms.Notepad.Hide()
 
             Dialogs.Expect(DialogResult.No)
-            f.ExitnToolStripMenuItem.PerformClick()
+            f.ExitToolStripMenuItem.PerformClick()
             Assert.True(f.Visible)
             Dialogs.Expect(DialogResult.Yes)
-            f.ExitnToolStripMenuItem.PerformClick()
+            f.ExitToolStripMenuItem.PerformClick()
             Assert.True(f.IsDisposed)
             Assert.Equal({"Quit", "Quit"}, Dialogs.Seen.ToArray())
         Finally
