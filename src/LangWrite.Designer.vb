@@ -40,10 +40,10 @@ Partial Class LangWrite
         Me.UndoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.RedoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.EditSeparator1 = New System.Windows.Forms.ToolStripSeparator
-        Me.SelectionMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SelectionMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PasteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SelectionMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.DeleteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EditSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.SelectAllToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.EditSeparator3 = New System.Windows.Forms.ToolStripSeparator
@@ -89,30 +89,30 @@ Partial Class LangWrite
         Me.PrintToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.ToolBarSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.UndoToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.RepeatToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.RedoToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.ToolBarSeparator2 = New System.Windows.Forms.ToolStripSeparator
-        Me.cutsab = New System.Windows.Forms.ToolStripButton
+        Me.CutToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.CopyToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.PasteToolStripButto = New System.Windows.Forms.ToolStripButton
+        Me.PasteToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.DeleteToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.selectAllToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.EditDropDownButton = New System.Windows.Forms.ToolStripDropDownButton
         Me.UndoToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.RedoToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SelectionMenuItem7 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SelectionMenuItem8 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CutToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CopyToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.PasteToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.EditorYo1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ReadOnlyToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolBarSeparator3 = New System.Windows.Forms.ToolStripSeparator
-        Me.Readerbtn1 = New System.Windows.Forms.ToolStripButton
+        Me.ReadOnlyToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.RefreshToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.DeleteAclipboardToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ClearClipboardToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.ToolStrip2 = New System.Windows.Forms.ToolStrip
-        Me.CutToolGlobalStripButton = New System.Windows.Forms.ToolStripButton
-        Me.CopyToolGlobalStripButton = New System.Windows.Forms.ToolStripButton
-        Me.PasteGlobalToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.PasteToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.AToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.CutToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.CopyToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.PasteToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.CutToolStripButton2 = New System.Windows.Forms.ToolStripButton
+        Me.CopyToolStripButton2 = New System.Windows.Forms.ToolStripButton
         Me.ToolBarSeparator4 = New System.Windows.Forms.ToolStripSeparator
         Me.DuplicateLineToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.BookmarkToolStripButton = New System.Windows.Forms.ToolStripButton
@@ -127,14 +127,14 @@ Partial Class LangWrite
         Me.UndoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RedoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextSeparator2 = New System.Windows.Forms.ToolStripSeparator
-        Me.Cut2Tool1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.Copy2Tool1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CutToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CopyToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.PasteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SelectionMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.DeleteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.SelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextSeparator3 = New System.Windows.Forms.ToolStripSeparator
-        Me.SelectionMenuItem5 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SelectionMenuItem6 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CommentLinesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DuplicateLinesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextSeparator4 = New System.Windows.Forms.ToolStripSeparator
         Me.ReadOnlyToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.PreviewToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -161,17 +161,17 @@ Partial Class LangWrite
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewTabToolStripButton, Me.SaveAsToolStripButton, Me.DiscardToolStripButton, Me.PrintToolStripButton, Me.ToolBarSeparator1, Me.UndoToolStripButton, Me.RepeatToolStripButton, Me.ToolBarSeparator2, Me.cutsab, Me.CopyToolStripButton, Me.PasteToolStripButto, Me.DeleteToolStripButton, Me.selectAllToolStripButton, Me.EditDropDownButton, Me.ToolBarSeparator3, Me.Readerbtn1, Me.RefreshToolStripButton, Me.DeleteAclipboardToolStripButton})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewTabToolStripButton, Me.SaveAsToolStripButton, Me.DiscardToolStripButton, Me.PrintToolStripButton, Me.ToolBarSeparator1, Me.UndoToolStripButton, Me.RedoToolStripButton, Me.ToolBarSeparator2, Me.CutToolStripButton, Me.CopyToolStripButton, Me.PasteToolStripButton, Me.DeleteToolStripButton, Me.selectAllToolStripButton, Me.EditDropDownButton, Me.ToolBarSeparator3, Me.ReadOnlyToolStripButton, Me.RefreshToolStripButton, Me.ClearClipboardToolStripButton})
         Me.ToolStrip1.Name = "ToolStrip1"
         '
         'ToolStrip2
         '
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolGlobalStripButton, Me.CopyToolGlobalStripButton, Me.PasteGlobalToolStripButton, Me.PasteToolStripButton, Me.AToolStripButton, Me.ToolBarSeparator4, Me.DuplicateLineToolStripButton, Me.BookmarkToolStripButton, Me.ToolBarSeparator5, Me.PhpToolStripButton, Me.TableToolStripButton, Me.GotolanguetoolGbutton, Me.GotohtmlandsaveToolStripButton})
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolStripButton1, Me.CopyToolStripButton1, Me.PasteToolStripButton1, Me.CutToolStripButton2, Me.CopyToolStripButton2, Me.ToolBarSeparator4, Me.DuplicateLineToolStripButton, Me.BookmarkToolStripButton, Me.ToolBarSeparator5, Me.PhpToolStripButton, Me.TableToolStripButton, Me.GotolanguetoolGbutton, Me.GotohtmlandsaveToolStripButton})
         Me.ToolStrip2.Name = "ToolStrip2"
         '
         'EditorContextMenu
         '
-        Me.EditorContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem1, Me.ContextSeparator1, Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ContextSeparator2, Me.Cut2Tool1, Me.Copy2Tool1, Me.PasteToolStripMenuItem1, Me.SelectionMenuItem4, Me.SelectAllToolStripMenuItem, Me.ContextSeparator3, Me.SelectionMenuItem5, Me.SelectionMenuItem6, Me.ContextSeparator4, Me.ReadOnlyToolStripMenuItem1, Me.PreviewToolStripMenuItem1})
+        Me.EditorContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem1, Me.ContextSeparator1, Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ContextSeparator2, Me.CutToolStripMenuItem1, Me.CopyToolStripMenuItem1, Me.PasteToolStripMenuItem1, Me.DeleteToolStripMenuItem1, Me.SelectAllToolStripMenuItem, Me.ContextSeparator3, Me.CommentLinesToolStripMenuItem, Me.DuplicateLinesToolStripMenuItem, Me.ContextSeparator4, Me.ReadOnlyToolStripMenuItem1, Me.PreviewToolStripMenuItem1})
         Me.EditorContextMenu.Name = "EditorContextMenu"
         '
         'TabsContextMenu
@@ -266,25 +266,25 @@ Partial Class LangWrite
         '
         Me.EditSeparator1.Name = "EditSeparator1"
         '
-        'SelectionMenuItem1
+        'CutToolStripMenuItem
         '
-        Me.SelectionMenuItem1.Name = "SelectionMenuItem1"
-        Me.SelectionMenuItem1.Text = "Cu&t"
+        Me.CutToolStripMenuItem.Name = "CutToolStripMenuItem"
+        Me.CutToolStripMenuItem.Text = "Cu&t"
         '
-        'SelectionMenuItem2
+        'CopyToolStripMenuItem
         '
-        Me.SelectionMenuItem2.Name = "SelectionMenuItem2"
-        Me.SelectionMenuItem2.Text = "&Copy"
+        Me.CopyToolStripMenuItem.Name = "CopyToolStripMenuItem"
+        Me.CopyToolStripMenuItem.Text = "&Copy"
         '
         'PasteToolStripMenuItem
         '
         Me.PasteToolStripMenuItem.Name = "PasteToolStripMenuItem"
         Me.PasteToolStripMenuItem.Text = "&Paste"
         '
-        'SelectionMenuItem3
+        'DeleteToolStripMenuItem
         '
-        Me.SelectionMenuItem3.Name = "SelectionMenuItem3"
-        Me.SelectionMenuItem3.Text = "&Delete"
+        Me.DeleteToolStripMenuItem.Name = "DeleteToolStripMenuItem"
+        Me.DeleteToolStripMenuItem.Text = "&Delete"
         '
         'EditSeparator2
         '
@@ -313,7 +313,7 @@ Partial Class LangWrite
         '
         'EditMenu
         '
-        Me.EditMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem1, Me.RedoToolStripMenuItem1, Me.EditSeparator1, Me.SelectionMenuItem1, Me.SelectionMenuItem2, Me.PasteToolStripMenuItem, Me.SelectionMenuItem3, Me.EditSeparator2, Me.SelectAllToolStripMenuItem1, Me.EditSeparator3, Me.ReadOnlyToolStripMenuItem, Me.WordWrapToolStripMenuItem1})
+        Me.EditMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem1, Me.RedoToolStripMenuItem1, Me.EditSeparator1, Me.CutToolStripMenuItem, Me.CopyToolStripMenuItem, Me.PasteToolStripMenuItem, Me.DeleteToolStripMenuItem, Me.EditSeparator2, Me.SelectAllToolStripMenuItem1, Me.EditSeparator3, Me.ReadOnlyToolStripMenuItem, Me.WordWrapToolStripMenuItem1})
         Me.EditMenu.Name = "EditMenu"
         Me.EditMenu.Text = "&Edit"
         '
@@ -520,29 +520,29 @@ Partial Class LangWrite
         Me.UndoToolStripButton.Name = "UndoToolStripButton"
         Me.UndoToolStripButton.Text = "Undo"
         '
-        'RepeatToolStripButton
+        'RedoToolStripButton
         '
-        Me.RepeatToolStripButton.Name = "RepeatToolStripButton"
-        Me.RepeatToolStripButton.Text = "Redo"
+        Me.RedoToolStripButton.Name = "RedoToolStripButton"
+        Me.RedoToolStripButton.Text = "Redo"
         '
         'ToolBarSeparator2
         '
         Me.ToolBarSeparator2.Name = "ToolBarSeparator2"
         '
-        'cutsab
+        'CutToolStripButton
         '
-        Me.cutsab.Name = "cutsab"
-        Me.cutsab.Text = "Cut"
+        Me.CutToolStripButton.Name = "CutToolStripButton"
+        Me.CutToolStripButton.Text = "Cut"
         '
         'CopyToolStripButton
         '
         Me.CopyToolStripButton.Name = "CopyToolStripButton"
         Me.CopyToolStripButton.Text = "Copy"
         '
-        'PasteToolStripButto
+        'PasteToolStripButton
         '
-        Me.PasteToolStripButto.Name = "PasteToolStripButto"
-        Me.PasteToolStripButto.Text = "Paste"
+        Me.PasteToolStripButton.Name = "PasteToolStripButton"
+        Me.PasteToolStripButton.Text = "Paste"
         '
         'DeleteToolStripButton
         '
@@ -564,29 +564,29 @@ Partial Class LangWrite
         Me.RedoToolStripMenuItem2.Name = "RedoToolStripMenuItem2"
         Me.RedoToolStripMenuItem2.Text = "Redo"
         '
-        'SelectionMenuItem7
+        'CutToolStripMenuItem2
         '
-        Me.SelectionMenuItem7.Name = "SelectionMenuItem7"
-        Me.SelectionMenuItem7.Text = "Cut"
+        Me.CutToolStripMenuItem2.Name = "CutToolStripMenuItem2"
+        Me.CutToolStripMenuItem2.Text = "Cut"
         '
-        'SelectionMenuItem8
+        'CopyToolStripMenuItem2
         '
-        Me.SelectionMenuItem8.Name = "SelectionMenuItem8"
-        Me.SelectionMenuItem8.Text = "Copy"
+        Me.CopyToolStripMenuItem2.Name = "CopyToolStripMenuItem2"
+        Me.CopyToolStripMenuItem2.Text = "Copy"
         '
         'PasteToolStripMenuItem2
         '
         Me.PasteToolStripMenuItem2.Name = "PasteToolStripMenuItem2"
         Me.PasteToolStripMenuItem2.Text = "Paste"
         '
-        'EditorYo1
+        'ReadOnlyToolStripMenuItem2
         '
-        Me.EditorYo1.Name = "EditorYo1"
-        Me.EditorYo1.Text = "Read only"
+        Me.ReadOnlyToolStripMenuItem2.Name = "ReadOnlyToolStripMenuItem2"
+        Me.ReadOnlyToolStripMenuItem2.Text = "Read only"
         '
         'EditDropDownButton
         '
-        Me.EditDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem2, Me.RedoToolStripMenuItem2, Me.SelectionMenuItem7, Me.SelectionMenuItem8, Me.PasteToolStripMenuItem2, Me.EditorYo1})
+        Me.EditDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem2, Me.RedoToolStripMenuItem2, Me.CutToolStripMenuItem2, Me.CopyToolStripMenuItem2, Me.PasteToolStripMenuItem2, Me.ReadOnlyToolStripMenuItem2})
         Me.EditDropDownButton.Name = "EditDropDownButton"
         Me.EditDropDownButton.Text = "Edit"
         '
@@ -594,46 +594,46 @@ Partial Class LangWrite
         '
         Me.ToolBarSeparator3.Name = "ToolBarSeparator3"
         '
-        'Readerbtn1
+        'ReadOnlyToolStripButton
         '
-        Me.Readerbtn1.CheckOnClick = True
-        Me.Readerbtn1.Name = "Readerbtn1"
-        Me.Readerbtn1.Text = "Read only"
+        Me.ReadOnlyToolStripButton.CheckOnClick = True
+        Me.ReadOnlyToolStripButton.Name = "ReadOnlyToolStripButton"
+        Me.ReadOnlyToolStripButton.Text = "Read only"
         '
         'RefreshToolStripButton
         '
         Me.RefreshToolStripButton.Name = "RefreshToolStripButton"
         Me.RefreshToolStripButton.Text = "Refresh"
         '
-        'DeleteAclipboardToolStripButton
+        'ClearClipboardToolStripButton
         '
-        Me.DeleteAclipboardToolStripButton.Name = "DeleteAclipboardToolStripButton"
-        Me.DeleteAclipboardToolStripButton.Text = "Clear clipboard"
+        Me.ClearClipboardToolStripButton.Name = "ClearClipboardToolStripButton"
+        Me.ClearClipboardToolStripButton.Text = "Clear clipboard"
         '
-        'CutToolGlobalStripButton
+        'CutToolStripButton1
         '
-        Me.CutToolGlobalStripButton.Name = "CutToolGlobalStripButton"
-        Me.CutToolGlobalStripButton.Text = "Cut"
+        Me.CutToolStripButton1.Name = "CutToolStripButton1"
+        Me.CutToolStripButton1.Text = "Cut"
         '
-        'CopyToolGlobalStripButton
+        'CopyToolStripButton1
         '
-        Me.CopyToolGlobalStripButton.Name = "CopyToolGlobalStripButton"
-        Me.CopyToolGlobalStripButton.Text = "Copy"
+        Me.CopyToolStripButton1.Name = "CopyToolStripButton1"
+        Me.CopyToolStripButton1.Text = "Copy"
         '
-        'PasteGlobalToolStripButton
+        'PasteToolStripButton1
         '
-        Me.PasteGlobalToolStripButton.Name = "PasteGlobalToolStripButton"
-        Me.PasteGlobalToolStripButton.Text = "Paste"
+        Me.PasteToolStripButton1.Name = "PasteToolStripButton1"
+        Me.PasteToolStripButton1.Text = "Paste"
         '
-        'PasteToolStripButton
+        'CutToolStripButton2
         '
-        Me.PasteToolStripButton.Name = "PasteToolStripButton"
-        Me.PasteToolStripButton.Text = "Cut"
+        Me.CutToolStripButton2.Name = "CutToolStripButton2"
+        Me.CutToolStripButton2.Text = "Cut"
         '
-        'AToolStripButton
+        'CopyToolStripButton2
         '
-        Me.AToolStripButton.Name = "AToolStripButton"
-        Me.AToolStripButton.Text = "Copy"
+        Me.CopyToolStripButton2.Name = "CopyToolStripButton2"
+        Me.CopyToolStripButton2.Text = "Copy"
         '
         'ToolBarSeparator4
         '
@@ -696,25 +696,25 @@ Partial Class LangWrite
         '
         Me.ContextSeparator2.Name = "ContextSeparator2"
         '
-        'Cut2Tool1
+        'CutToolStripMenuItem1
         '
-        Me.Cut2Tool1.Name = "Cut2Tool1"
-        Me.Cut2Tool1.Text = "Cut"
+        Me.CutToolStripMenuItem1.Name = "CutToolStripMenuItem1"
+        Me.CutToolStripMenuItem1.Text = "Cut"
         '
-        'Copy2Tool1
+        'CopyToolStripMenuItem1
         '
-        Me.Copy2Tool1.Name = "Copy2Tool1"
-        Me.Copy2Tool1.Text = "Copy"
+        Me.CopyToolStripMenuItem1.Name = "CopyToolStripMenuItem1"
+        Me.CopyToolStripMenuItem1.Text = "Copy"
         '
         'PasteToolStripMenuItem1
         '
         Me.PasteToolStripMenuItem1.Name = "PasteToolStripMenuItem1"
         Me.PasteToolStripMenuItem1.Text = "Paste"
         '
-        'SelectionMenuItem4
+        'DeleteToolStripMenuItem1
         '
-        Me.SelectionMenuItem4.Name = "SelectionMenuItem4"
-        Me.SelectionMenuItem4.Text = "Delete"
+        Me.DeleteToolStripMenuItem1.Name = "DeleteToolStripMenuItem1"
+        Me.DeleteToolStripMenuItem1.Text = "Delete"
         '
         'SelectAllToolStripMenuItem
         '
@@ -725,15 +725,15 @@ Partial Class LangWrite
         '
         Me.ContextSeparator3.Name = "ContextSeparator3"
         '
-        'SelectionMenuItem5
+        'CommentLinesToolStripMenuItem
         '
-        Me.SelectionMenuItem5.Name = "SelectionMenuItem5"
-        Me.SelectionMenuItem5.Text = "Comment lines"
+        Me.CommentLinesToolStripMenuItem.Name = "CommentLinesToolStripMenuItem"
+        Me.CommentLinesToolStripMenuItem.Text = "Comment lines"
         '
-        'SelectionMenuItem6
+        'DuplicateLinesToolStripMenuItem
         '
-        Me.SelectionMenuItem6.Name = "SelectionMenuItem6"
-        Me.SelectionMenuItem6.Text = "Duplicate lines"
+        Me.DuplicateLinesToolStripMenuItem.Name = "DuplicateLinesToolStripMenuItem"
+        Me.DuplicateLinesToolStripMenuItem.Text = "Duplicate lines"
         '
         'ContextSeparator4
         '
@@ -859,10 +859,10 @@ Partial Class LangWrite
     Friend WithEvents UndoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RedoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SelectionMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectionMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectionMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SelectAllToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditSeparator3 As System.Windows.Forms.ToolStripSeparator
@@ -908,30 +908,30 @@ Partial Class LangWrite
     Friend WithEvents PrintToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolBarSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents UndoToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents RepeatToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents RedoToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolBarSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents cutsab As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CutToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents CopyToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents PasteToolStripButto As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PasteToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents DeleteToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents selectAllToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EditDropDownButton As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents UndoToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RedoToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectionMenuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectionMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EditorYo1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReadOnlyToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolBarSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Readerbtn1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ReadOnlyToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents RefreshToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents DeleteAclipboardToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ClearClipboardToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
-    Friend WithEvents CutToolGlobalStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents CopyToolGlobalStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents PasteGlobalToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents PasteToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents AToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CutToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CopyToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PasteToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CutToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CopyToolStripButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolBarSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents DuplicateLineToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents BookmarkToolStripButton As System.Windows.Forms.ToolStripButton
@@ -946,14 +946,14 @@ Partial Class LangWrite
     Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RedoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Cut2Tool1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Copy2Tool1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectionMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SelectionMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectionMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommentLinesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DuplicateLinesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ReadOnlyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreviewToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

@@ -384,32 +384,32 @@ Partial Public Class LangWrite
         ' Only a positive length enables the eight selection items. Zero, meaning a bare caret,
         ' and any negative value both disable them.
         If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).SelectionLength < 0 Then
-            SelectionMenuItem1.Enabled = False
-            SelectionMenuItem2.Enabled = False
-            SelectionMenuItem3.Enabled = False
-            SelectionMenuItem4.Enabled = False
-            SelectionMenuItem5.Enabled = False
-            SelectionMenuItem6.Enabled = False
-            SelectionMenuItem7.Enabled = False
-            SelectionMenuItem8.Enabled = False
+            CutToolStripMenuItem.Enabled = False
+            CopyToolStripMenuItem.Enabled = False
+            DeleteToolStripMenuItem.Enabled = False
+            DeleteToolStripMenuItem1.Enabled = False
+            CommentLinesToolStripMenuItem.Enabled = False
+            DuplicateLinesToolStripMenuItem.Enabled = False
+            CutToolStripMenuItem2.Enabled = False
+            CopyToolStripMenuItem2.Enabled = False
         ElseIf CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).SelectionLength > 0 Then
-            SelectionMenuItem1.Enabled = True
-            SelectionMenuItem2.Enabled = True
-            SelectionMenuItem3.Enabled = True
-            SelectionMenuItem4.Enabled = True
-            SelectionMenuItem5.Enabled = True
-            SelectionMenuItem6.Enabled = True
-            SelectionMenuItem7.Enabled = True
-            SelectionMenuItem8.Enabled = True
+            CutToolStripMenuItem.Enabled = True
+            CopyToolStripMenuItem.Enabled = True
+            DeleteToolStripMenuItem.Enabled = True
+            DeleteToolStripMenuItem1.Enabled = True
+            CommentLinesToolStripMenuItem.Enabled = True
+            DuplicateLinesToolStripMenuItem.Enabled = True
+            CutToolStripMenuItem2.Enabled = True
+            CopyToolStripMenuItem2.Enabled = True
         Else
-            SelectionMenuItem1.Enabled = False
-            SelectionMenuItem2.Enabled = False
-            SelectionMenuItem3.Enabled = False
-            SelectionMenuItem4.Enabled = False
-            SelectionMenuItem5.Enabled = False
-            SelectionMenuItem6.Enabled = False
-            SelectionMenuItem7.Enabled = False
-            SelectionMenuItem8.Enabled = False
+            CutToolStripMenuItem.Enabled = False
+            CopyToolStripMenuItem.Enabled = False
+            DeleteToolStripMenuItem.Enabled = False
+            DeleteToolStripMenuItem1.Enabled = False
+            CommentLinesToolStripMenuItem.Enabled = False
+            DuplicateLinesToolStripMenuItem.Enabled = False
+            CutToolStripMenuItem2.Enabled = False
+            CopyToolStripMenuItem2.Enabled = False
         End If
         If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
             SelectAllToolStripMenuItem1.Enabled = False
@@ -460,11 +460,11 @@ Partial Public Class LangWrite
         End If
     End Sub
 
-    Private Sub CutText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectionMenuItem1.Click, Cut2Tool1.Click, SelectionMenuItem7.Click
+    Private Sub CutText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click, CutToolStripMenuItem1.Click, CutToolStripMenuItem2.Click
         CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Cut()
     End Sub
 
-    Private Sub CopyText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectionMenuItem2.Click, Copy2Tool1.Click, SelectionMenuItem8.Click
+    Private Sub CopyText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click, CopyToolStripMenuItem1.Click, CopyToolStripMenuItem2.Click
         CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Copy()
     End Sub
 

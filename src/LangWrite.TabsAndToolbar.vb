@@ -22,21 +22,21 @@ Partial Public Class LangWrite
                 Me.Close()
         End Select
     End Sub
-    Private Sub LClecturetoolstripmenuitem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles Readerbtn1.Click
+    Private Sub ReadOnlyToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ReadOnlyToolStripButton.Click
         ' Read-only is set only on the selected tab's editor; other tabs keep their own setting.
-        ' EditorYo1 mirrors the state.
-        If Readerbtn1.Checked Then
+        ' ReadOnlyToolStripMenuItem2 mirrors the state.
+        If ReadOnlyToolStripButton.Checked Then
             ' Every tab page must hold its editor as Controls(0); another first control makes this
             ' cast throw InvalidCastException.
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).ReadOnly = True
-            EditorYo1.Checked = True
+            ReadOnlyToolStripMenuItem2.Checked = True
         Else
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).ReadOnly = False
-            EditorYo1.Checked = False
+            ReadOnlyToolStripMenuItem2.Checked = False
         End If
     End Sub
-    Private Sub EditorYo1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles EditorYo1.Click
-        Readerbtn1.PerformClick()
+    Private Sub ReadOnlyToolStripMenuItem2_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ReadOnlyToolStripMenuItem2.Click
+        ReadOnlyToolStripButton.PerformClick()
     End Sub
     Private Sub AllowWordWrap_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles WordWrapToolStripMenuItem1.Click
         ' Word wrap applies only to the selected tab's editor.
@@ -93,13 +93,13 @@ Partial Public Class LangWrite
             wwTabN = wwTabN - 1
         End If
     End Sub
-    Private Sub PasteToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PasteToolStripButton.Click
-        ' Forwards to Cut2Tool1's click handler.
-        Cut2Tool1.PerformClick()
+    Private Sub CutToolStripButton2_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CutToolStripButton2.Click
+        ' Forwards to CutToolStripMenuItem1's click handler.
+        CutToolStripMenuItem1.PerformClick()
     End Sub
-    Private Sub AToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles AToolStripButton.Click
-        ' Forwards to Copy2Tool1's click handler.
-        Copy2Tool1.PerformClick()
+    Private Sub CopyToolStripButton2_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CopyToolStripButton2.Click
+        ' Forwards to CopyToolStripMenuItem1's click handler.
+        CopyToolStripMenuItem1.PerformClick()
     End Sub
     Public Sub startdebug()
         HTMDebug.Show()
@@ -123,13 +123,13 @@ Partial Public Class LangWrite
         Timer1.Enabled = False
         startdebug()
     End Sub
-    Private Sub CutToolGlobalStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CutToolGlobalStripButton.Click
+    Private Sub CutToolStripButton1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CutToolStripButton1.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
     End Sub
-    Private Sub CopyToolGlobalStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CopyToolGlobalStripButton.Click
+    Private Sub CopyToolStripButton1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CopyToolStripButton1.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Copy()
     End Sub
-    Private Sub PasteGlobalToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PasteGlobalToolStripButton.Click
+    Private Sub PasteToolStripButton1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PasteToolStripButton1.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Paste()
     End Sub
     Private Sub DeleteToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DeleteToolStripButton.Click
@@ -284,16 +284,16 @@ Partial Public Class LangWrite
     Private Sub UndoToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles UndoToolStripButton.Click, UndoToolStripMenuItem.Click, UndoToolStripMenuItem1.Click, UndoToolStripMenuItem2.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Undo()
     End Sub
-    Private Sub cutsab_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles cutsab.Click
+    Private Sub CutToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CutToolStripButton.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
     End Sub
     Private Sub CopyToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CopyToolStripButton.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Copy()
     End Sub
-    Private Sub PasteToolStripButto_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PasteToolStripButto.Click
+    Private Sub PasteToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PasteToolStripButton.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Paste()
     End Sub
-    Private Sub DeleteToolStripButton_Click2(ByVal e As System.Object, ByVal l As System.EventArgs) Handles SelectionMenuItem3.Click, SelectionMenuItem4.Click
+    Private Sub DeleteToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DeleteToolStripMenuItem.Click, DeleteToolStripMenuItem1.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectedText = ""
     End Sub
     Private Sub DoublespaceToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DoublespaceToolStripMenuItem.Click
@@ -387,7 +387,7 @@ Partial Public Class LangWrite
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
         End If
     End Sub
-    Private Sub DuplicateLineToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DuplicateLineToolStripButton.Click, SelectionMenuItem6.Click
+    Private Sub DuplicateLineToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DuplicateLineToolStripButton.Click, DuplicateLinesToolStripMenuItem.Click
         ' Same duplicate-below pattern as the mode handler, but with no prefix and no auto-undo
         ' grouping.
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
@@ -397,11 +397,11 @@ Partial Public Class LangWrite
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection7)
     End Sub
-    Private Sub DeleteAclipboardToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DeleteAclipboardToolStripButton.Click
+    Private Sub ClearClipboardToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ClearClipboardToolStripButton.Click
         ' This clears the system clipboard, which other applications share.
         Clipboard.Clear()
     End Sub
-    Private Sub PasteToolStripButton_Click2(ByVal e As System.Object, ByVal l As System.EventArgs) Handles SelectionMenuItem5.Click
+    Private Sub CommentLinesToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CommentLinesToolStripMenuItem.Click
         ' In this mode a message is shown instead of a prefix; in the other modes the prefix goes
         ' on each line of the current selection.
         If DoublespaceToolStripMenuItem.Checked Then
@@ -430,7 +430,7 @@ Partial Public Class LangWrite
         End If
 
     End Sub
-    Private Sub RepeatToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles RepeatToolStripButton.Click, RedoToolStripMenuItem.Click, RedoToolStripMenuItem1.Click, RedoToolStripMenuItem2.Click
+    Private Sub RedoToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles RedoToolStripButton.Click, RedoToolStripMenuItem.Click, RedoToolStripMenuItem1.Click, RedoToolStripMenuItem2.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Redo()
     End Sub
     Private Sub GotolanguetoolGbutton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles GotolanguetoolGbutton.Click

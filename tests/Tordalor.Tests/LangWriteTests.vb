@@ -180,27 +180,27 @@ Public Class LangWriteTests
     <Fact>
     Public Sub EditingCommandsAndClipboard()
         Dim s = Sheet("abc def", 0, 3)
-        f.cutsab.PerformClick()
+        f.CutToolStripButton.PerformClick()
         Assert.Equal(" def", s.Text)
         Assert.Equal("abc", Clipboard.GetText())
         s.Select(0, 0)
-        f.PasteToolStripButto.PerformClick()
+        f.PasteToolStripButton.PerformClick()
         Assert.Equal("abc def", s.Text)
         s.Select(4, 3)
-        f.AToolStripButton.PerformClick() ' copies through Copy2Tool1
+        f.CopyToolStripButton2.PerformClick() ' copies through CopyToolStripMenuItem1
         Assert.Equal("def", Clipboard.GetText())
         f.DeleteToolStripButton.PerformClick()
         Assert.Equal("abc ", s.Text)
         f.UndoToolStripButton.PerformClick()
         Assert.Equal("abc def", s.Text)
-        f.RepeatToolStripButton.PerformClick()
+        f.RedoToolStripButton.PerformClick()
         Assert.Equal("abc ", s.Text)
         f.selectAllToolStripButton.PerformClick()
         Assert.Equal(4, s.SelectionLength)
-        f.PasteToolStripButton.PerformClick() ' cuts through Cut2Tool1
+        f.CutToolStripButton2.PerformClick() ' cuts through CutToolStripMenuItem1
         Assert.Equal("", s.Text)
         f.RefreshToolStripButton.PerformClick()
-        f.DeleteAclipboardToolStripButton.PerformClick()
+        f.ClearClipboardToolStripButton.PerformClick()
         Assert.False(Clipboard.ContainsText())
     End Sub
 
@@ -210,9 +210,9 @@ Public Class LangWriteTests
         f.ReadOnlyToolStripMenuItem.Checked = False
         f.ReadOnlyToolStripMenuItem.PerformClick()
         Assert.True(s.ReadOnly And f.ReadOnlyToolStripMenuItem1.Checked)
-        f.Readerbtn1.Checked = True
-        f.Readerbtn1.PerformClick()
-        Assert.False(s.ReadOnly Or f.EditorYo1.Checked)
+        f.ReadOnlyToolStripButton.Checked = True
+        f.ReadOnlyToolStripButton.PerformClick()
+        Assert.False(s.ReadOnly Or f.ReadOnlyToolStripMenuItem2.Checked)
         f.WordWrapToolStripMenuItem1.Checked = False
         f.WordWrapToolStripMenuItem1.PerformClick()
         Assert.True(s.WordWrap)
@@ -224,14 +224,14 @@ Public Class LangWriteTests
         f.HTMLToolStripMenuItem.Checked = True
         f.EditMenu.ShowDropDown()
         f.EditMenu.HideDropDown()
-        Assert.True(f.PreviewToolStripMenuItem1.Enabled And f.SelectionMenuItem8.Enabled And f.PasteToolStripMenuItem1.Enabled)
+        Assert.True(f.PreviewToolStripMenuItem1.Enabled And f.CopyToolStripMenuItem2.Enabled And f.PasteToolStripMenuItem1.Enabled)
         Assert.True(f.WordWrapToolStripMenuItem1.Checked And Not f.ReadOnlyToolStripMenuItem.Checked)
         s.Select(0, 0)
         Clipboard.Clear()
         f.HTMLToolStripMenuItem.Checked = False
         f.EditorContextMenu.Show(f, 0, 0)
         f.EditorContextMenu.Close()
-        Assert.False(f.PreviewToolStripMenuItem.Enabled Or f.SelectionMenuItem1.Enabled Or f.PasteToolStripMenuItem3.Enabled)
+        Assert.False(f.PreviewToolStripMenuItem.Enabled Or f.CutToolStripMenuItem.Enabled Or f.PasteToolStripMenuItem3.Enabled)
 
         Raise(f.OpenToolStripMenuItem, "OnMouseEnter")
         Assert.Equal(Drawing.Color.Black, f.PrintToolStripMenuItem.ForeColor)
@@ -247,9 +247,9 @@ Public Class LangWriteTests
         f.ReadOnlyToolStripMenuItem.Checked = False
         f.ReadOnlyToolStripMenuItem1.PerformClick()
         Assert.True(s.ReadOnly And f.ReadOnlyToolStripMenuItem1.Checked)
-        f.Readerbtn1.Checked = True
-        f.EditorYo1.PerformClick()
-        Assert.False(s.ReadOnly Or f.EditorYo1.Checked)
+        f.ReadOnlyToolStripButton.Checked = True
+        f.ReadOnlyToolStripMenuItem2.PerformClick()
+        Assert.False(s.ReadOnly Or f.ReadOnlyToolStripMenuItem2.Checked)
     End Sub
 
     <Fact>
@@ -299,7 +299,7 @@ Public Class LangWriteTests
         Dim s = Sheet("a" & vbLf & "b", 0, 3)
         f.NewhtmlToolStripMenuItm.PerformClick()
         f.EditorContextMenu.Show(f, 0, 0)
-        f.SelectionMenuItem5.PerformClick()
+        f.CommentLinesToolStripMenuItem.PerformClick()
         f.EditorContextMenu.Close()
         Assert.Equal("es730a" & vbLf & "es730b", s.Text)
         s = Sheet("a" & vbLf & "b", 0, 1)
