@@ -59,12 +59,12 @@ Partial Class LangWrite
         Me.LuaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ModeMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.DoublespaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.NewhtmlToolStripMenuItm = New System.Windows.Forms.ToolStripMenuItem
-        Me.DebugoutToolstripmenuitem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewHtmlToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DebugOutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SpaceOTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SpeedhtmToolGStripMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpeedHtmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OtherModeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.FiveToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.FiveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolsMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.PreviewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolsSeparator1 = New System.Windows.Forms.ToolStripSeparator
@@ -77,11 +77,11 @@ Partial Class LangWrite
         Me.toggleMacroRecordingMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.executeMacroMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.assignMacroToHotkeyMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.OpenTabsmyMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.WindowMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.NewWindowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.RecenttoolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.WindowSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.HelpMenu = New System.Windows.Forms.ToolStripMenuItem
-        Me.ModeSable = New System.Windows.Forms.ToolStripMenuItem
+        Me.ShortcutsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
         Me.NewTabToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.SaveAsToolStripButton = New System.Windows.Forms.ToolStripButton
@@ -119,8 +119,8 @@ Partial Class LangWrite
         Me.ToolBarSeparator5 = New System.Windows.Forms.ToolStripSeparator
         Me.PhpToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.TableToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.GotolanguetoolGbutton = New System.Windows.Forms.ToolStripButton
-        Me.GotohtmlandsaveToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.PreviewToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.SaveAndPreviewToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.EditorContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.OpenToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextSeparator1 = New System.Windows.Forms.ToolStripSeparator
@@ -156,7 +156,7 @@ Partial Class LangWrite
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.EditMenu, Me.LanguageMenu, Me.ModeMenu, Me.ToolsMenu, Me.OpenTabsmyMenuItem, Me.HelpMenu})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.EditMenu, Me.LanguageMenu, Me.ModeMenu, Me.ToolsMenu, Me.WindowMenu, Me.HelpMenu})
         Me.MenuStrip1.Name = "MenuStrip1"
         '
         'ToolStrip1
@@ -166,7 +166,7 @@ Partial Class LangWrite
         '
         'ToolStrip2
         '
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolStripButton1, Me.CopyToolStripButton1, Me.PasteToolStripButton1, Me.CutToolStripButton2, Me.CopyToolStripButton2, Me.ToolBarSeparator4, Me.DuplicateLineToolStripButton, Me.BookmarkToolStripButton, Me.ToolBarSeparator5, Me.PhpToolStripButton, Me.TableToolStripButton, Me.GotolanguetoolGbutton, Me.GotohtmlandsaveToolStripButton})
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolStripButton1, Me.CopyToolStripButton1, Me.PasteToolStripButton1, Me.CutToolStripButton2, Me.CopyToolStripButton2, Me.ToolBarSeparator4, Me.DuplicateLineToolStripButton, Me.BookmarkToolStripButton, Me.ToolBarSeparator5, Me.PhpToolStripButton, Me.TableToolStripButton, Me.PreviewToolStripButton, Me.SaveAndPreviewToolStripButton})
         Me.ToolStrip2.Name = "ToolStrip2"
         '
         'EditorContextMenu
@@ -365,17 +365,17 @@ Partial Class LangWrite
         Me.DoublespaceToolStripMenuItem.Name = "DoublespaceToolStripMenuItem"
         Me.DoublespaceToolStripMenuItem.Text = "Double space"
         '
-        'NewhtmlToolStripMenuItm
+        'NewHtmlToolStripMenuItem
         '
-        Me.NewhtmlToolStripMenuItm.CheckOnClick = True
-        Me.NewhtmlToolStripMenuItm.Name = "NewhtmlToolStripMenuItm"
-        Me.NewhtmlToolStripMenuItm.Text = "New html"
+        Me.NewHtmlToolStripMenuItem.CheckOnClick = True
+        Me.NewHtmlToolStripMenuItem.Name = "NewHtmlToolStripMenuItem"
+        Me.NewHtmlToolStripMenuItem.Text = "New html"
         '
-        'DebugoutToolstripmenuitem
+        'DebugOutToolStripMenuItem
         '
-        Me.DebugoutToolstripmenuitem.CheckOnClick = True
-        Me.DebugoutToolstripmenuitem.Name = "DebugoutToolstripmenuitem"
-        Me.DebugoutToolstripmenuitem.Text = "Debug out"
+        Me.DebugOutToolStripMenuItem.CheckOnClick = True
+        Me.DebugOutToolStripMenuItem.Name = "DebugOutToolStripMenuItem"
+        Me.DebugOutToolStripMenuItem.Text = "Debug out"
         '
         'SpaceOTToolStripMenuItem
         '
@@ -383,11 +383,11 @@ Partial Class LangWrite
         Me.SpaceOTToolStripMenuItem.Name = "SpaceOTToolStripMenuItem"
         Me.SpaceOTToolStripMenuItem.Text = "Space OT"
         '
-        'SpeedhtmToolGStripMenu
+        'SpeedHtmToolStripMenuItem
         '
-        Me.SpeedhtmToolGStripMenu.CheckOnClick = True
-        Me.SpeedhtmToolGStripMenu.Name = "SpeedhtmToolGStripMenu"
-        Me.SpeedhtmToolGStripMenu.Text = "Speed htm"
+        Me.SpeedHtmToolStripMenuItem.CheckOnClick = True
+        Me.SpeedHtmToolStripMenuItem.Name = "SpeedHtmToolStripMenuItem"
+        Me.SpeedHtmToolStripMenuItem.Text = "Speed htm"
         '
         'OtherModeToolStripMenuItem
         '
@@ -395,15 +395,15 @@ Partial Class LangWrite
         Me.OtherModeToolStripMenuItem.Name = "OtherModeToolStripMenuItem"
         Me.OtherModeToolStripMenuItem.Text = "Other mode"
         '
-        'FiveToolStripMenuItem1
+        'FiveToolStripMenuItem
         '
-        Me.FiveToolStripMenuItem1.CheckOnClick = True
-        Me.FiveToolStripMenuItem1.Name = "FiveToolStripMenuItem1"
-        Me.FiveToolStripMenuItem1.Text = "Five"
+        Me.FiveToolStripMenuItem.CheckOnClick = True
+        Me.FiveToolStripMenuItem.Name = "FiveToolStripMenuItem"
+        Me.FiveToolStripMenuItem.Text = "Five"
         '
         'ModeMenu
         '
-        Me.ModeMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DoublespaceToolStripMenuItem, Me.NewhtmlToolStripMenuItm, Me.DebugoutToolstripmenuitem, Me.SpaceOTToolStripMenuItem, Me.SpeedhtmToolGStripMenu, Me.OtherModeToolStripMenuItem, Me.FiveToolStripMenuItem1})
+        Me.ModeMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DoublespaceToolStripMenuItem, Me.NewHtmlToolStripMenuItem, Me.DebugOutToolStripMenuItem, Me.SpaceOTToolStripMenuItem, Me.SpeedHtmToolStripMenuItem, Me.OtherModeToolStripMenuItem, Me.FiveToolStripMenuItem})
         Me.ModeMenu.Name = "ModeMenu"
         Me.ModeMenu.Text = "&Mode"
         '
@@ -470,24 +470,24 @@ Partial Class LangWrite
         Me.NewWindowToolStripMenuItem.Name = "NewWindowToolStripMenuItem"
         Me.NewWindowToolStripMenuItem.Text = "&New window"
         '
-        'RecenttoolStripSeparator3
+        'WindowSeparator1
         '
-        Me.RecenttoolStripSeparator3.Name = "RecenttoolStripSeparator3"
+        Me.WindowSeparator1.Name = "WindowSeparator1"
         '
-        'OpenTabsmyMenuItem
+        'WindowMenu
         '
-        Me.OpenTabsmyMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewWindowToolStripMenuItem, Me.RecenttoolStripSeparator3})
-        Me.OpenTabsmyMenuItem.Name = "OpenTabsmyMenuItem"
-        Me.OpenTabsmyMenuItem.Text = "&Window"
+        Me.WindowMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewWindowToolStripMenuItem, Me.WindowSeparator1})
+        Me.WindowMenu.Name = "WindowMenu"
+        Me.WindowMenu.Text = "&Window"
         '
-        'ModeSable
+        'ShortcutsToolStripMenuItem
         '
-        Me.ModeSable.Name = "ModeSable"
-        Me.ModeSable.Text = "&Shortcuts"
+        Me.ShortcutsToolStripMenuItem.Name = "ShortcutsToolStripMenuItem"
+        Me.ShortcutsToolStripMenuItem.Text = "&Shortcuts"
         '
         'HelpMenu
         '
-        Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ModeSable})
+        Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShortcutsToolStripMenuItem})
         Me.HelpMenu.Name = "HelpMenu"
         Me.HelpMenu.Text = "&Help"
         '
@@ -663,15 +663,15 @@ Partial Class LangWrite
         Me.TableToolStripButton.Name = "TableToolStripButton"
         Me.TableToolStripButton.Text = "Table"
         '
-        'GotolanguetoolGbutton
+        'PreviewToolStripButton
         '
-        Me.GotolanguetoolGbutton.Name = "GotolanguetoolGbutton"
-        Me.GotolanguetoolGbutton.Text = "Preview"
+        Me.PreviewToolStripButton.Name = "PreviewToolStripButton"
+        Me.PreviewToolStripButton.Text = "Preview"
         '
-        'GotohtmlandsaveToolStripButton
+        'SaveAndPreviewToolStripButton
         '
-        Me.GotohtmlandsaveToolStripButton.Name = "GotohtmlandsaveToolStripButton"
-        Me.GotohtmlandsaveToolStripButton.Text = "Save and preview"
+        Me.SaveAndPreviewToolStripButton.Name = "SaveAndPreviewToolStripButton"
+        Me.SaveAndPreviewToolStripButton.Text = "Save and preview"
         '
         'OpenToolStripMenuItem1
         '
@@ -878,12 +878,12 @@ Partial Class LangWrite
     Friend WithEvents LuaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ModeMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DoublespaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NewhtmlToolStripMenuItm As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DebugoutToolstripmenuitem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewHtmlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DebugOutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SpaceOTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SpeedhtmToolGStripMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpeedHtmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OtherModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FiveToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FiveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolsMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreviewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolsSeparator1 As System.Windows.Forms.ToolStripSeparator
@@ -896,11 +896,11 @@ Partial Class LangWrite
     Friend WithEvents toggleMacroRecordingMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents executeMacroMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents assignMacroToHotkeyMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OpenTabsmyMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewWindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RecenttoolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents WindowSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ModeSable As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShortcutsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents NewTabToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SaveAsToolStripButton As System.Windows.Forms.ToolStripButton
@@ -938,8 +938,8 @@ Partial Class LangWrite
     Friend WithEvents ToolBarSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PhpToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents TableToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents GotolanguetoolGbutton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents GotohtmlandsaveToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PreviewToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveAndPreviewToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EditorContextMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents OpenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextSeparator1 As System.Windows.Forms.ToolStripSeparator

@@ -101,7 +101,7 @@ Partial Public Class LangWrite
         ' Forwards to CopyToolStripMenuItem1's click handler.
         CopyToolStripMenuItem1.PerformClick()
     End Sub
-    Public Sub startdebug()
+    Public Sub ShowPreview()
         HTMDebug.Show()
         WindowState = FormWindowState.Normal
         ' Application.StartupPath is absolute, so fileName is already rooted and Path.Combine
@@ -115,13 +115,13 @@ Partial Public Class LangWrite
         writer.Close()
         HTMDebug.WebBrowser1.Navigate(pathName)
     End Sub
-    Private Sub TImerabd1_Tick(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PreviewToolStripMenuItem.Click, PreviewToolStripMenuItem1.Click
+    Private Sub PreviewToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PreviewToolStripMenuItem.Click, PreviewToolStripMenuItem1.Click
         Timer1.Start()
     End Sub
-    Private Sub StopTimerz2_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(ByVal e As System.Object, ByVal l As System.EventArgs) Handles Timer1.Tick
         ' The timer is stopped first so it does not trigger another preview.
         Timer1.Enabled = False
-        startdebug()
+        ShowPreview()
     End Sub
     Private Sub CutToolStripButton1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CutToolStripButton1.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
@@ -153,13 +153,13 @@ Partial Public Class LangWrite
             ' The mode items work as a radio group: every other mode is unchecked so that later
             ' handlers, which take the first checked mode, pick this one.
             DoublespaceToolStripMenuItem.Checked = False
-            NewhtmlToolStripMenuItm.Checked = False
-            DebugoutToolstripmenuitem.Checked = False
+            NewHtmlToolStripMenuItem.Checked = False
+            DebugOutToolStripMenuItem.Checked = False
             SpaceOTToolStripMenuItem.Checked = False
-            SpeedhtmToolGStripMenu.Checked = False
+            SpeedHtmToolStripMenuItem.Checked = False
             OtherModeToolStripMenuItem.Checked = False
-            FiveToolStripMenuItem1.Checked = True
-            If FiveToolStripMenuItem1.Checked Then
+            FiveToolStripMenuItem.Checked = True
+            If FiveToolStripMenuItem.Checked Then
                 DirectCast(EditorTabs.SelectedTab.Controls(0), _
                 FastColoredTextBoxNS.FastColoredTextBox).Language = FastColoredTextBoxNS.Language.PHP
                 DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Text = JSMessages.EqualsHtml
@@ -172,17 +172,17 @@ Partial Public Class LangWrite
             answ = MessageBox.Show(JSMessages.registercode, JSMessages.ChangeCode, _
             MessageBoxButtons.OKCancel, MessageBoxIcon.Warning)
             If answ = DialogResult.Cancel Then
-                FiveToolStripMenuItem1.Checked = False
+                FiveToolStripMenuItem.Checked = False
                 Exit Sub
             ElseIf answ = DialogResult.OK Then
                 DoublespaceToolStripMenuItem.Checked = False
-                NewhtmlToolStripMenuItm.Checked = False
-                DebugoutToolstripmenuitem.Checked = False
+                NewHtmlToolStripMenuItem.Checked = False
+                DebugOutToolStripMenuItem.Checked = False
                 SpaceOTToolStripMenuItem.Checked = False
-                SpeedhtmToolGStripMenu.Checked = False
+                SpeedHtmToolStripMenuItem.Checked = False
                 OtherModeToolStripMenuItem.Checked = False
-                FiveToolStripMenuItem1.Checked = True
-                If FiveToolStripMenuItem1.Checked Then
+                FiveToolStripMenuItem.Checked = True
+                If FiveToolStripMenuItem.Checked Then
                     DirectCast(EditorTabs.SelectedTab.Controls(0), _
                     FastColoredTextBoxNS.FastColoredTextBox).Language = FastColoredTextBoxNS.Language.PHP
                     ' The confirmed switch loads a different template from the empty-editor path.
@@ -192,7 +192,7 @@ Partial Public Class LangWrite
         End If
 
     End Sub
-    Private Sub ModeSable_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ModeSable.Click
+    Private Sub ShortcutsToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ShortcutsToolStripMenuItem.Click
         SES.Show()
     End Sub
     Private Sub CloseAllButThisToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllButThisToolStripMenuItem.Click
@@ -240,16 +240,16 @@ Partial Public Class LangWrite
     Public Sub UpdateWindowList()
         Dim form As TabPage
         windowList = New Collection
-        Dim counter As Integer = OpenTabsmyMenuItem.DropDownItems.Count
+        Dim counter As Integer = WindowMenu.DropDownItems.Count
         ' Items at indexes 0 and 1 are fixed entries and are kept; everything from index 2 on is
         ' rebuilt. Removal runs backward so indexes stay valid.
         For i As Integer = counter - 1 To 2 Step -1
-            OpenTabsmyMenuItem.DropDownItems.RemoveAt(i)
+            WindowMenu.DropDownItems.RemoveAt(i)
         Next
         If EditorTabs.TabPages.Count = 0 Then
-            RecenttoolStripSeparator3.Visible = False
+            WindowSeparator1.Visible = False
         Else
-            RecenttoolStripSeparator3.Visible = True
+            WindowSeparator1.Visible = True
             For Each form In EditorTabs.TabPages
                 windowList.Add(form)
             Next
@@ -265,7 +265,7 @@ Partial Public Class LangWrite
                 ' The check mark shows which tab is selected.
                 item.Checked = observarClass Is EditorTabs.SelectedTab
                 AddHandler item.Click, AddressOf WindowMenuItem_Click
-                OpenTabsmyMenuItem.DropDownItems.Add(item)
+                WindowMenu.DropDownItems.Add(item)
             Next
         End If
     End Sub
@@ -276,7 +276,7 @@ Partial Public Class LangWrite
         ' The list is rebuilt so the check mark moves to the newly selected tab.
         UpdateWindowList()
     End Sub
-    Private Sub OpenTabsmyMenuItem_DropDownOpened(ByVal e As System.Object, ByVal l As System.EventArgs) Handles OpenTabsmyMenuItem.DropDownOpened
+    Private Sub WindowMenu_DropDownOpened(ByVal e As System.Object, ByVal l As System.EventArgs) Handles WindowMenu.DropDownOpened
         ' The list is refreshed on every open, so it reflects tabs added or closed since the last
         ' time.
         UpdateWindowList()
@@ -315,7 +315,7 @@ Partial Public Class LangWrite
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection1)
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
-        ElseIf NewhtmlToolStripMenuItm.Checked Then
+        ElseIf NewHtmlToolStripMenuItem.Checked Then
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
             Dim selection2 As String
@@ -326,7 +326,7 @@ Partial Public Class LangWrite
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection2)
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
-        ElseIf DebugoutToolstripmenuitem.Checked Then
+        ElseIf DebugOutToolStripMenuItem.Checked Then
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
             Dim selection3 As String
@@ -352,7 +352,7 @@ Partial Public Class LangWrite
             ' the end of the document rather than after the copy.
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).AppendText _
             (JSMessages.es724)
-        ElseIf FiveToolStripMenuItem1.Checked Then
+        ElseIf FiveToolStripMenuItem.Checked Then
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
             Dim selection5 As String
@@ -374,7 +374,7 @@ Partial Public Class LangWrite
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection6)
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
-        ElseIf SpeedhtmToolGStripMenu.Checked Then
+        ElseIf SpeedHtmToolStripMenuItem.Checked Then
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).BeginAutoUndo()
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
             Dim selection7 As String
@@ -406,10 +406,10 @@ Partial Public Class LangWrite
         ' on each line of the current selection.
         If DoublespaceToolStripMenuItem.Checked Then
             MsgBox(JSMessages.htmepdebug)
-        ElseIf NewhtmlToolStripMenuItm.Checked Then
+        ElseIf NewHtmlToolStripMenuItem.Checked Then
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es730)
-        ElseIf DebugoutToolstripmenuitem.Checked Then
+        ElseIf DebugOutToolStripMenuItem.Checked Then
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es731)
         ElseIf SpaceOTToolStripMenuItem.Checked Then
@@ -418,13 +418,13 @@ Partial Public Class LangWrite
             ' Appended at the end of the document, not after the selection.
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).AppendText _
             (JSMessages.es733)
-        ElseIf FiveToolStripMenuItem1.Checked Then
+        ElseIf FiveToolStripMenuItem.Checked Then
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es734)
         ElseIf OtherModeToolStripMenuItem.Checked Then
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es735)
-        ElseIf SpeedhtmToolGStripMenu.Checked Then
+        ElseIf SpeedHtmToolStripMenuItem.Checked Then
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertLinePrefix _
             (JSMessages.es736)
         End If
@@ -433,11 +433,11 @@ Partial Public Class LangWrite
     Private Sub RedoToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles RedoToolStripButton.Click, RedoToolStripMenuItem.Click, RedoToolStripMenuItem1.Click, RedoToolStripMenuItem2.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Redo()
     End Sub
-    Private Sub GotolanguetoolGbutton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles GotolanguetoolGbutton.Click
+    Private Sub PreviewToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PreviewToolStripButton.Click
         PreviewToolStripMenuItem.PerformClick()
 
     End Sub
-    Private Sub GotohtmlandsaveToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles GotohtmlandsaveToolStripButton.Click
+    Private Sub SaveAndPreviewToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles SaveAndPreviewToolStripButton.Click
         PreviewToolStripMenuItem1.PerformClick()
 
     End Sub

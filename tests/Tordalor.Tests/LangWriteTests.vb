@@ -60,7 +60,7 @@ Public Class LangWriteTests
             f.PhpToolStripButton.PerformClick()
             Assert.Equal(Language.PHP, s.Language)
             Assert.Equal("EqualsHtml", s.Text)
-            Assert.True(f.FiveToolStripMenuItem1.Checked)
+            Assert.True(f.FiveToolStripMenuItem.Checked)
         Finally
             Dialogs.Clear()
         End Try
@@ -119,13 +119,13 @@ Public Class LangWriteTests
             f.NewTabToolStripButton.PerformClick()
             Assert.Equal(4, f.EditorTabs.TabCount)
 
-            f.OpenTabsmyMenuItem.ShowDropDown()
-            Dim list = f.OpenTabsmyMenuItem.DropDownItems
+            f.WindowMenu.ShowDropDown()
+            Dim list = f.WindowMenu.DropDownItems
             Assert.Equal(6, list.Count)
             Assert.Equal("2:2", list(3).Text)
             Assert.True(CType(list(5), ToolStripMenuItem).Checked)
             list(3).PerformClick()
-            f.OpenTabsmyMenuItem.HideDropDown()
+            f.WindowMenu.HideDropDown()
             Assert.Equal(1, f.EditorTabs.SelectedIndex)
 
             f.CloseTabToolStripMenuItem.PerformClick()
@@ -259,7 +259,7 @@ Public Class LangWriteTests
             f.HTMLToolStripMenuItem.Checked = True
             f.ToolsMenu.ShowDropDown()
             f.ToolsMenu.HideDropDown()
-            f.GotolanguetoolGbutton.PerformClick()
+            f.PreviewToolStripButton.PerformClick()
             Dim file = Application.StartupPath & "ATTdefault"
             Dim until = Date.Now.AddSeconds(3)
             While Not App.Forms.HTMDebug.Visible And Date.Now < until
@@ -272,7 +272,7 @@ Public Class LangWriteTests
             f.TableToolStripButton.PerformClick()
             Assert.True(App.Forms.HTMLTable.Visible)
             App.Forms.HTMLTable.Close()
-            f.ModeSable.PerformClick()
+            f.ShortcutsToolStripMenuItem.PerformClick()
             Assert.Equal(22, App.Forms.SES.ListView1.Items.Count)
             App.Forms.SES.Close()
             f.NotepadToolStripMenuItem.PerformClick()
@@ -297,7 +297,7 @@ Public Class LangWriteTests
             mode.Checked = False
         Next
         Dim s = Sheet("a" & vbLf & "b", 0, 3)
-        f.NewhtmlToolStripMenuItm.PerformClick()
+        f.NewHtmlToolStripMenuItem.PerformClick()
         f.EditorContextMenu.Show(f, 0, 0)
         f.CommentLinesToolStripMenuItem.PerformClick()
         f.EditorContextMenu.Close()
