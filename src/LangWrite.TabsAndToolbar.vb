@@ -10,10 +10,10 @@ Partial Public Class LangWrite
     ''' </summary>
     Dim fastTabs As New ArrayList
     Dim wwTabN As Integer
-    Private Sub NotepadToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles NotepadToolStripMenuItem.Click
+    Private Sub NotepadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotepadToolStripMenuItem.Click
         Notepad.Show()
     End Sub
-    Private Sub ExitToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         ' Choosing No closes nothing.
         Select Case MsgBox(JSWriteClass.JSMessages.ExitQuestion, _
        MsgBoxStyle.YesNo, JSWriteClass.JSMessages.Quit)
@@ -22,7 +22,7 @@ Partial Public Class LangWrite
                 Me.Close()
         End Select
     End Sub
-    Private Sub ReadOnlyToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ReadOnlyToolStripButton.Click
+    Private Sub ReadOnlyToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadOnlyToolStripButton.Click
         ' Read-only is set only on the selected tab's editor; other tabs keep their own setting.
         ' ReadOnlyToolStripMenuItem2 mirrors the state.
         If ReadOnlyToolStripButton.Checked Then
@@ -35,10 +35,10 @@ Partial Public Class LangWrite
             ReadOnlyToolStripMenuItem2.Checked = False
         End If
     End Sub
-    Private Sub ReadOnlyToolStripMenuItem2_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ReadOnlyToolStripMenuItem2.Click
+    Private Sub ReadOnlyToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadOnlyToolStripMenuItem2.Click
         ReadOnlyToolStripButton.PerformClick()
     End Sub
-    Private Sub AllowWordWrap_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles WordWrapToolStripMenuItem1.Click
+    Private Sub AllowWordWrap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WordWrapToolStripMenuItem1.Click
         ' Word wrap applies only to the selected tab's editor.
         If WordWrapToolStripMenuItem1.Checked = True Then
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).WordWrap = True
@@ -49,34 +49,34 @@ Partial Public Class LangWrite
     ''' <summary>
     ''' Opens an independent editor window with its own tabs.
     ''' </summary>
-    Private Sub NewWindowToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles NewWindowToolStripMenuItem.Click
-        Dim norm As Form
-        norm = New LangWrite
-        norm.Show()
+    Private Sub NewWindowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewWindowToolStripMenuItem.Click
+        Dim window As Form
+        window = New LangWrite
+        window.Show()
     End Sub
-    Private Sub NewTabToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles NewTabToolStripMenuItem.Click
-        Dim until As New FastColoredTextBoxNS.FastColoredTextBox
-        Dim marker As New TabPage
-        marker.Controls.Add(until)
-        fastTabs.Add(until)
-        until.Dock = System.Windows.Forms.DockStyle.Fill
+    Private Sub NewTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewTabToolStripMenuItem.Click
+        Dim editor As New FastColoredTextBoxNS.FastColoredTextBox
+        Dim page As New TabPage
+        page.Controls.Add(editor)
+        fastTabs.Add(editor)
+        editor.Dock = System.Windows.Forms.DockStyle.Fill
         ' The number is the tab count before adding, plus one: with 2 tabs open the new one is
         ' numbered 3. Numbers can repeat, since closing tab 2 of 3 and adding again gives 3.
-        Dim earlier As Integer = EditorTabs.TabPages.Count + 1
-        marker.Text = JSMessages.Anew & CStr(earlier) & JSMessages.AnewString
-        EditorTabs.Controls.Add(marker)
-        EditorTabs.SelectedTab = marker
+        Dim tabNumber As Integer = EditorTabs.TabPages.Count + 1
+        page.Text = JSMessages.Anew & CStr(tabNumber) & JSMessages.AnewString
+        EditorTabs.Controls.Add(page)
+        EditorTabs.SelectedTab = page
 
-        until.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        editor.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 
-        until.PreferredLineWidth = 0
-        until.LineNumberColor = System.Drawing.Color.Gray
-        until.Language = FastColoredTextBoxNS.Language.Custom
+        editor.PreferredLineWidth = 0
+        editor.LineNumberColor = System.Drawing.Color.Gray
+        editor.Language = FastColoredTextBoxNS.Language.Custom
         ' SelectedTab was set to the new page above, so this cast reaches the editor just created.
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).CurrentLineColor _
         = System.Drawing.Color.Silver
     End Sub
-    Private Sub CloseTabToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseTabToolStripMenuItem.Click
+    Private Sub CloseTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseTabToolStripMenuItem.Click
         ' At least one tab is always kept, so the Controls(0) casts in other handlers have a tab
         ' to work on.
         If EditorTabs.TabCount = 1 Then
@@ -93,11 +93,11 @@ Partial Public Class LangWrite
             wwTabN = wwTabN - 1
         End If
     End Sub
-    Private Sub CutToolStripButton2_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CutToolStripButton2.Click
+    Private Sub CutToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripButton2.Click
         ' Forwards to CutToolStripMenuItem1's click handler.
         CutToolStripMenuItem1.PerformClick()
     End Sub
-    Private Sub CopyToolStripButton2_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CopyToolStripButton2.Click
+    Private Sub CopyToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripButton2.Click
         ' Forwards to CopyToolStripMenuItem1's click handler.
         CopyToolStripMenuItem1.PerformClick()
     End Sub
@@ -115,37 +115,37 @@ Partial Public Class LangWrite
         writer.Close()
         HTMDebug.WebBrowser1.Navigate(pathName)
     End Sub
-    Private Sub PreviewToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PreviewToolStripMenuItem.Click, PreviewToolStripMenuItem1.Click
+    Private Sub PreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviewToolStripMenuItem.Click, PreviewToolStripMenuItem1.Click
         Timer1.Start()
     End Sub
-    Private Sub Timer1_Tick(ByVal e As System.Object, ByVal l As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The timer is stopped first so it does not trigger another preview.
         Timer1.Enabled = False
         ShowPreview()
     End Sub
-    Private Sub CutToolStripButton1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CutToolStripButton1.Click
+    Private Sub CutToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripButton1.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
     End Sub
-    Private Sub CopyToolStripButton1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CopyToolStripButton1.Click
+    Private Sub CopyToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripButton1.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Copy()
     End Sub
-    Private Sub PasteToolStripButton1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PasteToolStripButton1.Click
+    Private Sub PasteToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripButton1.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Paste()
     End Sub
-    Private Sub DeleteToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DeleteToolStripButton.Click
+    Private Sub DeleteToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripButton.Click
         ' Assigning "" deletes the selection; with an empty selection the text is unchanged.
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectedText = ""
     End Sub
-    Private Sub selectAllToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles selectAllToolStripButton.Click, SelectAllToolStripMenuItem.Click, SelectAllToolStripMenuItem1.Click
+    Private Sub selectAllToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles selectAllToolStripButton.Click, SelectAllToolStripMenuItem.Click, SelectAllToolStripMenuItem1.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectAll()
     End Sub
-    Private Sub RefreshToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles RefreshToolStripButton.Click
+    Private Sub RefreshToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripButton.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Refresh()
     End Sub
-    Private Sub TableToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles TableToolStripButton.Click
+    Private Sub TableToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TableToolStripButton.Click
         HTMLTable.Show()
     End Sub
-    Private Sub PhpToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PhpToolStripButton.Click, PhpToolStripMenuItem.Click
+    Private Sub PhpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhpToolStripButton.Click, PhpToolStripMenuItem.Click
         ' VB compares strings with Nothing as if it were "", so this branch runs for an empty
         ' editor as well as an unset text.
         If DirectCast(EditorTabs.SelectedTab.Controls(0), _
@@ -192,53 +192,53 @@ Partial Public Class LangWrite
         End If
 
     End Sub
-    Private Sub ShortcutsToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ShortcutsToolStripMenuItem.Click
+    Private Sub ShortcutsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShortcutsToolStripMenuItem.Click
         SES.Show()
     End Sub
-    Private Sub CloseAllButThisToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllButThisToolStripMenuItem.Click
-        Dim yo As Integer
+    Private Sub CloseAllButThisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseAllButThisToolStripMenuItem.Click
+        Dim index As Integer
         ' Walking backward keeps the indexes of pages not yet visited valid while pages are
         ' removed; the selected tab is the one kept.
-        For yo = EditorTabs.TabPages.Count - 1 To 0 Step -1
-            If EditorTabs.TabPages(yo) Is EditorTabs.SelectedTab Then
+        For index = EditorTabs.TabPages.Count - 1 To 0 Step -1
+            If EditorTabs.TabPages(index) Is EditorTabs.SelectedTab Then
             Else
-                EditorTabs.TabPages.RemoveAt(yo)
+                EditorTabs.TabPages.RemoveAt(index)
             End If
         Next
     End Sub
-    Private Sub CloseAllButThisToolStripMenuItem1_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllButThisToolStripMenuItem1.Click
+    Private Sub CloseAllButThisToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseAllButThisToolStripMenuItem1.Click
         CloseAllButThisToolStripMenuItem.PerformClick()
     End Sub
-    Private Sub CloseAllToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CloseAllToolStripMenuItem.Click
+    Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseAllToolStripMenuItem.Click
         ' Clearing leaves no tab, so a fresh one is created right away; handlers that cast
         ' SelectedTab.Controls(0) need a tab to exist.
         EditorTabs.TabPages.Clear()
-        Dim until As New FastColoredTextBoxNS.FastColoredTextBox
-        Dim playConBarramarker As New TabPage
-        playConBarramarker.Controls.Add(until)
-        fastTabs.Add(until)
-        until.Dock = System.Windows.Forms.DockStyle.Fill
+        Dim editor As New FastColoredTextBoxNS.FastColoredTextBox
+        Dim page As New TabPage
+        page.Controls.Add(editor)
+        fastTabs.Add(editor)
+        editor.Dock = System.Windows.Forms.DockStyle.Fill
         ' Count is 0 after Clear, so this tab is always numbered 1.
-        Dim SaberMarker As Integer = EditorTabs.TabPages.Count + 1
-        playConBarramarker.Text = JSMessages.FilleName & CStr(SaberMarker) & JSMessages.FilleExt
-        EditorTabs.Controls.Add(playConBarramarker)
-        EditorTabs.SelectedTab = playConBarramarker
+        Dim tabNumber As Integer = EditorTabs.TabPages.Count + 1
+        page.Text = JSMessages.FilleName & CStr(tabNumber) & JSMessages.FilleExt
+        EditorTabs.Controls.Add(page)
+        EditorTabs.SelectedTab = page
 
-        until.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        editor.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 
-        until.PreferredLineWidth = 0
-        until.LineNumberColor = System.Drawing.Color.Gray
+        editor.PreferredLineWidth = 0
+        editor.LineNumberColor = System.Drawing.Color.Gray
         ' This handler attaches EditorContextMenu to the new editor; the other new-tab handler does not.
-        until.ContextMenuStrip = EditorContextMenu
+        editor.ContextMenuStrip = EditorContextMenu
     End Sub
-    Private Sub NewTabToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles NewTabToolStripButton.Click
+    Private Sub NewTabToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewTabToolStripButton.Click
         NewTabToolStripMenuItem1.PerformClick()
     End Sub
     ''' <summary>
     ''' Rebuilds the open-tabs submenu from the current tab pages each time it is called.
     ''' </summary>
     Public Sub UpdateWindowList()
-        Dim form As TabPage
+        Dim tab As TabPage
         windowList = New Collection
         Dim counter As Integer = WindowMenu.DropDownItems.Count
         ' Items at indexes 0 and 1 are fixed entries and are kept; everything from index 2 on is
@@ -250,53 +250,53 @@ Partial Public Class LangWrite
             WindowSeparator1.Visible = False
         Else
             WindowSeparator1.Visible = True
-            For Each form In EditorTabs.TabPages
-                windowList.Add(form)
+            For Each tab In EditorTabs.TabPages
+                windowList.Add(tab)
             Next
             Dim j As Integer
             ' Collection is 1-based, so the menu numbering starts at 1.
             For j = 1 To windowList.Count
                 Dim item As New ToolStripMenuItem
-                Dim observarClass As TabPage
-                observarClass = DirectCast(windowList.Item(j), TabPage)
-                item.Text = CStr(j) & JSMessages.DeuxPoints & observarClass.Text
+                Dim page As TabPage
+                page = DirectCast(windowList.Item(j), TabPage)
+                item.Text = CStr(j) & JSMessages.DeuxPoints & page.Text
                 ' The tab page is stored in Tag so WindowMenuItem_Click can select it.
-                item.Tag = observarClass
+                item.Tag = page
                 ' The check mark shows which tab is selected.
-                item.Checked = observarClass Is EditorTabs.SelectedTab
+                item.Checked = page Is EditorTabs.SelectedTab
                 AddHandler item.Click, AddressOf WindowMenuItem_Click
                 WindowMenu.DropDownItems.Add(item)
             Next
         End If
     End Sub
-    Private Sub WindowMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs)
-        Dim item As ToolStripItem = DirectCast(e, ToolStripItem)
-        Dim observarClass As TabPage = DirectCast(item.Tag, TabPage)
-        EditorTabs.SelectedTab = observarClass
+    Private Sub WindowMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim item As ToolStripItem = DirectCast(sender, ToolStripItem)
+        Dim page As TabPage = DirectCast(item.Tag, TabPage)
+        EditorTabs.SelectedTab = page
         ' The list is rebuilt so the check mark moves to the newly selected tab.
         UpdateWindowList()
     End Sub
-    Private Sub WindowMenu_DropDownOpened(ByVal e As System.Object, ByVal l As System.EventArgs) Handles WindowMenu.DropDownOpened
+    Private Sub WindowMenu_DropDownOpened(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowMenu.DropDownOpened
         ' The list is refreshed on every open, so it reflects tabs added or closed since the last
         ' time.
         UpdateWindowList()
     End Sub
-    Private Sub UndoToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles UndoToolStripButton.Click, UndoToolStripMenuItem.Click, UndoToolStripMenuItem1.Click, UndoToolStripMenuItem2.Click
+    Private Sub UndoToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UndoToolStripButton.Click, UndoToolStripMenuItem.Click, UndoToolStripMenuItem1.Click, UndoToolStripMenuItem2.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Undo()
     End Sub
-    Private Sub CutToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CutToolStripButton.Click
+    Private Sub CutToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripButton.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Cut()
     End Sub
-    Private Sub CopyToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CopyToolStripButton.Click
+    Private Sub CopyToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripButton.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Copy()
     End Sub
-    Private Sub PasteToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PasteToolStripButton.Click
+    Private Sub PasteToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripButton.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Paste()
     End Sub
-    Private Sub DeleteToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DeleteToolStripMenuItem.Click, DeleteToolStripMenuItem1.Click
+    Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click, DeleteToolStripMenuItem1.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).SelectedText = ""
     End Sub
-    Private Sub DoublespaceToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DoublespaceToolStripMenuItem.Click
+    Private Sub DoublespaceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoublespaceToolStripMenuItem.Click
         ' Only the first checked mode in this chain applies; if none is checked, nothing happens.
         If DoublespaceToolStripMenuItem.Checked Then
             ' Begin/EndAutoUndo group the prefix and the inserted copy into a single undo step.
@@ -387,7 +387,7 @@ Partial Public Class LangWrite
             DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).EndAutoUndo()
         End If
     End Sub
-    Private Sub DuplicateLineToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles DuplicateLineToolStripButton.Click, DuplicateLinesToolStripMenuItem.Click
+    Private Sub DuplicateLineToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DuplicateLineToolStripButton.Click, DuplicateLinesToolStripMenuItem.Click
         ' Same duplicate-below pattern as the mode handler, but with no prefix and no auto-undo
         ' grouping.
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Expand()
@@ -397,11 +397,11 @@ Partial Public Class LangWrite
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.Start = DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Selection.End
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).InsertText(selection7)
     End Sub
-    Private Sub ClearClipboardToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles ClearClipboardToolStripButton.Click
+    Private Sub ClearClipboardToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearClipboardToolStripButton.Click
         ' This clears the system clipboard, which other applications share.
         Clipboard.Clear()
     End Sub
-    Private Sub CommentLinesToolStripMenuItem_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles CommentLinesToolStripMenuItem.Click
+    Private Sub CommentLinesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommentLinesToolStripMenuItem.Click
         ' In this mode a message is shown instead of a prefix; in the other modes the prefix goes
         ' on each line of the current selection.
         If DoublespaceToolStripMenuItem.Checked Then
@@ -430,18 +430,18 @@ Partial Public Class LangWrite
         End If
 
     End Sub
-    Private Sub RedoToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles RedoToolStripButton.Click, RedoToolStripMenuItem.Click, RedoToolStripMenuItem1.Click, RedoToolStripMenuItem2.Click
+    Private Sub RedoToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedoToolStripButton.Click, RedoToolStripMenuItem.Click, RedoToolStripMenuItem1.Click, RedoToolStripMenuItem2.Click
         DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).Redo()
     End Sub
-    Private Sub PreviewToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles PreviewToolStripButton.Click
+    Private Sub PreviewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviewToolStripButton.Click
         PreviewToolStripMenuItem.PerformClick()
 
     End Sub
-    Private Sub SaveAndPreviewToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles SaveAndPreviewToolStripButton.Click
+    Private Sub SaveAndPreviewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAndPreviewToolStripButton.Click
         PreviewToolStripMenuItem1.PerformClick()
 
     End Sub
-    Private Sub BookmarkToolStripButton_Click(ByVal e As System.Object, ByVal l As System.EventArgs) Handles BookmarkToolStripButton.Click
+    Private Sub BookmarkToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BookmarkToolStripButton.Click
         ' The bookmark goes on the line where the selection starts; iLine is zero-based.
         DirectCast(EditorTabs.SelectedTab.Controls(0), _
        FastColoredTextBoxNS.FastColoredTextBox).Bookmarks.Add(DirectCast(EditorTabs.SelectedTab.Controls(0), _
