@@ -300,16 +300,14 @@ Partial Public Class LangWrite
             ' This is counted before the page is added, so with two tabs open the new one is
             ' titled "3".
             tabNumber = EditorTabs.TabPages.Count + 1
-            page.Text = "" & CStr(tabNumber) & ""
+            page.Text = CStr(tabNumber)
             EditorTabs.Controls.Add(page)
             EditorTabs.SelectedTab = page
             editor.BorderStyle = Windows.Forms.BorderStyle.Fixed3D
             editor.PreferredLineWidth = 0
             editor.LineNumberColor = Color.Gray
             editor.ContextMenuStrip = EditorContextMenu
-            ' SelectedTab was set to the new page just above, so this reaches the same editor as
-            ' the local variable.
-            CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).CurrentLineColor = Color.Silver
+            editor.CurrentLineColor = Color.Silver
         Catch ex As Exception
             MsgBox("", MsgBoxStyle.Exclamation, "")
         End Try
@@ -338,11 +336,10 @@ Partial Public Class LangWrite
     End Sub
 
     Private Sub savedf_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles savedf.FileOk
-        Dim fileName As String = savedf.FileName
         ' StreamWriter given a path replaces any existing file and writes UTF-8. An IO error here
         ' propagates out of the handler. FileOk runs only after the user confirms a name, and
         ' e.Cancel stays False, so the dialog closes once writing is done.
-        Dim writer As New StreamWriter(fileName)
+        Dim writer As New StreamWriter(savedf.FileName)
         writer.Write(CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text)
         writer.Close()
     End Sub

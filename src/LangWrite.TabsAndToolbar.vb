@@ -72,9 +72,7 @@ Partial Public Class LangWrite
         editor.PreferredLineWidth = 0
         editor.LineNumberColor = System.Drawing.Color.Gray
         editor.Language = FastColoredTextBoxNS.Language.Custom
-        ' SelectedTab was set to the new page above, so this cast reaches the editor just created.
-        DirectCast(EditorTabs.SelectedTab.Controls(0), FastColoredTextBoxNS.FastColoredTextBox).CurrentLineColor _
-        = System.Drawing.Color.Silver
+        editor.CurrentLineColor = System.Drawing.Color.Silver
     End Sub
     Private Sub CloseTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseTabToolStripMenuItem.Click
         ' At least one tab is always kept, so the Controls(0) casts in other handlers have a tab
