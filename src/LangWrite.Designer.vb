@@ -143,8 +143,8 @@ Partial Class LangWrite
         Me.CloseAllButThisToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.PasteToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.EditorTabs = New System.Windows.Forms.TabControl
-        Me.opendf = New System.Windows.Forms.OpenFileDialog
-        Me.savedf = New System.Windows.Forms.SaveFileDialog
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1.SuspendLayout()
@@ -962,8 +962,8 @@ Partial Class LangWrite
     Friend WithEvents CloseAllButThisToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditorTabs As System.Windows.Forms.TabControl
-    Friend WithEvents opendf As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents savedf As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

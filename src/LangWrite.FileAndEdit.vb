@@ -82,10 +82,10 @@ Partial Public Class LangWrite
         If CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = Nothing Then
             ' Filter entries alternate label and pattern, separated by "|". Patterns within one
             ' entry are separated by ";".
-            opendf.Filter = "(*.html,*.htm,*.php)|*.xml;*.html;*.htm;*.php|(*.lua)|*.lua|(*.psc)|*.psc|(*.py)|*.py|(*.js)|*.js|All Files|*.*"
-            If opendf.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Dim file As String = opendf.FileName
-                EditorTabs.SelectedTab.Text = opendf.SafeFileName
+            OpenFileDialog1.Filter = "(*.html,*.htm,*.php)|*.xml;*.html;*.htm;*.php|(*.lua)|*.lua|(*.psc)|*.psc|(*.py)|*.py|(*.js)|*.js|All Files|*.*"
+            If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Dim file As String = OpenFileDialog1.FileName
+                EditorTabs.SelectedTab.Text = OpenFileDialog1.SafeFileName
                 ' Matching uses EndsWith, which is case-sensitive, so "PAGE.HTML" matches no
                 ' branch. The .py and .js files the filter offers match none either. Such a file's
                 ' text is loaded as it is, and the editor keeps its language.
@@ -178,10 +178,10 @@ Partial Public Class LangWrite
             If dr = Windows.Forms.DialogResult.Cancel Then
                 Return
             ElseIf dr = Windows.Forms.DialogResult.OK Then
-                opendf.Filter = "(*.html,*.htm,*.php)|*.xml;*.html;*.htm;*.php|(*.lua)|*.lua|(*.psc)|*.psc|(*.py)|*.py|(*.js)|*.js|All Files|*.*"
-                If opendf.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    Dim file As String = opendf.FileName
-                    EditorTabs.SelectedTab.Text = opendf.SafeFileName
+                OpenFileDialog1.Filter = "(*.html,*.htm,*.php)|*.xml;*.html;*.htm;*.php|(*.lua)|*.lua|(*.psc)|*.psc|(*.py)|*.py|(*.js)|*.js|All Files|*.*"
+                If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    Dim file As String = OpenFileDialog1.FileName
+                    EditorTabs.SelectedTab.Text = OpenFileDialog1.SafeFileName
                     If file.EndsWith(".cpp") Then
                         CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Language = FastColoredTextBoxNS.Language.CSharp
                         CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text = IO.File.ReadAllText(file)
@@ -331,15 +331,15 @@ Partial Public Class LangWrite
     End Sub
 
     Private Sub ShowSaveDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
-        ' Writing happens in savedf_FileOk, so cancelling this dialog writes nothing.
-        savedf.ShowDialog()
+        ' Writing happens in SaveFileDialog1_FileOk, so cancelling this dialog writes nothing.
+        SaveFileDialog1.ShowDialog()
     End Sub
 
-    Private Sub savedf_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles savedf.FileOk
+    Private Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         ' StreamWriter given a path replaces any existing file and writes UTF-8. An IO error here
         ' propagates out of the handler. FileOk runs only after the user confirms a name, and
         ' e.Cancel stays False, so the dialog closes once writing is done.
-        Dim writer As New StreamWriter(savedf.FileName)
+        Dim writer As New StreamWriter(SaveFileDialog1.FileName)
         writer.Write(CType(EditorTabs.SelectedTab.Controls(0), FastColoredTextBox).Text)
         writer.Close()
     End Sub
@@ -486,8 +486,8 @@ Partial Public Class LangWrite
     End Sub
 
     Private Sub ShowSaveDialog2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripButton.Click
-        ' This is the same as ShowSaveDialog: the file is written only in savedf_FileOk.
-        savedf.ShowDialog()
+        ' This is the same as ShowSaveDialog: the file is written only in SaveFileDialog1_FileOk.
+        SaveFileDialog1.ShowDialog()
     End Sub
 
     Private Sub PrintCurrent2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click

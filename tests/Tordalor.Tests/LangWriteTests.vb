@@ -70,8 +70,8 @@ Public Class LangWriteTests
     Public Sub OpenPicksTheLanguageByExtensionAndSaveAsWritesTheSheet()
         Dim dir = Path.Combine(Path.GetTempPath(), "lw" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
-        f.opendf.InitialDirectory = dir ' Mono's dialogs otherwise start in the last folder any run used
-        f.savedf.InitialDirectory = dir
+        f.OpenFileDialog1.InitialDirectory = dir ' Mono's dialogs otherwise start in the last folder any run used
+        f.SaveFileDialog1.InitialDirectory = dir
         Try
             For Each name In {"a.html", "b.php", "c.lua", "d.js"}
                 File.WriteAllText(Path.Combine(dir, name), "<p>" & name)
