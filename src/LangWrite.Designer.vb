@@ -22,8 +22,8 @@ Partial Class LangWrite
         Me.components = New System.ComponentModel.Container
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.FileMenu = New System.Windows.Forms.ToolStripMenuItem
-        Me.NewDistanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DiscardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FileSeparator1 = New System.Windows.Forms.ToolStripSeparator
@@ -31,40 +31,40 @@ Partial Class LangWrite
         Me.PageSetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FileSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.CloseTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CloseAllButThisToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CloseAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.CloseAllToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.FileSeparator3 = New System.Windows.Forms.ToolStripSeparator
-        Me.BlocNotesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ExitnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NotepadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EditMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.UndoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.RedoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.EditSeparator1 = New System.Windows.Forms.ToolStripSeparator
-        Me.SelectionMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SelectionMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PasteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SelectionMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.DeleteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EditSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.SelectAllToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.EditSeparator3 = New System.Windows.Forms.ToolStripSeparator
         Me.ReadOnlyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.WordWrapToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.LanguageMenu = New System.Windows.Forms.ToolStripMenuItem
-        Me.blocnotas = New System.Windows.Forms.ToolStripMenuItem
+        Me.PlainTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CSharpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.VBToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HTMLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.PreguntaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PhpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.XMLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.lua = New System.Windows.Forms.ToolStripMenuItem
+        Me.LuaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ModeMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.DoublespaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.NewhtmlToolStripMenuItm = New System.Windows.Forms.ToolStripMenuItem
-        Me.DebugoutToolstripmenuitem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewHtmlToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DebugOutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SpaceOTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SpeedhtmToolGStripMenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpeedHtmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OtherModeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.FiveToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.FiveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolsMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.PreviewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolsSeparator1 = New System.Windows.Forms.ToolStripSeparator
@@ -77,74 +77,74 @@ Partial Class LangWrite
         Me.toggleMacroRecordingMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.executeMacroMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.assignMacroToHotkeyMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.OpenTabsmyMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.WindowMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.NewWindowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.RecenttoolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.WindowSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.HelpMenu = New System.Windows.Forms.ToolStripMenuItem
-        Me.ModeSable = New System.Windows.Forms.ToolStripMenuItem
+        Me.ShortcutsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
-        Me.NewCtoolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.NewTabToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.SaveAsToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.DiscardToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.PrintToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.ToolBarSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.UndoToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.RepeatToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.RedoToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.ToolBarSeparator2 = New System.Windows.Forms.ToolStripSeparator
-        Me.cutsab = New System.Windows.Forms.ToolStripButton
+        Me.CutToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.CopyToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.PasteToolStripButto = New System.Windows.Forms.ToolStripButton
+        Me.PasteToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.DeleteToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.selectAllToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.EditDropDownButton = New System.Windows.Forms.ToolStripDropDownButton
         Me.UndoToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.RedoToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SelectionMenuItem7 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SelectionMenuItem8 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CutToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CopyToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.PasteToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.EditorYo1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ReadOnlyToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolBarSeparator3 = New System.Windows.Forms.ToolStripSeparator
-        Me.Readerbtn1 = New System.Windows.Forms.ToolStripButton
+        Me.ReadOnlyToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.RefreshToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.DeleteAclipboardToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ClearClipboardToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.ToolStrip2 = New System.Windows.Forms.ToolStrip
-        Me.CutToolGlobalStripButton = New System.Windows.Forms.ToolStripButton
-        Me.CopyToolGlobalStripButton = New System.Windows.Forms.ToolStripButton
-        Me.PasteGlobalToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.PasteToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.AToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.CutToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.CopyToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.PasteToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.CutToolStripButton2 = New System.Windows.Forms.ToolStripButton
+        Me.CopyToolStripButton2 = New System.Windows.Forms.ToolStripButton
         Me.ToolBarSeparator4 = New System.Windows.Forms.ToolStripSeparator
         Me.DuplicateLineToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.BookmarkToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.ToolBarSeparator5 = New System.Windows.Forms.ToolStripSeparator
-        Me.HtmlToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.PhpToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.TableToolStripButton = New System.Windows.Forms.ToolStripButton
-        Me.GotolanguetoolGbutton = New System.Windows.Forms.ToolStripButton
-        Me.GotohtmlandsaveToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.PreviewToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.SaveAndPreviewToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.EditorContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.OpenToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.UndoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RedoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextSeparator2 = New System.Windows.Forms.ToolStripSeparator
-        Me.Cut2Tool1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.Copy2Tool1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CutToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CopyToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.PasteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SelectionMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.DeleteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.SelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextSeparator3 = New System.Windows.Forms.ToolStripSeparator
-        Me.SelectionMenuItem5 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SelectionMenuItem6 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CommentLinesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DuplicateLinesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextSeparator4 = New System.Windows.Forms.ToolStripSeparator
         Me.ReadOnlyToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.PreviewToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.TabsContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.NewZtoolZCsubstripZbutton = New System.Windows.Forms.ToolStripMenuItem
-        Me.CloseAllButThisToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewTabToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CloseAllButThisToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.PasteToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
-        Me.Tabz1 = New System.Windows.Forms.TabControl
-        Me.opendf = New System.Windows.Forms.OpenFileDialog
-        Me.savedf = New System.Windows.Forms.SaveFileDialog
+        Me.EditorTabs = New System.Windows.Forms.TabControl
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1.SuspendLayout()
@@ -156,38 +156,38 @@ Partial Class LangWrite
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.EditMenu, Me.LanguageMenu, Me.ModeMenu, Me.ToolsMenu, Me.OpenTabsmyMenuItem, Me.HelpMenu})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.EditMenu, Me.LanguageMenu, Me.ModeMenu, Me.ToolsMenu, Me.WindowMenu, Me.HelpMenu})
         Me.MenuStrip1.Name = "MenuStrip1"
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewCtoolStripButton, Me.SaveAsToolStripButton, Me.DiscardToolStripButton, Me.PrintToolStripButton, Me.ToolBarSeparator1, Me.UndoToolStripButton, Me.RepeatToolStripButton, Me.ToolBarSeparator2, Me.cutsab, Me.CopyToolStripButton, Me.PasteToolStripButto, Me.DeleteToolStripButton, Me.selectAllToolStripButton, Me.EditDropDownButton, Me.ToolBarSeparator3, Me.Readerbtn1, Me.RefreshToolStripButton, Me.DeleteAclipboardToolStripButton})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewTabToolStripButton, Me.SaveAsToolStripButton, Me.DiscardToolStripButton, Me.PrintToolStripButton, Me.ToolBarSeparator1, Me.UndoToolStripButton, Me.RedoToolStripButton, Me.ToolBarSeparator2, Me.CutToolStripButton, Me.CopyToolStripButton, Me.PasteToolStripButton, Me.DeleteToolStripButton, Me.selectAllToolStripButton, Me.EditDropDownButton, Me.ToolBarSeparator3, Me.ReadOnlyToolStripButton, Me.RefreshToolStripButton, Me.ClearClipboardToolStripButton})
         Me.ToolStrip1.Name = "ToolStrip1"
         '
         'ToolStrip2
         '
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolGlobalStripButton, Me.CopyToolGlobalStripButton, Me.PasteGlobalToolStripButton, Me.PasteToolStripButton, Me.AToolStripButton, Me.ToolBarSeparator4, Me.DuplicateLineToolStripButton, Me.BookmarkToolStripButton, Me.ToolBarSeparator5, Me.HtmlToolStripButton, Me.TableToolStripButton, Me.GotolanguetoolGbutton, Me.GotohtmlandsaveToolStripButton})
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolStripButton1, Me.CopyToolStripButton1, Me.PasteToolStripButton1, Me.CutToolStripButton2, Me.CopyToolStripButton2, Me.ToolBarSeparator4, Me.DuplicateLineToolStripButton, Me.BookmarkToolStripButton, Me.ToolBarSeparator5, Me.PhpToolStripButton, Me.TableToolStripButton, Me.PreviewToolStripButton, Me.SaveAndPreviewToolStripButton})
         Me.ToolStrip2.Name = "ToolStrip2"
         '
         'EditorContextMenu
         '
-        Me.EditorContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem1, Me.ContextSeparator1, Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ContextSeparator2, Me.Cut2Tool1, Me.Copy2Tool1, Me.PasteToolStripMenuItem1, Me.SelectionMenuItem4, Me.SelectAllToolStripMenuItem, Me.ContextSeparator3, Me.SelectionMenuItem5, Me.SelectionMenuItem6, Me.ContextSeparator4, Me.ReadOnlyToolStripMenuItem1, Me.PreviewToolStripMenuItem1})
+        Me.EditorContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem1, Me.ContextSeparator1, Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ContextSeparator2, Me.CutToolStripMenuItem1, Me.CopyToolStripMenuItem1, Me.PasteToolStripMenuItem1, Me.DeleteToolStripMenuItem1, Me.SelectAllToolStripMenuItem, Me.ContextSeparator3, Me.CommentLinesToolStripMenuItem, Me.DuplicateLinesToolStripMenuItem, Me.ContextSeparator4, Me.ReadOnlyToolStripMenuItem1, Me.PreviewToolStripMenuItem1})
         Me.EditorContextMenu.Name = "EditorContextMenu"
         '
         'TabsContextMenu
         '
-        Me.TabsContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewZtoolZCsubstripZbutton, Me.CloseAllButThisToolStripMenuItem, Me.PasteToolStripMenuItem3})
+        Me.TabsContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewTabToolStripMenuItem1, Me.CloseAllButThisToolStripMenuItem1, Me.PasteToolStripMenuItem3})
         Me.TabsContextMenu.Name = "TabsContextMenu"
         '
-        'NewDistanceToolStripMenuItem
+        'NewTabToolStripMenuItem
         '
-        Me.NewDistanceToolStripMenuItem.Name = "NewDistanceToolStripMenuItem"
-        Me.NewDistanceToolStripMenuItem.Text = "New &tab"
+        Me.NewTabToolStripMenuItem.Name = "NewTabToolStripMenuItem"
+        Me.NewTabToolStripMenuItem.Text = "New &tab"
         '
-        'NewToolStripMenuItem
+        'OpenToolStripMenuItem
         '
-        Me.NewToolStripMenuItem.Name = "NewToolStripMenuItem"
-        Me.NewToolStripMenuItem.Text = "&Open..."
+        Me.OpenToolStripMenuItem.Name = "OpenToolStripMenuItem"
+        Me.OpenToolStripMenuItem.Text = "&Open..."
         '
         'SaveAsToolStripMenuItem
         '
@@ -222,33 +222,33 @@ Partial Class LangWrite
         Me.CloseTabToolStripMenuItem.Name = "CloseTabToolStripMenuItem"
         Me.CloseTabToolStripMenuItem.Text = "&Close tab"
         '
+        'CloseAllButThisToolStripMenuItem
+        '
+        Me.CloseAllButThisToolStripMenuItem.Name = "CloseAllButThisToolStripMenuItem"
+        Me.CloseAllButThisToolStripMenuItem.Text = "Close all &but this"
+        '
         'CloseAllToolStripMenuItem
         '
         Me.CloseAllToolStripMenuItem.Name = "CloseAllToolStripMenuItem"
-        Me.CloseAllToolStripMenuItem.Text = "Close all &but this"
-        '
-        'CloseAllToolStripMenuItem1
-        '
-        Me.CloseAllToolStripMenuItem1.Name = "CloseAllToolStripMenuItem1"
-        Me.CloseAllToolStripMenuItem1.Text = "Close a&ll"
+        Me.CloseAllToolStripMenuItem.Text = "Close a&ll"
         '
         'FileSeparator3
         '
         Me.FileSeparator3.Name = "FileSeparator3"
         '
-        'BlocNotesToolStripMenuItem
+        'NotepadToolStripMenuItem
         '
-        Me.BlocNotesToolStripMenuItem.Name = "BlocNotesToolStripMenuItem"
-        Me.BlocNotesToolStripMenuItem.Text = "&Notepad"
+        Me.NotepadToolStripMenuItem.Name = "NotepadToolStripMenuItem"
+        Me.NotepadToolStripMenuItem.Text = "&Notepad"
         '
-        'ExitnToolStripMenuItem
+        'ExitToolStripMenuItem
         '
-        Me.ExitnToolStripMenuItem.Name = "ExitnToolStripMenuItem"
-        Me.ExitnToolStripMenuItem.Text = "E&xit"
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.Text = "E&xit"
         '
         'FileMenu
         '
-        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewDistanceToolStripMenuItem, Me.NewToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.DiscardToolStripMenuItem, Me.FileSeparator1, Me.PrintToolStripMenuItem, Me.PageSetupToolStripMenuItem, Me.FileSeparator2, Me.CloseTabToolStripMenuItem, Me.CloseAllToolStripMenuItem, Me.CloseAllToolStripMenuItem1, Me.FileSeparator3, Me.BlocNotesToolStripMenuItem, Me.ExitnToolStripMenuItem})
+        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewTabToolStripMenuItem, Me.OpenToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.DiscardToolStripMenuItem, Me.FileSeparator1, Me.PrintToolStripMenuItem, Me.PageSetupToolStripMenuItem, Me.FileSeparator2, Me.CloseTabToolStripMenuItem, Me.CloseAllButThisToolStripMenuItem, Me.CloseAllToolStripMenuItem, Me.FileSeparator3, Me.NotepadToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.FileMenu.Name = "FileMenu"
         Me.FileMenu.Text = "&File"
         '
@@ -266,25 +266,25 @@ Partial Class LangWrite
         '
         Me.EditSeparator1.Name = "EditSeparator1"
         '
-        'SelectionMenuItem1
+        'CutToolStripMenuItem
         '
-        Me.SelectionMenuItem1.Name = "SelectionMenuItem1"
-        Me.SelectionMenuItem1.Text = "Cu&t"
+        Me.CutToolStripMenuItem.Name = "CutToolStripMenuItem"
+        Me.CutToolStripMenuItem.Text = "Cu&t"
         '
-        'SelectionMenuItem2
+        'CopyToolStripMenuItem
         '
-        Me.SelectionMenuItem2.Name = "SelectionMenuItem2"
-        Me.SelectionMenuItem2.Text = "&Copy"
+        Me.CopyToolStripMenuItem.Name = "CopyToolStripMenuItem"
+        Me.CopyToolStripMenuItem.Text = "&Copy"
         '
         'PasteToolStripMenuItem
         '
         Me.PasteToolStripMenuItem.Name = "PasteToolStripMenuItem"
         Me.PasteToolStripMenuItem.Text = "&Paste"
         '
-        'SelectionMenuItem3
+        'DeleteToolStripMenuItem
         '
-        Me.SelectionMenuItem3.Name = "SelectionMenuItem3"
-        Me.SelectionMenuItem3.Text = "&Delete"
+        Me.DeleteToolStripMenuItem.Name = "DeleteToolStripMenuItem"
+        Me.DeleteToolStripMenuItem.Text = "&Delete"
         '
         'EditSeparator2
         '
@@ -313,15 +313,15 @@ Partial Class LangWrite
         '
         'EditMenu
         '
-        Me.EditMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem1, Me.RedoToolStripMenuItem1, Me.EditSeparator1, Me.SelectionMenuItem1, Me.SelectionMenuItem2, Me.PasteToolStripMenuItem, Me.SelectionMenuItem3, Me.EditSeparator2, Me.SelectAllToolStripMenuItem1, Me.EditSeparator3, Me.ReadOnlyToolStripMenuItem, Me.WordWrapToolStripMenuItem1})
+        Me.EditMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem1, Me.RedoToolStripMenuItem1, Me.EditSeparator1, Me.CutToolStripMenuItem, Me.CopyToolStripMenuItem, Me.PasteToolStripMenuItem, Me.DeleteToolStripMenuItem, Me.EditSeparator2, Me.SelectAllToolStripMenuItem1, Me.EditSeparator3, Me.ReadOnlyToolStripMenuItem, Me.WordWrapToolStripMenuItem1})
         Me.EditMenu.Name = "EditMenu"
         Me.EditMenu.Text = "&Edit"
         '
-        'blocnotas
+        'PlainTextToolStripMenuItem
         '
-        Me.blocnotas.Checked = True
-        Me.blocnotas.Name = "blocnotas"
-        Me.blocnotas.Text = "&Plain text"
+        Me.PlainTextToolStripMenuItem.Checked = True
+        Me.PlainTextToolStripMenuItem.Name = "PlainTextToolStripMenuItem"
+        Me.PlainTextToolStripMenuItem.Text = "&Plain text"
         '
         'CSharpToolStripMenuItem
         '
@@ -338,24 +338,24 @@ Partial Class LangWrite
         Me.HTMLToolStripMenuItem.Name = "HTMLToolStripMenuItem"
         Me.HTMLToolStripMenuItem.Text = "&HTML"
         '
-        'PreguntaToolStripMenuItem
+        'PhpToolStripMenuItem
         '
-        Me.PreguntaToolStripMenuItem.Name = "PreguntaToolStripMenuItem"
-        Me.PreguntaToolStripMenuItem.Text = "PH&P"
+        Me.PhpToolStripMenuItem.Name = "PhpToolStripMenuItem"
+        Me.PhpToolStripMenuItem.Text = "PH&P"
         '
         'XMLToolStripMenuItem
         '
         Me.XMLToolStripMenuItem.Name = "XMLToolStripMenuItem"
         Me.XMLToolStripMenuItem.Text = "&XML"
         '
-        'lua
+        'LuaToolStripMenuItem
         '
-        Me.lua.Name = "lua"
-        Me.lua.Text = "&Lua"
+        Me.LuaToolStripMenuItem.Name = "LuaToolStripMenuItem"
+        Me.LuaToolStripMenuItem.Text = "&Lua"
         '
         'LanguageMenu
         '
-        Me.LanguageMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.blocnotas, Me.CSharpToolStripMenuItem, Me.VBToolStripMenuItem, Me.HTMLToolStripMenuItem, Me.PreguntaToolStripMenuItem, Me.XMLToolStripMenuItem, Me.lua})
+        Me.LanguageMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PlainTextToolStripMenuItem, Me.CSharpToolStripMenuItem, Me.VBToolStripMenuItem, Me.HTMLToolStripMenuItem, Me.PhpToolStripMenuItem, Me.XMLToolStripMenuItem, Me.LuaToolStripMenuItem})
         Me.LanguageMenu.Name = "LanguageMenu"
         Me.LanguageMenu.Text = "&Language"
         '
@@ -365,17 +365,17 @@ Partial Class LangWrite
         Me.DoublespaceToolStripMenuItem.Name = "DoublespaceToolStripMenuItem"
         Me.DoublespaceToolStripMenuItem.Text = "Double space"
         '
-        'NewhtmlToolStripMenuItm
+        'NewHtmlToolStripMenuItem
         '
-        Me.NewhtmlToolStripMenuItm.CheckOnClick = True
-        Me.NewhtmlToolStripMenuItm.Name = "NewhtmlToolStripMenuItm"
-        Me.NewhtmlToolStripMenuItm.Text = "New html"
+        Me.NewHtmlToolStripMenuItem.CheckOnClick = True
+        Me.NewHtmlToolStripMenuItem.Name = "NewHtmlToolStripMenuItem"
+        Me.NewHtmlToolStripMenuItem.Text = "New html"
         '
-        'DebugoutToolstripmenuitem
+        'DebugOutToolStripMenuItem
         '
-        Me.DebugoutToolstripmenuitem.CheckOnClick = True
-        Me.DebugoutToolstripmenuitem.Name = "DebugoutToolstripmenuitem"
-        Me.DebugoutToolstripmenuitem.Text = "Debug out"
+        Me.DebugOutToolStripMenuItem.CheckOnClick = True
+        Me.DebugOutToolStripMenuItem.Name = "DebugOutToolStripMenuItem"
+        Me.DebugOutToolStripMenuItem.Text = "Debug out"
         '
         'SpaceOTToolStripMenuItem
         '
@@ -383,11 +383,11 @@ Partial Class LangWrite
         Me.SpaceOTToolStripMenuItem.Name = "SpaceOTToolStripMenuItem"
         Me.SpaceOTToolStripMenuItem.Text = "Space OT"
         '
-        'SpeedhtmToolGStripMenu
+        'SpeedHtmToolStripMenuItem
         '
-        Me.SpeedhtmToolGStripMenu.CheckOnClick = True
-        Me.SpeedhtmToolGStripMenu.Name = "SpeedhtmToolGStripMenu"
-        Me.SpeedhtmToolGStripMenu.Text = "Speed htm"
+        Me.SpeedHtmToolStripMenuItem.CheckOnClick = True
+        Me.SpeedHtmToolStripMenuItem.Name = "SpeedHtmToolStripMenuItem"
+        Me.SpeedHtmToolStripMenuItem.Text = "Speed htm"
         '
         'OtherModeToolStripMenuItem
         '
@@ -395,15 +395,15 @@ Partial Class LangWrite
         Me.OtherModeToolStripMenuItem.Name = "OtherModeToolStripMenuItem"
         Me.OtherModeToolStripMenuItem.Text = "Other mode"
         '
-        'FiveToolStripMenuItem1
+        'FiveToolStripMenuItem
         '
-        Me.FiveToolStripMenuItem1.CheckOnClick = True
-        Me.FiveToolStripMenuItem1.Name = "FiveToolStripMenuItem1"
-        Me.FiveToolStripMenuItem1.Text = "Five"
+        Me.FiveToolStripMenuItem.CheckOnClick = True
+        Me.FiveToolStripMenuItem.Name = "FiveToolStripMenuItem"
+        Me.FiveToolStripMenuItem.Text = "Five"
         '
         'ModeMenu
         '
-        Me.ModeMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DoublespaceToolStripMenuItem, Me.NewhtmlToolStripMenuItm, Me.DebugoutToolstripmenuitem, Me.SpaceOTToolStripMenuItem, Me.SpeedhtmToolGStripMenu, Me.OtherModeToolStripMenuItem, Me.FiveToolStripMenuItem1})
+        Me.ModeMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DoublespaceToolStripMenuItem, Me.NewHtmlToolStripMenuItem, Me.DebugOutToolStripMenuItem, Me.SpaceOTToolStripMenuItem, Me.SpeedHtmToolStripMenuItem, Me.OtherModeToolStripMenuItem, Me.FiveToolStripMenuItem})
         Me.ModeMenu.Name = "ModeMenu"
         Me.ModeMenu.Text = "&Mode"
         '
@@ -470,31 +470,31 @@ Partial Class LangWrite
         Me.NewWindowToolStripMenuItem.Name = "NewWindowToolStripMenuItem"
         Me.NewWindowToolStripMenuItem.Text = "&New window"
         '
-        'RecenttoolStripSeparator3
+        'WindowSeparator1
         '
-        Me.RecenttoolStripSeparator3.Name = "RecenttoolStripSeparator3"
+        Me.WindowSeparator1.Name = "WindowSeparator1"
         '
-        'OpenTabsmyMenuItem
+        'WindowMenu
         '
-        Me.OpenTabsmyMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewWindowToolStripMenuItem, Me.RecenttoolStripSeparator3})
-        Me.OpenTabsmyMenuItem.Name = "OpenTabsmyMenuItem"
-        Me.OpenTabsmyMenuItem.Text = "&Window"
+        Me.WindowMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewWindowToolStripMenuItem, Me.WindowSeparator1})
+        Me.WindowMenu.Name = "WindowMenu"
+        Me.WindowMenu.Text = "&Window"
         '
-        'ModeSable
+        'ShortcutsToolStripMenuItem
         '
-        Me.ModeSable.Name = "ModeSable"
-        Me.ModeSable.Text = "&Shortcuts"
+        Me.ShortcutsToolStripMenuItem.Name = "ShortcutsToolStripMenuItem"
+        Me.ShortcutsToolStripMenuItem.Text = "&Shortcuts"
         '
         'HelpMenu
         '
-        Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ModeSable})
+        Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShortcutsToolStripMenuItem})
         Me.HelpMenu.Name = "HelpMenu"
         Me.HelpMenu.Text = "&Help"
         '
-        'NewCtoolStripButton
+        'NewTabToolStripButton
         '
-        Me.NewCtoolStripButton.Name = "NewCtoolStripButton"
-        Me.NewCtoolStripButton.Text = "New tab"
+        Me.NewTabToolStripButton.Name = "NewTabToolStripButton"
+        Me.NewTabToolStripButton.Text = "New tab"
         '
         'SaveAsToolStripButton
         '
@@ -520,29 +520,29 @@ Partial Class LangWrite
         Me.UndoToolStripButton.Name = "UndoToolStripButton"
         Me.UndoToolStripButton.Text = "Undo"
         '
-        'RepeatToolStripButton
+        'RedoToolStripButton
         '
-        Me.RepeatToolStripButton.Name = "RepeatToolStripButton"
-        Me.RepeatToolStripButton.Text = "Redo"
+        Me.RedoToolStripButton.Name = "RedoToolStripButton"
+        Me.RedoToolStripButton.Text = "Redo"
         '
         'ToolBarSeparator2
         '
         Me.ToolBarSeparator2.Name = "ToolBarSeparator2"
         '
-        'cutsab
+        'CutToolStripButton
         '
-        Me.cutsab.Name = "cutsab"
-        Me.cutsab.Text = "Cut"
+        Me.CutToolStripButton.Name = "CutToolStripButton"
+        Me.CutToolStripButton.Text = "Cut"
         '
         'CopyToolStripButton
         '
         Me.CopyToolStripButton.Name = "CopyToolStripButton"
         Me.CopyToolStripButton.Text = "Copy"
         '
-        'PasteToolStripButto
+        'PasteToolStripButton
         '
-        Me.PasteToolStripButto.Name = "PasteToolStripButto"
-        Me.PasteToolStripButto.Text = "Paste"
+        Me.PasteToolStripButton.Name = "PasteToolStripButton"
+        Me.PasteToolStripButton.Text = "Paste"
         '
         'DeleteToolStripButton
         '
@@ -564,29 +564,29 @@ Partial Class LangWrite
         Me.RedoToolStripMenuItem2.Name = "RedoToolStripMenuItem2"
         Me.RedoToolStripMenuItem2.Text = "Redo"
         '
-        'SelectionMenuItem7
+        'CutToolStripMenuItem2
         '
-        Me.SelectionMenuItem7.Name = "SelectionMenuItem7"
-        Me.SelectionMenuItem7.Text = "Cut"
+        Me.CutToolStripMenuItem2.Name = "CutToolStripMenuItem2"
+        Me.CutToolStripMenuItem2.Text = "Cut"
         '
-        'SelectionMenuItem8
+        'CopyToolStripMenuItem2
         '
-        Me.SelectionMenuItem8.Name = "SelectionMenuItem8"
-        Me.SelectionMenuItem8.Text = "Copy"
+        Me.CopyToolStripMenuItem2.Name = "CopyToolStripMenuItem2"
+        Me.CopyToolStripMenuItem2.Text = "Copy"
         '
         'PasteToolStripMenuItem2
         '
         Me.PasteToolStripMenuItem2.Name = "PasteToolStripMenuItem2"
         Me.PasteToolStripMenuItem2.Text = "Paste"
         '
-        'EditorYo1
+        'ReadOnlyToolStripMenuItem2
         '
-        Me.EditorYo1.Name = "EditorYo1"
-        Me.EditorYo1.Text = "Read only"
+        Me.ReadOnlyToolStripMenuItem2.Name = "ReadOnlyToolStripMenuItem2"
+        Me.ReadOnlyToolStripMenuItem2.Text = "Read only"
         '
         'EditDropDownButton
         '
-        Me.EditDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem2, Me.RedoToolStripMenuItem2, Me.SelectionMenuItem7, Me.SelectionMenuItem8, Me.PasteToolStripMenuItem2, Me.EditorYo1})
+        Me.EditDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem2, Me.RedoToolStripMenuItem2, Me.CutToolStripMenuItem2, Me.CopyToolStripMenuItem2, Me.PasteToolStripMenuItem2, Me.ReadOnlyToolStripMenuItem2})
         Me.EditDropDownButton.Name = "EditDropDownButton"
         Me.EditDropDownButton.Text = "Edit"
         '
@@ -594,46 +594,46 @@ Partial Class LangWrite
         '
         Me.ToolBarSeparator3.Name = "ToolBarSeparator3"
         '
-        'Readerbtn1
+        'ReadOnlyToolStripButton
         '
-        Me.Readerbtn1.CheckOnClick = True
-        Me.Readerbtn1.Name = "Readerbtn1"
-        Me.Readerbtn1.Text = "Read only"
+        Me.ReadOnlyToolStripButton.CheckOnClick = True
+        Me.ReadOnlyToolStripButton.Name = "ReadOnlyToolStripButton"
+        Me.ReadOnlyToolStripButton.Text = "Read only"
         '
         'RefreshToolStripButton
         '
         Me.RefreshToolStripButton.Name = "RefreshToolStripButton"
         Me.RefreshToolStripButton.Text = "Refresh"
         '
-        'DeleteAclipboardToolStripButton
+        'ClearClipboardToolStripButton
         '
-        Me.DeleteAclipboardToolStripButton.Name = "DeleteAclipboardToolStripButton"
-        Me.DeleteAclipboardToolStripButton.Text = "Clear clipboard"
+        Me.ClearClipboardToolStripButton.Name = "ClearClipboardToolStripButton"
+        Me.ClearClipboardToolStripButton.Text = "Clear clipboard"
         '
-        'CutToolGlobalStripButton
+        'CutToolStripButton1
         '
-        Me.CutToolGlobalStripButton.Name = "CutToolGlobalStripButton"
-        Me.CutToolGlobalStripButton.Text = "Cut"
+        Me.CutToolStripButton1.Name = "CutToolStripButton1"
+        Me.CutToolStripButton1.Text = "Cut"
         '
-        'CopyToolGlobalStripButton
+        'CopyToolStripButton1
         '
-        Me.CopyToolGlobalStripButton.Name = "CopyToolGlobalStripButton"
-        Me.CopyToolGlobalStripButton.Text = "Copy"
+        Me.CopyToolStripButton1.Name = "CopyToolStripButton1"
+        Me.CopyToolStripButton1.Text = "Copy"
         '
-        'PasteGlobalToolStripButton
+        'PasteToolStripButton1
         '
-        Me.PasteGlobalToolStripButton.Name = "PasteGlobalToolStripButton"
-        Me.PasteGlobalToolStripButton.Text = "Paste"
+        Me.PasteToolStripButton1.Name = "PasteToolStripButton1"
+        Me.PasteToolStripButton1.Text = "Paste"
         '
-        'PasteToolStripButton
+        'CutToolStripButton2
         '
-        Me.PasteToolStripButton.Name = "PasteToolStripButton"
-        Me.PasteToolStripButton.Text = "Cut"
+        Me.CutToolStripButton2.Name = "CutToolStripButton2"
+        Me.CutToolStripButton2.Text = "Cut"
         '
-        'AToolStripButton
+        'CopyToolStripButton2
         '
-        Me.AToolStripButton.Name = "AToolStripButton"
-        Me.AToolStripButton.Text = "Copy"
+        Me.CopyToolStripButton2.Name = "CopyToolStripButton2"
+        Me.CopyToolStripButton2.Text = "Copy"
         '
         'ToolBarSeparator4
         '
@@ -653,25 +653,25 @@ Partial Class LangWrite
         '
         Me.ToolBarSeparator5.Name = "ToolBarSeparator5"
         '
-        'HtmlToolStripButton
+        'PhpToolStripButton
         '
-        Me.HtmlToolStripButton.Name = "HtmlToolStripButton"
-        Me.HtmlToolStripButton.Text = "PHP"
+        Me.PhpToolStripButton.Name = "PhpToolStripButton"
+        Me.PhpToolStripButton.Text = "PHP"
         '
         'TableToolStripButton
         '
         Me.TableToolStripButton.Name = "TableToolStripButton"
         Me.TableToolStripButton.Text = "Table"
         '
-        'GotolanguetoolGbutton
+        'PreviewToolStripButton
         '
-        Me.GotolanguetoolGbutton.Name = "GotolanguetoolGbutton"
-        Me.GotolanguetoolGbutton.Text = "Preview"
+        Me.PreviewToolStripButton.Name = "PreviewToolStripButton"
+        Me.PreviewToolStripButton.Text = "Preview"
         '
-        'GotohtmlandsaveToolStripButton
+        'SaveAndPreviewToolStripButton
         '
-        Me.GotohtmlandsaveToolStripButton.Name = "GotohtmlandsaveToolStripButton"
-        Me.GotohtmlandsaveToolStripButton.Text = "Save and preview"
+        Me.SaveAndPreviewToolStripButton.Name = "SaveAndPreviewToolStripButton"
+        Me.SaveAndPreviewToolStripButton.Text = "Save and preview"
         '
         'OpenToolStripMenuItem1
         '
@@ -696,25 +696,25 @@ Partial Class LangWrite
         '
         Me.ContextSeparator2.Name = "ContextSeparator2"
         '
-        'Cut2Tool1
+        'CutToolStripMenuItem1
         '
-        Me.Cut2Tool1.Name = "Cut2Tool1"
-        Me.Cut2Tool1.Text = "Cut"
+        Me.CutToolStripMenuItem1.Name = "CutToolStripMenuItem1"
+        Me.CutToolStripMenuItem1.Text = "Cut"
         '
-        'Copy2Tool1
+        'CopyToolStripMenuItem1
         '
-        Me.Copy2Tool1.Name = "Copy2Tool1"
-        Me.Copy2Tool1.Text = "Copy"
+        Me.CopyToolStripMenuItem1.Name = "CopyToolStripMenuItem1"
+        Me.CopyToolStripMenuItem1.Text = "Copy"
         '
         'PasteToolStripMenuItem1
         '
         Me.PasteToolStripMenuItem1.Name = "PasteToolStripMenuItem1"
         Me.PasteToolStripMenuItem1.Text = "Paste"
         '
-        'SelectionMenuItem4
+        'DeleteToolStripMenuItem1
         '
-        Me.SelectionMenuItem4.Name = "SelectionMenuItem4"
-        Me.SelectionMenuItem4.Text = "Delete"
+        Me.DeleteToolStripMenuItem1.Name = "DeleteToolStripMenuItem1"
+        Me.DeleteToolStripMenuItem1.Text = "Delete"
         '
         'SelectAllToolStripMenuItem
         '
@@ -725,15 +725,15 @@ Partial Class LangWrite
         '
         Me.ContextSeparator3.Name = "ContextSeparator3"
         '
-        'SelectionMenuItem5
+        'CommentLinesToolStripMenuItem
         '
-        Me.SelectionMenuItem5.Name = "SelectionMenuItem5"
-        Me.SelectionMenuItem5.Text = "Comment lines"
+        Me.CommentLinesToolStripMenuItem.Name = "CommentLinesToolStripMenuItem"
+        Me.CommentLinesToolStripMenuItem.Text = "Comment lines"
         '
-        'SelectionMenuItem6
+        'DuplicateLinesToolStripMenuItem
         '
-        Me.SelectionMenuItem6.Name = "SelectionMenuItem6"
-        Me.SelectionMenuItem6.Text = "Duplicate lines"
+        Me.DuplicateLinesToolStripMenuItem.Name = "DuplicateLinesToolStripMenuItem"
+        Me.DuplicateLinesToolStripMenuItem.Text = "Duplicate lines"
         '
         'ContextSeparator4
         '
@@ -749,33 +749,33 @@ Partial Class LangWrite
         Me.PreviewToolStripMenuItem1.Name = "PreviewToolStripMenuItem1"
         Me.PreviewToolStripMenuItem1.Text = "Preview"
         '
-        'NewZtoolZCsubstripZbutton
+        'NewTabToolStripMenuItem1
         '
-        Me.NewZtoolZCsubstripZbutton.Name = "NewZtoolZCsubstripZbutton"
-        Me.NewZtoolZCsubstripZbutton.Text = "New tab"
+        Me.NewTabToolStripMenuItem1.Name = "NewTabToolStripMenuItem1"
+        Me.NewTabToolStripMenuItem1.Text = "New tab"
         '
-        'CloseAllButThisToolStripMenuItem
+        'CloseAllButThisToolStripMenuItem1
         '
-        Me.CloseAllButThisToolStripMenuItem.Name = "CloseAllButThisToolStripMenuItem"
-        Me.CloseAllButThisToolStripMenuItem.Text = "Close all but this"
+        Me.CloseAllButThisToolStripMenuItem1.Name = "CloseAllButThisToolStripMenuItem1"
+        Me.CloseAllButThisToolStripMenuItem1.Text = "Close all but this"
         '
         'PasteToolStripMenuItem3
         '
         Me.PasteToolStripMenuItem3.Name = "PasteToolStripMenuItem3"
         Me.PasteToolStripMenuItem3.Text = "Paste"
         '
-        'Tabz1
+        'EditorTabs
         '
-        Me.Tabz1.ContextMenuStrip = Me.TabsContextMenu
-        Me.Tabz1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Tabz1.Name = "Tabz1"
-        Me.Tabz1.SelectedIndex = 0
-        Me.Tabz1.TabIndex = 3
+        Me.EditorTabs.ContextMenuStrip = Me.TabsContextMenu
+        Me.EditorTabs.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.EditorTabs.Name = "EditorTabs"
+        Me.EditorTabs.SelectedIndex = 0
+        Me.EditorTabs.TabIndex = 3
         '
         'LangWrite
         '
         Me.ClientSize = New System.Drawing.Size(990, 560)
-        Me.Controls.Add(Me.Tabz1)
+        Me.Controls.Add(Me.EditorTabs)
         Me.Controls.Add(Me.ToolStrip2)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Controls.Add(Me.MenuStrip1)
@@ -841,8 +841,8 @@ Partial Class LangWrite
 
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NewDistanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DiscardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileSeparator1 As System.Windows.Forms.ToolStripSeparator
@@ -850,40 +850,40 @@ Partial Class LangWrite
     Friend WithEvents PageSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CloseTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllButThisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CloseAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CloseAllToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents BlocNotesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotepadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UndoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RedoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SelectionMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectionMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectionMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SelectAllToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ReadOnlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WordWrapToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LanguageMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents blocnotas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlainTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CSharpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HTMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PreguntaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PhpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents lua As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LuaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ModeMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DoublespaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NewhtmlToolStripMenuItm As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DebugoutToolstripmenuitem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewHtmlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DebugOutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SpaceOTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SpeedhtmToolGStripMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpeedHtmToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OtherModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FiveToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FiveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolsMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreviewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolsSeparator1 As System.Windows.Forms.ToolStripSeparator
@@ -896,74 +896,74 @@ Partial Class LangWrite
     Friend WithEvents toggleMacroRecordingMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents executeMacroMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents assignMacroToHotkeyMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OpenTabsmyMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewWindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RecenttoolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents WindowSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ModeSable As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShortcutsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    Friend WithEvents NewCtoolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents NewTabToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SaveAsToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents DiscardToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents PrintToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolBarSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents UndoToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents RepeatToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents RedoToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolBarSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents cutsab As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CutToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents CopyToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents PasteToolStripButto As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PasteToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents DeleteToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents selectAllToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EditDropDownButton As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents UndoToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RedoToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectionMenuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectionMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EditorYo1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReadOnlyToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolBarSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Readerbtn1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ReadOnlyToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents RefreshToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents DeleteAclipboardToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ClearClipboardToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
-    Friend WithEvents CutToolGlobalStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents CopyToolGlobalStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents PasteGlobalToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents PasteToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents AToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CutToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CopyToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PasteToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CutToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CopyToolStripButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolBarSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents DuplicateLineToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents BookmarkToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolBarSeparator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents HtmlToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PhpToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents TableToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents GotolanguetoolGbutton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents GotohtmlandsaveToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PreviewToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveAndPreviewToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents EditorContextMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents OpenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RedoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Cut2Tool1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Copy2Tool1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectionMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SelectionMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectionMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommentLinesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DuplicateLinesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ReadOnlyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreviewToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TabsContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents NewZtoolZCsubstripZbutton As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CloseAllButThisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewTabToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllButThisToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Tabz1 As System.Windows.Forms.TabControl
-    Friend WithEvents opendf As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents savedf As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents EditorTabs As System.Windows.Forms.TabControl
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

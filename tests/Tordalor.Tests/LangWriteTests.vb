@@ -16,7 +16,7 @@ Public Class LangWriteTests
     End Sub
 
     Private Function Sheet() As FastColoredTextBox
-        Return CType(f.Tabz1.SelectedTab.Controls(0), FastColoredTextBox)
+        Return CType(f.EditorTabs.SelectedTab.Controls(0), FastColoredTextBox)
     End Function
 
     ''' <summary>Sets the sheet's text and selects the given part of it.</summary>
@@ -48,19 +48,19 @@ Public Class LangWriteTests
             Assert.Equal("<option value="""">", s.Text)
             f.HTMLToolStripMenuItem.PerformClick()
             Assert.Equal("<html>" & vbLf & "</html>", s.Text)
-            f.lua.PerformClick() ' Cancel: only the Lua item is unchecked
+            f.LuaToolStripMenuItem.PerformClick() ' Cancel: only the Lua item is unchecked
             Assert.True(f.HTMLToolStripMenuItem.Checked)
             Assert.Equal(Language.HTML, s.Language)
-            f.lua.PerformClick()
+            f.LuaToolStripMenuItem.PerformClick()
             Assert.Equal(Language.SQL, s.Language)
             Assert.Equal("-- LUA PROGRAM HERE", s.Text)
             Assert.False(f.HTMLToolStripMenuItem.Checked Or f.VBToolStripMenuItem.Checked)
-            f.blocnotas.PerformClick()
+            f.PlainTextToolStripMenuItem.PerformClick()
             Assert.Equal(Language.Custom, s.Language)
-            f.HtmlToolStripButton.PerformClick()
+            f.PhpToolStripButton.PerformClick()
             Assert.Equal(Language.PHP, s.Language)
             Assert.Equal("EqualsHtml", s.Text)
-            Assert.True(f.FiveToolStripMenuItem1.Checked)
+            Assert.True(f.FiveToolStripMenuItem.Checked)
         Finally
             Dialogs.Clear()
         End Try
@@ -70,34 +70,34 @@ Public Class LangWriteTests
     Public Sub OpenPicksTheLanguageByExtensionAndSaveAsWritesTheSheet()
         Dim dir = Path.Combine(Path.GetTempPath(), "lw" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
-        f.opendf.InitialDirectory = dir ' Mono's dialogs otherwise start in the last folder any run used
-        f.savedf.InitialDirectory = dir
+        f.OpenFileDialog1.InitialDirectory = dir ' Mono's dialogs otherwise start in the last folder any run used
+        f.SaveFileDialog1.InitialDirectory = dir
         Try
             For Each name In {"a.html", "b.php", "c.lua", "d.js"}
                 File.WriteAllText(Path.Combine(dir, name), "<p>" & name)
             Next
             Sheet("")
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "a.html"))
-            f.NewToolStripMenuItem.PerformClick()
-            Assert.Equal("a.html", f.Tabz1.SelectedTab.Text)
+            f.OpenToolStripMenuItem.PerformClick()
+            Assert.Equal("a.html", f.EditorTabs.SelectedTab.Text)
             Assert.Equal("<p>a.html", Sheet().Text)
             Assert.True(f.HTMLToolStripMenuItem.Checked)
             Dialogs.Expect(DialogResult.OK)
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "b.php"))
             f.OpenToolStripMenuItem1.PerformClick()
             Assert.Equal(Language.XML, Sheet().Language)
-            Assert.True(f.PreguntaToolStripMenuItem.Checked And Not f.HTMLToolStripMenuItem.Checked)
+            Assert.True(f.PhpToolStripMenuItem.Checked And Not f.HTMLToolStripMenuItem.Checked)
             Dialogs.Expect(DialogResult.OK)
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "c.lua"))
-            f.NewToolStripMenuItem.PerformClick()
-            Assert.True(f.lua.Checked And Not f.PreguntaToolStripMenuItem.Checked)
+            f.OpenToolStripMenuItem.PerformClick()
+            Assert.True(f.LuaToolStripMenuItem.Checked And Not f.PhpToolStripMenuItem.Checked)
 
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "saved.lua"))
             f.SaveAsToolStripMenuItem.PerformClick()
             Assert.Equal("<p>c.lua", File.ReadAllText(Path.Combine(dir, "saved.lua")))
             Dialogs.Expect(DialogResult.OK)
             Dialogs.Expect(DialogResult.OK, Path.Combine(dir, "d.js")) ' no language of its own
-            f.NewToolStripMenuItem.PerformClick()
+            f.OpenToolStripMenuItem.PerformClick()
             Assert.Equal("<p>d.js", Sheet().Text)
         Finally
             Dialogs.Clear()
@@ -108,40 +108,40 @@ Public Class LangWriteTests
     <Fact>
     Public Sub TabsAreAddedListedClosedAndWindowsOpened()
         Try
-            f.CloseAllToolStripMenuItem1.PerformClick()
-            Assert.Equal("FilleName1FilleExt", f.Tabz1.SelectedTab.Text)
+            f.CloseAllToolStripMenuItem.PerformClick()
+            Assert.Equal("FilleName1FilleExt", f.EditorTabs.SelectedTab.Text)
             Assert.Same(f.EditorContextMenu, Sheet().ContextMenuStrip)
-            f.NewZtoolZCsubstripZbutton.PerformClick()
-            Assert.Equal("2", f.Tabz1.SelectedTab.Text)
+            f.NewTabToolStripMenuItem1.PerformClick()
+            Assert.Equal("2", f.EditorTabs.SelectedTab.Text)
             Assert.Same(f.EditorContextMenu, Sheet().ContextMenuStrip)
-            f.NewDistanceToolStripMenuItem.PerformClick()
-            Assert.Equal("Anew3AnewString", f.Tabz1.SelectedTab.Text)
-            f.NewCtoolStripButton.PerformClick()
-            Assert.Equal(4, f.Tabz1.TabCount)
+            f.NewTabToolStripMenuItem.PerformClick()
+            Assert.Equal("Anew3AnewString", f.EditorTabs.SelectedTab.Text)
+            f.NewTabToolStripButton.PerformClick()
+            Assert.Equal(4, f.EditorTabs.TabCount)
 
-            f.OpenTabsmyMenuItem.ShowDropDown()
-            Dim list = f.OpenTabsmyMenuItem.DropDownItems
+            f.WindowMenu.ShowDropDown()
+            Dim list = f.WindowMenu.DropDownItems
             Assert.Equal(6, list.Count)
             Assert.Equal("2:2", list(3).Text)
             Assert.True(CType(list(5), ToolStripMenuItem).Checked)
             list(3).PerformClick()
-            f.OpenTabsmyMenuItem.HideDropDown()
-            Assert.Equal(1, f.Tabz1.SelectedIndex)
+            f.WindowMenu.HideDropDown()
+            Assert.Equal(1, f.EditorTabs.SelectedIndex)
 
             f.CloseTabToolStripMenuItem.PerformClick()
-            Assert.Equal(3, f.Tabz1.TabCount)
-            f.CloseAllButThisToolStripMenuItem.PerformClick()
-            Assert.Equal(1, f.Tabz1.TabCount)
+            Assert.Equal(3, f.EditorTabs.TabCount)
+            f.CloseAllButThisToolStripMenuItem1.PerformClick()
+            Assert.Equal(1, f.EditorTabs.TabCount)
             Dialogs.Expect(DialogResult.OK)
             f.CloseTabToolStripMenuItem.PerformClick()
             Assert.Equal({"ATten"}, Dialogs.Seen.ToArray())
-            Assert.Equal(1, f.Tabz1.TabCount)
+            Assert.Equal(1, f.EditorTabs.TabCount)
 
             Dim before = Application.OpenForms.OfType(Of Tordalor.LangWrite).Count()
             f.NewWindowToolStripMenuItem.PerformClick()
             Dim other = Application.OpenForms.OfType(Of Tordalor.LangWrite).Last()
             Assert.Equal(before + 1, Application.OpenForms.OfType(Of Tordalor.LangWrite).Count())
-            Assert.Equal(1, other.Tabz1.TabCount)
+            Assert.Equal(1, other.EditorTabs.TabCount)
             other.Close()
         Finally
             Dialogs.Clear()
@@ -180,27 +180,27 @@ Public Class LangWriteTests
     <Fact>
     Public Sub EditingCommandsAndClipboard()
         Dim s = Sheet("abc def", 0, 3)
-        f.cutsab.PerformClick()
+        f.CutToolStripButton.PerformClick()
         Assert.Equal(" def", s.Text)
         Assert.Equal("abc", Clipboard.GetText())
         s.Select(0, 0)
-        f.PasteToolStripButto.PerformClick()
+        f.PasteToolStripButton.PerformClick()
         Assert.Equal("abc def", s.Text)
         s.Select(4, 3)
-        f.AToolStripButton.PerformClick() ' copies through Copy2Tool1
+        f.CopyToolStripButton2.PerformClick() ' copies through CopyToolStripMenuItem1
         Assert.Equal("def", Clipboard.GetText())
         f.DeleteToolStripButton.PerformClick()
         Assert.Equal("abc ", s.Text)
         f.UndoToolStripButton.PerformClick()
         Assert.Equal("abc def", s.Text)
-        f.RepeatToolStripButton.PerformClick()
+        f.RedoToolStripButton.PerformClick()
         Assert.Equal("abc ", s.Text)
         f.selectAllToolStripButton.PerformClick()
         Assert.Equal(4, s.SelectionLength)
-        f.PasteToolStripButton.PerformClick() ' cuts through Cut2Tool1
+        f.CutToolStripButton2.PerformClick() ' cuts through CutToolStripMenuItem1
         Assert.Equal("", s.Text)
         f.RefreshToolStripButton.PerformClick()
-        f.DeleteAclipboardToolStripButton.PerformClick()
+        f.ClearClipboardToolStripButton.PerformClick()
         Assert.False(Clipboard.ContainsText())
     End Sub
 
@@ -210,9 +210,9 @@ Public Class LangWriteTests
         f.ReadOnlyToolStripMenuItem.Checked = False
         f.ReadOnlyToolStripMenuItem.PerformClick()
         Assert.True(s.ReadOnly And f.ReadOnlyToolStripMenuItem1.Checked)
-        f.Readerbtn1.Checked = True
-        f.Readerbtn1.PerformClick()
-        Assert.False(s.ReadOnly Or f.EditorYo1.Checked)
+        f.ReadOnlyToolStripButton.Checked = True
+        f.ReadOnlyToolStripButton.PerformClick()
+        Assert.False(s.ReadOnly Or f.ReadOnlyToolStripMenuItem2.Checked)
         f.WordWrapToolStripMenuItem1.Checked = False
         f.WordWrapToolStripMenuItem1.PerformClick()
         Assert.True(s.WordWrap)
@@ -224,32 +224,32 @@ Public Class LangWriteTests
         f.HTMLToolStripMenuItem.Checked = True
         f.EditMenu.ShowDropDown()
         f.EditMenu.HideDropDown()
-        Assert.True(f.PreviewToolStripMenuItem1.Enabled And f.SelectionMenuItem8.Enabled And f.PasteToolStripMenuItem1.Enabled)
+        Assert.True(f.PreviewToolStripMenuItem1.Enabled And f.CopyToolStripMenuItem2.Enabled And f.PasteToolStripMenuItem1.Enabled)
         Assert.True(f.WordWrapToolStripMenuItem1.Checked And Not f.ReadOnlyToolStripMenuItem.Checked)
         s.Select(0, 0)
         Clipboard.Clear()
         f.HTMLToolStripMenuItem.Checked = False
         f.EditorContextMenu.Show(f, 0, 0)
         f.EditorContextMenu.Close()
-        Assert.False(f.PreviewToolStripMenuItem.Enabled Or f.SelectionMenuItem1.Enabled Or f.PasteToolStripMenuItem3.Enabled)
+        Assert.False(f.PreviewToolStripMenuItem.Enabled Or f.CutToolStripMenuItem.Enabled Or f.PasteToolStripMenuItem3.Enabled)
 
-        Raise(f.NewToolStripMenuItem, "OnMouseEnter")
+        Raise(f.OpenToolStripMenuItem, "OnMouseEnter")
         Assert.Equal(Drawing.Color.Black, f.PrintToolStripMenuItem.ForeColor)
-        Raise(f.NewToolStripMenuItem, "OnMouseLeave")
+        Raise(f.OpenToolStripMenuItem, "OnMouseLeave")
         Assert.Equal(Drawing.Color.Gray, f.WordWrapToolStripMenuItem1.ForeColor)
     End Sub
 
     <Fact>
     Public Sub PhpItemAndTheMirrorReadOnlyItemsDoTheirJobs()
         Dim s = Sheet("")
-        f.PreguntaToolStripMenuItem.PerformClick()
+        f.PhpToolStripMenuItem.PerformClick()
         Assert.Equal(Language.PHP, s.Language)
         f.ReadOnlyToolStripMenuItem.Checked = False
         f.ReadOnlyToolStripMenuItem1.PerformClick()
         Assert.True(s.ReadOnly And f.ReadOnlyToolStripMenuItem1.Checked)
-        f.Readerbtn1.Checked = True
-        f.EditorYo1.PerformClick()
-        Assert.False(s.ReadOnly Or f.EditorYo1.Checked)
+        f.ReadOnlyToolStripButton.Checked = True
+        f.ReadOnlyToolStripMenuItem2.PerformClick()
+        Assert.False(s.ReadOnly Or f.ReadOnlyToolStripMenuItem2.Checked)
     End Sub
 
     <Fact>
@@ -259,7 +259,7 @@ Public Class LangWriteTests
             f.HTMLToolStripMenuItem.Checked = True
             f.ToolsMenu.ShowDropDown()
             f.ToolsMenu.HideDropDown()
-            f.GotolanguetoolGbutton.PerformClick()
+            f.PreviewToolStripButton.PerformClick()
             Dim file = Application.StartupPath & "ATTdefault"
             Dim until = Date.Now.AddSeconds(3)
             While Not App.Forms.HTMDebug.Visible And Date.Now < until
@@ -272,18 +272,18 @@ Public Class LangWriteTests
             f.TableToolStripButton.PerformClick()
             Assert.True(App.Forms.HTMLTable.Visible)
             App.Forms.HTMLTable.Close()
-            f.ModeSable.PerformClick()
+            f.ShortcutsToolStripMenuItem.PerformClick()
             Assert.Equal(22, App.Forms.SES.ListView1.Items.Count)
             App.Forms.SES.Close()
-            f.BlocNotesToolStripMenuItem.PerformClick()
+            f.NotepadToolStripMenuItem.PerformClick()
             Assert.True(App.Forms.Notepad.Visible)
             App.Forms.Notepad.Hide()
 
             Dialogs.Expect(DialogResult.No)
-            f.ExitnToolStripMenuItem.PerformClick()
+            f.ExitToolStripMenuItem.PerformClick()
             Assert.True(f.Visible)
             Dialogs.Expect(DialogResult.Yes)
-            f.ExitnToolStripMenuItem.PerformClick()
+            f.ExitToolStripMenuItem.PerformClick()
             Assert.True(f.IsDisposed)
             Assert.Equal({"Quit", "Quit"}, Dialogs.Seen.ToArray())
         Finally
@@ -297,9 +297,9 @@ Public Class LangWriteTests
             mode.Checked = False
         Next
         Dim s = Sheet("a" & vbLf & "b", 0, 3)
-        f.NewhtmlToolStripMenuItm.PerformClick()
+        f.NewHtmlToolStripMenuItem.PerformClick()
         f.EditorContextMenu.Show(f, 0, 0)
-        f.SelectionMenuItem5.PerformClick()
+        f.CommentLinesToolStripMenuItem.PerformClick()
         f.EditorContextMenu.Close()
         Assert.Equal("es730a" & vbLf & "es730b", s.Text)
         s = Sheet("a" & vbLf & "b", 0, 1)
