@@ -30,7 +30,7 @@ Public Class MRUMenu
         Get
             Dim s As String = m_FileName
             ' An empty or missing name falls back to a file in the application folder.
-            If s Is Nothing Or s = "" Then s = IO.Path.Combine(My.Application.Info.DirectoryPath, cm.GetString(1181))
+            If s Is Nothing Or s = "" Then s = IO.Path.Combine(My.Application.Info.DirectoryPath, MruStrings.GetString(1181))
             Return s
         End Get
         Set(ByVal value As String)
@@ -52,7 +52,7 @@ Public Class MRUMenu
     End Property
 
     Private m_ShowClearRecent As Boolean = True
-    Private m_ClearRecentTitle As String = cm.GetString(1240)
+    Private m_ClearRecentTitle As String = MruStrings.GetString(1240)
     ''' <summary>
     ''' Setting this also replaces the menu title. If no title is passed, the literal default
     ''' overwrites the resource title.
@@ -137,8 +137,8 @@ Public Class MRUMenu
 
                 ' Entries are appended to whatever is already in the list. Load does not remove
                 ' duplicates.
-                For Each child As Xml.XmlNode In doc.GetElementsByTagName(cm.GetString(1243)).Item(0).ChildNodes
-                    Dim s As String = child.Attributes(cm.GetString(1244)).Value
+                For Each child As Xml.XmlNode In doc.GetElementsByTagName(MruStrings.GetString(1243)).Item(0).ChildNodes
+                    Dim s As String = child.Attributes(MruStrings.GetString(1244)).Value
 
                     ' Relative paths must be made full.
                     If relative Then s = MakeRelative(s, False)
@@ -157,7 +157,7 @@ Public Class MRUMenu
                 Dim me1 As New MruException
                 me1.ErrorType = MruException.MruErrorType.FileWontOpen
                 me1.innerException = ex.Message
-                me1.message = cm.GetString(1245)
+                me1.message = MruStrings.GetString(1245)
 
                 RaiseEvent MruError(me1)
             End Try
@@ -165,8 +165,8 @@ Public Class MRUMenu
 
             Dim me1 As New MruException
             me1.ErrorType = MruException.MruErrorType.FileNotFound
-            me1.innerException = cm.GetString(1247) & FileName
-            me1.message = cm.GetString(1248)
+            me1.innerException = MruStrings.GetString(1247) & FileName
+            me1.message = MruStrings.GetString(1248)
 
             RaiseEvent MruError(me1)
         End If
@@ -176,7 +176,7 @@ Public Class MRUMenu
 
     Public Sub Clear()
         ' Show the user a message box
-        Dim x As MsgBoxResult = MsgBox(cm.GetString(1249), MsgBoxStyle.Question Or MsgBoxStyle.YesNo, cm.GetString(1250))
+        Dim x As MsgBoxResult = MsgBox(MruStrings.GetString(1249), MsgBoxStyle.Question Or MsgBoxStyle.YesNo, MruStrings.GetString(1250))
 
         ' Delete all items
         If x = MsgBoxResult.Yes Then
@@ -192,17 +192,17 @@ Public Class MRUMenu
         If IO.Directory.Exists(IO.Path.GetDirectoryName(Me.FileName)) Then
 
             Dim sbs As New System.Xml.XmlDocument
-            sbs.AppendChild(sbs.CreateXmlDeclaration(cm.GetString(1251), Nothing, Nothing))
+            sbs.AppendChild(sbs.CreateXmlDeclaration(MruStrings.GetString(1251), Nothing, Nothing))
 
-            Dim XmlElem As Xml.XmlElement = sbs.CreateElement(cm.GetString(1252))
+            Dim XmlElem As Xml.XmlElement = sbs.CreateElement(MruStrings.GetString(1252))
 
             For Each item As MruItem In mruList
                 ' make a new element to hold the contents
-                Dim el As Xml.XmlElement = sbs.CreateElement(cm.GetString(1253))
+                Dim el As Xml.XmlElement = sbs.CreateElement(MruStrings.GetString(1253))
 
                 ' make a new attribute to hold the name of the
                 ' file as you need between sess
-                Dim att As Xml.XmlAttribute = sbs.CreateAttribute(cm.GetString(1254))
+                Dim att As Xml.XmlAttribute = sbs.CreateAttribute(MruStrings.GetString(1254))
 
                 ' assign it's value from our mru list
                 Dim path As String = item.FullPath
@@ -226,16 +226,16 @@ Public Class MRUMenu
             Catch XmlEx As Exception
                 Dim er As New MruException
                 er.ErrorType = MruException.MruErrorType.NoSave
-                er.innerException = XmlEx.Message & cm.GetString(1255) & XmlEx.InnerException?.ToString
-                er.message = cm.GetString(1256)
+                er.innerException = XmlEx.Message & MruStrings.GetString(1255) & XmlEx.InnerException?.ToString
+                er.message = MruStrings.GetString(1256)
 
                 RaiseEvent MruError(er)
             End Try
         Else
             Dim er As New MruException
             er.ErrorType = MruException.MruErrorType.NonExistantDir
-            er.innerException = cm.GetString(1257) & IO.Path.GetDirectoryName(Me.FileName)
-            er.message = cm.GetString(1258)
+            er.innerException = MruStrings.GetString(1257) & IO.Path.GetDirectoryName(Me.FileName)
+            er.message = MruStrings.GetString(1258)
             RaiseEvent MruError(er)
         End If
     End Sub
@@ -256,7 +256,7 @@ Public Class MRUMenu
         With _frm
             .Height = 300
             .FormBorderStyle = FormBorderStyle.FixedToolWindow
-            .Text = cm.GetString(1259)
+            .Text = MruStrings.GetString(1259)
             .StartPosition = FormStartPosition.CenterParent
             .Font = _owner.Font
 
@@ -280,13 +280,13 @@ Public Class MRUMenu
         End With
         _frm.Controls.Add(_listbox)
 
-        _tip.ToolTipTitle = cm.GetString(1260)
+        _tip.ToolTipTitle = MruStrings.GetString(1260)
         _tip.UseAnimation = True
         _tip.UseFading = True
 
         With _btnClear
             ' I like to use resources and avoid magic strings when possible.
-            .Text = cm.GetString(1261)
+            .Text = MruStrings.GetString(1261)
             .Top = _listbox.Bottom + 10
             .Left = 10
             .Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
@@ -294,7 +294,7 @@ Public Class MRUMenu
         _frm.Controls.Add(_btnClear)
 
         With _btnOpen
-            .Text = cm.GetString(1262)
+            .Text = MruStrings.GetString(1262)
             .Top = _listbox.Bottom + 10
             .Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
         End With
@@ -302,15 +302,15 @@ Public Class MRUMenu
 
         Dim mruData As New DataTable
 
-        mruData.Columns.Add(cm.GetString(1263))
-        mruData.Columns.Add(cm.GetString(1264))
+        mruData.Columns.Add(MruStrings.GetString(1263))
+        mruData.Columns.Add(MruStrings.GetString(1264))
         Dim t As Integer = 0
         Dim g As Graphics = _frm.CreateGraphics
 
         For Each mi As MruItem In mruList
             Dim index As Integer = mruList.IndexOf(mi) + 1 ' it shouldn't be zero based.
 
-            Dim s As String = index.ToString & cm.GetString(1265) & mi.Name
+            Dim s As String = index.ToString & MruStrings.GetString(1265) & mi.Name
 
             Dim size As Integer = CInt(g.MeasureString(s, _listbox.Font).Width)
             If size > t Then
@@ -318,16 +318,16 @@ Public Class MRUMenu
             End If
 
             Dim dr As DataRow = mruData.NewRow()
-            dr(cm.GetString(1266)) = s ' This should be the preview of the list
-            dr(cm.GetString(1267)) = mi.FullPath 'This should be the full path
+            dr(MruStrings.GetString(1266)) = s ' This should be the preview of the list
+            dr(MruStrings.GetString(1267)) = mi.FullPath 'This should be the full path
             mruData.Rows.Add(dr)
 
         Next mi
         g.Dispose()
 
         _listbox.DataSource = mruData
-        _listbox.DisplayMember = cm.GetString(1268)
-        _listbox.ValueMember = cm.GetString(1269)
+        _listbox.DisplayMember = MruStrings.GetString(1268)
+        _listbox.ValueMember = MruStrings.GetString(1269)
 
         ' The form is sized to the widest measured entry plus padding and 20px of slack. The Open
         ' button is placed only after this width is final.
@@ -420,7 +420,7 @@ Public Class MRUMenu
         For Each item In mruList
             Dim ea As New EventArgs ' I need this for an argument
 
-            mi = menuTop.DropDownItems.Add(recentNumber.ToString & cm.GetString(1270) & item.Name, Nothing, AddressOf _menuItem_Click)
+            mi = menuTop.DropDownItems.Add(recentNumber.ToString & MruStrings.GetString(1270) & item.Name, Nothing, AddressOf _menuItem_Click)
 
             ' Tag carries the full path that _menuItem_Click raises in mruItemClick.
             mi.Tag = item.FullPath
@@ -437,13 +437,13 @@ Public Class MRUMenu
         ' Top list has "more..." if there are more to view.
         If mruList.Count > MaxItems Then
             ' The full-list window is offered only when some entries are hidden.
-            menuTop.DropDownItems.Add(cm.GetString(1271), Nothing, AddressOf showFullList)
+            menuTop.DropDownItems.Add(MruStrings.GetString(1271), Nothing, AddressOf showFullList)
 
         End If
         ' Finally if there are any items then add a menu item to clear the list
         ' (only if set to show this item (default is true))
         If mruList.Count > 0 And m_ShowClearRecent Then
-            menuTop.DropDownItems.Add(cm.GetString(1272))
+            menuTop.DropDownItems.Add(MruStrings.GetString(1272))
             mi = menuTop.DropDownItems.Add(m_ClearRecentTitle, Nothing, AddressOf Clear)
         End If
 
@@ -500,7 +500,7 @@ Public Class MRUMenu
     Private Sub _listbox_hover(ByVal sender As Object, ByVal e As System.EventArgs) Handles _listbox.SelectedIndexChanged
         Dim ss As String = _listbox.SelectedValue.ToString
         Select Case ss
-            Case cm.GetString(1273)
+            Case MruStrings.GetString(1273)
                 Return
             Case Else
                 ' Shows the full path just below the window for 2 seconds.
@@ -535,7 +535,7 @@ Public Class MRUMenu
                 Dim len As Integer = MRUMenu.Width - end1 - 1
                 Dim s As String = FullPath
                 If FullPath.Length - len > 0 Then
-                    s = FullPath.Substring(0, end1) & cm.GetString(1274) & FullPath.Substring(FullPath.Length - len)
+                    s = FullPath.Substring(0, end1) & MruStrings.GetString(1274) & FullPath.Substring(FullPath.Length - len)
                 End If
                 Return s
             End Get

@@ -3,7 +3,7 @@ Namespace BrariLio
     ''' <summary>
     ''' Holder of the hidden texts that MRUMenu looks up by number: each is given as its key.
     ''' </summary>
-    Friend Class cm
+    Friend Class MruStrings
 
         Public Shared Function GetString(ByVal key As Integer) As String
             Return key.ToString()
