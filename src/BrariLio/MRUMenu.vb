@@ -6,7 +6,6 @@ Public Class MRUMenu
     ''' </summary>
     Private mruList As New List(Of MruItem)
 #Region "Window Form Components"
-    Private WithEvents _menuItem As ToolStripMenuItem
     Private menuTop As ToolStripMenuItem
 #End Region
 
@@ -129,8 +128,7 @@ Public Class MRUMenu
     Public Sub Load()
         ' A missing or unreadable file raises MruError instead of throwing, and leaves the list
         ' unchanged.
-        Dim file As Boolean = IO.File.Exists(FileName)
-        If file Then
+        If IO.File.Exists(FileName) Then
             Dim doc As New Xml.XmlDocument
             Try
                 doc.Load(FileName)
@@ -154,21 +152,21 @@ Public Class MRUMenu
 
             Catch ex As Exception
 
-                Dim me1 As New MruException
-                me1.ErrorType = MruException.MruErrorType.FileWontOpen
-                me1.innerException = ex.Message
-                me1.message = MruStrings.GetString(1245)
+                Dim er As New MruException
+                er.ErrorType = MruException.MruErrorType.FileWontOpen
+                er.innerException = ex.Message
+                er.message = MruStrings.GetString(1245)
 
-                RaiseEvent MruError(me1)
+                RaiseEvent MruError(er)
             End Try
         Else
 
-            Dim me1 As New MruException
-            me1.ErrorType = MruException.MruErrorType.FileNotFound
-            me1.innerException = MruStrings.GetString(1247) & FileName
-            me1.message = MruStrings.GetString(1248)
+            Dim er As New MruException
+            er.ErrorType = MruException.MruErrorType.FileNotFound
+            er.innerException = MruStrings.GetString(1247) & FileName
+            er.message = MruStrings.GetString(1248)
 
-            RaiseEvent MruError(me1)
+            RaiseEvent MruError(er)
         End If
 
     End Sub
@@ -176,10 +174,10 @@ Public Class MRUMenu
 
     Public Sub Clear()
         ' Show the user a message box
-        Dim x As MsgBoxResult = MsgBox(MruStrings.GetString(1249), MsgBoxStyle.Question Or MsgBoxStyle.YesNo, MruStrings.GetString(1250))
+        Dim answer As MsgBoxResult = MsgBox(MruStrings.GetString(1249), MsgBoxStyle.Question Or MsgBoxStyle.YesNo, MruStrings.GetString(1250))
 
         ' Delete all items
-        If x = MsgBoxResult.Yes Then
+        If answer = MsgBoxResult.Yes Then
             ' Only the in-memory list is cleared. The stored file changes on the next Save.
             mruList.Clear()
             UpdateMenu()
@@ -191,18 +189,18 @@ Public Class MRUMenu
         ' NonExistantDir instead.
         If IO.Directory.Exists(IO.Path.GetDirectoryName(Me.FileName)) Then
 
-            Dim sbs As New System.Xml.XmlDocument
-            sbs.AppendChild(sbs.CreateXmlDeclaration(MruStrings.GetString(1251), Nothing, Nothing))
+            Dim doc As New System.Xml.XmlDocument
+            doc.AppendChild(doc.CreateXmlDeclaration(MruStrings.GetString(1251), Nothing, Nothing))
 
-            Dim XmlElem As Xml.XmlElement = sbs.CreateElement(MruStrings.GetString(1252))
+            Dim XmlElem As Xml.XmlElement = doc.CreateElement(MruStrings.GetString(1252))
 
             For Each item As MruItem In mruList
                 ' make a new element to hold the contents
-                Dim el As Xml.XmlElement = sbs.CreateElement(MruStrings.GetString(1253))
+                Dim el As Xml.XmlElement = doc.CreateElement(MruStrings.GetString(1253))
 
                 ' make a new attribute to hold the name of the
-                ' file as you need between sess
-                Dim att As Xml.XmlAttribute = sbs.CreateAttribute(MruStrings.GetString(1254))
+                ' file as you need between sessions
+                Dim att As Xml.XmlAttribute = doc.CreateAttribute(MruStrings.GetString(1254))
 
                 ' assign it's value from our mru list
                 Dim path As String = item.FullPath
@@ -218,15 +216,15 @@ Public Class MRUMenu
             Next
 
             ' add the finished file to the xmldoc
-            sbs.AppendChild(XmlElem)
+            doc.AppendChild(XmlElem)
 
             ' save it.
             Try
-                sbs.Save(Me.FileName)
-            Catch XmlEx As Exception
+                doc.Save(Me.FileName)
+            Catch ex As Exception
                 Dim er As New MruException
                 er.ErrorType = MruException.MruErrorType.NoSave
-                er.innerException = XmlEx.Message & MruStrings.GetString(1255) & XmlEx.InnerException?.ToString
+                er.innerException = ex.Message & MruStrings.GetString(1255) & ex.InnerException?.ToString
                 er.message = MruStrings.GetString(1256)
 
                 RaiseEvent MruError(er)
@@ -304,7 +302,7 @@ Public Class MRUMenu
 
         mruData.Columns.Add(MruStrings.GetString(1263))
         mruData.Columns.Add(MruStrings.GetString(1264))
-        Dim t As Integer = 0
+        Dim widest As Integer = 0
         Dim g As Graphics = _frm.CreateGraphics
 
         For Each mi As MruItem In mruList
@@ -313,8 +311,8 @@ Public Class MRUMenu
             Dim s As String = index.ToString & MruStrings.GetString(1265) & mi.Name
 
             Dim size As Integer = CInt(g.MeasureString(s, _listbox.Font).Width)
-            If size > t Then
-                t = size
+            If size > widest Then
+                widest = size
             End If
 
             Dim dr As DataRow = mruData.NewRow()
@@ -331,16 +329,15 @@ Public Class MRUMenu
 
         ' The form is sized to the widest measured entry plus padding and 20px of slack. The Open
         ' button is placed only after this width is final.
-        _frm.Width = t + _frm.Padding.Left + _frm.Padding.Right + 20
+        _frm.Width = widest + _frm.Padding.Left + _frm.Padding.Right + 20
 
         _btnOpen.Left = _frm.Width - _btnOpen.Width - 25
 
         ' The minimum is set so that it can be resized by the user limited by the size of the resized button below.
         ' Else it can get too small and you cannot easily get the form back to a good size.
-        Dim bounds As New Size(_frm.Width, _frm.Height)
         ' The computed size becomes the minimum, so the user can enlarge the window but not shrink
         ' it below the content.
-        _frm.MinimumSize = bounds
+        _frm.MinimumSize = New Size(_frm.Width, _frm.Height)
 
         _frm.ShowDialog(_owner)
         _frm.Controls.Remove(_btnClear)
@@ -369,10 +366,10 @@ Public Class MRUMenu
             ' Saving splits on "\" and returns the path unchanged when the first segment (the drive)
             ' differs from the application folder's. Loading resolves the stored text against the
             ' application folder, so "..\" segments are collapsed and a full path stays as it is.
-            Dim aL() As String = s.Split(CChar("\"))
-            Dim aF() As String = folder.Split(CChar("\"))
+            Dim pathParts() As String = s.Split(CChar("\"))
+            Dim folderParts() As String = folder.Split(CChar("\"))
             ' if the first part is not the same then there is no real point in relativising it.
-            If aL(0) <> aF(0) Then
+            If pathParts(0) <> folderParts(0) Then
                 Return s
             End If
 
@@ -383,19 +380,19 @@ Public Class MRUMenu
             ' After this loop i is the first segment where the two paths differ, or one past the
             ' shorter length if all shared segments match. For example, folder C:\App\Bin and file
             ' C:\App\Docs\a.txt stop at i = 2, giving "..\Docs\a.txt".
-            For i = 1 To Math.Min(aL.Length, aF.Length) - 1
-                If aL(i) <> aF(i) Then Exit For
+            For i = 1 To Math.Min(pathParts.Length, folderParts.Length) - 1
+                If pathParts(i) <> folderParts(i) Then Exit For
             Next
 
-            ' if i=aF.Length then there is no need
+            ' if i=folderParts.Length then there is no need
             ' to put anything in front of the subsequent "..\" this
             ' means that we are dealing with a child directory of the
             ' current one.
-            For t As Integer = 1 To aF.Length - i
+            For t As Integer = 1 To folderParts.Length - i
                 r &= "..\"
             Next
             ' then we join all the remaining parts together from the path
-            r &= String.Join("\", aL, i, aL.Length - i)
+            r &= String.Join("\", pathParts, i, pathParts.Length - i)
 
         Else
             r = IO.Path.GetFullPath(IO.Path.Combine(folder, s))
@@ -418,11 +415,9 @@ Public Class MRUMenu
         menuTop.DropDownItems.Clear()
 
         For Each item In mruList
-            Dim ea As New EventArgs ' I need this for an argument
+            mi = menuTop.DropDownItems.Add(recentNumber.ToString & MruStrings.GetString(1270) & item.Name, Nothing, AddressOf RecentItem_Click)
 
-            mi = menuTop.DropDownItems.Add(recentNumber.ToString & MruStrings.GetString(1270) & item.Name, Nothing, AddressOf _menuItem_Click)
-
-            ' Tag carries the full path that _menuItem_Click raises in mruItemClick.
+            ' Tag carries the full path that RecentItem_Click raises in mruItemClick.
             mi.Tag = item.FullPath
             mi.ToolTipText = item.FullPath
             mi.DisplayStyle = ToolStripItemDisplayStyle.Text
@@ -474,7 +469,7 @@ Public Class MRUMenu
 
     Public Event mruItemClick(ByVal mruPath As String)
 
-    Private Sub _menuItem_Click(ByVal sender As ToolStripMenuItem, ByVal ea As EventArgs)
+    Private Sub RecentItem_Click(ByVal sender As ToolStripMenuItem, ByVal ea As EventArgs)
         RaiseEvent mruItemClick(sender.Tag)
     End Sub
 
@@ -497,14 +492,14 @@ Public Class MRUMenu
 #End Region
 
 #Region "Mouse"
-    Private Sub _listbox_hover(ByVal sender As Object, ByVal e As System.EventArgs) Handles _listbox.SelectedIndexChanged
-        Dim ss As String = _listbox.SelectedValue.ToString
-        Select Case ss
+    Private Sub _listbox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _listbox.SelectedIndexChanged
+        Dim path As String = _listbox.SelectedValue.ToString
+        Select Case path
             Case MruStrings.GetString(1273)
                 Return
             Case Else
                 ' Shows the full path just below the window for 2 seconds.
-                _tip.Show(ss, _frm, 0, _frm.Height, 2000)
+                _tip.Show(path, _frm, 0, _frm.Height, 2000)
         End Select
 
     End Sub
@@ -517,25 +512,25 @@ Public Class MRUMenu
 #End Region
 
     Private Structure MruItem
-        Private _fP As String
+        Private _fullPath As String
         Public Property FullPath() As String
             Get
-                Return _fP
+                Return _fullPath
             End Get
             Set(ByVal value As String)
-                _fP = value
+                _fullPath = value
             End Set
         End Property
 
         Public ReadOnly Property Name() As String
             Get
-                ' Shortened display name. With Width 35, len is 31, so a path longer than 31 chars
+                ' Shortened display name. With Width 35, tailLength is 31, so a path longer than 31 chars
                 ' shows its first 3 chars, the separator, then its last 31 chars.
-                Dim end1 As Integer = 3
-                Dim len As Integer = MRUMenu.Width - end1 - 1
+                Dim headLength As Integer = 3
+                Dim tailLength As Integer = MRUMenu.Width - headLength - 1
                 Dim s As String = FullPath
-                If FullPath.Length - len > 0 Then
-                    s = FullPath.Substring(0, end1) & MruStrings.GetString(1274) & FullPath.Substring(FullPath.Length - len)
+                If FullPath.Length - tailLength > 0 Then
+                    s = FullPath.Substring(0, headLength) & MruStrings.GetString(1274) & FullPath.Substring(FullPath.Length - tailLength)
                 End If
                 Return s
             End Get
