@@ -270,18 +270,18 @@ Public Class ColorComboBox
             Dim drawColor As Color = CType(Items(e.Index), Color)
             ' The swatch starts 5 px from the left. With a 15 px item it is 12 by 10 px, drawn at
             ' Top + 2.
-            Dim color As System.Drawing.Rectangle = New Rectangle(5, e.Bounds.Top + 2, e.Bounds.Height - 3, e.Bounds.Height - 5)
+            Dim swatch As New Rectangle(5, e.Bounds.Top + 2, e.Bounds.Height - 3, e.Bounds.Height - 5)
             Dim foreBrush As Brush = If((e.State And DrawItemState.Selected) = DrawItemState.Selected, Brushes.White, Brushes.Black)
 
             Using p As New Pen(drawColor), b As New SolidBrush(drawColor)
-                e.Graphics.DrawRectangle(p, color)
-                e.Graphics.FillRectangle(b, color)
+                e.Graphics.DrawRectangle(p, swatch)
+                e.Graphics.FillRectangle(b, swatch)
             End Using
 
             ' The black outline sits one pixel outside the swatch, so Transparent still shows as a
             ' box.
-            color.Inflate(1, 1)
-            e.Graphics.DrawRectangle(Pens.Black, color)
+            swatch.Inflate(1, 1)
+            e.Graphics.DrawRectangle(Pens.Black, swatch)
             ' The text starts at Height + 5, just past the swatch, and is centred vertically. With
             ' a 15 px item and a 13 px font, (15 - 13) \ 2 = 1 px below Top.
             e.Graphics.DrawString(drawColor.Name, Font, foreBrush, e.Bounds.Height + 5, ((e.Bounds.Height - Font.Height) \ 2) + e.Bounds.Top)
@@ -289,7 +289,7 @@ Public Class ColorComboBox
     End Sub
 
     Private Function CompareByHue(ByVal c1 As Color, ByVal c2 As Color) As Integer
-        Dim comparisonInt As Integer
+        Dim result As Integer
 
         ' Grays have hue 0 and saturation 0, so they sort before red, which also has hue 0 but
         ' full saturation; among themselves they order by brightness.
@@ -297,17 +297,17 @@ Public Class ColorComboBox
         Dim saturation As Integer = c1.GetSaturation().CompareTo(c2.GetSaturation())
         Dim brightness As Integer = c1.GetBrightness().CompareTo(c2.GetBrightness())
 
-        If True = (hue <> 0) Then
-            comparisonInt = hue
-        ElseIf True = (saturation <> 0) Then
-            comparisonInt = saturation
-        ElseIf True = (brightness <> 0) Then
-            comparisonInt = brightness
+        If hue <> 0 Then
+            result = hue
+        ElseIf saturation <> 0 Then
+            result = saturation
+        ElseIf brightness <> 0 Then
+            result = brightness
         Else
-            comparisonInt = 0
+            result = 0
         End If
 
-        Return comparisonInt
+        Return result
     End Function
 
     Private Function CompareByName(ByVal c1 As Color, ByVal c2 As Color) As Integer
