@@ -55,31 +55,31 @@ Public Class CustomizeToolStrip
     ''' </summary>
     Public Function ShowDialog() As String
         Dim Result As String = ""
-        Dim Form As New CustomizeDialog
+        Dim Dialog As New CustomizeDialog
         If DefaultSetting = "" Then
-            Form.ResetButton.Visible = False
+            Dialog.ResetButton.Visible = False
         End If
-        Form.AvailableButtonsLabel.Text = LanguageStrings(CustomizableToolStripLanguageStrings.AvailableToolBarButtons)
-        Form.CurrentButtonsLabel.Text = LanguageStrings(CustomizableToolStripLanguageStrings.CurrentToolBatButtons)
-        Form.OKButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.OK)
-        Form.CancelButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.Cancel)
-        Form.ResetButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.Reset)
-        Form.MoveUpButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.MoveUp)
-        Form.MoveDownButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.MoveDown)
-        Form.AddButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.Add)
-        Form.RemoveButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.Remove)
-        Form.Text = LanguageStrings(CustomizableToolStripLanguageStrings.TitleBar)
-        Form.SeparatorName = LanguageStrings(CustomizableToolStripLanguageStrings.Separator)
+        Dialog.AvailableButtonsLabel.Text = LanguageStrings(CustomizableToolStripLanguageStrings.AvailableToolBarButtons)
+        Dialog.CurrentButtonsLabel.Text = LanguageStrings(CustomizableToolStripLanguageStrings.CurrentToolBatButtons)
+        Dialog.OKButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.OK)
+        Dialog.CancelButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.Cancel)
+        Dialog.ResetButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.Reset)
+        Dialog.MoveUpButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.MoveUp)
+        Dialog.MoveDownButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.MoveDown)
+        Dialog.AddButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.Add)
+        Dialog.RemoveButton.Text = LanguageStrings(CustomizableToolStripLanguageStrings.Remove)
+        Dialog.Text = LanguageStrings(CustomizableToolStripLanguageStrings.TitleBar)
+        Dialog.SeparatorName = LanguageStrings(CustomizableToolStripLanguageStrings.Separator)
         ' This assumes the dialog's available list already holds the separator entry at index 0.
-        Form.AvailableListBox.Items(0).Text = LanguageStrings(CustomizableToolStripLanguageStrings.Separator)
-        Form.ResetWarningText = LanguageStrings(CustomizableToolStripLanguageStrings.WarningText)
-        Form.ResetWarningTitle = LanguageStrings(CustomizableToolStripLanguageStrings.WarningTitle)
+        Dialog.AvailableListBox.Items(0).Text = LanguageStrings(CustomizableToolStripLanguageStrings.Separator)
+        Dialog.ResetWarningText = LanguageStrings(CustomizableToolStripLanguageStrings.WarningText)
+        Dialog.ResetWarningTitle = LanguageStrings(CustomizableToolStripLanguageStrings.WarningTitle)
         ' Non-separator items are captured now because the rebuild below removes every separator
         ' from ToolStrip.Items.
-        Dim SeparatedToolStripItems As New List(Of ToolStripItem)
+        Dim NonSeparatorItems As New List(Of ToolStripItem)
         For Each ToolStripItem As ToolStripItem In ToolStrip.Items
             If Not TypeOf ToolStripItem Is ToolStripSeparator Then
-                SeparatedToolStripItems.Add(ToolStripItem)
+                NonSeparatorItems.Add(ToolStripItem)
             End If
         Next
         For Each ToolStripItem As ToolStripItem In ToolStrip.Items
@@ -90,7 +90,7 @@ Public Class CustomizeToolStrip
                     Dim ListViewItem As New ListViewItem
                     ListViewItem.Text = LanguageStrings(CustomizableToolStripLanguageStrings.Separator)
                     ListViewItem.Name = "separator"
-                    Form.CurrentListBox.Items.Add(ListViewItem)
+                    Dialog.CurrentListBox.Items.Add(ListViewItem)
                 Else
                     Dim ListViewItem As New ListViewItem
                     If Not ToolStripItem.Text = "" Then
@@ -105,10 +105,10 @@ Public Class CustomizeToolStrip
                     End If
                     ListViewItem.Name = ToolStripItem.Name
                     If Not ToolStripItem.Image Is Nothing Then
-                        Form.CurrentImageList.Images.Add(ToolStripItem.Name, ToolStripItem.Image)
+                        Dialog.CurrentImageList.Images.Add(ToolStripItem.Name, ToolStripItem.Image)
                         ListViewItem.ImageKey = ToolStripItem.Name
                     End If
-                    Form.CurrentListBox.Items.Add(ListViewItem)
+                    Dialog.CurrentListBox.Items.Add(ListViewItem)
                 End If
             Else
                 If Not TypeOf ToolStripItem Is ToolStripSeparator Then
@@ -124,10 +124,10 @@ Public Class CustomizeToolStrip
                     End If
                     ListViewItem.Name = ToolStripItem.Name
                     If Not ToolStripItem.Image Is Nothing Then
-                        Form.CurrentImageList.Images.Add(ToolStripItem.Name, ToolStripItem.Image)
+                        Dialog.CurrentImageList.Images.Add(ToolStripItem.Name, ToolStripItem.Image)
                         ListViewItem.ImageKey = ToolStripItem.Name
                     End If
-                    Form.AvailableListBox.Items.Add(ListViewItem)
+                    Dialog.AvailableListBox.Items.Add(ListViewItem)
                 End If
             End If
         Next
@@ -135,7 +135,7 @@ Public Class CustomizeToolStrip
         Dim CurrentButtonListString As String = ""
         ' Only names still present in ToolStrip.Items are written, so entries without a matching
         ' item are dropped from the Cancel result.
-        For Each ListViewItem As ListViewItem In Form.CurrentListBox.Items
+        For Each ListViewItem As ListViewItem In Dialog.CurrentListBox.Items
             If ListViewItem.Name = "separator" Then
                 CurrentButtonListString += "|separator"
             Else
@@ -155,12 +155,12 @@ Public Class CustomizeToolStrip
             End If
             DefaultStringArray = DefaultSetting.Split("|")
         Else
-            Form.ResetButton.Visible = False
+            Dialog.ResetButton.Visible = False
         End If
-        Dim ResetDialog As DialogResult = Form.ShowDialog
+        Dim Answer As DialogResult = Dialog.ShowDialog
         ' The reset result rebuilds from DefaultStringArray, which is only assigned when
         ' DefaultSetting is non-empty.
-        If ResetDialog = Windows.Forms.DialogResult.Ignore Then
+        If Answer = Windows.Forms.DialogResult.Ignore Then
             ' The items are copied first because removing from ToolStrip.Items while enumerating
             ' it would break the loop.
             Dim ToolStripItems As New List(Of ToolStripItem)
@@ -176,15 +176,14 @@ Public Class CustomizeToolStrip
                     ToolStripItem.Visible = False
                 End If
             Next
-            Dim I As Integer = 0
             For Each ButtonString As String In DefaultStringArray
                 If ButtonString = "separator" Then
-                    Dim Separator As New ToolStripSeparator
-                    Separator.Name = "vikon_separator" + New Random().Next.ToString
-                    ToolStrip.Items.Add(Separator)
+                    Dim NewSeparator As New ToolStripSeparator
+                    NewSeparator.Name = "vikon_separator" + New Random().Next.ToString
+                    ToolStrip.Items.Add(NewSeparator)
                     Result += "|separator"
                 Else
-                    For Each ToolStripItem As ToolStripItem In SeparatedToolStripItems
+                    For Each ToolStripItem As ToolStripItem In NonSeparatorItems
                         If ButtonString = ToolStripItem.Name Then
                             Dim NewToolStripItem As ToolStripItem = ToolStrip.Items(ToolStripItem.Name)
                             NewToolStripItem.Visible = True
@@ -196,9 +195,8 @@ Public Class CustomizeToolStrip
                         End If
                     Next
                 End If
-                I += 1
             Next
-        ElseIf ResetDialog = Windows.Forms.DialogResult.OK Then
+        ElseIf Answer = Windows.Forms.DialogResult.OK Then
             Dim ToolStripItems As New List(Of ToolStripItem)
             For Each ToolStripItem As Object In ToolStrip.Items
                 ToolStripItems.Add(ToolStripItem)
@@ -210,15 +208,14 @@ Public Class CustomizeToolStrip
                     ToolStripItem.Visible = False
                 End If
             Next
-            Dim I As Integer = 0
-            For Each ListViewItem As ListViewItem In Form.CurrentListBox.Items
+            For Each ListViewItem As ListViewItem In Dialog.CurrentListBox.Items
                 If ListViewItem.Name = "separator" Then
-                    Dim Separator As New ToolStripSeparator
-                    Separator.Name = "vikon_separator" + New Random().Next.ToString
-                    ToolStrip.Items.Add(Separator)
+                    Dim NewSeparator As New ToolStripSeparator
+                    NewSeparator.Name = "vikon_separator" + New Random().Next.ToString
+                    ToolStrip.Items.Add(NewSeparator)
                     Result += "|separator"
                 Else
-                    For Each ToolStripItem As ToolStripItem In SeparatedToolStripItems
+                    For Each ToolStripItem As ToolStripItem In NonSeparatorItems
                         If ListViewItem.Name = ToolStripItem.Name Then
                             Dim NewToolStripItem As ToolStripItem = ToolStrip.Items(ToolStripItem.Name)
                             NewToolStripItem.Visible = True
@@ -228,12 +225,11 @@ Public Class CustomizeToolStrip
                         End If
                     Next
                 End If
-                I += 1
             Next
-        ElseIf ResetDialog = Windows.Forms.DialogResult.Cancel Then
+        ElseIf Answer = Windows.Forms.DialogResult.Cancel Then
             Result = CurrentButtonListString
         End If
-        Form.Dispose()
+        Dialog.Dispose()
         Return Result
     End Function
 
@@ -243,24 +239,24 @@ Public Class CustomizeToolStrip
     ''' Names not found are ignored.
     ''' </summary>
     Public Sub UpdateToolStripWithString(SavedString As String)
-        Dim WriteOK As Integer = 0
+        Dim StartsWithHash As Boolean = False
         If SavedString.Length > 0 Then
             If SavedString(0) = "#" Then
-                WriteOK = 1
+                StartsWithHash = True
             End If
         End If
-        If WriteOK Then
+        If StartsWithHash Then
             SavedString = SavedString.Substring(1)
         End If
         If SavedString = "" Then
             SavedString = DefaultSetting
         End If
-        Dim DefaultStringArray() As String
-        DefaultStringArray = SavedString.Split("|")
-        Dim SeparatedToolStripItems As New List(Of ToolStripItem)
+        Dim SavedStringArray() As String
+        SavedStringArray = SavedString.Split("|")
+        Dim NonSeparatorItems As New List(Of ToolStripItem)
         For Each ToolStripItem As ToolStripItem In ToolStrip.Items
             If Not TypeOf ToolStripItem Is ToolStripSeparator Then
-                SeparatedToolStripItems.Add(ToolStripItem)
+                NonSeparatorItems.Add(ToolStripItem)
             End If
         Next
         Dim ToolStripItems As New List(Of ToolStripItem)
@@ -274,15 +270,14 @@ Public Class CustomizeToolStrip
                 ToolStripItem.Visible = False
             End If
         Next
-        Dim I As Integer = 0
-        For Each ButtonString As String In DefaultStringArray
+        For Each ButtonString As String In SavedStringArray
 
             If ButtonString = "separator" Then
-                Dim Separator As New ToolStripSeparator
-                Separator.Name = "vikon_separator" + New Random().Next.ToString
-                ToolStrip.Items.Add(Separator)
+                Dim NewSeparator As New ToolStripSeparator
+                NewSeparator.Name = "vikon_separator" + New Random().Next.ToString
+                ToolStrip.Items.Add(NewSeparator)
             Else
-                For Each ToolStripItem As ToolStripItem In SeparatedToolStripItems
+                For Each ToolStripItem As ToolStripItem In NonSeparatorItems
                     If ButtonString = ToolStripItem.Name Then
                         Dim NewToolStripItem As ToolStripItem = ToolStrip.Items(ToolStripItem.Name)
                         NewToolStripItem.Visible = True
@@ -291,7 +286,6 @@ Public Class CustomizeToolStrip
                     End If
                 Next
             End If
-            I += 1
         Next
     End Sub
 End Class
