@@ -23,8 +23,8 @@ Partial Class CustomizeDialog
         Dim ListViewItem1 As System.Windows.Forms.ListViewItem = New System.Windows.Forms.ListViewItem("Separator")
         Me.AvailableButtonsLabel = New System.Windows.Forms.Label
         Me.CurrentButtonsLabel = New System.Windows.Forms.Label
-        Me.AvailableListBox = New System.Windows.Forms.ListView
-        Me.CurrentListBox = New System.Windows.Forms.ListView
+        Me.AvailableListView = New System.Windows.Forms.ListView
+        Me.CurrentListView = New System.Windows.Forms.ListView
         Me.CurrentImageList = New System.Windows.Forms.ImageList(Me.components)
         Me.AddButton = New System.Windows.Forms.Button
         Me.RemoveButton = New System.Windows.Forms.Button
@@ -51,28 +51,28 @@ Partial Class CustomizeDialog
         Me.CurrentButtonsLabel.TabIndex = 4
         Me.CurrentButtonsLabel.Text = "Current toolbar buttons:"
         '
-        'AvailableListBox
+        'AvailableListView
         '
-        Me.AvailableListBox.HideSelection = False
-        Me.AvailableListBox.Items.AddRange(New System.Windows.Forms.ListViewItem() {ListViewItem1})
-        Me.AvailableListBox.Location = New System.Drawing.Point(12, 28)
-        Me.AvailableListBox.MultiSelect = False
-        Me.AvailableListBox.Name = "AvailableListBox"
-        Me.AvailableListBox.Size = New System.Drawing.Size(160, 220)
-        Me.AvailableListBox.SmallImageList = Me.CurrentImageList
-        Me.AvailableListBox.TabIndex = 1
-        Me.AvailableListBox.View = System.Windows.Forms.View.List
+        Me.AvailableListView.HideSelection = False
+        Me.AvailableListView.Items.AddRange(New System.Windows.Forms.ListViewItem() {ListViewItem1})
+        Me.AvailableListView.Location = New System.Drawing.Point(12, 28)
+        Me.AvailableListView.MultiSelect = False
+        Me.AvailableListView.Name = "AvailableListView"
+        Me.AvailableListView.Size = New System.Drawing.Size(160, 220)
+        Me.AvailableListView.SmallImageList = Me.CurrentImageList
+        Me.AvailableListView.TabIndex = 1
+        Me.AvailableListView.View = System.Windows.Forms.View.List
         '
-        'CurrentListBox
+        'CurrentListView
         '
-        Me.CurrentListBox.HideSelection = False
-        Me.CurrentListBox.Location = New System.Drawing.Point(264, 28)
-        Me.CurrentListBox.MultiSelect = False
-        Me.CurrentListBox.Name = "CurrentListBox"
-        Me.CurrentListBox.Size = New System.Drawing.Size(160, 220)
-        Me.CurrentListBox.SmallImageList = Me.CurrentImageList
-        Me.CurrentListBox.TabIndex = 5
-        Me.CurrentListBox.View = System.Windows.Forms.View.List
+        Me.CurrentListView.HideSelection = False
+        Me.CurrentListView.Location = New System.Drawing.Point(264, 28)
+        Me.CurrentListView.MultiSelect = False
+        Me.CurrentListView.Name = "CurrentListView"
+        Me.CurrentListView.Size = New System.Drawing.Size(160, 220)
+        Me.CurrentListView.SmallImageList = Me.CurrentImageList
+        Me.CurrentListView.TabIndex = 5
+        Me.CurrentListView.View = System.Windows.Forms.View.List
         '
         'CurrentImageList
         '
@@ -149,8 +149,8 @@ Partial Class CustomizeDialog
         Me.Controls.Add(Me.MoveUpButton)
         Me.Controls.Add(Me.RemoveButton)
         Me.Controls.Add(Me.AddButton)
-        Me.Controls.Add(Me.CurrentListBox)
-        Me.Controls.Add(Me.AvailableListBox)
+        Me.Controls.Add(Me.CurrentListView)
+        Me.Controls.Add(Me.AvailableListView)
         Me.Controls.Add(Me.CurrentButtonsLabel)
         Me.Controls.Add(Me.AvailableButtonsLabel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -166,8 +166,8 @@ Partial Class CustomizeDialog
     End Sub
     Friend WithEvents AvailableButtonsLabel As System.Windows.Forms.Label
     Friend WithEvents CurrentButtonsLabel As System.Windows.Forms.Label
-    Friend WithEvents AvailableListBox As System.Windows.Forms.ListView
-    Friend WithEvents CurrentListBox As System.Windows.Forms.ListView
+    Friend WithEvents AvailableListView As System.Windows.Forms.ListView
+    Friend WithEvents CurrentListView As System.Windows.Forms.ListView
     Friend WithEvents CurrentImageList As System.Windows.Forms.ImageList
     Friend WithEvents AddButton As System.Windows.Forms.Button
     Friend WithEvents RemoveButton As System.Windows.Forms.Button

@@ -12,31 +12,31 @@ Public Class CustomizeDialog
     ''' The separator entry, first in the available list, is copied and stays there.
     ''' </summary>
     Private Sub AddButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AddButton.Click
-        If AvailableListBox.SelectedItems.Count = 0 Then Return
-        Dim Item As ListViewItem = AvailableListBox.SelectedItems(0)
+        If AvailableListView.SelectedItems.Count = 0 Then Return
+        Dim Item As ListViewItem = AvailableListView.SelectedItems(0)
         If Item.Index = 0 Then
             Item = New ListViewItem(SeparatorName)
             Item.Name = "separator"
         Else
-            AvailableListBox.Items.Remove(Item)
+            AvailableListView.Items.Remove(Item)
         End If
-        CurrentListBox.Items.Add(Item)
+        CurrentListView.Items.Add(Item)
     End Sub
 
     Private Sub RemoveButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveButton.Click
-        If CurrentListBox.SelectedItems.Count = 0 Then Return
-        Dim Item As ListViewItem = CurrentListBox.SelectedItems(0)
-        CurrentListBox.Items.Remove(Item)
-        If Item.Name <> "separator" Then AvailableListBox.Items.Add(Item)
+        If CurrentListView.SelectedItems.Count = 0 Then Return
+        Dim Item As ListViewItem = CurrentListView.SelectedItems(0)
+        CurrentListView.Items.Remove(Item)
+        If Item.Name <> "separator" Then AvailableListView.Items.Add(Item)
     End Sub
 
     Private Sub MoveButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MoveUpButton.Click, MoveDownButton.Click
-        If CurrentListBox.SelectedItems.Count = 0 Then Return
-        Dim Item As ListViewItem = CurrentListBox.SelectedItems(0)
+        If CurrentListView.SelectedItems.Count = 0 Then Return
+        Dim Item As ListViewItem = CurrentListView.SelectedItems(0)
         Dim Index As Integer = Item.Index + If(sender Is MoveUpButton, -1, 1)
-        If Index < 0 Or Index >= CurrentListBox.Items.Count Then Return
-        CurrentListBox.Items.Remove(Item)
-        CurrentListBox.Items.Insert(Index, Item)
+        If Index < 0 Or Index >= CurrentListView.Items.Count Then Return
+        CurrentListView.Items.Remove(Item)
+        CurrentListView.Items.Insert(Index, Item)
     End Sub
 
     Private Sub ResetButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click

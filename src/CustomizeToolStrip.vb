@@ -71,7 +71,7 @@ Public Class CustomizeToolStrip
         Dialog.Text = LanguageStrings(CustomizableToolStripLanguageStrings.TitleBar)
         Dialog.SeparatorName = LanguageStrings(CustomizableToolStripLanguageStrings.Separator)
         ' This assumes the dialog's available list already holds the separator entry at index 0.
-        Dialog.AvailableListBox.Items(0).Text = LanguageStrings(CustomizableToolStripLanguageStrings.Separator)
+        Dialog.AvailableListView.Items(0).Text = LanguageStrings(CustomizableToolStripLanguageStrings.Separator)
         Dialog.ResetWarningText = LanguageStrings(CustomizableToolStripLanguageStrings.WarningText)
         Dialog.ResetWarningTitle = LanguageStrings(CustomizableToolStripLanguageStrings.WarningTitle)
         ' Non-separator items are captured now because the rebuild below removes every separator
@@ -90,7 +90,7 @@ Public Class CustomizeToolStrip
                     Dim ListViewItem As New ListViewItem
                     ListViewItem.Text = LanguageStrings(CustomizableToolStripLanguageStrings.Separator)
                     ListViewItem.Name = "separator"
-                    Dialog.CurrentListBox.Items.Add(ListViewItem)
+                    Dialog.CurrentListView.Items.Add(ListViewItem)
                 Else
                     Dim ListViewItem As New ListViewItem
                     If Not ToolStripItem.Text = "" Then
@@ -108,7 +108,7 @@ Public Class CustomizeToolStrip
                         Dialog.CurrentImageList.Images.Add(ToolStripItem.Name, ToolStripItem.Image)
                         ListViewItem.ImageKey = ToolStripItem.Name
                     End If
-                    Dialog.CurrentListBox.Items.Add(ListViewItem)
+                    Dialog.CurrentListView.Items.Add(ListViewItem)
                 End If
             Else
                 If Not TypeOf ToolStripItem Is ToolStripSeparator Then
@@ -127,7 +127,7 @@ Public Class CustomizeToolStrip
                         Dialog.CurrentImageList.Images.Add(ToolStripItem.Name, ToolStripItem.Image)
                         ListViewItem.ImageKey = ToolStripItem.Name
                     End If
-                    Dialog.AvailableListBox.Items.Add(ListViewItem)
+                    Dialog.AvailableListView.Items.Add(ListViewItem)
                 End If
             End If
         Next
@@ -135,7 +135,7 @@ Public Class CustomizeToolStrip
         Dim CurrentButtonListString As String = ""
         ' Only names still present in ToolStrip.Items are written, so entries without a matching
         ' item are dropped from the Cancel result.
-        For Each ListViewItem As ListViewItem In Dialog.CurrentListBox.Items
+        For Each ListViewItem As ListViewItem In Dialog.CurrentListView.Items
             If ListViewItem.Name = "separator" Then
                 CurrentButtonListString += "|separator"
             Else
@@ -208,7 +208,7 @@ Public Class CustomizeToolStrip
                     ToolStripItem.Visible = False
                 End If
             Next
-            For Each ListViewItem As ListViewItem In Dialog.CurrentListBox.Items
+            For Each ListViewItem As ListViewItem In Dialog.CurrentListView.Items
                 If ListViewItem.Name = "separator" Then
                     Dim NewSeparator As New ToolStripSeparator
                     NewSeparator.Name = "vikon_separator" + New Random().Next.ToString

@@ -146,18 +146,18 @@ Public Class Notepad12Tests
             Assert.Empty(Shown())
             Customize(Sub(f)
                           For Each name In {"toolsbuttonSaveSchema", "toolsbuttonRichText", "toolsbuttonNewSchema"}
-                              Press(f.AvailableListBox.Items(name), f.AddButton)
+                              Press(f.AvailableListView.Items(name), f.AddButton)
                           Next
-                          Press(f.AvailableListBox.Items(0), f.AddButton)
-                          Press(f.CurrentListBox.Items(3), f.MoveUpButton)
-                          Press(f.CurrentListBox.Items("toolsbuttonRichText"), f.RemoveButton)
+                          Press(f.AvailableListView.Items(0), f.AddButton)
+                          Press(f.CurrentListView.Items(3), f.MoveUpButton)
+                          Press(f.CurrentListView.Items("toolsbuttonRichText"), f.RemoveButton)
                           f.OKButton.PerformClick()
                       End Sub)
             Dim layout = {"toolsbuttonSaveSchema", "separator", "toolsbuttonNewSchema"}
             Assert.Equal(layout, Shown())
             Assert.Equal("|" & String.Join("|", layout), App.Settings.ToolStripSetting)
             Customize(Sub(f)
-                          Press(f.CurrentListBox.Items(0), f.RemoveButton)
+                          Press(f.CurrentListView.Items(0), f.RemoveButton)
                           f.CancelButton.PerformClick()
                       End Sub)
             Assert.Equal(layout, Shown())
