@@ -22,172 +22,172 @@ Partial Class ManageFiles
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Label1 = New System.Windows.Forms.Label()
-        Me.Label2 = New System.Windows.Forms.Label()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button4 = New System.Windows.Forms.Button()
-        Me.TextBox2 = New System.Windows.Forms.TextBox()
-        Me.Label3 = New System.Windows.Forms.Label()
-        Me.Button5 = New System.Windows.Forms.Button()
-        Me.Button6 = New System.Windows.Forms.Button()
-        Me.Button7 = New System.Windows.Forms.Button()
-        Me.Button8 = New System.Windows.Forms.Button()
+        Me.lblLocation = New System.Windows.Forms.Label()
+        Me.lblFile = New System.Windows.Forms.Label()
+        Me.txtFile = New System.Windows.Forms.TextBox()
+        Me.btnCopyTo = New System.Windows.Forms.Button()
+        Me.btnBrowse = New System.Windows.Forms.Button()
+        Me.btnDelete = New System.Windows.Forms.Button()
+        Me.btnMoveTo = New System.Windows.Forms.Button()
+        Me.txtMoveTarget = New System.Windows.Forms.TextBox()
+        Me.lblMoveTo = New System.Windows.Forms.Label()
+        Me.btnBrowseTarget = New System.Windows.Forms.Button()
+        Me.btnCancelMove = New System.Windows.Forms.Button()
+        Me.btnMoveOK = New System.Windows.Forms.Button()
+        Me.btnSelectItem = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'Label1
+        'lblLocation
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(12, 9)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(52, 13)
-        Me.Label1.TabIndex = 0
-        Me.Label1.Text = "Location:"
+        Me.lblLocation.AutoSize = True
+        Me.lblLocation.Location = New System.Drawing.Point(12, 9)
+        Me.lblLocation.Name = "lblLocation"
+        Me.lblLocation.Size = New System.Drawing.Size(52, 13)
+        Me.lblLocation.TabIndex = 0
+        Me.lblLocation.Text = "Location:"
         '
-        'Label2
+        'lblFile
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(12, 36)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(27, 13)
-        Me.Label2.TabIndex = 1
-        Me.Label2.Text = "Files"
+        Me.lblFile.AutoSize = True
+        Me.lblFile.Location = New System.Drawing.Point(12, 36)
+        Me.lblFile.Name = "lblFile"
+        Me.lblFile.Size = New System.Drawing.Size(27, 13)
+        Me.lblFile.TabIndex = 1
+        Me.lblFile.Text = "Files"
         '
-        'TextBox1
+        'txtFile
         '
-        Me.TextBox1.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.HistoryList
-        Me.TextBox1.BackColor = System.Drawing.Color.White
-        Me.TextBox1.Location = New System.Drawing.Point(49, 33)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ReadOnly = True
-        Me.TextBox1.Size = New System.Drawing.Size(397, 20)
-        Me.TextBox1.TabIndex = 2
+        Me.txtFile.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.HistoryList
+        Me.txtFile.BackColor = System.Drawing.Color.White
+        Me.txtFile.Location = New System.Drawing.Point(49, 33)
+        Me.txtFile.Name = "txtFile"
+        Me.txtFile.ReadOnly = True
+        Me.txtFile.Size = New System.Drawing.Size(397, 20)
+        Me.txtFile.TabIndex = 2
         '
-        'Button1
+        'btnCopyTo
         '
-        Me.Button1.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.Button1.Enabled = False
-        Me.Button1.Location = New System.Drawing.Point(49, 115)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 3
-        Me.Button1.Text = "Copy To"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnCopyTo.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.btnCopyTo.Enabled = False
+        Me.btnCopyTo.Location = New System.Drawing.Point(49, 115)
+        Me.btnCopyTo.Name = "btnCopyTo"
+        Me.btnCopyTo.Size = New System.Drawing.Size(75, 23)
+        Me.btnCopyTo.TabIndex = 3
+        Me.btnCopyTo.Text = "Copy To"
+        Me.btnCopyTo.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnBrowse
         '
-        Me.Button2.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.Button2.Location = New System.Drawing.Point(371, 115)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 4
-        Me.Button2.Text = "Browse"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnBrowse.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.btnBrowse.Location = New System.Drawing.Point(371, 115)
+        Me.btnBrowse.Name = "btnBrowse"
+        Me.btnBrowse.Size = New System.Drawing.Size(75, 23)
+        Me.btnBrowse.TabIndex = 4
+        Me.btnBrowse.Text = "Browse"
+        Me.btnBrowse.UseVisualStyleBackColor = True
         '
-        'Button3
+        'btnDelete
         '
-        Me.Button3.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.Button3.Enabled = False
-        Me.Button3.Location = New System.Drawing.Point(130, 115)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(75, 23)
-        Me.Button3.TabIndex = 5
-        Me.Button3.Text = "Delete"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnDelete.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.btnDelete.Enabled = False
+        Me.btnDelete.Location = New System.Drawing.Point(130, 115)
+        Me.btnDelete.Name = "btnDelete"
+        Me.btnDelete.Size = New System.Drawing.Size(75, 23)
+        Me.btnDelete.TabIndex = 5
+        Me.btnDelete.Text = "Delete"
+        Me.btnDelete.UseVisualStyleBackColor = True
         '
-        'Button4
+        'btnMoveTo
         '
-        Me.Button4.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.Button4.Enabled = False
-        Me.Button4.Location = New System.Drawing.Point(211, 115)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(75, 23)
-        Me.Button4.TabIndex = 6
-        Me.Button4.Text = "Move To"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.btnMoveTo.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.btnMoveTo.Enabled = False
+        Me.btnMoveTo.Location = New System.Drawing.Point(211, 115)
+        Me.btnMoveTo.Name = "btnMoveTo"
+        Me.btnMoveTo.Size = New System.Drawing.Size(75, 23)
+        Me.btnMoveTo.TabIndex = 6
+        Me.btnMoveTo.Text = "Move To"
+        Me.btnMoveTo.UseVisualStyleBackColor = True
         '
-        'TextBox2
+        'txtMoveTarget
         '
-        Me.TextBox2.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.HistoryList
-        Me.TextBox2.BackColor = System.Drawing.Color.White
-        Me.TextBox2.Location = New System.Drawing.Point(49, 59)
-        Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.ReadOnly = True
-        Me.TextBox2.Size = New System.Drawing.Size(397, 20)
-        Me.TextBox2.TabIndex = 7
-        Me.TextBox2.Visible = False
+        Me.txtMoveTarget.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.HistoryList
+        Me.txtMoveTarget.BackColor = System.Drawing.Color.White
+        Me.txtMoveTarget.Location = New System.Drawing.Point(49, 59)
+        Me.txtMoveTarget.Name = "txtMoveTarget"
+        Me.txtMoveTarget.ReadOnly = True
+        Me.txtMoveTarget.Size = New System.Drawing.Size(397, 20)
+        Me.txtMoveTarget.TabIndex = 7
+        Me.txtMoveTarget.Visible = False
         '
-        'Label3
+        'lblMoveTo
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(12, 62)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(23, 13)
-        Me.Label3.TabIndex = 8
-        Me.Label3.Text = "To:"
-        Me.Label3.Visible = False
+        Me.lblMoveTo.AutoSize = True
+        Me.lblMoveTo.Location = New System.Drawing.Point(12, 62)
+        Me.lblMoveTo.Name = "lblMoveTo"
+        Me.lblMoveTo.Size = New System.Drawing.Size(23, 13)
+        Me.lblMoveTo.TabIndex = 8
+        Me.lblMoveTo.Text = "To:"
+        Me.lblMoveTo.Visible = False
         '
-        'Button5
+        'btnBrowseTarget
         '
-        Me.Button5.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.Button5.Location = New System.Drawing.Point(371, 85)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(75, 23)
-        Me.Button5.TabIndex = 9
-        Me.Button5.Text = "Browse"
-        Me.Button5.UseVisualStyleBackColor = True
-        Me.Button5.Visible = False
+        Me.btnBrowseTarget.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.btnBrowseTarget.Location = New System.Drawing.Point(371, 85)
+        Me.btnBrowseTarget.Name = "btnBrowseTarget"
+        Me.btnBrowseTarget.Size = New System.Drawing.Size(75, 23)
+        Me.btnBrowseTarget.TabIndex = 9
+        Me.btnBrowseTarget.Text = "Browse"
+        Me.btnBrowseTarget.UseVisualStyleBackColor = True
+        Me.btnBrowseTarget.Visible = False
         '
-        'Button6
+        'btnCancelMove
         '
-        Me.Button6.Location = New System.Drawing.Point(130, 85)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(75, 23)
-        Me.Button6.TabIndex = 10
-        Me.Button6.Text = "Cancel"
-        Me.Button6.UseVisualStyleBackColor = True
-        Me.Button6.Visible = False
+        Me.btnCancelMove.Location = New System.Drawing.Point(130, 85)
+        Me.btnCancelMove.Name = "btnCancelMove"
+        Me.btnCancelMove.Size = New System.Drawing.Size(75, 23)
+        Me.btnCancelMove.TabIndex = 10
+        Me.btnCancelMove.Text = "Cancel"
+        Me.btnCancelMove.UseVisualStyleBackColor = True
+        Me.btnCancelMove.Visible = False
         '
-        'Button7
+        'btnMoveOK
         '
-        Me.Button7.Location = New System.Drawing.Point(49, 85)
-        Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(75, 23)
-        Me.Button7.TabIndex = 11
-        Me.Button7.Text = "OK"
-        Me.Button7.UseVisualStyleBackColor = True
-        Me.Button7.Visible = False
+        Me.btnMoveOK.Location = New System.Drawing.Point(49, 85)
+        Me.btnMoveOK.Name = "btnMoveOK"
+        Me.btnMoveOK.Size = New System.Drawing.Size(75, 23)
+        Me.btnMoveOK.TabIndex = 11
+        Me.btnMoveOK.Text = "OK"
+        Me.btnMoveOK.UseVisualStyleBackColor = True
+        Me.btnMoveOK.Visible = False
         '
-        'Button8
+        'btnSelectItem
         '
-        Me.Button8.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.Button8.Location = New System.Drawing.Point(290, 115)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(75, 23)
-        Me.Button8.TabIndex = 12
-        Me.Button8.Text = "F/D Select"
-        Me.Button8.UseVisualStyleBackColor = True
+        Me.btnSelectItem.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.btnSelectItem.Location = New System.Drawing.Point(290, 115)
+        Me.btnSelectItem.Name = "btnSelectItem"
+        Me.btnSelectItem.Size = New System.Drawing.Size(75, 23)
+        Me.btnSelectItem.TabIndex = 12
+        Me.btnSelectItem.Text = "F/D Select"
+        Me.btnSelectItem.UseVisualStyleBackColor = True
         '
         'ManageFiles
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(459, 145)
-        Me.Controls.Add(Me.Button7)
-        Me.Controls.Add(Me.Button6)
-        Me.Controls.Add(Me.Button5)
-        Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.TextBox2)
-        Me.Controls.Add(Me.Button4)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Button8)
+        Me.Controls.Add(Me.btnMoveOK)
+        Me.Controls.Add(Me.btnCancelMove)
+        Me.Controls.Add(Me.btnBrowseTarget)
+        Me.Controls.Add(Me.lblMoveTo)
+        Me.Controls.Add(Me.txtMoveTarget)
+        Me.Controls.Add(Me.btnMoveTo)
+        Me.Controls.Add(Me.btnDelete)
+        Me.Controls.Add(Me.btnBrowse)
+        Me.Controls.Add(Me.btnCopyTo)
+        Me.Controls.Add(Me.txtFile)
+        Me.Controls.Add(Me.lblFile)
+        Me.Controls.Add(Me.lblLocation)
+        Me.Controls.Add(Me.btnSelectItem)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MaximumSize = New System.Drawing.Size(465, 175)
@@ -202,17 +202,17 @@ Partial Class ManageFiles
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents Button7 As System.Windows.Forms.Button
-    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents lblLocation As System.Windows.Forms.Label
+    Friend WithEvents lblFile As System.Windows.Forms.Label
+    Friend WithEvents txtFile As System.Windows.Forms.TextBox
+    Friend WithEvents btnCopyTo As System.Windows.Forms.Button
+    Friend WithEvents btnBrowse As System.Windows.Forms.Button
+    Friend WithEvents btnDelete As System.Windows.Forms.Button
+    Friend WithEvents btnMoveTo As System.Windows.Forms.Button
+    Friend WithEvents txtMoveTarget As System.Windows.Forms.TextBox
+    Friend WithEvents lblMoveTo As System.Windows.Forms.Label
+    Friend WithEvents btnBrowseTarget As System.Windows.Forms.Button
+    Friend WithEvents btnCancelMove As System.Windows.Forms.Button
+    Friend WithEvents btnMoveOK As System.Windows.Forms.Button
+    Friend WithEvents btnSelectItem As System.Windows.Forms.Button
 End Class

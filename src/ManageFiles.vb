@@ -1,12 +1,12 @@
 Imports System.IO
 
 ''' <summary>
-''' Delete and move act on the path shown in TextBox1, and the move target is built from
+''' Delete and move act on the path shown in txtFile, and the move target is built from
 ''' appDoc.FileName, so both depend on a prior Browse.
 ''' </summary>
 Public Class ManageFiles
 
-    Private Sub Browse(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Browse(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         Try
             appDoc.odf = New OpenFileDialog
             appDoc.odf.FileName = ""
@@ -16,24 +16,24 @@ Public Class ManageFiles
                 ' later to build the move target.
                 appDoc.FilePath = appDoc.odf.FileName.ToString
                 appDoc.FileName = appDoc.odf.SafeFileName.ToString
-                TextBox1.Text = appDoc.FilePath
-                Label1.Text = "Location: " & Path.GetDirectoryName(appDoc.odf.FileName)
+                txtFile.Text = appDoc.FilePath
+                lblLocation.Text = "Location: " & Path.GetDirectoryName(appDoc.odf.FileName)
             End If
         Catch ex As System.Exception
             MsgBox(ex.Message)
         End Try
     End Sub
 
-    Private Sub DeleteFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub DeleteFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         ' Existence is checked before asking, so a missing path reports failure without a
         ' confirmation prompt.
-        If My.Computer.FileSystem.FileExists(TextBox1.Text) Then
+        If My.Computer.FileSystem.FileExists(txtFile.Text) Then
             Dim dr As MsgBoxResult = MsgBox("Are you sure you want to delete this file?", MsgBoxStyle.YesNo, "Warning!")
             If dr = MsgBoxResult.No Then
                 Exit Sub
             ElseIf dr = MsgBoxResult.Yes Then
                 Dim str As String
-                str = TextBox1.Text
+                str = txtFile.Text
                 Try
                     File.Delete(str)
                     MsgBox("File was successfully deleted.", MsgBoxStyle.Information, "Success!")
@@ -46,55 +46,55 @@ Public Class ManageFiles
         End If
     End Sub
 
-    Private Sub CopyFileTo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub CopyFileTo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopyTo.Click
         CopyTo.ShowDialog()
     End Sub
 
     ''' <summary>
-    ''' TextBox1 is read-only and only Browse writes it, so copy, delete and move stay disabled
+    ''' txtFile is read-only and only Browse writes it, so copy, delete and move stay disabled
     ''' until a file has been chosen.
     ''' </summary>
-    Private Sub FileTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        If TextBox1.Text = "" Then
-            Button1.Enabled = False
-            Button3.Enabled = False
-            Button4.Enabled = False
+    Private Sub FileTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFile.TextChanged
+        If txtFile.Text = "" Then
+            btnCopyTo.Enabled = False
+            btnDelete.Enabled = False
+            btnMoveTo.Enabled = False
         Else
-            Button1.Enabled = True
-            Button3.Enabled = True
-            Button4.Enabled = True
+            btnCopyTo.Enabled = True
+            btnDelete.Enabled = True
+            btnMoveTo.Enabled = True
         End If
     End Sub
 
-    Private Sub MoveTo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub MoveTo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMoveTo.Click
         ' 175 matches the designer MaximumSize and uncovers the move row; 121 matches MinimumSize
         ' and hides it again.
         Me.Size = New Point(465, 175)
-        TextBox2.Visible = True
-        Label3.Visible = True
-        Button5.Visible = True
-        Button4.Enabled = False
-        Button6.Visible = True
-        Button7.Visible = True
+        txtMoveTarget.Visible = True
+        lblMoveTo.Visible = True
+        btnBrowseTarget.Visible = True
+        btnMoveTo.Enabled = False
+        btnCancelMove.Visible = True
+        btnMoveOK.Visible = True
     End Sub
 
-    Private Sub Cancel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub CancelMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelMove.Click
         Me.Size = New Point(465, 121)
-        TextBox2.Visible = False
-        Label3.Visible = False
-        Button5.Visible = False
-        Button4.Enabled = True
-        Button6.Visible = False
-        Button7.Visible = False
+        txtMoveTarget.Visible = False
+        lblMoveTo.Visible = False
+        btnBrowseTarget.Visible = False
+        btnMoveTo.Enabled = True
+        btnCancelMove.Visible = False
+        btnMoveOK.Visible = False
     End Sub
 
-    Private Sub Browse1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub BrowseTarget(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseTarget.Click
         Try
             appDoc.odd = New FolderBrowserDialog
             If appDoc.odd.ShowDialog = DialogResult.OK Then
                 ' The file keeps its name in the new folder, for example folder C:\Out and file
                 ' a.txt give C:\Out\a.txt.
-                TextBox2.Text = appDoc.odd.SelectedPath.ToString & "\" & appDoc.FileName
+                txtMoveTarget.Text = appDoc.odd.SelectedPath.ToString & "\" & appDoc.FileName
                 appDoc.MoveFPath = appDoc.odd.SelectedPath.ToString & "\" & appDoc.FileName
             End If
         Catch ex As Exception
@@ -102,10 +102,10 @@ Public Class ManageFiles
         End Try
     End Sub
 
-    Private Sub MoveFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Private Sub MoveFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMoveOK.Click
         Try
             ' The True argument overwrites any file already at the target path.
-            My.Computer.FileSystem.MoveFile(TextBox1.Text, TextBox2.Text, True)
+            My.Computer.FileSystem.MoveFile(txtFile.Text, txtMoveTarget.Text, True)
             MsgBox("File was successfully moved.", MsgBoxStyle.Information, "Success!")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -115,67 +115,67 @@ Public Class ManageFiles
     ''' <summary>
     ''' The window opens at the compact height with the move row hidden.
     ''' </summary>
-    Private Sub Form5(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub ManageFiles_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Size = New Point(465, 121)
 
-        ' The first checked language item wins, in the order English, German, French, RTLayout; if
+        ' The first checked language item wins, in the order English, German, French, right-to-left; if
         ' none is checked the designer captions stay.
         If Notepad.LanguageItem1.Checked Then
             Me.Text = "Manage Files"
-            Label1.Text = "Location:"
-            Label2.Text = "Files"
-            Label3.Text = "To:"
-            Button7.Text = "OK"
-            Button6.Text = "Cancel"
-            Button4.Text = "Move to"
-            Button1.Text = "Copy to"
-            Button3.Text = "Delete"
-            Button5.Text = "Browse"
-            Button8.Text = "Folder/File Seletion Continue"
-            Button2.Text = "Browse"
+            lblLocation.Text = "Location:"
+            lblFile.Text = "Files"
+            lblMoveTo.Text = "To:"
+            btnMoveOK.Text = "OK"
+            btnCancelMove.Text = "Cancel"
+            btnMoveTo.Text = "Move to"
+            btnCopyTo.Text = "Copy to"
+            btnDelete.Text = "Delete"
+            btnBrowseTarget.Text = "Browse"
+            btnSelectItem.Text = "Folder/File Seletion Continue"
+            btnBrowse.Text = "Browse"
         ElseIf Notepad.LanguageItem2.Checked Then
             Me.Text = "Verwalten Sie Ihre Dateien"
-            Label1.Text = "Standort:"
-            Label2.Text = "Dateien"
-            Label3.Text = "Zu:"
-            Button7.Text = "Okay"
-            Button6.Text = "Stornieren"
-            Button4.Text = "Verschieben nach"
-            Button1.Text = "Kopieren in"
-            Button3.Text = "Löschen"
-            Button5.Text = "Durchsuchen"
-            Button8.Text = "Ordner / Datei Seletion Weitermachen"
-            Button2.Text = "Durchsuchen"
+            lblLocation.Text = "Standort:"
+            lblFile.Text = "Dateien"
+            lblMoveTo.Text = "Zu:"
+            btnMoveOK.Text = "Okay"
+            btnCancelMove.Text = "Stornieren"
+            btnMoveTo.Text = "Verschieben nach"
+            btnCopyTo.Text = "Kopieren in"
+            btnDelete.Text = "Löschen"
+            btnBrowseTarget.Text = "Durchsuchen"
+            btnSelectItem.Text = "Ordner / Datei Seletion Weitermachen"
+            btnBrowse.Text = "Durchsuchen"
         ElseIf Notepad.LanguageItem3.Checked Then
             Me.Text = "Gérer les fichiers"
-            Label1.Text = "Emplacement:"
-            Label2.Text = "Fichiers"
-            Label3.Text = "Pour:"
-            Button7.Text = "D'accord"
-            Button6.Text = "Annuler"
-            Button4.Text = "Déplacer à"
-            Button1.Text = "copier à"
-            Button3.Text = "supprimer"
-            Button5.Text = "Sélectionner"
-            Button8.Text = "Dossier / Fichier Seletion Continuer"
-            Button2.Text = "Sélectionner"
+            lblLocation.Text = "Emplacement:"
+            lblFile.Text = "Fichiers"
+            lblMoveTo.Text = "Pour:"
+            btnMoveOK.Text = "D'accord"
+            btnCancelMove.Text = "Annuler"
+            btnMoveTo.Text = "Déplacer à"
+            btnCopyTo.Text = "copier à"
+            btnDelete.Text = "supprimer"
+            btnBrowseTarget.Text = "Sélectionner"
+            btnSelectItem.Text = "Dossier / Fichier Seletion Continuer"
+            btnBrowse.Text = "Sélectionner"
         ElseIf Notepad.LanguageItem4.Checked Then
             Me.Text = "إدارة الملفات"
-            Label1.Text = "موقع:"
-            Label2.Text = "ملفات"
-            Label3.Text = ":به"
-            Button7.Text = "شحذ"
-            Button6.Text = "إلغاء"
-            Button4.Text = "نسخ إلى"
-            Button1.Text = "إلى نسخ"
-            Button3.Text = "حذف"
-            Button5.Text = "تصفح"
-            Button8.Text = "دليل/الملف تحديد متابعة كوي"
-            Button2.Text = "تصفح"
+            lblLocation.Text = "موقع:"
+            lblFile.Text = "ملفات"
+            lblMoveTo.Text = ":به"
+            btnMoveOK.Text = "شحذ"
+            btnCancelMove.Text = "إلغاء"
+            btnMoveTo.Text = "نسخ إلى"
+            btnCopyTo.Text = "إلى نسخ"
+            btnDelete.Text = "حذف"
+            btnBrowseTarget.Text = "تصفح"
+            btnSelectItem.Text = "دليل/الملف تحديد متابعة كوي"
+            btnBrowse.Text = "تصفح"
         End If
     End Sub
 
-    Private Sub SelectItem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    Private Sub SelectItem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectItem.Click
         ChooseItem.ShowDialog()
     End Sub
 End Class
