@@ -23,71 +23,71 @@ Partial Class FileLock
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog
-        Me.Button3 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Label1 = New System.Windows.Forms.Label
-        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.btnUnlock = New System.Windows.Forms.Button
+        Me.btnLock = New System.Windows.Forms.Button
+        Me.btnBrowse = New System.Windows.Forms.Button
+        Me.lblPath = New System.Windows.Forms.Label
+        Me.txtPath = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
-        'Button3
+        'btnUnlock
         '
-        Me.Button3.Enabled = False
-        Me.Button3.Location = New System.Drawing.Point(93, 51)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(75, 23)
-        Me.Button3.TabIndex = 10
-        Me.Button3.Text = "Acces Aloƫt"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnUnlock.Enabled = False
+        Me.btnUnlock.Location = New System.Drawing.Point(93, 51)
+        Me.btnUnlock.Name = "btnUnlock"
+        Me.btnUnlock.Size = New System.Drawing.Size(75, 23)
+        Me.btnUnlock.TabIndex = 10
+        Me.btnUnlock.Text = "Acces Aloƫt"
+        Me.btnUnlock.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnLock
         '
-        Me.Button2.Enabled = False
-        Me.Button2.Location = New System.Drawing.Point(12, 51)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 9
-        Me.Button2.Text = "Acces Weigeren"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnLock.Enabled = False
+        Me.btnLock.Location = New System.Drawing.Point(12, 51)
+        Me.btnLock.Name = "btnLock"
+        Me.btnLock.Size = New System.Drawing.Size(75, 23)
+        Me.btnLock.TabIndex = 9
+        Me.btnLock.Text = "Acces Weigeren"
+        Me.btnLock.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnBrowse
         '
-        Me.Button1.Location = New System.Drawing.Point(228, 51)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 8
-        Me.Button1.Text = "Bladeren"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnBrowse.Location = New System.Drawing.Point(228, 51)
+        Me.btnBrowse.Name = "btnBrowse"
+        Me.btnBrowse.Size = New System.Drawing.Size(75, 23)
+        Me.btnBrowse.TabIndex = 8
+        Me.btnBrowse.Text = "Bladeren"
+        Me.btnBrowse.UseVisualStyleBackColor = True
         '
-        'Label1
+        'lblPath
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Location = New System.Drawing.Point(9, 9)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(33, 13)
-        Me.Label1.TabIndex = 7
-        Me.Label1.Text = "Pad: "
+        Me.lblPath.AutoSize = True
+        Me.lblPath.BackColor = System.Drawing.Color.Transparent
+        Me.lblPath.Location = New System.Drawing.Point(9, 9)
+        Me.lblPath.Name = "lblPath"
+        Me.lblPath.Size = New System.Drawing.Size(33, 13)
+        Me.lblPath.TabIndex = 7
+        Me.lblPath.Text = "Pad: "
         '
-        'TextBox1
+        'txtPath
         '
-        Me.TextBox1.BackColor = System.Drawing.Color.White
-        Me.TextBox1.Location = New System.Drawing.Point(12, 25)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ReadOnly = True
-        Me.TextBox1.Size = New System.Drawing.Size(291, 20)
-        Me.TextBox1.TabIndex = 6
+        Me.txtPath.BackColor = System.Drawing.Color.White
+        Me.txtPath.Location = New System.Drawing.Point(12, 25)
+        Me.txtPath.Name = "txtPath"
+        Me.txtPath.ReadOnly = True
+        Me.txtPath.Size = New System.Drawing.Size(291, 20)
+        Me.txtPath.TabIndex = 6
         '
         'FileLock
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(315, 86)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.btnUnlock)
+        Me.Controls.Add(Me.btnLock)
+        Me.Controls.Add(Me.btnBrowse)
+        Me.Controls.Add(Me.lblPath)
+        Me.Controls.Add(Me.txtPath)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -102,9 +102,9 @@ Partial Class FileLock
 
     End Sub
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents btnUnlock As System.Windows.Forms.Button
+    Friend WithEvents btnLock As System.Windows.Forms.Button
+    Friend WithEvents btnBrowse As System.Windows.Forms.Button
+    Friend WithEvents lblPath As System.Windows.Forms.Label
+    Friend WithEvents txtPath As System.Windows.Forms.TextBox
 End Class

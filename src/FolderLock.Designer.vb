@@ -22,72 +22,72 @@ Partial Class FolderLock
   'Do not modify it using the code editor.
   <System.Diagnostics.DebuggerStepThrough()> _
   Private Sub InitializeComponent()
-    Me.TextBox1 = New System.Windows.Forms.TextBox
-    Me.Label1 = New System.Windows.Forms.Label
-    Me.Button1 = New System.Windows.Forms.Button
-    Me.Button2 = New System.Windows.Forms.Button
-    Me.Button3 = New System.Windows.Forms.Button
+    Me.txtFolder = New System.Windows.Forms.TextBox
+    Me.lblFolder = New System.Windows.Forms.Label
+    Me.btnBrowse = New System.Windows.Forms.Button
+    Me.btnLock = New System.Windows.Forms.Button
+    Me.btnUnlock = New System.Windows.Forms.Button
     Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog
     Me.SuspendLayout()
     '
-    'TextBox1
+    'txtFolder
     '
-    Me.TextBox1.BackColor = System.Drawing.Color.White
-    Me.TextBox1.Location = New System.Drawing.Point(12, 25)
-    Me.TextBox1.Name = "TextBox1"
-    Me.TextBox1.ReadOnly = True
-    Me.TextBox1.Size = New System.Drawing.Size(291, 20)
-    Me.TextBox1.TabIndex = 0
+    Me.txtFolder.BackColor = System.Drawing.Color.White
+    Me.txtFolder.Location = New System.Drawing.Point(12, 25)
+    Me.txtFolder.Name = "txtFolder"
+    Me.txtFolder.ReadOnly = True
+    Me.txtFolder.Size = New System.Drawing.Size(291, 20)
+    Me.txtFolder.TabIndex = 0
     '
-    'Label1
+    'lblFolder
     '
-    Me.Label1.AutoSize = True
-    Me.Label1.BackColor = System.Drawing.Color.Transparent
-    Me.Label1.Location = New System.Drawing.Point(9, 9)
-    Me.Label1.Name = "Label1"
-    Me.Label1.Size = New System.Drawing.Size(33, 13)
-    Me.Label1.TabIndex = 1
-    Me.Label1.Text = "Folder"
+    Me.lblFolder.AutoSize = True
+    Me.lblFolder.BackColor = System.Drawing.Color.Transparent
+    Me.lblFolder.Location = New System.Drawing.Point(9, 9)
+    Me.lblFolder.Name = "lblFolder"
+    Me.lblFolder.Size = New System.Drawing.Size(33, 13)
+    Me.lblFolder.TabIndex = 1
+    Me.lblFolder.Text = "Folder"
     '
-    'Button1
+    'btnBrowse
     '
-    Me.Button1.Location = New System.Drawing.Point(228, 51)
-    Me.Button1.Name = "Button1"
-    Me.Button1.Size = New System.Drawing.Size(75, 23)
-    Me.Button1.TabIndex = 2
-    Me.Button1.Text = "Browse"
-    Me.Button1.UseVisualStyleBackColor = True
+    Me.btnBrowse.Location = New System.Drawing.Point(228, 51)
+    Me.btnBrowse.Name = "btnBrowse"
+    Me.btnBrowse.Size = New System.Drawing.Size(75, 23)
+    Me.btnBrowse.TabIndex = 2
+    Me.btnBrowse.Text = "Browse"
+    Me.btnBrowse.UseVisualStyleBackColor = True
     '
-    'Button2
+    'btnLock
     '
-    Me.Button2.Enabled = False
-    Me.Button2.Location = New System.Drawing.Point(12, 51)
-    Me.Button2.Name = "Button2"
-    Me.Button2.Size = New System.Drawing.Size(75, 23)
-    Me.Button2.TabIndex = 3
-    Me.Button2.Text = "Lock Folder"
-    Me.Button2.UseVisualStyleBackColor = True
+    Me.btnLock.Enabled = False
+    Me.btnLock.Location = New System.Drawing.Point(12, 51)
+    Me.btnLock.Name = "btnLock"
+    Me.btnLock.Size = New System.Drawing.Size(75, 23)
+    Me.btnLock.TabIndex = 3
+    Me.btnLock.Text = "Lock Folder"
+    Me.btnLock.UseVisualStyleBackColor = True
     '
-    'Button3
+    'btnUnlock
     '
-    Me.Button3.Enabled = False
-    Me.Button3.Location = New System.Drawing.Point(93, 51)
-    Me.Button3.Name = "Button3"
-    Me.Button3.Size = New System.Drawing.Size(75, 23)
-    Me.Button3.TabIndex = 4
-    Me.Button3.Text = "Unlock Folder"
-    Me.Button3.UseVisualStyleBackColor = True
+    Me.btnUnlock.Enabled = False
+    Me.btnUnlock.Location = New System.Drawing.Point(93, 51)
+    Me.btnUnlock.Name = "btnUnlock"
+    Me.btnUnlock.Size = New System.Drawing.Size(75, 23)
+    Me.btnUnlock.TabIndex = 4
+    Me.btnUnlock.Text = "Unlock Folder"
+    Me.btnUnlock.UseVisualStyleBackColor = True
     '
     'FolderLock
     '
     Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
     Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
     Me.ClientSize = New System.Drawing.Size(315, 86)
-    Me.Controls.Add(Me.Button3)
-    Me.Controls.Add(Me.Button2)
-    Me.Controls.Add(Me.Button1)
-    Me.Controls.Add(Me.Label1)
-    Me.Controls.Add(Me.TextBox1)
+    Me.Controls.Add(Me.btnUnlock)
+    Me.Controls.Add(Me.btnLock)
+    Me.Controls.Add(Me.btnBrowse)
+    Me.Controls.Add(Me.lblFolder)
+    Me.Controls.Add(Me.txtFolder)
     Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
     Me.MaximizeBox = False
     Me.MinimizeBox = False
@@ -101,10 +101,10 @@ Partial Class FolderLock
     Me.PerformLayout()
 
   End Sub
-  Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-  Friend WithEvents Label1 As System.Windows.Forms.Label
-  Friend WithEvents Button1 As System.Windows.Forms.Button
-  Friend WithEvents Button2 As System.Windows.Forms.Button
-  Friend WithEvents Button3 As System.Windows.Forms.Button
+  Friend WithEvents txtFolder As System.Windows.Forms.TextBox
+  Friend WithEvents lblFolder As System.Windows.Forms.Label
+  Friend WithEvents btnBrowse As System.Windows.Forms.Button
+  Friend WithEvents btnLock As System.Windows.Forms.Button
+  Friend WithEvents btnUnlock As System.Windows.Forms.Button
   Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
 End Class

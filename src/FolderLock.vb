@@ -4,58 +4,58 @@ Imports System.Security.AccessControl
 
 Public Class FolderLock
 
-  Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+  Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
     With FolderBrowserDialog1
       ' Cancelling keeps the previous path, and the read-only box is only filled from here.
       If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-        TextBox1.Text = .SelectedPath
+        txtFolder.Text = .SelectedPath
       End If
     End With
   End Sub
 
-  Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+  Private Sub btnLock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLock.Click
     Try
-      Dim DirInfo As FileSystemSecurity = System.IO.File.GetAccessControl(TextBox1.Text)
-      ' Button3 removes this exact rule, so the user name, rights and Deny type must stay the same
+      Dim security As FileSystemSecurity = System.IO.File.GetAccessControl(txtFolder.Text)
+      ' btnUnlock removes this exact rule, so the user name, rights and Deny type must stay the same
       ' in both handlers.
-      DirInfo.AddAccessRule(New FileSystemAccessRule(Environment.UserName, FileSystemRights.FullControl, AccessControlType.Deny))
+      security.AddAccessRule(New FileSystemAccessRule(Environment.UserName, FileSystemRights.FullControl, AccessControlType.Deny))
       ' The edited rules only take effect once written back to the path.
-      System.IO.File.SetAccessControl(TextBox1.Text, DirInfo)
+      System.IO.File.SetAccessControl(txtFolder.Text, security)
       MsgBox("The Folder has been locked", MsgBoxStyle.Information, "Vikon")
-      Button2.Enabled = False
-      Button3.Enabled = True
+      btnLock.Enabled = False
+      btnUnlock.Enabled = True
     Catch ex As Exception
       ' After a failure both buttons are enabled so either action can be retried.
       MessageBox.Show(ex.Message)
-      Button2.Enabled = True
-      Button3.Enabled = True
+      btnLock.Enabled = True
+      btnUnlock.Enabled = True
     End Try
   End Sub
 
-  Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+  Private Sub btnUnlock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUnlock.Click
     Try
-      Dim DirInfo As FileSystemSecurity = System.IO.File.GetAccessControl(TextBox1.Text)
-      DirInfo.RemoveAccessRule(New FileSystemAccessRule(Environment.UserName, FileSystemRights.FullControl, AccessControlType.Deny))
-      System.IO.File.SetAccessControl(TextBox1.Text, DirInfo)
+      Dim security As FileSystemSecurity = System.IO.File.GetAccessControl(txtFolder.Text)
+      security.RemoveAccessRule(New FileSystemAccessRule(Environment.UserName, FileSystemRights.FullControl, AccessControlType.Deny))
+      System.IO.File.SetAccessControl(txtFolder.Text, security)
       MsgBox("The Folder has been Unlocked", MsgBoxStyle.Information, "Vikon")
-      Button3.Enabled = False
-      Button2.Enabled = True
+      btnUnlock.Enabled = False
+      btnLock.Enabled = True
     Catch ex As Exception
       MessageBox.Show(ex.Message)
-      Button3.Enabled = True
-      Button2.Enabled = True
+      btnUnlock.Enabled = True
+      btnLock.Enabled = True
     End Try
   End Sub
 
-  Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+  Private Sub txtFolder_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFolder.TextChanged
     ' Any non-empty path enables both buttons, so the form does not track whether the folder is
     ' locked.
-    If TextBox1.Text = vbNullString Then
-      Button2.Enabled = False
-      Button3.Enabled = False
+    If txtFolder.Text = vbNullString Then
+      btnLock.Enabled = False
+      btnUnlock.Enabled = False
     Else
-      Button2.Enabled = True
-      Button3.Enabled = True
+      btnLock.Enabled = True
+      btnUnlock.Enabled = True
     End If
   End Sub
 
@@ -63,28 +63,28 @@ Public Class FolderLock
     ' The first checked mode wins; with none checked the default captions stay.
     If Notepad.LanguageItem1.Checked Then
       Me.Text = "folderlockhdr"
-      Label1.Text = "folderlockfolder"
-      Button1.Text = "folderlockbrow"
-      Button2.Text = "folderlocklck"
-      Button3.Text = "folderlockunlock"
+      lblFolder.Text = "folderlockfolder"
+      btnBrowse.Text = "folderlockbrow"
+      btnLock.Text = "folderlocklck"
+      btnUnlock.Text = "folderlockunlock"
     ElseIf Notepad.LanguageItem2.Checked Then
       Me.Text = "comonhdr"
-      Label1.Text = "comonfolder"
-      Button1.Text = "comonbrow"
-      Button2.Text = "comonlock"
-      Button3.Text = "comonunlock"
+      lblFolder.Text = "comonfolder"
+      btnBrowse.Text = "comonbrow"
+      btnLock.Text = "comonlock"
+      btnUnlock.Text = "comonunlock"
     ElseIf Notepad.LanguageItem3.Checked Then
       Me.Text = "asphdr"
-      Label1.Text = "aspfolder"
-      Button1.Text = "aspbrow"
-      Button2.Text = "asplock"
-      Button3.Text = "aspunlock"
+      lblFolder.Text = "aspfolder"
+      btnBrowse.Text = "aspbrow"
+      btnLock.Text = "asplock"
+      btnUnlock.Text = "aspunlock"
     ElseIf Notepad.LanguageItem4.Checked Then
       Me.Text = "cpphdr"
-      Label1.Text = "cppfolder"
-      Button1.Text = "cppbrow"
-      Button2.Text = "cpplock"
-      Button3.Text = "cppunlock"
+      lblFolder.Text = "cppfolder"
+      btnBrowse.Text = "cppbrow"
+      btnLock.Text = "cpplock"
+      btnUnlock.Text = "cppunlock"
     End If
   End Sub
 

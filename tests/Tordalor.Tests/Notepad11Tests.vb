@@ -289,10 +289,10 @@ Public Class Notepad11Tests
                                     form.Close()
                                 End Sub
             With App.Forms.FileLock
-                lockAndUnlock(App.Forms.FileLock, .TextBox1, .Button2, .Button3, locked)
+                lockAndUnlock(App.Forms.FileLock, .txtPath, .btnLock, .btnUnlock, locked)
             End With
             With App.Forms.FolderLock
-                lockAndUnlock(App.Forms.FolderLock, .TextBox1, .Button2, .Button3, Path.GetDirectoryName(locked))
+                lockAndUnlock(App.Forms.FolderLock, .txtFolder, .btnLock, .btnUnlock, Path.GetDirectoryName(locked))
             End With
             Assert.Equal(7, Dialogs.Seen.Count)
         Finally
