@@ -22,126 +22,126 @@ Partial Class TabsAppearance
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.RadioButton3 = New System.Windows.Forms.RadioButton()
-        Me.RadioButton2 = New System.Windows.Forms.RadioButton()
-        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
-        Me.RadioButton5 = New System.Windows.Forms.RadioButton()
-        Me.RadioButton6 = New System.Windows.Forms.RadioButton()
-        Me.GroupBox1.SuspendLayout()
-        Me.GroupBox2.SuspendLayout()
+        Me.grpTabs = New System.Windows.Forms.GroupBox()
+        Me.rdBtnFlatButtons = New System.Windows.Forms.RadioButton()
+        Me.rdBtnButtons = New System.Windows.Forms.RadioButton()
+        Me.rdBtnNormal = New System.Windows.Forms.RadioButton()
+        Me.btnApply = New System.Windows.Forms.Button()
+        Me.btnDone = New System.Windows.Forms.Button()
+        Me.grpToolbar = New System.Windows.Forms.GroupBox()
+        Me.rdBtnText = New System.Windows.Forms.RadioButton()
+        Me.rdBtnImage = New System.Windows.Forms.RadioButton()
+        Me.grpTabs.SuspendLayout()
+        Me.grpToolbar.SuspendLayout()
         Me.SuspendLayout()
         '
-        'GroupBox1
+        'grpTabs
         '
-        Me.GroupBox1.Controls.Add(Me.RadioButton3)
-        Me.GroupBox1.Controls.Add(Me.RadioButton2)
-        Me.GroupBox1.Controls.Add(Me.RadioButton1)
-        Me.GroupBox1.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.GroupBox1.Location = New System.Drawing.Point(9, 11)
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(230, 53)
-        Me.GroupBox1.TabIndex = 0
-        Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "Αvancement"
+        Me.grpTabs.Controls.Add(Me.rdBtnFlatButtons)
+        Me.grpTabs.Controls.Add(Me.rdBtnButtons)
+        Me.grpTabs.Controls.Add(Me.rdBtnNormal)
+        Me.grpTabs.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.grpTabs.Location = New System.Drawing.Point(9, 11)
+        Me.grpTabs.Name = "grpTabs"
+        Me.grpTabs.Size = New System.Drawing.Size(230, 53)
+        Me.grpTabs.TabIndex = 0
+        Me.grpTabs.TabStop = False
+        Me.grpTabs.Text = "Αvancement"
         '
-        'RadioButton3
+        'rdBtnFlatButtons
         '
-        Me.RadioButton3.AutoSize = True
-        Me.RadioButton3.Location = New System.Drawing.Point(140, 21)
-        Me.RadioButton3.Name = "RadioButton3"
-        Me.RadioButton3.Size = New System.Drawing.Size(83, 17)
-        Me.RadioButton3.TabIndex = 3
-        Me.RadioButton3.Text = "Flat buttons"
-        Me.RadioButton3.UseVisualStyleBackColor = True
+        Me.rdBtnFlatButtons.AutoSize = True
+        Me.rdBtnFlatButtons.Location = New System.Drawing.Point(140, 21)
+        Me.rdBtnFlatButtons.Name = "rdBtnFlatButtons"
+        Me.rdBtnFlatButtons.Size = New System.Drawing.Size(83, 17)
+        Me.rdBtnFlatButtons.TabIndex = 3
+        Me.rdBtnFlatButtons.Text = "Flat buttons"
+        Me.rdBtnFlatButtons.UseVisualStyleBackColor = True
         '
-        'RadioButton2
+        'rdBtnButtons
         '
-        Me.RadioButton2.AutoSize = True
-        Me.RadioButton2.Location = New System.Drawing.Point(72, 21)
-        Me.RadioButton2.Name = "RadioButton2"
-        Me.RadioButton2.Size = New System.Drawing.Size(62, 17)
-        Me.RadioButton2.TabIndex = 1
-        Me.RadioButton2.Text = "Buttons"
-        Me.RadioButton2.UseVisualStyleBackColor = True
+        Me.rdBtnButtons.AutoSize = True
+        Me.rdBtnButtons.Location = New System.Drawing.Point(72, 21)
+        Me.rdBtnButtons.Name = "rdBtnButtons"
+        Me.rdBtnButtons.Size = New System.Drawing.Size(62, 17)
+        Me.rdBtnButtons.TabIndex = 1
+        Me.rdBtnButtons.Text = "Buttons"
+        Me.rdBtnButtons.UseVisualStyleBackColor = True
         '
-        'RadioButton1
+        'rdBtnNormal
         '
-        Me.RadioButton1.AutoSize = True
-        Me.RadioButton1.Checked = True
-        Me.RadioButton1.Location = New System.Drawing.Point(8, 21)
-        Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.Size = New System.Drawing.Size(58, 17)
-        Me.RadioButton1.TabIndex = 0
-        Me.RadioButton1.TabStop = True
-        Me.RadioButton1.Text = "Normal"
-        Me.RadioButton1.UseVisualStyleBackColor = True
+        Me.rdBtnNormal.AutoSize = True
+        Me.rdBtnNormal.Checked = True
+        Me.rdBtnNormal.Location = New System.Drawing.Point(8, 21)
+        Me.rdBtnNormal.Name = "rdBtnNormal"
+        Me.rdBtnNormal.Size = New System.Drawing.Size(58, 17)
+        Me.rdBtnNormal.TabIndex = 0
+        Me.rdBtnNormal.TabStop = True
+        Me.rdBtnNormal.Text = "Normal"
+        Me.rdBtnNormal.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnApply
         '
-        Me.Button1.Enabled = False
-        Me.Button1.Location = New System.Drawing.Point(164, 130)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "Apply"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnApply.Enabled = False
+        Me.btnApply.Location = New System.Drawing.Point(164, 130)
+        Me.btnApply.Name = "btnApply"
+        Me.btnApply.Size = New System.Drawing.Size(75, 23)
+        Me.btnApply.TabIndex = 1
+        Me.btnApply.Text = "Apply"
+        Me.btnApply.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnDone
         '
-        Me.Button2.Location = New System.Drawing.Point(83, 130)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 2
-        Me.Button2.Text = "Done"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnDone.Location = New System.Drawing.Point(83, 130)
+        Me.btnDone.Name = "btnDone"
+        Me.btnDone.Size = New System.Drawing.Size(75, 23)
+        Me.btnDone.TabIndex = 2
+        Me.btnDone.Text = "Done"
+        Me.btnDone.UseVisualStyleBackColor = True
         '
-        'GroupBox2
+        'grpToolbar
         '
-        Me.GroupBox2.Controls.Add(Me.RadioButton5)
-        Me.GroupBox2.Controls.Add(Me.RadioButton6)
-        Me.GroupBox2.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.GroupBox2.Location = New System.Drawing.Point(9, 70)
-        Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(230, 53)
-        Me.GroupBox2.TabIndex = 3
-        Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "Toolbox options"
+        Me.grpToolbar.Controls.Add(Me.rdBtnText)
+        Me.grpToolbar.Controls.Add(Me.rdBtnImage)
+        Me.grpToolbar.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.grpToolbar.Location = New System.Drawing.Point(9, 70)
+        Me.grpToolbar.Name = "grpToolbar"
+        Me.grpToolbar.Size = New System.Drawing.Size(230, 53)
+        Me.grpToolbar.TabIndex = 3
+        Me.grpToolbar.TabStop = False
+        Me.grpToolbar.Text = "Toolbox options"
         '
-        'RadioButton5
+        'rdBtnText
         '
-        Me.RadioButton5.AutoSize = True
-        Me.RadioButton5.Location = New System.Drawing.Point(72, 21)
-        Me.RadioButton5.Name = "RadioButton5"
-        Me.RadioButton5.Size = New System.Drawing.Size(47, 17)
-        Me.RadioButton5.TabIndex = 1
-        Me.RadioButton5.Text = "Text"
-        Me.RadioButton5.UseVisualStyleBackColor = True
+        Me.rdBtnText.AutoSize = True
+        Me.rdBtnText.Location = New System.Drawing.Point(72, 21)
+        Me.rdBtnText.Name = "rdBtnText"
+        Me.rdBtnText.Size = New System.Drawing.Size(47, 17)
+        Me.rdBtnText.TabIndex = 1
+        Me.rdBtnText.Text = "Text"
+        Me.rdBtnText.UseVisualStyleBackColor = True
         '
-        'RadioButton6
+        'rdBtnImage
         '
-        Me.RadioButton6.AutoSize = True
-        Me.RadioButton6.Checked = True
-        Me.RadioButton6.Location = New System.Drawing.Point(8, 21)
-        Me.RadioButton6.Name = "RadioButton6"
-        Me.RadioButton6.Size = New System.Drawing.Size(60, 17)
-        Me.RadioButton6.TabIndex = 0
-        Me.RadioButton6.TabStop = True
-        Me.RadioButton6.Text = "Image"
-        Me.RadioButton6.UseVisualStyleBackColor = True
+        Me.rdBtnImage.AutoSize = True
+        Me.rdBtnImage.Checked = True
+        Me.rdBtnImage.Location = New System.Drawing.Point(8, 21)
+        Me.rdBtnImage.Name = "rdBtnImage"
+        Me.rdBtnImage.Size = New System.Drawing.Size(60, 17)
+        Me.rdBtnImage.TabIndex = 0
+        Me.rdBtnImage.TabStop = True
+        Me.rdBtnImage.Text = "Image"
+        Me.rdBtnImage.UseVisualStyleBackColor = True
         '
         'TabsAppearance
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(248, 165)
-        Me.Controls.Add(Me.GroupBox2)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.grpToolbar)
+        Me.Controls.Add(Me.btnDone)
+        Me.Controls.Add(Me.btnApply)
+        Me.Controls.Add(Me.grpTabs)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -151,20 +151,20 @@ Partial Class TabsAppearance
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "File tab appearance"
         Me.TopMost = True
-        Me.GroupBox1.ResumeLayout(False)
-        Me.GroupBox1.PerformLayout()
-        Me.GroupBox2.ResumeLayout(False)
-        Me.GroupBox2.PerformLayout()
+        Me.grpTabs.ResumeLayout(False)
+        Me.grpTabs.PerformLayout()
+        Me.grpToolbar.ResumeLayout(False)
+        Me.grpToolbar.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
-    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents grpTabs As System.Windows.Forms.GroupBox
+    Friend WithEvents rdBtnNormal As System.Windows.Forms.RadioButton
+    Friend WithEvents btnApply As System.Windows.Forms.Button
+    Friend WithEvents btnDone As System.Windows.Forms.Button
+    Friend WithEvents rdBtnFlatButtons As System.Windows.Forms.RadioButton
+    Friend WithEvents rdBtnButtons As System.Windows.Forms.RadioButton
+    Friend WithEvents grpToolbar As System.Windows.Forms.GroupBox
+    Friend WithEvents rdBtnText As System.Windows.Forms.RadioButton
+    Friend WithEvents rdBtnImage As System.Windows.Forms.RadioButton
 End Class

@@ -2,17 +2,17 @@ Public Class TabsAppearance
     ''' <summary>
     ''' Writes the in-memory settings to disk; the radio handlers have already changed them.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
         Try
             My.Settings.Save()
             ' Apply stays enabled if saving throws, so the user can try again after the message.
-            Button1.Enabled = False
+            btnApply.Enabled = False
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btnDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDone.Click
         ' Closing saves nothing itself; the looks already applied to the main window stay.
         Me.Close()
     End Sub
@@ -21,81 +21,81 @@ Public Class TabsAppearance
     ''' CheckedChanged fires on both check and uncheck, so each handler runs for the button losing
     ''' the check as well as the one gaining it.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
-        Button1.Enabled = True
+    Private Sub rdBtnNormal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnNormal.CheckedChanged
+        btnApply.Enabled = True
         Notepad.DisplayTabControl.Appearance = TabAppearance.Normal
         ' Storing Checked rather than True means an uncheck writes False, so only the selected
         ' style's flag stays set.
-        My.Settings.TAnormal = RadioButton1.Checked
+        My.Settings.TAnormal = rdBtnNormal.Checked
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
-        Button1.Enabled = True
+    Private Sub rdBtnButtons_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnButtons.CheckedChanged
+        btnApply.Enabled = True
         Notepad.DisplayTabControl.Appearance = TabAppearance.Buttons
-        My.Settings.TAbuttons = RadioButton2.Checked
+        My.Settings.TAbuttons = rdBtnButtons.Checked
     End Sub
 
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
-        Button1.Enabled = True
+    Private Sub rdBtnFlatButtons_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnFlatButtons.CheckedChanged
+        btnApply.Enabled = True
         Notepad.DisplayTabControl.Appearance = TabAppearance.FlatButtons
-        My.Settings.TAflatbuttons = RadioButton3.Checked
+        My.Settings.TAflatbuttons = rdBtnFlatButtons.Checked
     End Sub
 
     Private Sub TabsAppearance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Assigning Checked raises CheckedChanged whenever the value differs, so loading reruns
         ' the handlers below and applies the stored look to the main window.
-        RadioButton1.Checked = My.Settings.TAnormal
-        RadioButton2.Checked = My.Settings.TAbuttons
-        RadioButton3.Checked = My.Settings.TAflatbuttons
-        RadioButton5.Checked = My.Settings.TBtext
-        RadioButton6.Checked = My.Settings.TBimage
+        rdBtnNormal.Checked = My.Settings.TAnormal
+        rdBtnButtons.Checked = My.Settings.TAbuttons
+        rdBtnFlatButtons.Checked = My.Settings.TAflatbuttons
+        rdBtnText.Checked = My.Settings.TBtext
+        rdBtnImage.Checked = My.Settings.TBimage
         ' Those handlers enable Apply; nothing has been changed yet.
-        Button1.Enabled = False
+        btnApply.Enabled = False
 
         ' Only the first checked language applies; if none is checked, the designer texts stay.
         If Notepad.LanguageItem1.Checked = True Then
-            Me.GroupBox1.Text = "Tabs advancement"
-            Me.GroupBox2.Text = "Toolbox options"
+            Me.grpTabs.Text = "Tabs advancement"
+            Me.grpToolbar.Text = "Toolbox options"
             Me.Text = "File tabs appearance"
-            Me.Button1.Text = "Apply"
-            Me.Button2.Text = "Done"
-            Me.RadioButton6.Text = "Image"
-            Me.RadioButton5.Text = "Text"
+            Me.btnApply.Text = "Apply"
+            Me.btnDone.Text = "Done"
+            Me.rdBtnImage.Text = "Image"
+            Me.rdBtnText.Text = "Text"
         ElseIf Notepad.LanguageItem2.Checked = True Then
-            Me.GroupBox1.Text = "Αvancement"
-            Me.GroupBox2.Text = "Επιλογές εργαλειοθήκης"
+            Me.grpTabs.Text = "Αvancement"
+            Me.grpToolbar.Text = "Επιλογές εργαλειοθήκης"
             Me.Text = "Εμφάνιση καρτελών αρχείων"
-            Me.Button1.Text = "Εφαρμογή"
-            Me.Button2.Text = "Ολοκλήρωση"
-            Me.RadioButton6.Text = "Εικόνα"
-            Me.RadioButton5.Text = "Κείμενο"
+            Me.btnApply.Text = "Εφαρμογή"
+            Me.btnDone.Text = "Ολοκλήρωση"
+            Me.rdBtnImage.Text = "Εικόνα"
+            Me.rdBtnText.Text = "Κείμενο"
         ElseIf Notepad.LanguageItem3.Checked = True Then
-            Me.GroupBox1.Text = "Αvancement"
-            Me.GroupBox2.Text = "Optionen der Symbolleisten"
+            Me.grpTabs.Text = "Αvancement"
+            Me.grpToolbar.Text = "Optionen der Symbolleisten"
             Me.Text = "Tabs Anzeigen"
-            Me.Button1.Text = "Anwenden"
-            Me.Button2.Text = "Sich beeilen"
-            Me.RadioButton6.Text = "Imagem"
-            Me.RadioButton5.Text = "Text"
+            Me.btnApply.Text = "Anwenden"
+            Me.btnDone.Text = "Sich beeilen"
+            Me.rdBtnImage.Text = "Imagem"
+            Me.rdBtnText.Text = "Text"
         ElseIf Notepad.LanguageItem4.Checked = True Then
-            Me.GroupBox1.Text = "Pokroky"
-            Me.GroupBox2.Text = "Možnosti panela s nástrojmi"
+            Me.grpTabs.Text = "Pokroky"
+            Me.grpToolbar.Text = "Možnosti panela s nástrojmi"
             Me.Text = "Zobrazení súborov na záložke"
-            Me.Button1.Text = "Použiť"
-            Me.Button2.Text = "Urob sa"
-            Me.RadioButton6.Text = "Obrázok"
-            Me.RadioButton5.Text = "Text"
+            Me.btnApply.Text = "Použiť"
+            Me.btnDone.Text = "Urob sa"
+            Me.rdBtnImage.Text = "Obrázok"
+            Me.rdBtnText.Text = "Text"
         End If
 
 
     End Sub
 
     ''' <summary>
-    ''' This list of toolbar items must match the one in RadioButton5_CheckedChanged, or an item
+    ''' This list of toolbar items must match the one in rdBtnText_CheckedChanged, or an item
     ''' keeps its old display style after switching.
     ''' </summary>
-    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
-        Button1.Enabled = True
+    Private Sub rdBtnImage_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnImage.CheckedChanged
+        btnApply.Enabled = True
         Notepad.NewFileButton.DisplayStyle = ToolStripItemDisplayStyle.Image
         Notepad.iOpen.DisplayStyle = ToolStripItemDisplayStyle.Image
         Notepad.SaveFileButton.DisplayStyle = ToolStripItemDisplayStyle.Image
@@ -126,14 +126,14 @@ Public Class TabsAppearance
         Notepad.AlignLeftButton.DisplayStyle = ToolStripItemDisplayStyle.Image
         Notepad.SearchToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Image
         ' Stored as Checked, so the uncheck when Text is picked writes False here.
-        My.Settings.TBimage = RadioButton6.Checked
+        My.Settings.TBimage = rdBtnImage.Checked
     End Sub
 
     ''' <summary>
-    ''' Sets the same toolbar items as RadioButton6_CheckedChanged; keep the two lists in step.
+    ''' Sets the same toolbar items as rdBtnImage_CheckedChanged; keep the two lists in step.
     ''' </summary>
-    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
-        Button1.Enabled = True
+    Private Sub rdBtnText_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnText.CheckedChanged
+        btnApply.Enabled = True
         Notepad.NewFileButton.DisplayStyle = ToolStripItemDisplayStyle.Text
         Notepad.iOpen.DisplayStyle = ToolStripItemDisplayStyle.Text
         Notepad.SaveFileButton.DisplayStyle = ToolStripItemDisplayStyle.Text
@@ -164,7 +164,7 @@ Public Class TabsAppearance
         Notepad.AlignLeftButton.DisplayStyle = ToolStripItemDisplayStyle.Text
         Notepad.SearchToolstrip.DisplayStyle = ToolStripItemDisplayStyle.Text
         ' Stored as Checked, so the uncheck when Image is picked writes False here.
-        My.Settings.TBtext = RadioButton5.Checked
+        My.Settings.TBtext = rdBtnText.Checked
     End Sub
 
 

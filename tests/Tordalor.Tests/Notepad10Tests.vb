@@ -141,9 +141,9 @@ Public Class Notepad10Tests
     Public Sub TabsAppearanceSetsTheTabsAndTheToolbarButtons()
         Editor("")
         Dim answer As EventHandler = Sub(sender, e)
-                                         App.Forms.TabsAppearance.RadioButton2.Checked = True
-                                         App.Forms.TabsAppearance.RadioButton5.Checked = True
-                                         App.Forms.TabsAppearance.Button2.PerformClick()
+                                         App.Forms.TabsAppearance.rdBtnButtons.Checked = True
+                                         App.Forms.TabsAppearance.rdBtnText.Checked = True
+                                         App.Forms.TabsAppearance.btnDone.PerformClick()
                                      End Sub
         AddHandler App.Forms.TabsAppearance.Shown, answer
         Try
