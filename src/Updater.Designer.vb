@@ -22,47 +22,47 @@ Partial Class Updater
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.btnCheck = New System.Windows.Forms.Button()
+        Me.btnWebsite = New System.Windows.Forms.Button()
+        Me.lblResult = New System.Windows.Forms.Label()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
-        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.lblVersion = New System.Windows.Forms.ToolStripStatusLabel()
         Me.StatusStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'Button1
+        'btnCheck
         '
-        Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Button1.Location = New System.Drawing.Point(112, 67)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "Перейти"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnCheck.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnCheck.Location = New System.Drawing.Point(112, 67)
+        Me.btnCheck.Name = "btnCheck"
+        Me.btnCheck.Size = New System.Drawing.Size(75, 23)
+        Me.btnCheck.TabIndex = 1
+        Me.btnCheck.Text = "Перейти"
+        Me.btnCheck.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnWebsite
         '
-        Me.Button2.Enabled = False
-        Me.Button2.Location = New System.Drawing.Point(14, 67)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 2
-        Me.Button2.Text = "Пропустить"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnWebsite.Enabled = False
+        Me.btnWebsite.Location = New System.Drawing.Point(14, 67)
+        Me.btnWebsite.Name = "btnWebsite"
+        Me.btnWebsite.Size = New System.Drawing.Size(75, 23)
+        Me.btnWebsite.TabIndex = 2
+        Me.btnWebsite.Text = "Пропустить"
+        Me.btnWebsite.UseVisualStyleBackColor = True
         '
-        'Label1
+        'lblResult
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(11, 28)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(11, 13)
-        Me.Label1.TabIndex = 6
-        Me.Label1.Text = "."
-        Me.Label1.Visible = False
+        Me.lblResult.AutoSize = True
+        Me.lblResult.Location = New System.Drawing.Point(11, 28)
+        Me.lblResult.Name = "lblResult"
+        Me.lblResult.Size = New System.Drawing.Size(11, 13)
+        Me.lblResult.TabIndex = 6
+        Me.lblResult.Text = "."
+        Me.lblResult.Visible = False
         '
         'StatusStrip1
         '
-        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1})
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.lblVersion})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 103)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(202, 22)
@@ -70,11 +70,11 @@ Partial Class Updater
         Me.StatusStrip1.TabIndex = 7
         Me.StatusStrip1.Text = "StatusStrip1"
         '
-        'ToolStripStatusLabel1
+        'lblVersion
         '
-        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
-        Me.ToolStripStatusLabel1.Size = New System.Drawing.Size(13, 17)
-        Me.ToolStripStatusLabel1.Text = "0"
+        Me.lblVersion.Name = "lblVersion"
+        Me.lblVersion.Size = New System.Drawing.Size(13, 17)
+        Me.lblVersion.Text = "0"
         '
         'Updater
         '
@@ -82,9 +82,9 @@ Partial Class Updater
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(202, 125)
         Me.Controls.Add(Me.StatusStrip1)
-        Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.lblResult)
+        Me.Controls.Add(Me.btnWebsite)
+        Me.Controls.Add(Me.btnCheck)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -100,9 +100,9 @@ Partial Class Updater
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents btnCheck As System.Windows.Forms.Button
+    Friend WithEvents btnWebsite As System.Windows.Forms.Button
+    Friend WithEvents lblResult As System.Windows.Forms.Label
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
-    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblVersion As System.Windows.Forms.ToolStripStatusLabel
 End Class

@@ -15,8 +15,8 @@ Public Class UpdaterTests
             Dim seen As String = Nothing, thrown As Exception = Nothing
             Dialogs.WhenShown(updater, Sub()
                                            Try
-                                               updater.Button1.PerformClick()
-                                               seen = updater.Label1.Text & If(updater.Button2.Enabled, " +website", "") & If(updater.Button1.Enabled, "", " -check")
+                                               updater.btnCheck.PerformClick()
+                                               seen = updater.lblResult.Text & If(updater.btnWebsite.Enabled, " +website", "") & If(updater.btnCheck.Enabled, "", " -check")
                                            Catch ex As Exception
                                                thrown = ex
                                            End Try
