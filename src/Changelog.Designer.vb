@@ -24,19 +24,19 @@ Partial Class Changelog
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Changelog))
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnContinue = New System.Windows.Forms.Button
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.Separator1 = New Separator
         Me.SuspendLayout()
         '
-        'Button1
+        'btnContinue
         '
-        Me.Button1.Location = New System.Drawing.Point(207, 173)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "Continue"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnContinue.Location = New System.Drawing.Point(207, 173)
+        Me.btnContinue.Name = "btnContinue"
+        Me.btnContinue.Size = New System.Drawing.Size(75, 23)
+        Me.btnContinue.TabIndex = 1
+        Me.btnContinue.Text = "Continue"
+        Me.btnContinue.UseVisualStyleBackColor = True
         '
         'TextBox1
         '
@@ -65,7 +65,7 @@ Partial Class Changelog
         Me.ClientSize = New System.Drawing.Size(294, 208)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.Separator1)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnContinue)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -79,7 +79,7 @@ Partial Class Changelog
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnContinue As System.Windows.Forms.Button
     Friend WithEvents Separator1 As Tordalor.Separator
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
 End Class

@@ -1,6 +1,6 @@
 Public Class Changelog
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContinue.Click
         Close()
     End Sub
 
@@ -11,16 +11,16 @@ Public Class Changelog
     Private Sub Changelog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Notepad.LanguageItem2.Checked = True Then
             Text = "Yenilikler"
-            Button1.Text = "Devam et"
+            btnContinue.Text = "Devam et"
         ElseIf Notepad.LanguageItem3.Checked = True Then
             Text = "Novedades"
-            Button1.Text = "Continuar"
+            btnContinue.Text = "Continuar"
         ElseIf Notepad.LanguageItem1.Checked = True Then
             Text = "New Changes"
-            Button1.Text = "Continue"
+            btnContinue.Text = "Continue"
         ElseIf Notepad.LanguageItem4.Checked = True Then
             Text = "Izmjene u jeziku"
-            Button1.Text = "Nastavi"
+            btnContinue.Text = "Nastavi"
         End If
     End Sub
 

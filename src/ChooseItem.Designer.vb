@@ -23,35 +23,35 @@ Partial Class ChooseItem
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.btnFolder = New System.Windows.Forms.Button
+        Me.btnFile = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
-        'Button1
+        'btnFolder
         '
-        Me.Button1.Location = New System.Drawing.Point(12, 12)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(119, 24)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "&Folder"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnFolder.Location = New System.Drawing.Point(12, 12)
+        Me.btnFolder.Name = "btnFolder"
+        Me.btnFolder.Size = New System.Drawing.Size(119, 24)
+        Me.btnFolder.TabIndex = 0
+        Me.btnFolder.Text = "&Folder"
+        Me.btnFolder.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnFile
         '
-        Me.Button2.Location = New System.Drawing.Point(161, 12)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(119, 24)
-        Me.Button2.TabIndex = 1
-        Me.Button2.Text = "&File"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnFile.Location = New System.Drawing.Point(161, 12)
+        Me.btnFile.Name = "btnFile"
+        Me.btnFile.Size = New System.Drawing.Size(119, 24)
+        Me.btnFile.TabIndex = 1
+        Me.btnFile.Text = "&File"
+        Me.btnFile.UseVisualStyleBackColor = True
         '
         'ChooseItem
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(292, 48)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnFile)
+        Me.Controls.Add(Me.btnFolder)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -64,6 +64,6 @@ Partial Class ChooseItem
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnFolder As System.Windows.Forms.Button
+    Friend WithEvents btnFile As System.Windows.Forms.Button
 End Class
