@@ -26,7 +26,7 @@ Partial Class TimeDate
         Me.btnCancel = New System.Windows.Forms.Button
         Me.btnSelect = New System.Windows.Forms.Button
         Me.lstFormats = New System.Windows.Forms.ListBox
-        Me.Label1 = New System.Windows.Forms.Label
+        Me.lblFormats = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
         'chkCloseSelect
@@ -69,21 +69,21 @@ Partial Class TimeDate
         Me.lstFormats.Size = New System.Drawing.Size(326, 160)
         Me.lstFormats.TabIndex = 4
         '
-        'Label1
+        'lblFormats
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(9, 9)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(94, 13)
-        Me.Label1.TabIndex = 8
-        Me.Label1.Text = "Available formats:"
+        Me.lblFormats.AutoSize = True
+        Me.lblFormats.Location = New System.Drawing.Point(9, 9)
+        Me.lblFormats.Name = "lblFormats"
+        Me.lblFormats.Size = New System.Drawing.Size(94, 13)
+        Me.lblFormats.TabIndex = 8
+        Me.lblFormats.Text = "Available formats:"
         '
         'TimeDate
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(350, 227)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblFormats)
         Me.Controls.Add(Me.chkCloseSelect)
         Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.btnSelect)
@@ -106,5 +106,5 @@ Partial Class TimeDate
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents btnSelect As System.Windows.Forms.Button
     Friend WithEvents lstFormats As System.Windows.Forms.ListBox
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblFormats As System.Windows.Forms.Label
 End Class

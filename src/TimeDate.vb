@@ -7,10 +7,10 @@ Public Class TimeDate
             ' Rebuilding the date from its parts drops the milliseconds, so any format that shows
             ' fractions of a second shows zeros.
             Dim D As New DateTime(Now.Year, Now.Month, Now.Day, Now.Hour, Now.Minute, Now.Second)
-            Dim ch As String()
-            ch = Nothing
-            ch = D.GetDateTimeFormats
-            lstFormats.Items.AddRange(ch)
+            Dim formats As String()
+            formats = Nothing
+            formats = D.GetDateTimeFormats
+            lstFormats.Items.AddRange(formats)
             ' Sorting must come before the duplicate sweep, because the sweep only compares each
             ' item with its neighbour, so equal strings have to sit next to each other.
             lstFormats.Sorted = True
@@ -49,30 +49,30 @@ Public Class TimeDate
             btnSelect.Text = "Select"
             btnCancel.Text = "Cancel"
             chkCloseSelect.Text = "Close after selection"
-            Label1.Location = New System.Drawing.Point(9, 9)
-            Label1.Text = "Available formats:"
+            lblFormats.Location = New System.Drawing.Point(9, 9)
+            lblFormats.Text = "Available formats:"
         ElseIf Notepad.LanguageItem2.Checked = True Then
             Me.Text = "Date- Sum"
             btnSelect.Text = "Select"
             btnCancel.Text = "Cancel"
             chkCloseSelect.Text = "Close after selection"
-            Label1.Location = New System.Drawing.Point(9, 9)
-            Label1.Text = "Available formats:"
+            lblFormats.Location = New System.Drawing.Point(9, 9)
+            lblFormats.Text = "Available formats:"
         ElseIf Notepad.LanguageItem3.Checked = True Then
             Me.Text = "Time - Secant"
             btnSelect.Text = "Select"
             btnCancel.Text = "Cancel"
             chkCloseSelect.Text = "Close after selection"
-            Label1.Location = New System.Drawing.Point(9, 9)
-            Label1.Text = "Available formats:"
+            lblFormats.Location = New System.Drawing.Point(9, 9)
+            lblFormats.Text = "Available formats:"
         ElseIf Notepad.LanguageItem4.Checked = True Then
             Me.Text = "Date- Secant"
             btnSelect.Text = "Select"
             btnCancel.Text = "Cancel"
             chkCloseSelect.Text = "Close after selection"
             ' Only this mode moves the label.
-            Label1.Location = New System.Drawing.Point(258, 9)
-            Label1.Text = "Available formats:"
+            lblFormats.Location = New System.Drawing.Point(258, 9)
+            lblFormats.Text = "Available formats:"
         End If
     End Sub
 
@@ -101,7 +101,7 @@ Public Class TimeDate
     Private Sub btnSelect_HelpRequested(ByVal sender As System.Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles btnSelect.HelpRequested
         Help.ShowPopup(Me, "Help using this dialog, please see Dates and Time of the Technical Documentation.", hlpevent.MousePos)
     End Sub
-    Private Sub checkCloseSelect_HelpRequested(ByVal sender As System.Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles chkCloseSelect.HelpRequested
+    Private Sub chkCloseSelect_HelpRequested(ByVal sender As System.Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles chkCloseSelect.HelpRequested
         Help.ShowPopup(Me, "Check this if you want the dialog to automatically close once item is clicked.", hlpevent.MousePos)
 
     End Sub
