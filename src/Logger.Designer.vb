@@ -24,17 +24,17 @@ Partial Class Logger
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Logger))
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.btnClearList = New System.Windows.Forms.ToolStripButton
         Me.ListView1 = New System.Windows.Forms.ListView
-        Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader
-        Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader
-        Me.ColumnHeader4 = New System.Windows.Forms.ColumnHeader
+        Me.colState = New System.Windows.Forms.ColumnHeader
+        Me.colTime = New System.Windows.Forms.ColumnHeader
+        Me.colMessage = New System.Windows.Forms.ColumnHeader
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnClearList})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -42,19 +42,19 @@ Partial Class Logger
         Me.ToolStrip1.TabIndex = 0
         Me.ToolStrip1.Text = "ToolStrip1"
         '
-        'ToolStripButton1
+        'btnClearList
         '
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripButton1.Image = CType(resources.GetObject("btnClearList.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "btnClearList"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(56, 22)
-        Me.ToolStripButton1.Text = "Clear"
-        Me.ToolStripButton1.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
+        Me.btnClearList.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.btnClearList.Image = CType(resources.GetObject("btnClearList.Image"), System.Drawing.Image)
+        Me.btnClearList.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnClearList.Name = "btnClearList"
+        Me.btnClearList.Size = New System.Drawing.Size(56, 22)
+        Me.btnClearList.Text = "Clear"
+        Me.btnClearList.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
         '
         'ListView1
         '
-        Me.ListView1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader4})
+        Me.ListView1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.colState, Me.colTime, Me.colMessage})
         Me.ListView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ListView1.FullRowSelect = True
         Me.ListView1.GridLines = True
@@ -67,20 +67,20 @@ Partial Class Logger
         Me.ListView1.UseCompatibleStateImageBehavior = False
         Me.ListView1.View = System.Windows.Forms.View.Details
         '
-        'ColumnHeader1
+        'colState
         '
-        Me.ColumnHeader1.Text = "State"
-        Me.ColumnHeader1.Width = 80
+        Me.colState.Text = "State"
+        Me.colState.Width = 80
         '
-        'ColumnHeader2
+        'colTime
         '
-        Me.ColumnHeader2.Text = "Time"
-        Me.ColumnHeader2.Width = 120
+        Me.colTime.Text = "Time"
+        Me.colTime.Width = 120
         '
-        'ColumnHeader4
+        'colMessage
         '
-        Me.ColumnHeader4.Text = "Message"
-        Me.ColumnHeader4.Width = 210
+        Me.colMessage.Text = "Message"
+        Me.colMessage.Width = 210
         '
         'Logger
         '
@@ -105,9 +105,9 @@ Partial Class Logger
 
     End Sub
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents colState As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colTime As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colMessage As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnClearList As System.Windows.Forms.ToolStripButton
     Friend WithEvents ListView1 As System.Windows.Forms.ListView
 End Class
