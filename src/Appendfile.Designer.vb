@@ -22,52 +22,52 @@ Partial Class AppendFile
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.GroupBox2 = New System.Windows.Forms.GroupBox
-        Me.txt1 = New System.Windows.Forms.TextBox
-        Me.GroupBox3 = New System.Windows.Forms.GroupBox
+        Me.grpFileText = New System.Windows.Forms.GroupBox
+        Me.txtFile = New System.Windows.Forms.TextBox
+        Me.grpPosition = New System.Windows.Forms.GroupBox
         Me.rdBtnEnd = New System.Windows.Forms.RadioButton
-        Me.rdBtnBegining = New System.Windows.Forms.RadioButton
+        Me.rdBtnBeginning = New System.Windows.Forms.RadioButton
         Me.btnCancel = New System.Windows.Forms.Button
         Me.btnAdd = New System.Windows.Forms.Button
         Me.btnOpen = New System.Windows.Forms.Button
-        Me.GroupBox2.SuspendLayout()
-        Me.GroupBox3.SuspendLayout()
+        Me.grpFileText.SuspendLayout()
+        Me.grpPosition.SuspendLayout()
         Me.SuspendLayout()
         '
-        'GroupBox2
+        'grpFileText
         '
-        Me.GroupBox2.Controls.Add(Me.txt1)
-        Me.GroupBox2.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.GroupBox2.Location = New System.Drawing.Point(8, 11)
-        Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(320, 162)
-        Me.GroupBox2.TabIndex = 1
-        Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "Destination"
+        Me.grpFileText.Controls.Add(Me.txtFile)
+        Me.grpFileText.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.grpFileText.Location = New System.Drawing.Point(8, 11)
+        Me.grpFileText.Name = "grpFileText"
+        Me.grpFileText.Size = New System.Drawing.Size(320, 162)
+        Me.grpFileText.TabIndex = 1
+        Me.grpFileText.TabStop = False
+        Me.grpFileText.Text = "Destination"
         '
-        'txt1
+        'txtFile
         '
-        Me.txt1.BackColor = System.Drawing.SystemColors.Control
-        Me.txt1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.txt1.Location = New System.Drawing.Point(8, 19)
-        Me.txt1.Multiline = True
-        Me.txt1.Name = "txt1"
-        Me.txt1.ReadOnly = True
-        Me.txt1.ScrollBars = System.Windows.Forms.ScrollBars.Both
-        Me.txt1.Size = New System.Drawing.Size(305, 129)
-        Me.txt1.TabIndex = 3
+        Me.txtFile.BackColor = System.Drawing.SystemColors.Control
+        Me.txtFile.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtFile.Location = New System.Drawing.Point(8, 19)
+        Me.txtFile.Multiline = True
+        Me.txtFile.Name = "txtFile"
+        Me.txtFile.ReadOnly = True
+        Me.txtFile.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.txtFile.Size = New System.Drawing.Size(305, 129)
+        Me.txtFile.TabIndex = 3
         '
-        'GroupBox3
+        'grpPosition
         '
-        Me.GroupBox3.Controls.Add(Me.rdBtnEnd)
-        Me.GroupBox3.Controls.Add(Me.rdBtnBegining)
-        Me.GroupBox3.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.GroupBox3.Location = New System.Drawing.Point(8, 179)
-        Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(320, 72)
-        Me.GroupBox3.TabIndex = 2
-        Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "Content Position"
+        Me.grpPosition.Controls.Add(Me.rdBtnEnd)
+        Me.grpPosition.Controls.Add(Me.rdBtnBeginning)
+        Me.grpPosition.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.grpPosition.Location = New System.Drawing.Point(8, 179)
+        Me.grpPosition.Name = "grpPosition"
+        Me.grpPosition.Size = New System.Drawing.Size(320, 72)
+        Me.grpPosition.TabIndex = 2
+        Me.grpPosition.TabStop = False
+        Me.grpPosition.Text = "Content Position"
         '
         'rdBtnEnd
         '
@@ -81,15 +81,15 @@ Partial Class AppendFile
         Me.rdBtnEnd.Text = "Add &to end of the current content"
         Me.rdBtnEnd.UseVisualStyleBackColor = True
         '
-        'rdBtnBegining
+        'rdBtnBeginning
         '
-        Me.rdBtnBegining.AutoSize = True
-        Me.rdBtnBegining.Location = New System.Drawing.Point(9, 19)
-        Me.rdBtnBegining.Name = "rdBtnBegining"
-        Me.rdBtnBegining.Size = New System.Drawing.Size(205, 17)
-        Me.rdBtnBegining.TabIndex = 6
-        Me.rdBtnBegining.Text = "Add &before the current content"
-        Me.rdBtnBegining.UseVisualStyleBackColor = True
+        Me.rdBtnBeginning.AutoSize = True
+        Me.rdBtnBeginning.Location = New System.Drawing.Point(9, 19)
+        Me.rdBtnBeginning.Name = "rdBtnBeginning"
+        Me.rdBtnBeginning.Size = New System.Drawing.Size(205, 17)
+        Me.rdBtnBeginning.TabIndex = 6
+        Me.rdBtnBeginning.Text = "Add &before the current content"
+        Me.rdBtnBeginning.UseVisualStyleBackColor = True
         '
         'btnCancel
         '
@@ -127,8 +127,8 @@ Partial Class AppendFile
         Me.Controls.Add(Me.btnOpen)
         Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.btnAdd)
-        Me.Controls.Add(Me.GroupBox3)
-        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.grpPosition)
+        Me.Controls.Add(Me.grpFileText)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -139,19 +139,19 @@ Partial Class AppendFile
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Add File"
         Me.TopMost = True
-        Me.GroupBox2.ResumeLayout(False)
-        Me.GroupBox2.PerformLayout()
-        Me.GroupBox3.ResumeLayout(False)
-        Me.GroupBox3.PerformLayout()
+        Me.grpFileText.ResumeLayout(False)
+        Me.grpFileText.PerformLayout()
+        Me.grpPosition.ResumeLayout(False)
+        Me.grpPosition.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpFileText As System.Windows.Forms.GroupBox
+    Friend WithEvents grpPosition As System.Windows.Forms.GroupBox
     Friend WithEvents rdBtnEnd As System.Windows.Forms.RadioButton
-    Friend WithEvents rdBtnBegining As System.Windows.Forms.RadioButton
+    Friend WithEvents rdBtnBeginning As System.Windows.Forms.RadioButton
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents btnAdd As System.Windows.Forms.Button
     Friend WithEvents btnOpen As System.Windows.Forms.Button
-    Friend WithEvents txt1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtFile As System.Windows.Forms.TextBox
 End Class

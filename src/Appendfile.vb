@@ -6,14 +6,14 @@ Public Class AppendFile
 
     Private Sub btnOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOpen.Click
 
-        Funcs.FileManipulation.OpenFileForAdding(txt1)
+        Funcs.FileManipulation.OpenFileForAdding(txtFile)
 
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' If neither button is checked, Add does nothing and the dialog stays open.
-        If rdBtnBegining.Checked = True Then
-            AddAtBegining()
+        If rdBtnBeginning.Checked = True Then
+            AddAtBeginning()
 
         ElseIf rdBtnEnd.Checked = True Then
             AddAtEnd()
@@ -22,13 +22,13 @@ Public Class AppendFile
 
     End Sub
 
-    Private Sub AddAtBegining()
+    Private Sub AddAtBeginning()
 
         Dim strText As String
 
         ' The file text goes first, then a CrLf, then the document. For example, file "A" and
         ' document "B" give "A" & vbCrLf & "B".
-        strText = txt1.Text & ControlChars.NewLine
+        strText = txtFile.Text & ControlChars.NewLine
         ' This assumes the selected tab's first control is a RichTextBoxPrintCtrl. Any other
         ' control throws InvalidCastException.
         strText &= CType(Notepad.DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text
@@ -47,7 +47,7 @@ Public Class AppendFile
 
         ' The existing content stays in front, followed by a CrLf and then the file text.
         strText = CType(Notepad.DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text & ControlChars.NewLine
-        strText &= txt1.Text
+        strText &= txtFile.Text
 
         CType(Notepad.DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = strText
 
@@ -57,16 +57,16 @@ Public Class AppendFile
 
 
 
-    Private Sub txt1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt1.TextChanged
-        ' vbNullString compares equal to "", so Add stays disabled until txt1 holds some text.
-        If txt1.Text = vbNullString Then
+    Private Sub txtFile_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFile.TextChanged
+        ' vbNullString compares equal to "", so Add stays disabled until txtFile holds some text.
+        If txtFile.Text = vbNullString Then
             btnAdd.Enabled = False
         Else : btnAdd.Enabled = True
         End If
     End Sub
 
-    Private Sub rdBtnBegining_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdBtnBegining.CheckedChanged
-        My.Settings.RadAddToBegin = rdBtnBegining.Checked
+    Private Sub rdBtnBeginning_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdBtnBeginning.CheckedChanged
+        My.Settings.RadAddToBegin = rdBtnBeginning.Checked
     End Sub
 
     Private Sub rdBtnEnd_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdBtnEnd.CheckedChanged
@@ -83,7 +83,7 @@ Public Class AppendFile
         ' Order matters: the two buttons share a group, so checking one unchecks the other and
         ' fires its CheckedChanged, which writes that setting back. If both settings are false,
         ' nothing gets checked.
-        rdBtnBegining.Checked = My.Settings.RadAddToBegin
+        rdBtnBeginning.Checked = My.Settings.RadAddToBegin
         rdBtnEnd.Checked = My.Settings.RadAddToEnd
 
         ' The first checked mode wins. With none checked, the designer labels stay.
@@ -93,9 +93,9 @@ Public Class AppendFile
             btnAdd.Text = AppStringsResource.Captioning_Btn_AddCptn
             btnOpen.Text = AppStringsResource.Captioning_Btn_OpenFileCPTN
             Me.Text = AppStringsResource.Captioning_TitleCPTN
-            GroupBox2.Text = AppStringsResource.Captioning_GrpBoxCPTN
-            GroupBox3.Text = AppStringsResource.Captioning_GrpBox2CPTN
-            rdBtnBegining.Text = AppStringsResource.Captioning_BeginCPTN
+            grpFileText.Text = AppStringsResource.Captioning_GrpBoxCPTN
+            grpPosition.Text = AppStringsResource.Captioning_GrpBox2CPTN
+            rdBtnBeginning.Text = AppStringsResource.Captioning_BeginCPTN
             rdBtnEnd.Text = AppStringsResource.Captioning_EndCPTN
 
         ElseIf Notepad.LanguageItem2.Checked = True Then
@@ -104,9 +104,9 @@ Public Class AppendFile
             btnAdd.Text = AppStringsResource.Summarizing_Btn_Add
             btnOpen.Text = AppStringsResource.Summarizing_Btn_OpenFile
             Me.Text = AppStringsResource.Summarizing_Title
-            GroupBox2.Text = AppStringsResource.Summarizing_GrpBox
-            GroupBox3.Text = AppStringsResource.Summarizing_GrpBox2
-            rdBtnBegining.Text = AppStringsResource.Summarizing_Begin
+            grpFileText.Text = AppStringsResource.Summarizing_GrpBox
+            grpPosition.Text = AppStringsResource.Summarizing_GrpBox2
+            rdBtnBeginning.Text = AppStringsResource.Summarizing_Begin
             rdBtnEnd.Text = AppStringsResource.Summarizing_End
 
 
@@ -116,9 +116,9 @@ Public Class AppendFile
             btnAdd.Text = AppStringsResource.Interpretation_Btn_Add
             btnOpen.Text = AppStringsResource.Interpretation_Btn_OpenFile
             Me.Text = AppStringsResource.Interpretation_Title
-            GroupBox2.Text = AppStringsResource.Interpretation_GrpBox
-            GroupBox3.Text = AppStringsResource.Interpretation_GrpBox2
-            rdBtnBegining.Text = AppStringsResource.Interpretation_Begin
+            grpFileText.Text = AppStringsResource.Interpretation_GrpBox
+            grpPosition.Text = AppStringsResource.Interpretation_GrpBox2
+            rdBtnBeginning.Text = AppStringsResource.Interpretation_Begin
             rdBtnEnd.Text = AppStringsResource.Interpretation_End
 
         ElseIf Notepad.LanguageItem4.Checked = True Then
@@ -127,9 +127,9 @@ Public Class AppendFile
             btnAdd.Text = AppStringsResource.Transcription_Btn_Add
             btnOpen.Text = AppStringsResource.Transcription_Btn_OpenFile
             Me.Text = AppStringsResource.Transcription_Title
-            GroupBox2.Text = AppStringsResource.Transcription_GrpBox
-            GroupBox3.Text = AppStringsResource.Transcription_GrpBox2
-            rdBtnBegining.Text = AppStringsResource.Transcription_Begin
+            grpFileText.Text = AppStringsResource.Transcription_GrpBox
+            grpPosition.Text = AppStringsResource.Transcription_GrpBox2
+            rdBtnBeginning.Text = AppStringsResource.Transcription_Begin
             rdBtnEnd.Text = AppStringsResource.Transcription_End
         End If
 

@@ -232,7 +232,7 @@ Public Class Notepad9Tests
             For Each atStart In {True, False}
                 Dim box = Editor("doc")
                 Dialogs.WhenShown(dialog, Sub()
-                                              dialog.rdBtnBegining.Checked = atStart
+                                              dialog.rdBtnBeginning.Checked = atStart
                                               dialog.rdBtnEnd.Checked = Not atStart
                                               Dialogs.Expect(DialogResult.OK, file)
                                               dialog.btnOpen.PerformClick()
