@@ -22,8 +22,8 @@ Partial Class Find
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.ReplaceText = New System.Windows.Forms.TextBox()
-        Me.textToFind = New System.Windows.Forms.TextBox()
+        Me.txtReplace = New System.Windows.Forms.TextBox()
+        Me.txtFind = New System.Windows.Forms.TextBox()
         Me.lblReplace = New System.Windows.Forms.Label()
         Me.btnReplace = New System.Windows.Forms.Button()
         Me.btnReplaceAll = New System.Windows.Forms.Button()
@@ -33,19 +33,19 @@ Partial Class Find
         Me.chkCase = New System.Windows.Forms.CheckBox()
         Me.SuspendLayout()
         '
-        'ReplaceText
+        'txtReplace
         '
-        Me.ReplaceText.Location = New System.Drawing.Point(85, 36)
-        Me.ReplaceText.Name = "ReplaceText"
-        Me.ReplaceText.Size = New System.Drawing.Size(174, 20)
-        Me.ReplaceText.TabIndex = 20
+        Me.txtReplace.Location = New System.Drawing.Point(85, 36)
+        Me.txtReplace.Name = "txtReplace"
+        Me.txtReplace.Size = New System.Drawing.Size(174, 20)
+        Me.txtReplace.TabIndex = 20
         '
-        'textToFind
+        'txtFind
         '
-        Me.textToFind.Location = New System.Drawing.Point(85, 10)
-        Me.textToFind.Name = "textToFind"
-        Me.textToFind.Size = New System.Drawing.Size(174, 20)
-        Me.textToFind.TabIndex = 19
+        Me.txtFind.Location = New System.Drawing.Point(85, 10)
+        Me.txtFind.Name = "txtFind"
+        Me.txtFind.Size = New System.Drawing.Size(174, 20)
+        Me.txtFind.TabIndex = 19
         '
         'lblReplace
         '
@@ -127,8 +127,8 @@ Partial Class Find
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(368, 95)
-        Me.Controls.Add(Me.ReplaceText)
-        Me.Controls.Add(Me.textToFind)
+        Me.Controls.Add(Me.txtReplace)
+        Me.Controls.Add(Me.txtFind)
         Me.Controls.Add(Me.chkCase)
         Me.Controls.Add(Me.lblReplace)
         Me.Controls.Add(Me.btnReplace)
@@ -150,8 +150,8 @@ Partial Class Find
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents ReplaceText As System.Windows.Forms.TextBox
-    Friend WithEvents textToFind As System.Windows.Forms.TextBox
+    Friend WithEvents txtReplace As System.Windows.Forms.TextBox
+    Friend WithEvents txtFind As System.Windows.Forms.TextBox
     Friend WithEvents lblReplace As System.Windows.Forms.Label
     Friend WithEvents btnReplace As System.Windows.Forms.Button
     Friend WithEvents btnReplaceAll As System.Windows.Forms.Button

@@ -3,18 +3,16 @@ Public Class Find
         ' Searching starts one past Funcs.Editing.targetPosition, so pressing Find again moves on
         ' to the next match instead of finding the same one. The first control of the active tab
         ' is passed as the editor.
-        Funcs.Editing.FindText(Funcs.Editing.targetPosition + 1, Notepad.DisplayTabControl.SelectedTab.Controls.Item(0), textToFind, chkCase.Checked)
+        Funcs.Editing.FindText(Funcs.Editing.targetPosition + 1, Notepad.DisplayTabControl.SelectedTab.Controls.Item(0), txtFind, chkCase.Checked)
     End Sub
 
     Private Sub btnReplace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReplace.Click
-        ' Me.ReplaceText is this form's replacement TextBox, not the Funcs.Editing.ReplaceText
-        ' method of the same name.
-        Funcs.Editing.ReplaceText(Funcs.Editing.targetPosition + 1, Notepad.DisplayTabControl.SelectedTab.Controls.Item(0), textToFind, chkCase.Checked, Me.ReplaceText)
+        Funcs.Editing.ReplaceText(Funcs.Editing.targetPosition + 1, Notepad.DisplayTabControl.SelectedTab.Controls.Item(0), txtFind, chkCase.Checked, Me.txtReplace)
     End Sub
 
     Private Sub btnReplaceAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReplaceAll.Click
         ' Replace All takes no start position, unlike Find and Replace.
-        Funcs.Editing.ReplaceAll(Notepad.DisplayTabControl.SelectedTab.Controls.Item(0), textToFind, chkCase.Checked, Me.ReplaceText)
+        Funcs.Editing.ReplaceAll(Notepad.DisplayTabControl.SelectedTab.Controls.Item(0), txtFind, chkCase.Checked, Me.txtReplace)
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
@@ -25,12 +23,12 @@ Public Class Find
     ''' The designer starts all three action buttons disabled, so an empty search text never reaches
     ''' Funcs.Editing.
     ''' </summary>
-    Private Sub textToFind_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles textToFind.TextChanged
-        If textToFind.Text <> "" Then
+    Private Sub txtFind_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFind.TextChanged
+        If txtFind.Text <> "" Then
             btnFind.Enabled = True
             btnReplace.Enabled = True
             btnReplaceAll.Enabled = True
-        ElseIf textToFind.Text = "" Then
+        ElseIf txtFind.Text = "" Then
             btnFind.Enabled = False
             btnReplace.Enabled = False
             btnReplaceAll.Enabled = False
@@ -50,7 +48,7 @@ Public Class Find
     Private Sub btnCancel_HelpRequested(ByVal sender As System.Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles btnCancel.HelpRequested
         Help.ShowPopup(Me, "Closes this dialog box without making any further changes.", hlpevent.MousePos)
     End Sub
-    Private Sub ReplaceText_HelpRequested(ByVal sender As System.Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles ReplaceText.HelpRequested
+    Private Sub txtReplace_HelpRequested(ByVal sender As System.Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles txtReplace.HelpRequested
         Help.ShowPopup(Me, "Type the text that should take the place of the text you are searching for in the document.", hlpevent.MousePos)
     End Sub
     Private Sub btnReplaceAll_HelpRequested(ByVal sender As System.Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles btnReplaceAll.HelpRequested
@@ -59,7 +57,7 @@ Public Class Find
     Private Sub btnReplace_HelpRequested(ByVal sender As System.Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles btnReplace.HelpRequested
         Help.ShowPopup(Me, "Replaces the next occurrence of the text you are searching for with the replacement text.", hlpevent.MousePos)
     End Sub
-    Private Sub textToFind_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles textToFind.HelpRequested
+    Private Sub txtFind_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles txtFind.HelpRequested
         Help.ShowPopup(Me, "Type the text that you want to search for in the document.", hlpevent.MousePos)
     End Sub
 

@@ -200,7 +200,7 @@ Partial Public Class Notepad
     Private Sub CopyFindText_Click(ByVal e As Object, ByVal l As EventArgs) Handles CopyFindText.Click
         Try
             ' An empty find box makes SetText throw, which lands in the handler below.
-            My.Computer.Clipboard.SetText(Find.textToFind.Text)
+            My.Computer.Clipboard.SetText(Find.txtFind.Text)
             With Logger.ListView1.Items.Add(Q.Enough219345)
                 .SubItems.Add(Date.Now)
                 .SubItems.Add(Q.Enough219356)
@@ -215,7 +215,7 @@ Partial Public Class Notepad
     End Sub
     Private Sub CopyReplaceText_Click(ByVal e As Object, ByVal l As EventArgs) Handles CopyReplaceText.Click
         Try
-            My.Computer.Clipboard.SetText(Find.ReplaceText.Text)
+            My.Computer.Clipboard.SetText(Find.txtReplace.Text)
             With Logger.ListView1.Items.Add(Q.Expression219397)
                 .SubItems.Add(Date.Now)
                 .SubItems.Add(Q.Expression219420)

@@ -16,8 +16,8 @@ Public Class FindTests
         Tordalor.Funcs.Editing.targetPosition = -1
         With App.Forms.Find
             .Show()
-            .textToFind.Text = find
-            .ReplaceText.Text = replace
+            .txtFind.Text = find
+            .txtReplace.Text = replace
             .chkCase.Checked = matchCase
         End With
         Return editor

@@ -179,14 +179,14 @@ Public Class Notepad10Tests
         Editor("")
         Window.MenuItem44.PerformClick()
         Assert.Equal(Window.DisplayTabControl.SelectedTab.Text, Clipboard.GetText())
-        App.Forms.Find.textToFind.Text = "needle"
-        App.Forms.Find.ReplaceText.Text = "thread"
+        App.Forms.Find.txtFind.Text = "needle"
+        App.Forms.Find.txtReplace.Text = "thread"
         Window.CopyFindText.PerformClick()
         Assert.Equal("needle", Clipboard.GetText())
         Window.CopyReplaceText.PerformClick()
         Assert.Equal("thread", Clipboard.GetText())
 
-        App.Forms.Find.textToFind.Text = ""
+        App.Forms.Find.txtFind.Text = ""
         Try
             Dialogs.Expect(DialogResult.OK)
             Window.CopyFindText.PerformClick()
