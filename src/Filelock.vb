@@ -15,8 +15,8 @@ Public Class FileLock
             ofd.FileName = ""
             ofd.Filter = "Alle bestanden (*.*)|*.*"
             If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
-                filePath = ofd.FileName.ToString
-                fileName = ofd.SafeFileName.ToString
+                filePath = ofd.FileName
+                fileName = ofd.SafeFileName
                 txtPath.Text = filePath
             End If
         Catch ex As Exception

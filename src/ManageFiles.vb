@@ -14,8 +14,8 @@ Public Class ManageFiles
             If appDoc.odf.ShowDialog = DialogResult.OK Then
                 ' FilePath keeps the full path; FileName keeps only the name part, which is reused
                 ' later to build the move target.
-                appDoc.FilePath = appDoc.odf.FileName.ToString
-                appDoc.FileName = appDoc.odf.SafeFileName.ToString
+                appDoc.FilePath = appDoc.odf.FileName
+                appDoc.FileName = appDoc.odf.SafeFileName
                 txtFile.Text = appDoc.FilePath
                 lblLocation.Text = "Location: " & Path.GetDirectoryName(appDoc.odf.FileName)
             End If
@@ -32,10 +32,8 @@ Public Class ManageFiles
             If dr = MsgBoxResult.No Then
                 Exit Sub
             ElseIf dr = MsgBoxResult.Yes Then
-                Dim str As String
-                str = txtFile.Text
                 Try
-                    File.Delete(str)
+                    File.Delete(txtFile.Text)
                     MsgBox("File was successfully deleted.", MsgBoxStyle.Information, "Success!")
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Failure!")
@@ -94,8 +92,8 @@ Public Class ManageFiles
             If appDoc.odd.ShowDialog = DialogResult.OK Then
                 ' The file keeps its name in the new folder, for example folder C:\Out and file
                 ' a.txt give C:\Out\a.txt.
-                txtMoveTarget.Text = appDoc.odd.SelectedPath.ToString & "\" & appDoc.FileName
-                appDoc.MoveFPath = appDoc.odd.SelectedPath.ToString & "\" & appDoc.FileName
+                txtMoveTarget.Text = appDoc.odd.SelectedPath & "\" & appDoc.FileName
+                appDoc.MoveFPath = appDoc.odd.SelectedPath & "\" & appDoc.FileName
             End If
         Catch ex As Exception
             MsgBox("Something bad has happened.", MsgBoxStyle.Exclamation, "")

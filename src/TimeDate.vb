@@ -8,7 +8,6 @@ Public Class TimeDate
             ' fractions of a second shows zeros.
             Dim D As New DateTime(Now.Year, Now.Month, Now.Day, Now.Hour, Now.Minute, Now.Second)
             Dim formats As String()
-            formats = Nothing
             formats = D.GetDateTimeFormats
             lstFormats.Items.AddRange(formats)
             ' Sorting must come before the duplicate sweep, because the sweep only compares each
