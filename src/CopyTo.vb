@@ -4,9 +4,9 @@
 Public Class CopyTo
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        appDoc.odd = New FolderBrowserDialog
-        If appDoc.odd.ShowDialog = DialogResult.OK Then
-            TextBox1.Text = appDoc.odd.SelectedPath
+        appDoc.FolderDialog = New FolderBrowserDialog
+        If appDoc.FolderDialog.ShowDialog = DialogResult.OK Then
+            TextBox1.Text = appDoc.FolderDialog.SelectedPath
         End If
     End Sub
 

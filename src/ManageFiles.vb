@@ -8,16 +8,16 @@ Public Class ManageFiles
 
     Private Sub Browse(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         Try
-            appDoc.odf = New OpenFileDialog
-            appDoc.odf.FileName = ""
-            appDoc.odf.Filter = "All Files (*.*)|*.*|" & "Text Files (*.txt)|*.txt"
-            If appDoc.odf.ShowDialog = DialogResult.OK Then
+            appDoc.OpenDialog = New OpenFileDialog
+            appDoc.OpenDialog.FileName = ""
+            appDoc.OpenDialog.Filter = "All Files (*.*)|*.*|" & "Text Files (*.txt)|*.txt"
+            If appDoc.OpenDialog.ShowDialog = DialogResult.OK Then
                 ' FilePath keeps the full path; FileName keeps only the name part, which is reused
                 ' later to build the move target.
-                appDoc.FilePath = appDoc.odf.FileName
-                appDoc.FileName = appDoc.odf.SafeFileName
+                appDoc.FilePath = appDoc.OpenDialog.FileName
+                appDoc.FileName = appDoc.OpenDialog.SafeFileName
                 txtFile.Text = appDoc.FilePath
-                lblLocation.Text = "Location: " & Path.GetDirectoryName(appDoc.odf.FileName)
+                lblLocation.Text = "Location: " & Path.GetDirectoryName(appDoc.OpenDialog.FileName)
             End If
         Catch ex As System.Exception
             MsgBox(ex.Message)
@@ -88,12 +88,12 @@ Public Class ManageFiles
 
     Private Sub BrowseTarget(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseTarget.Click
         Try
-            appDoc.odd = New FolderBrowserDialog
-            If appDoc.odd.ShowDialog = DialogResult.OK Then
+            appDoc.FolderDialog = New FolderBrowserDialog
+            If appDoc.FolderDialog.ShowDialog = DialogResult.OK Then
                 ' The file keeps its name in the new folder, for example folder C:\Out and file
                 ' a.txt give C:\Out\a.txt.
-                txtMoveTarget.Text = appDoc.odd.SelectedPath & "\" & appDoc.FileName
-                appDoc.MoveFPath = appDoc.odd.SelectedPath & "\" & appDoc.FileName
+                txtMoveTarget.Text = appDoc.FolderDialog.SelectedPath & "\" & appDoc.FileName
+                appDoc.MoveTargetPath = appDoc.FolderDialog.SelectedPath & "\" & appDoc.FileName
             End If
         Catch ex As Exception
             MsgBox("Something bad has happened.", MsgBoxStyle.Exclamation, "")

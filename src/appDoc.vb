@@ -3,10 +3,10 @@
 ''' </summary>
 Public Class appDoc
 
-    Public Shared odf As OpenFileDialog
-    Public Shared odd As FolderBrowserDialog
+    Public Shared OpenDialog As OpenFileDialog
+    Public Shared FolderDialog As FolderBrowserDialog
     Public Shared FilePath As String
     Public Shared FileName As String
-    Public Shared MoveFPath As String
+    Public Shared MoveTargetPath As String
 
 End Class
