@@ -22,55 +22,55 @@ Partial Class AppInfo
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Label1 = New System.Windows.Forms.Label
-        Me.Label2 = New System.Windows.Forms.Label
-        Me.Label3 = New System.Windows.Forms.Label
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.lblName = New System.Windows.Forms.Label
+        Me.lblVersion = New System.Windows.Forms.Label
+        Me.lblPath = New System.Windows.Forms.Label
+        Me.btnOK = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
-        'Label1
+        'lblName
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(12, 9)
-        Me.Label1.Name = "Label1"
-        Me.Label1.TabIndex = 0
-        Me.Label1.Text = "Name:"
+        Me.lblName.AutoSize = True
+        Me.lblName.Location = New System.Drawing.Point(12, 9)
+        Me.lblName.Name = "lblName"
+        Me.lblName.TabIndex = 0
+        Me.lblName.Text = "Name:"
         '
-        'Label2
+        'lblVersion
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(12, 31)
-        Me.Label2.Name = "Label2"
-        Me.Label2.TabIndex = 1
-        Me.Label2.Text = "Version:"
+        Me.lblVersion.AutoSize = True
+        Me.lblVersion.Location = New System.Drawing.Point(12, 31)
+        Me.lblVersion.Name = "lblVersion"
+        Me.lblVersion.TabIndex = 1
+        Me.lblVersion.Text = "Version:"
         '
-        'Label3
+        'lblPath
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(12, 53)
-        Me.Label3.Name = "Label3"
-        Me.Label3.TabIndex = 2
-        Me.Label3.Text = "Path:"
+        Me.lblPath.AutoSize = True
+        Me.lblPath.Location = New System.Drawing.Point(12, 53)
+        Me.lblPath.Name = "lblPath"
+        Me.lblPath.TabIndex = 2
+        Me.lblPath.Text = "Path:"
         '
-        'Button1
+        'btnOK
         '
-        Me.Button1.Location = New System.Drawing.Point(290, 78)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 3
-        Me.Button1.Text = "OK"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnOK.Location = New System.Drawing.Point(290, 78)
+        Me.btnOK.Name = "btnOK"
+        Me.btnOK.Size = New System.Drawing.Size(75, 23)
+        Me.btnOK.TabIndex = 3
+        Me.btnOK.Text = "OK"
+        Me.btnOK.UseVisualStyleBackColor = True
         '
         'AppInfo
         '
-        Me.AcceptButton = Me.Button1
+        Me.AcceptButton = Me.btnOK
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(377, 113)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.btnOK)
+        Me.Controls.Add(Me.lblPath)
+        Me.Controls.Add(Me.lblVersion)
+        Me.Controls.Add(Me.lblName)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -83,8 +83,8 @@ Partial Class AppInfo
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents lblName As System.Windows.Forms.Label
+    Friend WithEvents lblVersion As System.Windows.Forms.Label
+    Friend WithEvents lblPath As System.Windows.Forms.Label
+    Friend WithEvents btnOK As System.Windows.Forms.Button
 End Class

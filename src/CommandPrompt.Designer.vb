@@ -22,48 +22,48 @@ Partial Class CommandPrompt
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.TextBox1 = New System.Windows.Forms.TextBox
-        Me.TextBox2 = New System.Windows.Forms.TextBox
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.txtOutput = New System.Windows.Forms.TextBox
+        Me.txtCommand = New System.Windows.Forms.TextBox
+        Me.btnRun = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
-        'TextBox1
+        'txtOutput
         '
-        Me.TextBox1.BackColor = System.Drawing.Color.Black
-        Me.TextBox1.ForeColor = System.Drawing.Color.White
-        Me.TextBox1.Location = New System.Drawing.Point(12, 12)
-        Me.TextBox1.Multiline = True
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ReadOnly = True
-        Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.TextBox1.Size = New System.Drawing.Size(434, 200)
-        Me.TextBox1.TabIndex = 2
+        Me.txtOutput.BackColor = System.Drawing.Color.Black
+        Me.txtOutput.ForeColor = System.Drawing.Color.White
+        Me.txtOutput.Location = New System.Drawing.Point(12, 12)
+        Me.txtOutput.Multiline = True
+        Me.txtOutput.Name = "txtOutput"
+        Me.txtOutput.ReadOnly = True
+        Me.txtOutput.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtOutput.Size = New System.Drawing.Size(434, 200)
+        Me.txtOutput.TabIndex = 2
         '
-        'TextBox2
+        'txtCommand
         '
-        Me.TextBox2.Location = New System.Drawing.Point(12, 220)
-        Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(353, 20)
-        Me.TextBox2.TabIndex = 0
+        Me.txtCommand.Location = New System.Drawing.Point(12, 220)
+        Me.txtCommand.Name = "txtCommand"
+        Me.txtCommand.Size = New System.Drawing.Size(353, 20)
+        Me.txtCommand.TabIndex = 0
         '
-        'Button1
+        'btnRun
         '
-        Me.Button1.Location = New System.Drawing.Point(371, 218)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "Run"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnRun.Location = New System.Drawing.Point(371, 218)
+        Me.btnRun.Name = "btnRun"
+        Me.btnRun.Size = New System.Drawing.Size(75, 23)
+        Me.btnRun.TabIndex = 1
+        Me.btnRun.Text = "Run"
+        Me.btnRun.UseVisualStyleBackColor = True
         '
         'CommandPrompt
         '
-        Me.AcceptButton = Me.Button1
+        Me.AcceptButton = Me.btnRun
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(458, 253)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.TextBox2)
-        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.btnRun)
+        Me.Controls.Add(Me.txtCommand)
+        Me.Controls.Add(Me.txtOutput)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -76,7 +76,7 @@ Partial Class CommandPrompt
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents txtOutput As System.Windows.Forms.TextBox
+    Friend WithEvents txtCommand As System.Windows.Forms.TextBox
+    Friend WithEvents btnRun As System.Windows.Forms.Button
 End Class

@@ -3,19 +3,19 @@
 ''' </summary>
 Public Class CopyTo
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         appDoc.FolderDialog = New FolderBrowserDialog
         If appDoc.FolderDialog.ShowDialog = DialogResult.OK Then
-            TextBox1.Text = appDoc.FolderDialog.SelectedPath
+            txtFolder.Text = appDoc.FolderDialog.SelectedPath
         End If
     End Sub
 
     ''' <summary>
     ''' A file of the same name in the folder is overwritten, as ManageFiles' move does.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Try
-            My.Computer.FileSystem.CopyFile(appDoc.FilePath, TextBox1.Text & "\" & appDoc.FileName, True)
+            My.Computer.FileSystem.CopyFile(appDoc.FilePath, txtFolder.Text & "\" & appDoc.FileName, True)
             MsgBox("File was successfully copied.", MsgBoxStyle.Information, "Success!")
             Me.Close()
         Catch ex As Exception
@@ -23,7 +23,7 @@ Public Class CopyTo
         End Try
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Close()
     End Sub
 

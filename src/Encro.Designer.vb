@@ -22,54 +22,54 @@ Partial Class Encro
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Label1 = New System.Windows.Forms.Label
-        Me.TextBox1 = New System.Windows.Forms.TextBox
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.lblKey = New System.Windows.Forms.Label
+        Me.txtKey = New System.Windows.Forms.TextBox
+        Me.btnEncrypt = New System.Windows.Forms.Button
+        Me.btnDecrypt = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
-        'Label1
+        'lblKey
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(12, 9)
-        Me.Label1.Name = "Label1"
-        Me.Label1.TabIndex = 0
-        Me.Label1.Text = "Key:"
+        Me.lblKey.AutoSize = True
+        Me.lblKey.Location = New System.Drawing.Point(12, 9)
+        Me.lblKey.Name = "lblKey"
+        Me.lblKey.TabIndex = 0
+        Me.lblKey.Text = "Key:"
         '
-        'TextBox1
+        'txtKey
         '
-        Me.TextBox1.Location = New System.Drawing.Point(12, 25)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(271, 20)
-        Me.TextBox1.TabIndex = 1
+        Me.txtKey.Location = New System.Drawing.Point(12, 25)
+        Me.txtKey.Name = "txtKey"
+        Me.txtKey.Size = New System.Drawing.Size(271, 20)
+        Me.txtKey.TabIndex = 1
         '
-        'Button1
+        'btnEncrypt
         '
-        Me.Button1.Location = New System.Drawing.Point(127, 51)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 2
-        Me.Button1.Text = "Encrypt"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnEncrypt.Location = New System.Drawing.Point(127, 51)
+        Me.btnEncrypt.Name = "btnEncrypt"
+        Me.btnEncrypt.Size = New System.Drawing.Size(75, 23)
+        Me.btnEncrypt.TabIndex = 2
+        Me.btnEncrypt.Text = "Encrypt"
+        Me.btnEncrypt.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnDecrypt
         '
-        Me.Button2.Location = New System.Drawing.Point(208, 51)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 3
-        Me.Button2.Text = "Decrypt"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnDecrypt.Location = New System.Drawing.Point(208, 51)
+        Me.btnDecrypt.Name = "btnDecrypt"
+        Me.btnDecrypt.Size = New System.Drawing.Size(75, 23)
+        Me.btnDecrypt.TabIndex = 3
+        Me.btnDecrypt.Text = "Decrypt"
+        Me.btnDecrypt.UseVisualStyleBackColor = True
         '
         'Encro
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(295, 86)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.btnDecrypt)
+        Me.Controls.Add(Me.btnEncrypt)
+        Me.Controls.Add(Me.txtKey)
+        Me.Controls.Add(Me.lblKey)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -82,8 +82,8 @@ Partial Class Encro
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents lblKey As System.Windows.Forms.Label
+    Friend WithEvents txtKey As System.Windows.Forms.TextBox
+    Friend WithEvents btnEncrypt As System.Windows.Forms.Button
+    Friend WithEvents btnDecrypt As System.Windows.Forms.Button
 End Class

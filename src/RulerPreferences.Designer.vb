@@ -22,88 +22,88 @@ Partial Class RulerPreferences
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Label1 = New System.Windows.Forms.Label()
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
-        Me.Label2 = New System.Windows.Forms.Label()
-        Me.ComboBox2 = New System.Windows.Forms.ComboBox()
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.lblScale = New System.Windows.Forms.Label()
+        Me.cboScale = New System.Windows.Forms.ComboBox()
+        Me.lblMarks = New System.Windows.Forms.Label()
+        Me.cboMarks = New System.Windows.Forms.ComboBox()
+        Me.chkMouseTracking = New System.Windows.Forms.CheckBox()
+        Me.btnOK = New System.Windows.Forms.Button()
+        Me.btnCancel = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'Label1
+        'lblScale
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(9, 15)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Text = "Scale"
+        Me.lblScale.AutoSize = True
+        Me.lblScale.Location = New System.Drawing.Point(9, 15)
+        Me.lblScale.Name = "lblScale"
+        Me.lblScale.Text = "Scale"
         '
-        'ComboBox1
+        'cboScale
         '
-        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox1.Location = New System.Drawing.Point(83, 12)
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(156, 21)
-        Me.ComboBox1.TabIndex = 0
+        Me.cboScale.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboScale.Location = New System.Drawing.Point(83, 12)
+        Me.cboScale.Name = "cboScale"
+        Me.cboScale.Size = New System.Drawing.Size(156, 21)
+        Me.cboScale.TabIndex = 0
         '
-        'Label2
+        'lblMarks
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(9, 42)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Text = "Marks"
+        Me.lblMarks.AutoSize = True
+        Me.lblMarks.Location = New System.Drawing.Point(9, 42)
+        Me.lblMarks.Name = "lblMarks"
+        Me.lblMarks.Text = "Marks"
         '
-        'ComboBox2
+        'cboMarks
         '
-        Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox2.Location = New System.Drawing.Point(83, 39)
-        Me.ComboBox2.Name = "ComboBox2"
-        Me.ComboBox2.Size = New System.Drawing.Size(156, 21)
-        Me.ComboBox2.TabIndex = 1
+        Me.cboMarks.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboMarks.Location = New System.Drawing.Point(83, 39)
+        Me.cboMarks.Name = "cboMarks"
+        Me.cboMarks.Size = New System.Drawing.Size(156, 21)
+        Me.cboMarks.TabIndex = 1
         '
-        'CheckBox1
+        'chkMouseTracking
         '
-        Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.Location = New System.Drawing.Point(12, 68)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.TabIndex = 2
-        Me.CheckBox1.Text = "Mouse tracking"
-        Me.CheckBox1.UseVisualStyleBackColor = True
+        Me.chkMouseTracking.AutoSize = True
+        Me.chkMouseTracking.Location = New System.Drawing.Point(12, 68)
+        Me.chkMouseTracking.Name = "chkMouseTracking"
+        Me.chkMouseTracking.TabIndex = 2
+        Me.chkMouseTracking.Text = "Mouse tracking"
+        Me.chkMouseTracking.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnOK
         '
-        Me.Button1.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.Button1.Location = New System.Drawing.Point(83, 96)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 3
-        Me.Button1.Text = "OK"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.btnOK.Location = New System.Drawing.Point(83, 96)
+        Me.btnOK.Name = "btnOK"
+        Me.btnOK.Size = New System.Drawing.Size(75, 23)
+        Me.btnOK.TabIndex = 3
+        Me.btnOK.Text = "OK"
+        Me.btnOK.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnCancel
         '
-        Me.Button2.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Button2.Location = New System.Drawing.Point(164, 96)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 4
-        Me.Button2.Text = "Cancel"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCancel.Location = New System.Drawing.Point(164, 96)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(75, 23)
+        Me.btnCancel.TabIndex = 4
+        Me.btnCancel.Text = "Cancel"
+        Me.btnCancel.UseVisualStyleBackColor = True
         '
         'RulerPreferences
         '
-        Me.AcceptButton = Me.Button1
+        Me.AcceptButton = Me.btnOK
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.CancelButton = Me.Button2
+        Me.CancelButton = Me.btnCancel
         Me.ClientSize = New System.Drawing.Size(248, 128)
-        Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.ComboBox2)
-        Me.Controls.Add(Me.CheckBox1)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.lblScale)
+        Me.Controls.Add(Me.cboScale)
+        Me.Controls.Add(Me.lblMarks)
+        Me.Controls.Add(Me.cboMarks)
+        Me.Controls.Add(Me.chkMouseTracking)
+        Me.Controls.Add(Me.btnOK)
+        Me.Controls.Add(Me.btnCancel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "RulerPreferences"
         Me.ShowInTaskbar = False
@@ -113,11 +113,11 @@ Partial Class RulerPreferences
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents lblScale As System.Windows.Forms.Label
+    Friend WithEvents cboScale As System.Windows.Forms.ComboBox
+    Friend WithEvents lblMarks As System.Windows.Forms.Label
+    Friend WithEvents cboMarks As System.Windows.Forms.ComboBox
+    Friend WithEvents chkMouseTracking As System.Windows.Forms.CheckBox
+    Friend WithEvents btnOK As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
 End Class

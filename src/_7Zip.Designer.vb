@@ -22,65 +22,65 @@ Partial Class _7Zip
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Label1 = New System.Windows.Forms.Label
-        Me.TextBox1 = New System.Windows.Forms.TextBox
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.lblFile = New System.Windows.Forms.Label
+        Me.txtFile = New System.Windows.Forms.TextBox
+        Me.btnBrowse = New System.Windows.Forms.Button
+        Me.btnCompress = New System.Windows.Forms.Button
+        Me.btnExtract = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
-        'Label1
+        'lblFile
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(12, 9)
-        Me.Label1.Name = "Label1"
-        Me.Label1.TabIndex = 0
-        Me.Label1.Text = "File:"
+        Me.lblFile.AutoSize = True
+        Me.lblFile.Location = New System.Drawing.Point(12, 9)
+        Me.lblFile.Name = "lblFile"
+        Me.lblFile.TabIndex = 0
+        Me.lblFile.Text = "File:"
         '
-        'TextBox1
+        'txtFile
         '
-        Me.TextBox1.Location = New System.Drawing.Point(49, 6)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(316, 20)
-        Me.TextBox1.TabIndex = 1
+        Me.txtFile.Location = New System.Drawing.Point(49, 6)
+        Me.txtFile.Name = "txtFile"
+        Me.txtFile.Size = New System.Drawing.Size(316, 20)
+        Me.txtFile.TabIndex = 1
         '
-        'Button1
+        'btnBrowse
         '
-        Me.Button1.Location = New System.Drawing.Point(371, 4)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 2
-        Me.Button1.Text = "Browse"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnBrowse.Location = New System.Drawing.Point(371, 4)
+        Me.btnBrowse.Name = "btnBrowse"
+        Me.btnBrowse.Size = New System.Drawing.Size(75, 23)
+        Me.btnBrowse.TabIndex = 2
+        Me.btnBrowse.Text = "Browse"
+        Me.btnBrowse.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnCompress
         '
-        Me.Button2.Location = New System.Drawing.Point(290, 32)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 3
-        Me.Button2.Text = "Compress"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnCompress.Location = New System.Drawing.Point(290, 32)
+        Me.btnCompress.Name = "btnCompress"
+        Me.btnCompress.Size = New System.Drawing.Size(75, 23)
+        Me.btnCompress.TabIndex = 3
+        Me.btnCompress.Text = "Compress"
+        Me.btnCompress.UseVisualStyleBackColor = True
         '
-        'Button3
+        'btnExtract
         '
-        Me.Button3.Location = New System.Drawing.Point(371, 32)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(75, 23)
-        Me.Button3.TabIndex = 4
-        Me.Button3.Text = "Extract"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnExtract.Location = New System.Drawing.Point(371, 32)
+        Me.btnExtract.Name = "btnExtract"
+        Me.btnExtract.Size = New System.Drawing.Size(75, 23)
+        Me.btnExtract.TabIndex = 4
+        Me.btnExtract.Text = "Extract"
+        Me.btnExtract.UseVisualStyleBackColor = True
         '
         '_7Zip
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(458, 67)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.btnExtract)
+        Me.Controls.Add(Me.btnCompress)
+        Me.Controls.Add(Me.btnBrowse)
+        Me.Controls.Add(Me.txtFile)
+        Me.Controls.Add(Me.lblFile)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -93,9 +93,9 @@ Partial Class _7Zip
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents lblFile As System.Windows.Forms.Label
+    Friend WithEvents txtFile As System.Windows.Forms.TextBox
+    Friend WithEvents btnBrowse As System.Windows.Forms.Button
+    Friend WithEvents btnCompress As System.Windows.Forms.Button
+    Friend WithEvents btnExtract As System.Windows.Forms.Button
 End Class

@@ -3,25 +3,25 @@
 ''' </summary>
 Public Class _7Zip
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         Dim ofd As New OpenFileDialog
         If ofd.ShowDialog = DialogResult.OK Then
-            TextBox1.Text = ofd.FileName
+            txtFile.Text = ofd.FileName
         End If
     End Sub
 
     ''' <summary>
     ''' Adds the file to an archive beside it, named after it with .7z added.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Run("a """ & TextBox1.Text & ".7z"" """ & TextBox1.Text & """")
+    Private Sub btnCompress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompress.Click
+        Run("a """ & txtFile.Text & ".7z"" """ & txtFile.Text & """")
     End Sub
 
     ''' <summary>
     ''' Extracts the archive into the folder that holds it.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Run("x """ & TextBox1.Text & """ -o""" & IO.Path.GetDirectoryName(TextBox1.Text) & """")
+    Private Sub btnExtract_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExtract.Click
+        Run("x """ & txtFile.Text & """ -o""" & IO.Path.GetDirectoryName(txtFile.Text) & """")
     End Sub
 
     Private Sub Run(ByVal arguments As String)

@@ -123,8 +123,8 @@ Public Class Notepad10Tests
     Public Sub RulerPreferencesSetBothRulers()
         Editor("")
         Dim answer As EventHandler = Sub(sender, e)
-                                         App.Forms.RulerPreferences.ComboBox1.SelectedItem = enumScaleMode.Centimetres
-                                         App.Forms.RulerPreferences.Button1.PerformClick()
+                                         App.Forms.RulerPreferences.cboScale.SelectedItem = enumScaleMode.Centimetres
+                                         App.Forms.RulerPreferences.btnOK.PerformClick()
                                      End Sub
         AddHandler App.Forms.RulerPreferences.Shown, answer
         Try

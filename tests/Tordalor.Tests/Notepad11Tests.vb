@@ -144,9 +144,9 @@ Public Class Notepad11Tests
         Dim zip = App.Forms._7Zip
         Try
             zip.Show()
-            zip.TextBox1.Text = "/tmp/notes.txt"
+            zip.txtFile.Text = "/tmp/notes.txt"
             Dialogs.Expect(DialogResult.OK) ' a failed start is reported
-            zip.Button2.PerformClick()
+            zip.btnCompress.PerformClick()
             For i = 1 To 50
                 If New FileInfo(args).Length > 0 Then Exit For
                 Threading.Thread.Sleep(100)
@@ -211,9 +211,9 @@ Public Class Notepad11Tests
             Assert.Equal("Copy To", Dialogs.Seen(1))
             ' Its success message would open over it, so the copy is made with Copy To shown modeless.
             App.Forms.CopyTo.Show()
-            App.Forms.CopyTo.TextBox1.Text = folder
+            App.Forms.CopyTo.txtFolder.Text = folder
             Dialogs.Expect(DialogResult.OK)
-            App.Forms.CopyTo.Button2.PerformClick()
+            App.Forms.CopyTo.btnOK.PerformClick()
             Assert.Equal("managed", File.ReadAllText(Path.Combine(folder, "chosen.txt")))
         Finally
             Dialogs.Clear()
@@ -334,9 +334,9 @@ Public Class Notepad11Tests
             Assert.Equal({"Command Prompt"}, Dialogs.Seen)
             With App.Forms.CommandPrompt
                 .Show()
-                .TextBox2.Text = "echo hello"
-                .Button1.PerformClick()
-                Assert.Contains("hello", .TextBox1.Text)
+                .txtCommand.Text = "echo hello"
+                .btnRun.PerformClick()
+                Assert.Contains("hello", .txtOutput.Text)
                 .Close()
             End With
         Finally
@@ -362,7 +362,7 @@ Public Class Notepad11Tests
             Assert.Equal({"Application Info"}, Dialogs.Seen)
             With App.Application.Info
                 Assert.Equal({"Name: " & .ProductName, "Version: " & .Version.ToString, "Path: " & .DirectoryPath},
-                             {App.Forms.AppInfo.Label1.Text, App.Forms.AppInfo.Label2.Text, App.Forms.AppInfo.Label3.Text})
+                             {App.Forms.AppInfo.lblName.Text, App.Forms.AppInfo.lblVersion.Text, App.Forms.AppInfo.lblPath.Text})
             End With
         Finally
             Dialogs.Clear()

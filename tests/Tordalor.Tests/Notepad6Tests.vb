@@ -242,20 +242,20 @@ Public Class Notepad6Tests
         Dim box = Editor("Hello")
         W.EncroToolStripMenuItem.PerformClick()
         Dim encro = App.Forms.Encro
-        encro.TextBox1.Text = "abcd"
-        encro.Button1.PerformClick()
+        encro.txtKey.Text = "abcd"
+        encro.btnEncrypt.PerformClick()
         Assert.NotEqual("Hello", box.Text)
-        encro.Button2.PerformClick()
+        encro.btnDecrypt.PerformClick()
         Assert.Equal("Hello", box.Text)
         ' Short keys, wide letters in the key and an accented letter in the text; no key leaves the text.
         Dialogs.Expect(DialogResult.OK)
         Try
             For Each key In {"abc", "日本語", ""}
                 box.Text = "Hello café"
-                encro.TextBox1.Text = key
-                encro.Button1.PerformClick()
+                encro.txtKey.Text = key
+                encro.btnEncrypt.PerformClick()
                 Assert.Equal(key = "", box.Text = "Hello café")
-                encro.Button2.PerformClick()
+                encro.btnDecrypt.PerformClick()
                 Assert.Equal("Hello café", box.Text)
             Next
         Finally
