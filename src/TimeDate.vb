@@ -6,9 +6,9 @@ Public Class TimeDate
         Try
             ' Rebuilding the date from its parts drops the milliseconds, so any format that shows
             ' fractions of a second shows zeros.
-            Dim D As New DateTime(Now.Year, Now.Month, Now.Day, Now.Hour, Now.Minute, Now.Second)
+            Dim current As New DateTime(Now.Year, Now.Month, Now.Day, Now.Hour, Now.Minute, Now.Second)
             Dim formats As String()
-            formats = D.GetDateTimeFormats
+            formats = current.GetDateTimeFormats
             lstFormats.Items.AddRange(formats)
             ' Sorting must come before the duplicate sweep, because the sweep only compares each
             ' item with its neighbour, so equal strings have to sit next to each other.
@@ -75,7 +75,7 @@ Public Class TimeDate
         End If
     End Sub
 
-    Private Sub Selected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
+    Private Sub InsertSelectedFormat(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         ' The editor is taken to be the first control on the selected tab. If another control sits
         ' at index 0, the cast fails.
         Dim oRichEditBox As RichTextBoxPrintCtrl = Notepad.DisplayTabControl.SelectedTab.Controls(0)
