@@ -123,8 +123,8 @@ Public Class Notepad10Tests
     Public Sub RulerPreferencesSetBothRulers()
         Editor("")
         Dim answer As EventHandler = Sub(sender, e)
-                                         App.Forms.RulerPreferences.ComboBox1.SelectedItem = enumScaleMode.Centimetres
-                                         App.Forms.RulerPreferences.Button1.PerformClick()
+                                         App.Forms.RulerPreferences.cboScale.SelectedItem = enumScaleMode.Centimetres
+                                         App.Forms.RulerPreferences.btnOK.PerformClick()
                                      End Sub
         AddHandler App.Forms.RulerPreferences.Shown, answer
         Try
@@ -141,9 +141,9 @@ Public Class Notepad10Tests
     Public Sub TabsAppearanceSetsTheTabsAndTheToolbarButtons()
         Editor("")
         Dim answer As EventHandler = Sub(sender, e)
-                                         App.Forms.TabsAppearance.RadioButton2.Checked = True
-                                         App.Forms.TabsAppearance.RadioButton5.Checked = True
-                                         App.Forms.TabsAppearance.Button2.PerformClick()
+                                         App.Forms.TabsAppearance.rdBtnButtons.Checked = True
+                                         App.Forms.TabsAppearance.rdBtnText.Checked = True
+                                         App.Forms.TabsAppearance.btnDone.PerformClick()
                                      End Sub
         AddHandler App.Forms.TabsAppearance.Shown, answer
         Try
@@ -179,14 +179,14 @@ Public Class Notepad10Tests
         Editor("")
         Window.MenuItem44.PerformClick()
         Assert.Equal(Window.DisplayTabControl.SelectedTab.Text, Clipboard.GetText())
-        App.Forms.Find.textToFind.Text = "needle"
-        App.Forms.Find.ReplaceText.Text = "thread"
+        App.Forms.Find.txtFind.Text = "needle"
+        App.Forms.Find.txtReplace.Text = "thread"
         Window.CopyFindText.PerformClick()
         Assert.Equal("needle", Clipboard.GetText())
         Window.CopyReplaceText.PerformClick()
         Assert.Equal("thread", Clipboard.GetText())
 
-        App.Forms.Find.textToFind.Text = ""
+        App.Forms.Find.txtFind.Text = ""
         Try
             Dialogs.Expect(DialogResult.OK)
             Window.CopyFindText.PerformClick()

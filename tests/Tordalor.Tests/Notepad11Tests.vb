@@ -144,9 +144,9 @@ Public Class Notepad11Tests
         Dim zip = App.Forms._7Zip
         Try
             zip.Show()
-            zip.TextBox1.Text = "/tmp/notes.txt"
+            zip.txtFile.Text = "/tmp/notes.txt"
             Dialogs.Expect(DialogResult.OK) ' a failed start is reported
-            zip.Button2.PerformClick()
+            zip.btnCompress.PerformClick()
             For i = 1 To 50
                 If New FileInfo(args).Length > 0 Then Exit For
                 Threading.Thread.Sleep(100)
@@ -202,18 +202,18 @@ Public Class Notepad11Tests
         Try
             Assert.Equal({"Opened Vikon file manager"}, Logged(AddressOf Window.FileManagerMenuItem.PerformClick))
             Dim manager = App.Forms.ManageFiles
-            Assert.Equal({"Move to", "Browse"}, {manager.Button4.Text, manager.Button5.Text})
+            Assert.Equal({"Move to", "Browse"}, {manager.btnMoveTo.Text, manager.btnBrowseTarget.Text})
             Dialogs.Expect(DialogResult.OK, chosen)
-            manager.Button2.PerformClick()
-            Assert.Equal(chosen, manager.TextBox1.Text)
+            manager.btnBrowse.PerformClick()
+            Assert.Equal(chosen, manager.txtFile.Text)
             Dialogs.Expect(DialogResult.Cancel)
-            manager.Button1.PerformClick()
+            manager.btnCopyTo.PerformClick()
             Assert.Equal("Copy To", Dialogs.Seen(1))
             ' Its success message would open over it, so the copy is made with Copy To shown modeless.
             App.Forms.CopyTo.Show()
-            App.Forms.CopyTo.TextBox1.Text = folder
+            App.Forms.CopyTo.txtFolder.Text = folder
             Dialogs.Expect(DialogResult.OK)
-            App.Forms.CopyTo.Button2.PerformClick()
+            App.Forms.CopyTo.btnOK.PerformClick()
             Assert.Equal("managed", File.ReadAllText(Path.Combine(folder, "chosen.txt")))
         Finally
             Dialogs.Clear()
@@ -230,31 +230,31 @@ Public Class Notepad11Tests
             Window.FileManagerMenuItem.PerformClick()
             Dim manager = App.Forms.ManageFiles
             Dialogs.Expect(DialogResult.OK, chosen)
-            manager.Button2.PerformClick()
-            manager.Button4.PerformClick()
-            Assert.True(manager.TextBox2.Visible)
+            manager.btnBrowse.PerformClick()
+            manager.btnMoveTo.PerformClick()
+            Assert.True(manager.txtMoveTarget.Visible)
             Dialogs.Expect(DialogResult.Cancel)
-            manager.Button5.PerformClick()
+            manager.btnBrowseTarget.PerformClick()
             Assert.Equal(2, Dialogs.Seen.Count)
-            manager.Button6.PerformClick()
-            Assert.False(manager.TextBox2.Visible)
-            manager.Button4.PerformClick()
-            manager.TextBox2.Text = moved
+            manager.btnCancelMove.PerformClick()
+            Assert.False(manager.txtMoveTarget.Visible)
+            manager.btnMoveTo.PerformClick()
+            manager.txtMoveTarget.Text = moved
             Dialogs.Expect(DialogResult.OK)
-            manager.Button7.PerformClick()
+            manager.btnMoveOK.PerformClick()
             Assert.True(File.Exists(moved) And Not File.Exists(chosen))
             Dialogs.Expect(DialogResult.OK, moved)
-            manager.Button2.PerformClick()
+            manager.btnBrowse.PerformClick()
             Dialogs.Expect(DialogResult.Yes)
             Dialogs.Expect(DialogResult.OK)
-            manager.Button3.PerformClick()
+            manager.btnDelete.PerformClick()
             Assert.False(File.Exists(moved))
             ' A file that may not be deleted (even by root) is reported.
             Dialogs.Expect(DialogResult.OK, "/proc/version")
-            manager.Button2.PerformClick()
+            manager.btnBrowse.PerformClick()
             Dialogs.Expect(DialogResult.Yes)
             Dialogs.Expect(DialogResult.OK)
-            manager.Button3.PerformClick()
+            manager.btnDelete.PerformClick()
             Assert.Equal("Failure!", Dialogs.Seen.Last())
         Finally
             Dialogs.Clear()
@@ -270,13 +270,13 @@ Public Class Notepad11Tests
         Try
             Window.FileManagerMenuItem.PerformClick()
             Dialogs.Expect(DialogResult.Cancel)
-            App.Forms.ManageFiles.Button8.PerformClick()
+            App.Forms.ManageFiles.btnSelectItem.PerformClick()
             App.Forms.ChooseItem.Show()
             Dialogs.Expect(DialogResult.Cancel)
-            App.Forms.ChooseItem.Button2.PerformClick()
+            App.Forms.ChooseItem.btnFile.PerformClick()
             App.Forms.ChooseItem.Show()
             Dialogs.Expect(DialogResult.Cancel)
-            App.Forms.ChooseItem.Button1.PerformClick()
+            App.Forms.ChooseItem.btnFolder.PerformClick()
             Assert.Equal({"What do you want to lock with a password?", "Vergrendel een bestand", "folderlockhdr"}, Dialogs.Seen)
             Dim lockAndUnlock = Sub(form As Form, box As TextBox, lock As Button, unlock As Button, target As String)
                                     form.Show()
@@ -289,10 +289,10 @@ Public Class Notepad11Tests
                                     form.Close()
                                 End Sub
             With App.Forms.FileLock
-                lockAndUnlock(App.Forms.FileLock, .TextBox1, .Button2, .Button3, locked)
+                lockAndUnlock(App.Forms.FileLock, .txtPath, .btnLock, .btnUnlock, locked)
             End With
             With App.Forms.FolderLock
-                lockAndUnlock(App.Forms.FolderLock, .TextBox1, .Button2, .Button3, Path.GetDirectoryName(locked))
+                lockAndUnlock(App.Forms.FolderLock, .txtFolder, .btnLock, .btnUnlock, Path.GetDirectoryName(locked))
             End With
             Assert.Equal(7, Dialogs.Seen.Count)
         Finally
@@ -334,9 +334,9 @@ Public Class Notepad11Tests
             Assert.Equal({"Command Prompt"}, Dialogs.Seen)
             With App.Forms.CommandPrompt
                 .Show()
-                .TextBox2.Text = "echo hello"
-                .Button1.PerformClick()
-                Assert.Contains("hello", .TextBox1.Text)
+                .txtCommand.Text = "echo hello"
+                .btnRun.PerformClick()
+                Assert.Contains("hello", .txtOutput.Text)
                 .Close()
             End With
         Finally
@@ -362,7 +362,7 @@ Public Class Notepad11Tests
             Assert.Equal({"Application Info"}, Dialogs.Seen)
             With App.Application.Info
                 Assert.Equal({"Name: " & .ProductName, "Version: " & .Version.ToString, "Path: " & .DirectoryPath},
-                             {App.Forms.AppInfo.Label1.Text, App.Forms.AppInfo.Label2.Text, App.Forms.AppInfo.Label3.Text})
+                             {App.Forms.AppInfo.lblName.Text, App.Forms.AppInfo.lblVersion.Text, App.Forms.AppInfo.lblPath.Text})
             End With
         Finally
             Dialogs.Clear()
