@@ -4771,7 +4771,7 @@ Partial Class Notepad
         '
         Me.ToolStripContentPanel1.Size = New System.Drawing.Size(8, 0)
         '
-        'TextItem1 ... TextItem191: Notepad.8.vb's names for the controls Notepad.7.vb captions, in the same order
+        'TextItem1 ... TextItem191: Notepad.LanguageItems.vb's names for the controls Notepad.LanguageItem2.vb captions, in the same order
         '
         Me.TextItem1 = Me.creatorToolStripMenuItem
         Me.TextItem2 = Me.dateCreatedToolStripMenuItem

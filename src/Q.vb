@@ -1,5 +1,5 @@
 ''' <summary>
-''' Holder of the hidden texts that Notepad.10.vb looks up by name: each is given as its key.
+''' Holder of the hidden texts that Notepad.LinesAndRulers.vb looks up by name: each is given as its key.
 ''' </summary>
 Public Class Q
 

@@ -1,6 +1,6 @@
 Namespace Global.Vikon.Classes.Resource
     ''' <summary>
-    ''' Holder of the hidden texts that Notepad.4.vb looks up by key in Vikon.lang.txt: each is given
+    ''' Holder of the hidden texts that Notepad.MenuCommands.vb looks up by key in Vikon.lang.txt: each is given
     ''' as its key.
     ''' </summary>
     Public Class ResManager

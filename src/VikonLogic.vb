@@ -1,4 +1,4 @@
-' The look-up Notepad.5.vb reaches through Imports VikonLogic: its texts are hidden, so each key comes back as it is.
+' The look-up Notepad.EditAndView.vb reaches through Imports VikonLogic: its texts are hidden, so each key comes back as it is.
 Namespace Global.VikonLogic
 
     Public Class language

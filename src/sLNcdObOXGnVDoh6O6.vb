@@ -1,7 +1,7 @@
 Namespace sLNcdObOXGnVDoh6O6
 
     ''' <summary>
-    ''' Holder of the hidden texts that Notepad.3.vb looks up by number: each is given as its key.
+    ''' Holder of the hidden texts that Notepad.LoadAndToolbar.vb looks up by number: each is given as its key.
     ''' </summary>
     Public Class Qij8gFwpG1nEyEmpf1
 

@@ -1,6 +1,6 @@
 Imports App = Tordalor.My
 
-' Notepad.7.vb / Notepad.8.vb: the Language menu's items pick the window's language.
+' Notepad.LanguageItem2.vb / Notepad.LanguageItems.vb: the Language menu's items pick the window's language.
 <Collection("Program")>
 Public Class LanguageTests
 

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Lyquidity.UtilityLibrary.Controls
 Imports App = Tordalor.My
 
-' The jobs of Notepad.10.vb, each used from its control in the main window.
+' The jobs of Notepad.LinesAndRulers.vb, each used from its control in the main window.
 <Collection("Program")>
 Public Class Notepad10Tests
 

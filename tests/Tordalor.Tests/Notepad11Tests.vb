@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Drawing
 Imports App = Tordalor.My
 
-' The jobs of Notepad.11.vb, each used from its control in the main window.
+' The jobs of Notepad.DropAndHelp.vb, each used from its control in the main window.
 <Collection("Program")>
 Public Class Notepad11Tests
 
@@ -182,7 +182,7 @@ Public Class Notepad11Tests
         Try
             Assert.Equal({"Viewed events list"}, Logged(AddressOf Window.ViewEventsMenuItem.PerformClick))
             Assert.Equal(1, Dialogs.Seen.Count)
-            ' Other pieces' print, save and open may ask first: each is answered Cancel.
+            ' The other print, save and open handlers may ask first: each is answered Cancel.
             For i = 1 To 3
                 Dialogs.Expect(DialogResult.Cancel)
             Next

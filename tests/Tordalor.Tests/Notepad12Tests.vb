@@ -1,7 +1,7 @@
 Imports System.IO
 Imports App = Tordalor.My
 
-' The jobs of Notepad.12.vb, each used from its control in the main window.
+' The jobs of Notepad.TextTools.vb, each used from its control in the main window.
 <Collection("Program")>
 Public Class Notepad12Tests
 

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Drawing
 Imports App = Tordalor.My
 
-' The jobs of Notepad.3.vb, each used from its control in the main window.
+' The jobs of Notepad.LoadAndToolbar.vb, each used from its control in the main window.
 <Collection("Program")>
 Public Class Notepad3Tests
 

@@ -3,7 +3,7 @@ Imports System.Drawing
 Imports System.Linq
 Imports App = Tordalor.My
 
-' Notepad.4.vb's jobs, each from the control it is attached to.
+' Notepad.MenuCommands.vb's jobs, each from the control it is attached to.
 <Collection("Program")>
 Public Class Notepad4Tests
 

@@ -1,11 +1,11 @@
 Imports System.Drawing.Printing
 Imports App = Tordalor.My
 
-' Notepad.5.vb's jobs, used from their controls. Its look-up texts are hidden, so each log row and status text is its key.
+' Notepad.EditAndView.vb's jobs, used from their controls. Its look-up texts are hidden, so each log row and status text is its key.
 <Collection("Program")>
 Public Class Notepad5Tests
 
-    ''' <summary>Shows the window with an editor tab holding the given text (the Load that makes the first tab is Notepad.3.vb's).</summary>
+    ''' <summary>Shows the window with an editor tab holding the given text (the Load that makes the first tab is Notepad.LoadAndToolbar.vb's).</summary>
     Private Shared Function Editor(ByVal text As String) As Tordalor.RichTextBoxPrintCtrl
         Dim f = App.Forms.Notepad
         f.Show()

@@ -3,7 +3,7 @@ Imports System.IO
 Imports NetSpell.SpellChecker
 Imports App = Tordalor.My
 
-' Notepad.6.vb: tabs, changelog, status refresh, tray, spell check, speech and the small windows it opens.
+' Notepad.TabsAndSpelling.vb: tabs, changelog, status refresh, tray, spell check, speech and the small windows it opens.
 ' Its texts are hidden: each shows as its key (StringTable.Decode).
 <Collection("Program")>
 Public Class Notepad6Tests

@@ -17,7 +17,7 @@ Public Class ProgramStart
     End Sub
 End Class
 
-' The jobs of Notepad.9.vb, each used from its control in the main window.
+' The jobs of Notepad.WindowsAndCase.vb, each used from its control in the main window.
 <Collection("Program")>
 Public Class Notepad9Tests
 

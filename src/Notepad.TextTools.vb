@@ -4,7 +4,7 @@ Partial Public Class Notepad
     Private Const LINE_INDEX As Integer = &HBB
     Private Const LINE_FROM_CHAR As Integer = &HC9
     Private customizeDialog As CustomizeToolStrip
-    ''' <summary>Holder of the hidden texts this piece looks up by number: each is given as its key.</summary>
+    ''' <summary>Holder of the hidden texts this part looks up by number: each is given as its key.</summary>
     Private Function Rm(ByVal key As Integer) As String
         Return key.ToString()
     End Function
