@@ -4,10 +4,10 @@ Partial Public Class Notepad
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Despite its name, mPrintPage holds a character offset into the selected tab's text, not a
-    ''' page number. It carries the print position from one PrintPage event to the next.
+    ''' The character offset into the selected tab's text where the next page starts. It carries the
+    ''' print position from one PrintPage event to the next.
     ''' </summary>
-    Private mPrintPage As Integer
+    Private nextPrintChar As Integer
 
     Private Sub threeToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption3.Click
         ' Every handler here expects the selected tab to hold a RichTextBoxPrintCtrl as its first
@@ -323,11 +323,11 @@ Partial Public Class Notepad
     Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
         ' This runs before every print or preview pass of PrintDocument1, so each pass starts
         ' again at the first character.
-        mPrintPage = 0 'beginnig of document
+        nextPrintChar = 0 'beginnig of document
     End Sub
 
     ''' <summary>
-    ''' Each call prints one page starting at mPrintPage, and the value it returns becomes the start
+    ''' Each call prints one page starting at nextPrintChar, and the value it returns becomes the start
     ''' of the next page. For example, with 5000 characters, a first page returning 2100 sets
     ''' HasMorePages, and the next call starts at 2100.
     ''' </summary>
@@ -335,13 +335,13 @@ Partial Public Class Notepad
         ' Mono draws a printer's text in points whatever the page unit, so a printer's page is laid out in
         ' points; a preview's page keeps its hundredths of an inch, the unit Mono measures preview text in.
         If Not PrintDocument1.PrintController.IsPreview Then e.Graphics.PageUnit = GraphicsUnit.Point
-        mPrintPage = CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
-        RichTextBoxPrintCtrl).Print(mPrintPage,
+        nextPrintChar = CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
+        RichTextBoxPrintCtrl).Print(nextPrintChar,
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).TextLength, e)
 
         ' Check for more pages. 
-        If mPrintPage < CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
+        If nextPrintChar < CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).TextLength Then
             e.HasMorePages = True
         Else

@@ -33,23 +33,23 @@ Partial Public Class Notepad
 
     Private Sub DuplicateLine(ByVal e As Object, ByVal l As EventArgs) Handles DuplicateLineToolStripMenuItem.Click
         'Get the current line, its start and its length
-        SswgOiMqvD(1) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
-        SswgOiMqvD(0) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, SswgOiMqvD(1), 0)
+        currentLine(1) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
+        currentLine(0) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, currentLine(1), 0)
         ' EM_LINELENGTH takes a character index, not a line number, and returns the length of the
         ' line holding it without the line break. With SelectionStart this is the same line
         ' EM_LINEFROMCHAR found from -1.
-        SswgOiMqvD(2) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINELENGTH, CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart, 0)
+        currentLine(2) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINELENGTH, CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart, 0)
         'Select the line
-        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart = SswgOiMqvD(0)
-        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength = SswgOiMqvD(2)
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart = currentLine(0)
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength = currentLine(2)
         'Bug in RichEdit control. Need to do it again...
-        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart = SswgOiMqvD(0)
-        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength = SswgOiMqvD(2)
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart = currentLine(0)
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength = currentLine(2)
         strRTFOut = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText
         'Deselect the line
         CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength = 0
         'Move to the end of the line
-        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart = SswgOiMqvD(0) + SswgOiMqvD(2)
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart = currentLine(0) + currentLine(2)
         ' The copy goes in with the Q.JohnSmithAndWife prefix in front of the saved line text.
         CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = Q.JohnSmithAndWife & strRTFOut
         ' Each log row has three columns: the action name, the current time, and a description.
@@ -61,9 +61,9 @@ Partial Public Class Notepad
 
     Private Sub SortLines(ByVal e As Object, ByVal l As EventArgs) Handles toolsmenuSortAsc.Click
         'Get the current line, its start and its length
-        SswgOiMqvD(1) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
-        SswgOiMqvD(0) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, SswgOiMqvD(1), 0)
-        SswgOiMqvD(2) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINELENGTH, CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart, 0)
+        currentLine(1) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
+        currentLine(0) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, currentLine(1), 0)
+        currentLine(2) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINELENGTH, CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart, 0)
         ' Assigning Lines back rewrites the whole text of the control, so this sorts every line in
         ' the tab, not just the current one.
         Dim arr As String() = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Lines
@@ -81,9 +81,9 @@ Partial Public Class Notepad
 
     Private Sub SortLinesWithComparer(ByVal e As Object, ByVal l As EventArgs) Handles itmUseASCIIcode.Click
         'Get the current line, its start and its length
-        SswgOiMqvD(1) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
-        SswgOiMqvD(0) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, SswgOiMqvD(1), 0)
-        SswgOiMqvD(2) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINELENGTH, CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart, 0)
+        currentLine(1) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
+        currentLine(0) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, currentLine(1), 0)
+        currentLine(2) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINELENGTH, CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart, 0)
         Dim arr As String() = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Lines
         Dim myComparerClass As IComparer = New ComparerClass()
         ' The order comes entirely from ComparerClass.
@@ -100,12 +100,12 @@ Partial Public Class Notepad
 
     Private Sub SelectLine(ByVal e As Object, ByVal l As EventArgs) Handles SelectLineToolStripMenuItem.Click
         'Get the current line, its start and its length
-        SswgOiMqvD(1) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
-        SswgOiMqvD(0) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, SswgOiMqvD(1), 0)
-        SswgOiMqvD(2) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINELENGTH, CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart, 0)
+        currentLine(1) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
+        currentLine(0) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, currentLine(1), 0)
+        currentLine(2) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINELENGTH, CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart, 0)
         'Select the line
-        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart = SswgOiMqvD(0)
-        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength = SswgOiMqvD(2)
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart = currentLine(0)
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength = currentLine(2)
         With Logger.ListView1.Items.Add(Q.Text152508)
             .SubItems.Add(Date.Now)
             .SubItems.Add(Q.Text152522)

@@ -1,8 +1,8 @@
 Partial Public Class Notepad
     Inherits System.Windows.Forms.Form
 
-    Private I4XgnKpvHB As Integer
-    Private acEg3wwI36 As CustomizeToolStrip
+    Private firstTabNumber As Integer
+    Private customizeDialog As CustomizeToolStrip
     Public WithEvents mruList As BrariLio.MRUMenu
 
     Private Sub ActivatedToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActivatedToolStripMenuItem.Click
@@ -147,16 +147,16 @@ Partial Public Class Notepad
         Me.mruList.Load()
         ' The editor must be added to the tab page before the page is selected. The lookups below
         ' go through SelectedTab.Controls.Item(0).
-        Me.QlKg949t7G.Controls.Add(TEXT_edit)
-        Me.lgDgMcKoDB.Add(TEXT_edit)
+        Me.firstTabPage.Controls.Add(TEXT_edit)
+        Me.editors.Add(TEXT_edit)
         TEXT_edit.Dock = System.Windows.Forms.DockStyle.Fill
         TEXT_edit.Focus()
         ' The number is taken before this page is added to the tab control. With no existing tabs
         ' the first page gets 1.
-        Me.I4XgnKpvHB = DisplayTabControl.TabPages.Count + 1
-        Me.QlKg949t7G.Text = sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118522) & CType(Me.I4XgnKpvHB, String) & sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118528)
-        DisplayTabControl.Controls.Add(Me.QlKg949t7G)
-        DisplayTabControl.SelectedTab = Me.QlKg949t7G
+        Me.firstTabNumber = DisplayTabControl.TabPages.Count + 1
+        Me.firstTabPage.Text = sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118522) & CType(Me.firstTabNumber, String) & sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118528)
+        DisplayTabControl.Controls.Add(Me.firstTabPage)
+        DisplayTabControl.SelectedTab = Me.firstTabPage
         TEXT_edit.SelectionFont = New System.Drawing.Font(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118568), 8, System.Drawing.FontStyle.Regular)
         TEXT_edit.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         TEXT_edit.ContextMenuStrip = EditorContextMenu
@@ -222,12 +222,12 @@ Partial Public Class Notepad
         lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118788))
         lvi.SubItems.Add(CType(DateTime.Now, String))
         lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118802))
-        acEg3wwI36 = New CustomizeToolStrip
-        acEg3wwI36.ToolStrip = ToolbarDocumentsVertical
-        acEg3wwI36.DefaultSetting = sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118838)
+        customizeDialog = New CustomizeToolStrip
+        customizeDialog.ToolStrip = ToolbarDocumentsVertical
+        customizeDialog.DefaultSetting = sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118838)
         ' The toolstrip layout is restored from the saved setting. DefaultSetting is assigned
         ' first so the customizer has a layout to fall back on.
-        acEg3wwI36.UpdateToolStripWithString(My.Settings.ToolStripSetting)
+        customizeDialog.UpdateToolStripWithString(My.Settings.ToolStripSetting)
         ' The status refresh starts once the first tab exists.
         StatusStriptimerLoadDelay.Start()
     End Sub

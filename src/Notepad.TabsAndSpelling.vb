@@ -18,7 +18,7 @@ Partial Public Class Notepad
         Dim newBox As New RichTextBoxPrintCtrl
         Dim newPage As New TabPage
         newPage.Controls.Add(newBox)
-        lgDgMcKoDB.Add(newBox)
+        editors.Add(newBox)
         newBox.Dock = DockStyle.Fill
         ' The number is taken before the page is added, so with two tabs open the new one is
         ' labelled with 3.
@@ -264,14 +264,14 @@ Partial Public Class Notepad
 
     Private Sub SpeakText(ByVal e As Object, ByVal l As EventArgs) Handles SpeakToolStripMenuItem.Click
         ' Volume runs from 0 to 100, and it is reset to the maximum on every call.
-        P4dgcTxFkA.Volume = 100
+        speaker.Volume = 100
         ' A non-empty selection is read aloud; otherwise the whole text is read. SpeakAsync
         ' returns at once and queues behind any speech still playing.
         If CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText <> "" Then
 
-            P4dgcTxFkA.SpeakAsync(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText)
+            speaker.SpeakAsync(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText)
         Else
-            P4dgcTxFkA.SpeakAsync(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text)
+            speaker.SpeakAsync(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text)
         End If
         With Logger.ListView1.Items.Add(StringTable.Decode(125154))
             .SubItems.Add(Date.Now)

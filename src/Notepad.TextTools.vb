@@ -3,7 +3,6 @@ Partial Public Class Notepad
 
     Private Const LINE_INDEX As Integer = &HBB
     Private Const LINE_FROM_CHAR As Integer = &HC9
-    Private customizeDialog As CustomizeToolStrip
     ''' <summary>Holder of the hidden texts this part looks up by number: each is given as its key.</summary>
     Private Function Rm(ByVal key As Integer) As String
         Return key.ToString()
@@ -154,7 +153,7 @@ Partial Public Class Notepad
         End If
     End Sub
     Private Sub CustomizeToolbar_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmToolbarsRearrangeToolbars.Click
-        My.Settings.ToolStripSetting = acEg3wwI36.ShowDialog()
+        My.Settings.ToolStripSetting = customizeDialog.ShowDialog()
     End Sub
     Private Sub Unused_Click(ByVal e As Object, ByVal l As EventArgs)
     End Sub

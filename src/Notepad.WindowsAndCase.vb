@@ -81,7 +81,7 @@ Partial Public Class Notepad
 		Dim NewRCTB As New RichTextBoxPrintCtrl()
 		Dim NewTabPage As New TabPage
 		NewTabPage.Controls.Add(NewRCTB)
-		lgDgMcKoDB.Add(NewRCTB)
+		editors.Add(NewRCTB)
 		NewRCTB.Dock = DockStyle.Fill
 		Dim TabCount As Integer
 		TabCount = (DisplayTabControl.TabPages.Count) + 1

@@ -74,9 +74,9 @@ Partial Public Class Notepad : Inherits Form
 
     Private j3igqv8fmb As New ListBox
 
-    Private NHigCrc2C5 As String = "NewDocument"
+    Private newDocumentName As String = "NewDocument"
 
-    Private lgDgMcKoDB As New System.Collections.ArrayList
+    Private editors As New System.Collections.ArrayList
 
     Private SQ6grh6FR6 As New Process
 
@@ -91,15 +91,15 @@ Partial Public Class Notepad : Inherits Form
 #Region "OPENING the new window menu buttons"
 
 
-    Private QlKg949t7G As New TabPage
+    Private firstTabPage As New TabPage
 
-    Private k6egmIlxCa As New Drawing.SolidBrush(ColorTranslator.FromHtml("#60ADF0"))
+    Private lightBlueBrush As New Drawing.SolidBrush(ColorTranslator.FromHtml("#60ADF0"))
 
-    Private P4dgcTxFkA As New Speech.Synthesis.SpeechSynthesizer
+    Private speaker As New Speech.Synthesis.SpeechSynthesizer
     ''' <summary>
     ''' The bound 2 gives three elements, indexes 0 through 2.
     ''' </summary>
-    Private SswgOiMqvD(2) As Integer
+    Private currentLine(2) As Integer
     Private jC3gBn5Hvh As Integer = 1
     Private DuOgFa4ypI As New Random
     Private ptsgbeJKUw As Short = 1000
