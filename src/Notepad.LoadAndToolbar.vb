@@ -19,9 +19,9 @@ Partial Public Class Notepad
         ' CType(DateTime.Now, String) formats with the current culture, so the timestamp format
         ' depends on the machine's regional settings.
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118096))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(118096))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118110))
+        lvi.SubItems.Add(StringTable.Decode(118110))
     End Sub
 
     Private Sub ALIGNLEFTToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlignLeftButton.Click
@@ -34,9 +34,9 @@ Partial Public Class Notepad
         ' caret's paragraph when nothing is selected.
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Left
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118158))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(118158))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118172))
+        lvi.SubItems.Add(StringTable.Decode(118172))
     End Sub
 
     Private Sub ALIGNCENTERToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlignCenterButton.Click
@@ -45,9 +45,9 @@ Partial Public Class Notepad
         AlignRightButton.Checked = False
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Center
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118196))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(118196))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118210))
+        lvi.SubItems.Add(StringTable.Decode(118210))
     End Sub
 
     Private Sub ALIGNRIGHTToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlignRightButton.Click
@@ -56,9 +56,9 @@ Partial Public Class Notepad
         AlignRightButton.Checked = True
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionAlignment = HorizontalAlignment.Right
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118238))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(118238))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118252))
+        lvi.SubItems.Add(StringTable.Decode(118252))
     End Sub
 
     Private Sub BoldSelectedText(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoldB.Click
@@ -74,13 +74,13 @@ Partial Public Class Notepad
                 CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
         Catch exc As Exception
-            MessageBox.Show(exc.Message.ToString(), sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118278))
+            MessageBox.Show(exc.Message.ToString(), StringTable.Decode(118278))
         End Try
         ' The log entry is written even when nothing changed or an exception was shown.
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118292))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(118292))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118306))
+        lvi.SubItems.Add(StringTable.Decode(118306))
     End Sub
 
     Private Sub ItalicSelectedText(ByVal sender As Object, ByVal e As System.EventArgs) Handles ItalicB.Click
@@ -92,12 +92,12 @@ Partial Public Class Notepad
                 CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
         Catch exc As Exception
-            MessageBox.Show(exc.Message.ToString(), sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118342))
+            MessageBox.Show(exc.Message.ToString(), StringTable.Decode(118342))
         End Try
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118356))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(118356))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118370))
+        lvi.SubItems.Add(StringTable.Decode(118370))
     End Sub
 
     Private Sub UnderlineSelectedText(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnderlineB.Click
@@ -110,12 +110,12 @@ Partial Public Class Notepad
                 SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
         Catch exc As Exception
-            MessageBox.Show(exc.Message.ToString(), sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118410))
+            MessageBox.Show(exc.Message.ToString(), StringTable.Decode(118410))
         End Try
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118424))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(118424))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118438))
+        lvi.SubItems.Add(StringTable.Decode(118438))
     End Sub
 
     Private Sub Notepad_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -141,7 +141,7 @@ Partial Public Class Notepad
         ' User settings are loaded first, so later steps that read settings see the stored values.
         Funcs.FileManipulation.LoadUserSettings()
         Me.mruList = New BrariLio.MRUMenu(itmReopenLastFileClosed, Me)
-        Me.mruList.FileName = System.Windows.Forms.Application.StartupPath & sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118484)
+        Me.mruList.FileName = System.Windows.Forms.Application.StartupPath & StringTable.Decode(118484)
         ' The recent-files list is given a maximum of three items before Load reads its file.
         Me.mruList.MaxItems = 3
         Me.mruList.Load()
@@ -154,10 +154,10 @@ Partial Public Class Notepad
         ' The number is taken before this page is added to the tab control. With no existing tabs
         ' the first page gets 1.
         Me.firstTabNumber = DisplayTabControl.TabPages.Count + 1
-        Me.firstTabPage.Text = sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118522) & CType(Me.firstTabNumber, String) & sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118528)
+        Me.firstTabPage.Text = StringTable.Decode(118522) & CType(Me.firstTabNumber, String) & StringTable.Decode(118528)
         DisplayTabControl.Controls.Add(Me.firstTabPage)
         DisplayTabControl.SelectedTab = Me.firstTabPage
-        TEXT_edit.SelectionFont = New System.Drawing.Font(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118568), 8, System.Drawing.FontStyle.Regular)
+        TEXT_edit.SelectionFont = New System.Drawing.Font(StringTable.Decode(118568), 8, System.Drawing.FontStyle.Regular)
         TEXT_edit.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         TEXT_edit.ContextMenuStrip = EditorContextMenu
         ' These boxes show the control's base Font, not the font at the caret.
@@ -166,29 +166,29 @@ Partial Public Class Notepad
         Try 'add availabe fonts to comboBox in ToolBar
             ' If enumerating fonts fails, the sizes added here stay in the list and only the
             ' family list may be incomplete.
-            toolsFontCombo.Items.AddRange(New String() {sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118584), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118590), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118596), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118602), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118608), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118616), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118624), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118632), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118640), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118648), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118656), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118664), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118672), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118680), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118688), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118696), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118704), _
-            sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118712)})
+            toolsFontCombo.Items.AddRange(New String() {StringTable.Decode(118584), _
+            StringTable.Decode(118590), _
+            StringTable.Decode(118596), _
+            StringTable.Decode(118602), _
+            StringTable.Decode(118608), _
+            StringTable.Decode(118616), _
+            StringTable.Decode(118624), _
+            StringTable.Decode(118632), _
+            StringTable.Decode(118640), _
+            StringTable.Decode(118648), _
+            StringTable.Decode(118656), _
+            StringTable.Decode(118664), _
+            StringTable.Decode(118672), _
+            StringTable.Decode(118680), _
+            StringTable.Decode(118688), _
+            StringTable.Decode(118696), _
+            StringTable.Decode(118704), _
+            StringTable.Decode(118712)})
             For Each oneFamily As System.Drawing.FontFamily In System.Drawing.FontFamily.Families
                 toolsSchemaCombo.Items.Add(oneFamily.Name)
             Next
         Catch e1 As Exception
-            MsgBox(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118720), MsgBoxStyle.Exclamation, sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118762))
+            MsgBox(StringTable.Decode(118720), MsgBoxStyle.Exclamation, StringTable.Decode(118762))
         End Try
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Multiline = True
 
@@ -219,12 +219,12 @@ Partial Public Class Notepad
         AddHandler TEXT_edit.DragDrop, AddressOf Me.FileDragDrop
 
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118788))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(118788))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118802))
+        lvi.SubItems.Add(StringTable.Decode(118802))
         customizeDialog = New CustomizeToolStrip
         customizeDialog.ToolStrip = ToolbarDocumentsVertical
-        customizeDialog.DefaultSetting = sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(118838)
+        customizeDialog.DefaultSetting = StringTable.Decode(118838)
         ' The toolstrip layout is restored from the saved setting. DefaultSetting is assigned
         ' first so the customizer has a layout to fall back on.
         customizeDialog.UpdateToolStripWithString(My.Settings.ToolStripSetting)
@@ -247,7 +247,7 @@ Partial Public Class Notepad
                 CType(toolsFontCombo.SelectedItem, Single), System.Drawing.FontStyle.Regular)
             End If
         Catch exc As Exception
-            MsgBox(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119636), MsgBoxStyle.Exclamation, sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119688))
+            MsgBox(StringTable.Decode(119636), MsgBoxStyle.Exclamation, StringTable.Decode(119688))
         End Try
     End Sub
 
@@ -261,12 +261,12 @@ Partial Public Class Notepad
                 SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
         Catch exc As Exception
-            MessageBox.Show(exc.Message.ToString(), sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119714))
+            MessageBox.Show(exc.Message.ToString(), StringTable.Decode(119714))
         End Try
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119728))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(119728))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119742))
+        lvi.SubItems.Add(StringTable.Decode(119742))
     End Sub
 
     Private Sub FontName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles toolsSchemaCombo.SelectedIndexChanged
@@ -276,7 +276,7 @@ Partial Public Class Notepad
             CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font = New Font(toolsSchemaCombo.SelectedItem.ToString(), CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font.Size, _
             CType(DisplayTabControl.SelectedTab.Controls.Item(0), System.Windows.Forms.RichTextBox).Font.Style)
         Catch exc As Exception
-            MsgBox(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119788), MsgBoxStyle.Exclamation, sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119830))
+            MsgBox(StringTable.Decode(119788), MsgBoxStyle.Exclamation, StringTable.Decode(119830))
         End Try
     End Sub
 
@@ -289,25 +289,25 @@ Partial Public Class Notepad
             StatusStrip1.Visible = False
         End If
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119856))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(119856))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119870))
+        lvi.SubItems.Add(StringTable.Decode(119870))
     End Sub
 
     Private Sub NewFileButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewFileButton.Click
         Funcs.FileManipulation.NewDocument(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119910))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(119910))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119924))
+        lvi.SubItems.Add(StringTable.Decode(119924))
     End Sub
 
     Private Sub SaveFileButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveFileButton.Click
         Funcs.FileManipulation.Save(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119974))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(119974))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(119988))
+        lvi.SubItems.Add(StringTable.Decode(119988))
     End Sub
 
     Private Sub Print_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintButton.Click
@@ -315,7 +315,7 @@ Partial Public Class Notepad
         ' An empty document shows a warning instead of the print dialog. The action is still
         ' logged.
         If (CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text = "") Then
-            MsgBox(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120038), MsgBoxStyle.Exclamation, sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120090))
+            MsgBox(StringTable.Decode(120038), MsgBoxStyle.Exclamation, StringTable.Decode(120090))
         Else
             ' The dialog is bound to the print document before it is shown, so the printer the
             ' user chooses is applied to that document.
@@ -326,25 +326,25 @@ Partial Public Class Notepad
             End If
         End If
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120104))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(120104))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120118))
+        lvi.SubItems.Add(StringTable.Decode(120118))
     End Sub
 
     Private Sub PrintPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintPreviewButton.Click
         showPrintPreview()
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120168))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(120168))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120182))
+        lvi.SubItems.Add(StringTable.Decode(120182))
     End Sub
 
     Private Sub Find_und_Replace_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchToolstrip.Click
         Find.Show()
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120248))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(120248))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120262))
+        lvi.SubItems.Add(StringTable.Decode(120262))
     End Sub
 
     Private Sub Kick_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CutToolstrip.Click
@@ -352,33 +352,33 @@ Partial Public Class Notepad
         ' whether or not it had any effect.
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Cut()
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120330))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(120330))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120344))
+        lvi.SubItems.Add(StringTable.Decode(120344))
     End Sub
 
     Private Sub Copy_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CopyToolstrip.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Copy()
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120372))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(120372))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120386))
+        lvi.SubItems.Add(StringTable.Decode(120386))
     End Sub
 
     Private Sub Klistra_in_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteToolstrip.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Paste()
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120416))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(120416))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120430))
+        lvi.SubItems.Add(StringTable.Decode(120430))
     End Sub
 
     Private Sub Upphva_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UndoToolstrip.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Undo()
         Dim lvi As System.Windows.Forms.ListViewItem
-        lvi = Logger.ListView1.Items.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120462))
+        lvi = Logger.ListView1.Items.Add(StringTable.Decode(120462))
         lvi.SubItems.Add(CType(DateTime.Now, String))
-        lvi.SubItems.Add(sLNcdObOXGnVDoh6O6.Qij8gFwpG1nEyEmpf1.kRaCvZWEj2(120476))
+        lvi.SubItems.Add(StringTable.Decode(120476))
     End Sub
 
 End Class

@@ -3,10 +3,6 @@ Partial Public Class Notepad
 
     Private Const LINE_INDEX As Integer = &HBB
     Private Const LINE_FROM_CHAR As Integer = &HC9
-    ''' <summary>Holder of the hidden texts this part looks up by number: each is given as its key.</summary>
-    Private Function Rm(ByVal key As Integer) As String
-        Return key.ToString()
-    End Function
     ''' <summary>The same edit control messages as SendMessage (LINE_INDEX, LINE_FROM_CHAR), answered by it.</summary>
     Private Function SendMessageA(ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
         Return SendMessage(hWnd, msg, wParam, lParam)
@@ -31,21 +27,21 @@ Partial Public Class Notepad
                 FuncsUniTXT.FileManipulation.SaveAsCopy(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl))
             End If
             ' If saving throws, the message is shown and no log entry is added.
-            Itm = Logger.ListView1.Items.Add(Rm(160044))
+            Itm = Logger.ListView1.Items.Add(StringTable.Decode(160044))
             Itm.SubItems.Add(CStr(DateTime.Now))
-            Itm.SubItems.Add(Rm(160058))
+            Itm.SubItems.Add(StringTable.Decode(160058))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub DateTimeShort_Click(ByVal e As Object, ByVal l As EventArgs) Handles DateTimeShortMenuItem.Click
-        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160106)
+        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = StringTable.Decode(160106)
     End Sub
     Private Sub DateTimeShortReverse_Click(ByVal e As Object, ByVal l As EventArgs) Handles DateTimeShortReverseMenuItem.Click
-        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160112)
+        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = StringTable.Decode(160112)
     End Sub
     Private Sub DateTimeNormal_Click(ByVal e As Object, ByVal l As EventArgs) Handles DateTimeNormalMenuItem.Click
-        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160118)
+        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = StringTable.Decode(160118)
     End Sub
     Private Sub Superscript_Click(ByVal e As Object, ByVal l As EventArgs) Handles SuperToolStripMenuItem.Click
         If SuperToolStripMenuItem.Checked = True Then
@@ -81,7 +77,7 @@ Partial Public Class Notepad
                 Line_Start = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_INDEX, Line_Number, 0)
 
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
-                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160124)
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = StringTable.Decode(160124)
 
                 ' The caret goes back to the line start, in front of the inserted text. Any
                 ' exception in this handler is swallowed.
@@ -114,7 +110,7 @@ Partial Public Class Notepad
 
                 ' The comparison ignores case, and the line is left unchanged when its first
                 ' character differs.
-                If String.Compare(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText, Rm(160134), True) = 0 Then
+                If String.Compare(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText, StringTable.Decode(160134), True) = 0 Then
                     CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = ""
                 End If
 

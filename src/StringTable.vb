@@ -1,5 +1,5 @@
 ''' <summary>
-''' Holder of the hidden texts that Notepad.TabsAndSpelling.vb looks up by number: each is given as its key.
+''' Holder of the hidden texts the main window looks up by number: each is given as its key.
 ''' </summary>
 Public Class StringTable
 
