@@ -12,8 +12,8 @@ Partial Public Class Notepad
     ''' Each dropped file is handled in turn, so when several text files are dropped the last one
     ''' decides the tab's title and content, while every dropped image is pasted.
     ''' </summary>
-    Private Sub FileDragDrop(ByVal e As Object, ByVal l As DragEventArgs)
-        For Each x As String In CType(l.Data.GetData(DataFormats.FileDrop), String())
+    Private Sub FileDragDrop(ByVal sender As Object, ByVal e As DragEventArgs)
+        For Each x As String In CType(e.Data.GetData(DataFormats.FileDrop), String())
             ' The match is case-sensitive, so an extension in another case goes to Case Else and
             ' shows the invalid-type message.
             Select Case Path.GetExtension(x)
@@ -80,7 +80,7 @@ Partial Public Class Notepad
         Next
     End Sub
 
-    Private Sub ShowWindowList_Click(ByVal e As Object, ByVal l As EventArgs) Handles ShowWindowListMenuItem.Click
+    Private Sub ShowWindowList_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ShowWindowListMenuItem.Click
         ' ShowDialog blocks, so the log row is added only after the list window closes.
         My.Forms.WindowList.ShowDialog()
         ' Every log row is built as message, then time, then the kind "Event"; keep this order so
@@ -90,7 +90,7 @@ Partial Public Class Notepad
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub ViewHelp_Click(ByVal e As Object, ByVal l As EventArgs) Handles ViewHelpMenuItem.Click
+    Private Sub ViewHelp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ViewHelpMenuItem.Click
         Try
             ' Every "Debug" in the path becomes "help", so "C:\app\bin\Debug" becomes
             ' "C:\app\bin\help". A path without "Debug" stays unchanged.
@@ -106,7 +106,7 @@ Partial Public Class Notepad
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub Open7ZipGui_Click(ByVal e As Object, ByVal l As EventArgs) Handles Open7ZipGuiMenuItem.Click
+    Private Sub Open7ZipGui_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Open7ZipGuiMenuItem.Click
         ' Only the file's presence next to the program is checked before the dialog opens.
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\7zip.exe") = True Then
             _7Zip.ShowDialog()
@@ -120,7 +120,7 @@ Partial Public Class Notepad
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub LabDraftsHelp_Click(ByVal e As Object, ByVal l As EventArgs) Handles LabDraftsHelpMenuItem.Click
+    Private Sub LabDraftsHelp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles LabDraftsHelpMenuItem.Click
         Try
             Dim rep As String = Application.StartupPath.Replace("Debug", "help")
             Process.Start(rep & "\sh.dal")
@@ -132,7 +132,7 @@ Partial Public Class Notepad
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub FileDeleter_Click(ByVal e As Object, ByVal l As EventArgs) Handles FileDeleterMenuItem.Click
+    Private Sub FileDeleter_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FileDeleterMenuItem.Click
         ' This row is written before the dialog, so it appears even if the user cancels.
         Dim log = Logger.ListView1.Items.Add("Initialized file deleter")
         log.SubItems.Add(DateTime.Now)
@@ -167,33 +167,33 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub ViewEvents_Click(ByVal e As Object, ByVal l As EventArgs) Handles ViewEventsMenuItem.Click
+    Private Sub ViewEvents_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ViewEventsMenuItem.Click
         Logger.ShowDialog()
         Dim log = Logger.ListView1.Items.Add("Viewed events list")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub LogPrint_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmPrint.Click, PrintButton.Click
+    Private Sub LogPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmPrint.Click, PrintButton.Click
         Dim log = Logger.ListView1.Items.Add("Printed Vikon document")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub LogSave_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmSave.Click, SaveFileButton.Click
+    Private Sub LogSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmSave.Click, SaveFileButton.Click
 
         Dim log = Logger.ListView1.Items.Add("Saved Vikon document")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub LogOpen_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmOpen.Click
+    Private Sub LogOpen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmOpen.Click
         Dim log = Logger.ListView1.Items.Add("Opened Vikon document")
         log.SubItems.Add(DateTime.Now)
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub FileManager_Click(ByVal e As Object, ByVal l As EventArgs) Handles FileManagerMenuItem.Click
+    Private Sub FileManager_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FileManagerMenuItem.Click
         ' Show does not block, so the log row is added while the file manager is open.
         ManageFiles.Show()
         Dim log = Logger.ListView1.Items.Add("Opened Vikon file manager")
@@ -201,7 +201,7 @@ Partial Public Class Notepad
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub CleanDocument_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmClearAllFormatting.Click
+    Private Sub CleanDocument_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmClearAllFormatting.Click
         ' The first control of the tab is taken to be the document editor.
         Funcs.FileManipulation.Clean(DisplayTabControl.SelectedTab.Controls(0))
         Dim log = Logger.ListView1.Items.Add("Cleaned Vikon document")
@@ -209,7 +209,7 @@ Partial Public Class Notepad
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub InsertDateTime_Click(ByVal e As Object, ByVal l As EventArgs) Handles InsertDateLabelsMenuItem.Click
+    Private Sub InsertDateTime_Click(ByVal sender As Object, ByVal e As EventArgs) Handles InsertDateLabelsMenuItem.Click
         ' This cast throws if the tab's first control is not a RichTextBoxPrintCtrl.
         Dim rtb As RichTextBoxPrintCtrl = DisplayTabControl.SelectedTab.Controls(0)
         rtb.AppendText(WeekdayLabel.Text & ", " & DateLabel.Text & ", " & YearLabel.Text & ", " & TimeLabel.Text)
@@ -218,7 +218,7 @@ Partial Public Class Notepad
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub HelpAndContact_Click(ByVal e As Object, ByVal l As EventArgs) Handles HelpAndContactMenuItem.Click
+    Private Sub HelpAndContact_Click(ByVal sender As Object, ByVal e As EventArgs) Handles HelpAndContactMenuItem.Click
         ' The name is taken from the startup path, so the working directory does not matter.
         Try
             Process.Start(Application.StartupPath & "\help.html")
@@ -231,7 +231,7 @@ Partial Public Class Notepad
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub CommandPrompt_Click(ByVal e As Object, ByVal l As EventArgs) Handles CommandPromptMenuItem.Click
+    Private Sub CommandPrompt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CommandPromptMenuItem.Click
         ' The row is logged before the modal window opens, so it is present while the window is
         ' shown.
         Dim log = Logger.ListView1.Items.Add("Viewed Command Prompt")
@@ -241,7 +241,7 @@ Partial Public Class Notepad
     End Sub
 
 
-    Private Sub DefaultColours_Click(ByVal e As Object, ByVal l As EventArgs) Handles DefaultColoursMenuItem.Click
+    Private Sub DefaultColours_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DefaultColoursMenuItem.Click
         DisplayTabControl.SelectedTab.Controls(0).ForeColor = Color.Black
         DisplayTabControl.SelectedTab.Controls(0).BackColor = Color.White
 
@@ -250,11 +250,11 @@ Partial Public Class Notepad
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub AppInfo_Click(ByVal e As Object, ByVal l As EventArgs) Handles AppInfoMenuItem.Click
+    Private Sub AppInfo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AppInfoMenuItem.Click
         AppInfo.ShowDialog()
     End Sub
 
-    Private Sub ReturnToNewDocumentView_Click(ByVal e As Object, ByVal l As EventArgs) Handles ReturnToNewDocumentViewMenuItem.Click
+    Private Sub ReturnToNewDocumentView_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ReturnToNewDocumentViewMenuItem.Click
         ' The Point converts to a Size of 268 wide by 286 high. The resize handler tests these
         ' same numbers, so change them together.
         Size = New Point(268, 286)
@@ -263,7 +263,7 @@ Partial Public Class Notepad
         log.SubItems.Add("Event")
     End Sub
 
-    Private Sub Notepad_Resize(ByVal e As Object, ByVal l As EventArgs) Handles Me.Resize
+    Private Sub Notepad_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
         ' The menu item is turned off only when the window is at exactly 268 by 286.
         If Me.Size.Height = 286 And Me.Size.Width = 268 Then
             ReturnToNewDocumentViewMenuItem.Enabled = False

@@ -9,7 +9,7 @@ Partial Public Class Notepad
     ''' </summary>
     Private nextPrintChar As Integer
 
-    Private Sub threeToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption3.Click
+    Private Sub IndentOption3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption3.Click
         ' Every handler here expects the selected tab to hold a RichTextBoxPrintCtrl as its first
         ' control. With no selected tab or another control type, the CType line throws.
         ' SelectionIndent applies to the paragraphs under the selection, and the checks below keep
@@ -23,7 +23,7 @@ Partial Public Class Notepad
         IndentOption5.Checked = False
         IndentOption6.Checked = False
     End Sub
-    Private Sub fourToolStripMenuItem3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption4.Click
+    Private Sub IndentOption4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption4.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectionIndent = 15
         IndentOption1.Checked = False
@@ -33,7 +33,7 @@ Partial Public Class Notepad
         IndentOption5.Checked = False
         IndentOption6.Checked = False
     End Sub
-    Private Sub TheChtioiToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption5.Click
+    Private Sub IndentOption5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption5.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectionIndent = 20
         IndentOption1.Checked = False
@@ -43,7 +43,7 @@ Partial Public Class Notepad
         IndentOption5.Checked = True
         IndentOption6.Checked = False
     End Sub
-    Private Sub sixToolStripMenuItem4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption6.Click
+    Private Sub IndentOption6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption6.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectionIndent = 25
         IndentOption1.Checked = False
@@ -53,7 +53,7 @@ Partial Public Class Notepad
         IndentOption5.Checked = False
         IndentOption6.Checked = True
     End Sub
-    Private Sub PoKaimonaToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toolsbuttonBulletRichText.Click
+    Private Sub BulletsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toolsbuttonBulletRichText.Click
         ' The branch follows the item's Checked state as it stands when Click fires, and this
         ' handler never flips it. BulletsMenuItem mirrors the same bullet state.
         If toolsbuttonBulletRichText.Checked = True Then

@@ -31,7 +31,7 @@ Partial Public Class Notepad
 #End Region
 #Region " Line Operations "
 
-    Private Sub DuplicateLine(ByVal e As Object, ByVal l As EventArgs) Handles DuplicateLineToolStripMenuItem.Click
+    Private Sub DuplicateLine(ByVal sender As Object, ByVal e As EventArgs) Handles DuplicateLineToolStripMenuItem.Click
         'Get the current line, its start and its length
         currentLine(1) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
         currentLine(0) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, currentLine(1), 0)
@@ -59,7 +59,7 @@ Partial Public Class Notepad
         End With
     End Sub
 
-    Private Sub SortLines(ByVal e As Object, ByVal l As EventArgs) Handles toolsmenuSortAsc.Click
+    Private Sub SortLines(ByVal sender As Object, ByVal e As EventArgs) Handles toolsmenuSortAsc.Click
         'Get the current line, its start and its length
         currentLine(1) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
         currentLine(0) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, currentLine(1), 0)
@@ -79,7 +79,7 @@ Partial Public Class Notepad
         End With
     End Sub
 
-    Private Sub SortLinesWithComparer(ByVal e As Object, ByVal l As EventArgs) Handles itmUseASCIIcode.Click
+    Private Sub SortLinesWithComparer(ByVal sender As Object, ByVal e As EventArgs) Handles itmUseASCIIcode.Click
         'Get the current line, its start and its length
         currentLine(1) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
         currentLine(0) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, currentLine(1), 0)
@@ -98,7 +98,7 @@ Partial Public Class Notepad
         End With
     End Sub
 
-    Private Sub SelectLine(ByVal e As Object, ByVal l As EventArgs) Handles SelectLineToolStripMenuItem.Click
+    Private Sub SelectLine(ByVal sender As Object, ByVal e As EventArgs) Handles SelectLineToolStripMenuItem.Click
         'Get the current line, its start and its length
         currentLine(1) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
         currentLine(0) = SendMessage(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, currentLine(1), 0)
@@ -112,10 +112,10 @@ Partial Public Class Notepad
         End With
     End Sub
 #End Region
-    Private Sub EraseSelectedText(ByVal e As Object, ByVal l As EventArgs) Handles DeleteToolstrip.Click
+    Private Sub EraseSelectedText(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteToolstrip.Click
         CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = ""
     End Sub
-    Private Sub ShowLineNumbersToolStripMenuItem_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmRowShowLineNumbers.Click
+    Private Sub ShowLineNumbersToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmRowShowLineNumbers.Click
         If itmRowShowLineNumbers.Checked = True Then
             DirectCast(VerticalRuler, Control).Visible = True
         Else
@@ -130,7 +130,7 @@ Partial Public Class Notepad
         ' "F2" gives two decimals in the current culture, e.g. 3.14159 becomes "3.14".
         lblPosition.Text = Q.Long18AndBrandyMixtureOfMagic & e.Value.ToString("F2")
     End Sub
-    Private Sub ToolStripMenuItem_Click(ByVal e As Object, ByVal l As EventArgs) Handles ShowRulersToolStripMenuItem.Click
+    Private Sub ShowRulers_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ShowRulersToolStripMenuItem.Click
         If ShowRulersToolStripMenuItem.Checked = True Then
             RulerControl.Visible = True
             VerticalRuler.Visible = True
@@ -143,7 +143,7 @@ Partial Public Class Notepad
             .SubItems.Add(Q.Long18AndBrandyMixtureEc)
         End With
     End Sub
-    Private Sub ToolStripMenuItem_Click_1(ByVal e As Object, ByVal l As EventArgs) Handles itmHorizontalRuler.Click
+    Private Sub HorizontalRuler_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmHorizontalRuler.Click
         If itmHorizontalRuler.Checked = True Then
             RulerControl.Visible = True
             lblPosition.Visible = True
@@ -156,7 +156,7 @@ Partial Public Class Notepad
             .SubItems.Add(Q.Enough219210)
         End With
     End Sub
-    Private Sub ToolStripMenuItem_Click_2(ByVal e As Object, ByVal l As EventArgs) Handles VerticalNumbersOfLinesToolStripMenuItem.Click
+    Private Sub VerticalNumbersOfLines_Click(ByVal sender As Object, ByVal e As EventArgs) Handles VerticalNumbersOfLinesToolStripMenuItem.Click
         If VerticalNumbersOfLinesToolStripMenuItem.Checked = True Then
             VerticalRuler.VerticalNumbers = True
         Else
@@ -167,28 +167,28 @@ Partial Public Class Notepad
             .SubItems.Add(Q.Enough219255)
         End With
     End Sub
-    Private Sub ToolStripMenuItem_Click_3(ByVal e As Object, ByVal l As EventArgs) Handles RulerPreferencesToolStripMenuItem.Click
+    Private Sub RulerPreferences_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RulerPreferencesToolStripMenuItem.Click
         RulerPreferences.ShowDialog()
         With Logger.ListView1.Items.Add(Q.Enough219259)
             .SubItems.Add(Date.Now)
             .SubItems.Add(Q.Enough219267)
         End With
     End Sub
-    Private Sub ToolStripMenuItem_Click_4(ByVal e As Object, ByVal l As EventArgs) Handles TabsAppearanceToolStripMenuItem.Click
+    Private Sub TabsAppearance_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TabsAppearanceToolStripMenuItem.Click
         TabsAppearance.ShowDialog()
         With Logger.ListView1.Items.Add(Q.Enough219273)
             .SubItems.Add(Date.Now)
             .SubItems.Add(Q.Enough219295)
         End With
     End Sub
-    Private Sub ExpertSettingsToolStripMenuItem_Click(ByVal e As Object, ByVal l As EventArgs) Handles ExpertSettingsToolStripMenuItem.Click
+    Private Sub ExpertSettingsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExpertSettingsToolStripMenuItem.Click
         AppSetts.ShowDialog()
         With Logger.ListView1.Items.Add(Q.Enough219301)
             .SubItems.Add(Date.Now)
             .SubItems.Add(Q.Enough219311)
         End With
     End Sub
-    Private Sub MenuItem44_Click(ByVal e As Object, ByVal l As EventArgs) Handles MenuItem44.Click
+    Private Sub MenuItem44_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem44.Click
         ' Clipboard.SetText throws on an empty string, so the selected tab needs a non-empty title
         ' here.
         My.Computer.Clipboard.SetText(DisplayTabControl.SelectedTab.Text)
@@ -197,7 +197,7 @@ Partial Public Class Notepad
             .SubItems.Add(Q.Enough219340)
         End With
     End Sub
-    Private Sub CopyFindText_Click(ByVal e As Object, ByVal l As EventArgs) Handles CopyFindText.Click
+    Private Sub CopyFindText_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CopyFindText.Click
         Try
             ' An empty find box makes SetText throw, which lands in the handler below.
             My.Computer.Clipboard.SetText(Find.textToFind.Text)
@@ -213,7 +213,7 @@ Partial Public Class Notepad
             End With
         End Try
     End Sub
-    Private Sub CopyReplaceText_Click(ByVal e As Object, ByVal l As EventArgs) Handles CopyReplaceText.Click
+    Private Sub CopyReplaceText_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CopyReplaceText.Click
         Try
             My.Computer.Clipboard.SetText(Find.ReplaceText.Text)
             With Logger.ListView1.Items.Add(Q.Expression219397)
@@ -228,7 +228,7 @@ Partial Public Class Notepad
             End With
         End Try
     End Sub
-    Private Sub TextDictionaryOption_Click(ByVal e As Object, ByVal l As EventArgs) Handles TextDictionaryOption.Click
+    Private Sub TextDictionaryOption_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextDictionaryOption.Click
         ' Clearing the other two options keeps exactly one spell mode checked.
         DefaultSpellOption.Checked = False
         TextDictionaryOption.Checked = True
@@ -251,7 +251,7 @@ Partial Public Class Notepad
             .SubItems.Add(Q.Expression219641)
         End With
     End Sub
-    Private Sub OpenWebsite_Click(ByVal e As Object, ByVal l As EventArgs) Handles OpenWebsite.Click
+    Private Sub OpenWebsite_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OpenWebsite.Click
         Try
             ' Process.Start throws if no program is registered for the target, so the failure goes
             ' to the message box instead of crashing the form.
@@ -268,7 +268,7 @@ Partial Public Class Notepad
             End With
         End Try
     End Sub
-    Private Sub OpenHelpProject_Click(ByVal e As Object, ByVal l As EventArgs) Handles OpenHelpProject.Click
+    Private Sub OpenHelpProject_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OpenHelpProject.Click
         Try
             System.Diagnostics.Process.Start(Q.HelpProject219932)
             With Logger.ListView1.Items.Add(Q.Ready219954)
@@ -283,7 +283,7 @@ Partial Public Class Notepad
             End With
         End Try
     End Sub
-    Private Sub OpenWebLink_Click(ByVal e As Object, ByVal l As EventArgs) Handles OpenWebLink.Click
+    Private Sub OpenWebLink_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OpenWebLink.Click
         Try
             System.Diagnostics.Process.Start(Q.Lka229CP)
             With Logger.ListView1.Items.Add(Q.Method219202KKInve)
@@ -298,11 +298,11 @@ Partial Public Class Notepad
             End With
         End Try
     End Sub
-    Private Sub RichText_LinkClicked(ByVal e As Object, ByVal l As LinkClickedEventArgs) Handles TEXT_edit.LinkClicked
+    Private Sub RichText_LinkClicked(ByVal sender As Object, ByVal e As LinkClickedEventArgs) Handles TEXT_edit.LinkClicked
         Dim target As Uri = Nothing
-        If Not Uri.TryCreate(l.LinkText, UriKind.Absolute, target) Then
-            If l.LinkText Is Nothing OrElse Not l.LinkText.StartsWith("www.", StringComparison.OrdinalIgnoreCase) OrElse
-               Not Uri.TryCreate("http://" & l.LinkText, UriKind.Absolute, target) Then
+        If Not Uri.TryCreate(e.LinkText, UriKind.Absolute, target) Then
+            If e.LinkText Is Nothing OrElse Not e.LinkText.StartsWith("www.", StringComparison.OrdinalIgnoreCase) OrElse
+               Not Uri.TryCreate("http://" & e.LinkText, UriKind.Absolute, target) Then
                 Return
             End If
         End If
@@ -316,7 +316,7 @@ Partial Public Class Notepad
         Return target.Scheme = Uri.UriSchemeHttp OrElse target.Scheme = Uri.UriSchemeHttps OrElse
                target.Scheme = Uri.UriSchemeFtp OrElse target.Scheme = Uri.UriSchemeMailto
     End Function
-    Private Sub RepasteText_Click(ByVal e As Object, ByVal l As EventArgs) Handles RepasteText.Click
+    Private Sub RepasteText_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RepasteText.Click
         For Each ctl As Object In DisplayTabControl.SelectedTab.Controls
             If TypeOf ctl Is RichTextBoxPrintCtrl Then
                 ' The whole text is selected first, so Copy puts all of it on the clipboard and

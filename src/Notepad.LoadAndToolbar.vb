@@ -24,7 +24,7 @@ Partial Public Class Notepad
         lvi.SubItems.Add(StringTable.Decode(118110))
     End Sub
 
-    Private Sub ALIGNLEFTToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlignLeftButton.Click
+    Private Sub AlignLeftButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlignLeftButton.Click
         ' Exactly one of the three alignment items stays checked. Each alignment handler sets all
         ' three explicitly.
         AlignLeftButton.Checked = True
@@ -39,7 +39,7 @@ Partial Public Class Notepad
         lvi.SubItems.Add(StringTable.Decode(118172))
     End Sub
 
-    Private Sub ALIGNCENTERToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlignCenterButton.Click
+    Private Sub AlignCenterButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlignCenterButton.Click
         AlignLeftButton.Checked = False
         AlignCenterButton.Checked = True
         AlignRightButton.Checked = False
@@ -50,7 +50,7 @@ Partial Public Class Notepad
         lvi.SubItems.Add(StringTable.Decode(118210))
     End Sub
 
-    Private Sub ALIGNRIGHTToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlignRightButton.Click
+    Private Sub AlignRightButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlignRightButton.Click
         AlignLeftButton.Checked = False
         AlignCenterButton.Checked = False
         AlignRightButton.Checked = True
@@ -118,7 +118,7 @@ Partial Public Class Notepad
         lvi.SubItems.Add(StringTable.Decode(118438))
     End Sub
 
-    Private Sub Notepad_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Notepad_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Escape is acted on only while the form is borderless. In any other state the key passes
         ' through untouched.
         If (Me.FormBorderStyle <> Windows.Forms.FormBorderStyle.None) Then
@@ -137,7 +137,7 @@ Partial Public Class Notepad
         End If
     End Sub
 
-    Private Sub TEXT_edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Notepad_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' User settings are loaded first, so later steps that read settings see the stored values.
         Funcs.FileManipulation.LoadUserSettings()
         Me.mruList = New BrariLio.MRUMenu(itmReopenLastFileClosed, Me)
@@ -339,7 +339,7 @@ Partial Public Class Notepad
         lvi.SubItems.Add(StringTable.Decode(120182))
     End Sub
 
-    Private Sub Find_und_Replace_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchToolstrip.Click
+    Private Sub FindAndReplace_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchToolstrip.Click
         Find.Show()
         Dim lvi As System.Windows.Forms.ListViewItem
         lvi = Logger.ListView1.Items.Add(StringTable.Decode(120248))
@@ -347,7 +347,7 @@ Partial Public Class Notepad
         lvi.SubItems.Add(StringTable.Decode(120262))
     End Sub
 
-    Private Sub Kick_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CutToolstrip.Click
+    Private Sub Cut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CutToolstrip.Click
         ' Cut, Copy, Paste and Undo act on the current tab's editor only. Each action is logged
         ' whether or not it had any effect.
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Cut()
@@ -365,7 +365,7 @@ Partial Public Class Notepad
         lvi.SubItems.Add(StringTable.Decode(120386))
     End Sub
 
-    Private Sub Klistra_in_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteToolstrip.Click
+    Private Sub Paste_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteToolstrip.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Paste()
         Dim lvi As System.Windows.Forms.ListViewItem
         lvi = Logger.ListView1.Items.Add(StringTable.Decode(120416))
@@ -373,7 +373,7 @@ Partial Public Class Notepad
         lvi.SubItems.Add(StringTable.Decode(120430))
     End Sub
 
-    Private Sub Upphva_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UndoToolstrip.Click
+    Private Sub Undo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UndoToolstrip.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Undo()
         Dim lvi As System.Windows.Forms.ListViewItem
         lvi = Logger.ListView1.Items.Add(StringTable.Decode(120462))

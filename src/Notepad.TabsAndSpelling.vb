@@ -5,7 +5,7 @@ Partial Public Class Notepad
     Dim SymbolCount As String
     Dim MatchCount As String
 
-    Private Sub ShowChangelog(ByVal e As Object, ByVal l As EventArgs) Handles ChangelogToolStripMenuItem.Click
+    Private Sub ShowChangelog(ByVal sender As Object, ByVal e As EventArgs) Handles ChangelogToolStripMenuItem.Click
 
         Changelog.ShowDialog()
         ' Each log row holds a label, the current time converted to text and a description.
@@ -14,7 +14,7 @@ Partial Public Class Notepad
             .SubItems.Add(StringTable.Decode(123976))
         End With
     End Sub
-    Private Sub InsertNewTab(ByVal e As Object, ByVal l As EventArgs) Handles NewTabToolStripMenuItem.Click
+    Private Sub InsertNewTab(ByVal sender As Object, ByVal e As EventArgs) Handles NewTabToolStripMenuItem.Click
         Dim newBox As New RichTextBoxPrintCtrl
         Dim newPage As New TabPage
         newPage.Controls.Add(newBox)
@@ -44,7 +44,7 @@ Partial Public Class Notepad
     End Sub
 
     Private TabCounter As Integer
-    Private Sub CloseTab_Click(ByVal e As Object, ByVal l As EventArgs) Handles CloseTab.Click
+    Private Sub CloseTab_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CloseTab.Click
         ' The last tab cannot be closed, so SelectedTab always has a box for the other handlers to
         ' read.
         If DisplayTabControl.TabCount = 1 Then
@@ -76,7 +76,7 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub RefreshStatus(ByVal e As Object, ByVal l As EventArgs) Handles StatusStriptimerLoadDelay.Tick
+    Private Sub RefreshStatus(ByVal sender As Object, ByVal e As EventArgs) Handles StatusStriptimerLoadDelay.Tick
         ' The loop adds to these counters, so they are reset on every refresh.
         NumberCount = 0
         SymbolCount = 0
@@ -140,7 +140,7 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub PasteWithLog(ByVal e As Object, ByVal l As EventArgs) Handles PasteMenuItem.Click
+    Private Sub PasteWithLog(ByVal sender As Object, ByVal e As EventArgs) Handles PasteMenuItem.Click
         ' This goes through the toolbar button's Click handler, so the menu and the toolbar share
         ' one paste path.
         PasteToolstrip.PerformClick()
@@ -149,13 +149,13 @@ Partial Public Class Notepad
             .SubItems.Add(StringTable.Decode(124556))
         End With
     End Sub
-    Private Sub CutMenu_Click(ByVal e As Object, ByVal l As EventArgs) Handles CutMenu.Click
+    Private Sub CutMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CutMenu.Click
         CutToolstrip.PerformClick()
     End Sub
-    Private Sub PasteMenu(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub PasteMenu(ByVal sender As Object, ByVal e As EventArgs)
         PasteToolstrip.PerformClick()
     End Sub
-    Private Sub ConvertToProperCase(ByVal e As Object, ByVal l As EventArgs) Handles itmSelectionTitleCase.Click, TitleCaseToolStripMenuItem.Click
+    Private Sub ConvertToProperCase(ByVal sender As Object, ByVal e As EventArgs) Handles itmSelectionTitleCase.Click, TitleCaseToolStripMenuItem.Click
         Dim converted As String
         converted = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText
         ' ProperCase capitalises the first letter of each word and lowercases the rest, so "hELLO
@@ -168,7 +168,7 @@ Partial Public Class Notepad
         End With
     End Sub
 
-    Private Sub ShowContents(ByVal e As Object, ByVal l As EventArgs) Handles ContentsToolStripMenuItem.Click
+    Private Sub ShowContents(ByVal sender As Object, ByVal e As EventArgs) Handles ContentsToolStripMenuItem.Click
 
         Contents.Show()
         With Logger.ListView1.Items.Add(StringTable.Decode(124634))
@@ -176,7 +176,7 @@ Partial Public Class Notepad
             .SubItems.Add(StringTable.Decode(124648))
         End With
     End Sub
-    Private Sub OpenLicence(ByVal e As Object, ByVal l As EventArgs) Handles LicenceToolStripMenuItem.Click
+    Private Sub OpenLicence(ByVal sender As Object, ByVal e As EventArgs) Handles LicenceToolStripMenuItem.Click
 
 
         ' Process.Start with a string opens it with the shell's default handler.
@@ -186,7 +186,7 @@ Partial Public Class Notepad
             .SubItems.Add(StringTable.Decode(124746))
         End With
     End Sub
-    Private Sub ShowMaxL(ByVal e As Object, ByVal l As EventArgs) Handles MaxLToolStripMenuItem.Click
+    Private Sub ShowMaxL(ByVal sender As Object, ByVal e As EventArgs) Handles MaxLToolStripMenuItem.Click
         MaxL.Show()
         With Logger.ListView1.Items.Add(StringTable.Decode(124792))
             .SubItems.Add(Date.Now)
@@ -194,7 +194,7 @@ Partial Public Class Notepad
         End With
     End Sub
 
-    Private Sub ToggleAutoDragDrop(ByVal e As Object, ByVal l As EventArgs) Handles MicrosoftWriteOptionToolStripMenuItem.Click
+    Private Sub ToggleAutoDragDrop(ByVal sender As Object, ByVal e As EventArgs) Handles MicrosoftWriteOptionToolStripMenuItem.Click
         If MicrosoftWriteOptionToolStripMenuItem.Checked = True Then
             CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = True
         Else
@@ -208,14 +208,14 @@ Partial Public Class Notepad
     End Sub
 
 
-    Private Sub InsertUnicode(ByVal e As Object, ByVal l As EventArgs) Handles UnicodeCharToolStripMenuItem.Click
+    Private Sub InsertUnicode(ByVal sender As Object, ByVal e As EventArgs) Handles UnicodeCharToolStripMenuItem.Click
         UnicodeChar.ShowDialog()
         With Logger.ListView1.Items.Add(StringTable.Decode(124914))
             .SubItems.Add(Date.Now)
             .SubItems.Add(StringTable.Decode(124928))
         End With
     End Sub
-    Private Sub OpenSecondLicence(ByVal e As Object, ByVal l As EventArgs) Handles SecondLicenceToolStripMenuItem.Click
+    Private Sub OpenSecondLicence(ByVal sender As Object, ByVal e As EventArgs) Handles SecondLicenceToolStripMenuItem.Click
         Process.Start(StringTable.Decode(124990))
         With Logger.ListView1.Items.Add(StringTable.Decode(125008))
             .SubItems.Add(Date.Now)
@@ -223,10 +223,10 @@ Partial Public Class Notepad
         End With
     End Sub
 
-    Private Sub ShowSupport(ByVal e As Object, ByVal l As EventArgs) Handles SupportToolStripMenuItem.Click
+    Private Sub ShowSupport(ByVal sender As Object, ByVal e As EventArgs) Handles SupportToolStripMenuItem.Click
         SupportToolStripButton.PerformClick()
     End Sub
-    Private Sub UpdateTrayState(ByVal e As Object, ByVal l As EventArgs) Handles MyBase.Resize
+    Private Sub UpdateTrayState(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Resize
         If Me.WindowState = FormWindowState.Minimized Then
             RulerControl.MouseTrackingOn = False
         Else
@@ -250,7 +250,7 @@ Partial Public Class Notepad
             End If
         End If
     End Sub
-    Private Sub RestoreFromTray(ByVal e As Object, ByVal l As System.Windows.Forms.MouseEventArgs) Handles NotifyIconTaskBarIcon.MouseDoubleClick
+    Private Sub RestoreFromTray(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIconTaskBarIcon.MouseDoubleClick
         ' Show must come before restoring WindowState, or the hidden form stays invisible.
         If Me.WindowState = FormWindowState.Minimized Then
             Me.Show()
@@ -258,11 +258,11 @@ Partial Public Class Notepad
             Me.WindowState = FormWindowState.Normal
         End If
     End Sub
-    Private Sub ShowEncro(ByVal e As Object, ByVal l As EventArgs) Handles EncroToolStripMenuItem.Click
+    Private Sub ShowEncro(ByVal sender As Object, ByVal e As EventArgs) Handles EncroToolStripMenuItem.Click
         Encro.Show()
     End Sub
 
-    Private Sub SpeakText(ByVal e As Object, ByVal l As EventArgs) Handles SpeakToolStripMenuItem.Click
+    Private Sub SpeakText(ByVal sender As Object, ByVal e As EventArgs) Handles SpeakToolStripMenuItem.Click
         ' Volume runs from 0 to 100, and it is reset to the maximum on every call.
         speaker.Volume = 100
         ' A non-empty selection is read aloud; otherwise the whole text is read. SpeakAsync
@@ -278,7 +278,7 @@ Partial Public Class Notepad
             .SubItems.Add(StringTable.Decode(125168))
         End With
     End Sub
-    Private Sub ToggleSound(ByVal e As Object, ByVal l As EventArgs) Handles EnableSoundToolStripMenuItem3.Click
+    Private Sub ToggleSound(ByVal sender As Object, ByVal e As EventArgs) Handles EnableSoundToolStripMenuItem3.Click
         If EnableSoundToolStripMenuItem3.Checked = True Then
             SoundToolStripMenuItem3.Enabled = False
         Else
@@ -291,7 +291,7 @@ Partial Public Class Notepad
     End Sub
 
 
-    Private Sub RunSpellCheck(ByVal e As Object, ByVal l As EventArgs) Handles itmCheckSpelling.Click
+    Private Sub RunSpellCheck(ByVal sender As Object, ByVal e As EventArgs) Handles itmCheckSpelling.Click
         Try
             Dim folder As String = Application.StartupPath.Replace(StringTable.Decode(125258), StringTable.Decode(125268))
             DictionaryHunspell.DictionaryFolder = folder
@@ -358,7 +358,7 @@ Partial Public Class Notepad
         ' already holds that text, nothing changes and the marks made above stay.
         CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = HunspellDictionary.Text
     End Sub
-    Private Sub WriteConsoleMessage(ByVal e As Object, ByVal l As EventArgs) Handles ConsoleMessageToolStripMenuItem.Click
+    Private Sub WriteConsoleMessage(ByVal sender As Object, ByVal e As EventArgs) Handles ConsoleMessageToolStripMenuItem.Click
         Console.WriteLine(StringTable.Decode(125652))
 
     End Sub

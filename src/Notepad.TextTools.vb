@@ -15,7 +15,7 @@ Partial Public Class Notepad
         Return True
     End Function
 
-    Private Sub SaveCopy_Click(ByVal e As Object, ByVal l As EventArgs) Handles SaveCopyMenuItem.Click
+    Private Sub SaveCopy_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveCopyMenuItem.Click
         Try
             Dim Itm As ListViewItem
             ' The checked format item picks which routine writes the copy.
@@ -34,16 +34,16 @@ Partial Public Class Notepad
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub DateTimeShort_Click(ByVal e As Object, ByVal l As EventArgs) Handles DateTimeShortMenuItem.Click
+    Private Sub DateTimeShort_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DateTimeShortMenuItem.Click
         CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = StringTable.Decode(160106)
     End Sub
-    Private Sub DateTimeShortReverse_Click(ByVal e As Object, ByVal l As EventArgs) Handles DateTimeShortReverseMenuItem.Click
+    Private Sub DateTimeShortReverse_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DateTimeShortReverseMenuItem.Click
         CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = StringTable.Decode(160112)
     End Sub
-    Private Sub DateTimeNormal_Click(ByVal e As Object, ByVal l As EventArgs) Handles DateTimeNormalMenuItem.Click
+    Private Sub DateTimeNormal_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DateTimeNormalMenuItem.Click
         CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = StringTable.Decode(160118)
     End Sub
-    Private Sub Superscript_Click(ByVal e As Object, ByVal l As EventArgs) Handles SuperToolStripMenuItem.Click
+    Private Sub Superscript_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SuperToolStripMenuItem.Click
         If SuperToolStripMenuItem.Checked = True Then
             ' Setting Checked from code does not raise the other item's Click handler, so only the
             ' menu mark is cleared. The offset below replaces the subscript one.
@@ -54,7 +54,7 @@ Partial Public Class Notepad
             CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 0
         End If
     End Sub
-    Private Sub Subscript_Click(ByVal e As Object, ByVal l As EventArgs) Handles SubToolStripMenuItem.Click
+    Private Sub Subscript_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SubToolStripMenuItem.Click
         If SubToolStripMenuItem.Checked = True Then
             SuperToolStripMenuItem.Checked = False
             ' A negative offset lowers the text below the baseline.
@@ -63,7 +63,7 @@ Partial Public Class Notepad
             CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 0
         End If
     End Sub
-    Private Sub InsertLinePrefix_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmIndentSelectedText.Click
+    Private Sub InsertLinePrefix_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmIndentSelectedText.Click
         Try
             If CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).TextLength > 0 Then
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
@@ -87,7 +87,7 @@ Partial Public Class Notepad
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub RemoveLinePrefix_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmOutdentSelectedText.Click
+    Private Sub RemoveLinePrefix_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmOutdentSelectedText.Click
         Dim Line_Number, Line_Start As Integer
         Try
             Dim X As IntPtr
@@ -129,7 +129,7 @@ Partial Public Class Notepad
             CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = False
         End Try
     End Sub
-    Private Sub SelectionProtect_Click(ByVal e As Object, ByVal l As EventArgs) Handles ProtectTxtToolStripMenuItem.Click
+    Private Sub SelectionProtect_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ProtectTxtToolStripMenuItem.Click
         Try
             If ProtectTxtToolStripMenuItem.Checked = True Then
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionProtected = True
@@ -140,7 +140,7 @@ Partial Public Class Notepad
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub TransparentMode_Click(ByVal e As Object, ByVal l As EventArgs) Handles serkVysToolStripMenuItem.Click
+    Private Sub TransparentMode_Click(ByVal sender As Object, ByVal e As EventArgs) Handles serkVysToolStripMenuItem.Click
         If serkVysToolStripMenuItem.Checked = True Then
             ' The form becomes 80% opaque.
             Me.Opacity = 0.8
@@ -148,9 +148,9 @@ Partial Public Class Notepad
             Me.Opacity = 1
         End If
     End Sub
-    Private Sub CustomizeToolbar_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmToolbarsRearrangeToolbars.Click
+    Private Sub CustomizeToolbar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmToolbarsRearrangeToolbars.Click
         My.Settings.ToolStripSetting = customizeDialog.ShowDialog()
     End Sub
-    Private Sub Unused_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub Unused_Click(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 End Class

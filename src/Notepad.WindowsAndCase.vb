@@ -395,7 +395,7 @@ Partial Public Class Notepad
 		End With
 	End Sub
 
-	Private Sub dtblclcki(ByVal path As String) Handles mruList.mruItemClick
+	Private Sub mruList_mruItemClick(ByVal path As String) Handles mruList.mruItemClick
 		Try
 			' Opens the path with its associated program. Focus is then returned to this form.
 			Call Process.Start(path)
@@ -405,7 +405,7 @@ Partial Public Class Notepad
 		End Try
 	End Sub
 
-	Private Sub FsSs_MruException(ByVal e As Tordalor.BrariLio.MRUMenu.MruException) Handles mruList.MruError
+	Private Sub mruList_MruError(ByVal e As Tordalor.BrariLio.MRUMenu.MruException) Handles mruList.MruError
 		' ChrW(13) separates the error type, message and inner exception in the box.
 		Dim msg As String = "Most recently used Fle Error:" & ChrW(13) & e.ErrorType.ToString() & ChrW(13)
 		msg &= ("Error Message:" & ChrW(13) & e.message & ChrW(13))

@@ -484,7 +484,7 @@ Partial Public Class Notepad
         ColorFrame.ForeColor = System.Drawing.Color.Black
         InfoFrame.ForeColor = System.Drawing.Color.Black
     End Sub
-    Private Sub RadButton7_MouseleaveWhite(ByVal sender As Object, ByVal e As EventArgs) Handles RadButton7.MouseLeave
+    Private Sub RadButton7_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles RadButton7.MouseLeave
         QuickAccessFrame.ForeColor = System.Drawing.Color.Gray
         AccessibilityFrame.ForeColor = System.Drawing.Color.Gray
         TextFrame.ForeColor = System.Drawing.Color.Gray
@@ -495,7 +495,7 @@ Partial Public Class Notepad
     End Sub
 
 
-    Private Sub NotepadProClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Notepad_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         Try
 
             ' The recent-files list is saved before the prompt, so it persists even when the user
