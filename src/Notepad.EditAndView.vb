@@ -261,7 +261,7 @@ Partial Public Class Notepad
         OneToolStripMenuItem.Checked = True
         TwoToolStripMenuItem.Checked = False
         ThreeToolStripMenuItem.Checked = False
-        FoudToolStripMenuItem.Checked = False
+        FourToolStripMenuItem.Checked = False
         FiveToolStripMenuItem.Checked = False
         SixToolStripMenuItem.Checked = False
 
@@ -275,7 +275,7 @@ Partial Public Class Notepad
         OneToolStripMenuItem.Checked = False
         TwoToolStripMenuItem.Checked = True
         ThreeToolStripMenuItem.Checked = False
-        FoudToolStripMenuItem.Checked = False
+        FourToolStripMenuItem.Checked = False
         FiveToolStripMenuItem.Checked = False
         SixToolStripMenuItem.Checked = False
     End Sub
@@ -285,17 +285,17 @@ Partial Public Class Notepad
         OneToolStripMenuItem.Checked = False
         TwoToolStripMenuItem.Checked = False
         ThreeToolStripMenuItem.Checked = True
-        FoudToolStripMenuItem.Checked = False
+        FourToolStripMenuItem.Checked = False
         FiveToolStripMenuItem.Checked = False
         SixToolStripMenuItem.Checked = False
     End Sub
-    Private Sub FoudToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FoudToolStripMenuItem.Click
+    Private Sub FourToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FourToolStripMenuItem.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).BulletIndent = 15
         OneToolStripMenuItem.Checked = False
         TwoToolStripMenuItem.Checked = False
         ThreeToolStripMenuItem.Checked = False
-        FoudToolStripMenuItem.Checked = True
+        FourToolStripMenuItem.Checked = True
         FiveToolStripMenuItem.Checked = False
         SixToolStripMenuItem.Checked = False
     End Sub
@@ -305,7 +305,7 @@ Partial Public Class Notepad
         OneToolStripMenuItem.Checked = False
         TwoToolStripMenuItem.Checked = False
         ThreeToolStripMenuItem.Checked = False
-        FoudToolStripMenuItem.Checked = False
+        FourToolStripMenuItem.Checked = False
         FiveToolStripMenuItem.Checked = True
         SixToolStripMenuItem.Checked = False
     End Sub
@@ -315,7 +315,7 @@ Partial Public Class Notepad
         OneToolStripMenuItem.Checked = False
         TwoToolStripMenuItem.Checked = False
         ThreeToolStripMenuItem.Checked = False
-        FoudToolStripMenuItem.Checked = False
+        FourToolStripMenuItem.Checked = False
         FiveToolStripMenuItem.Checked = False
         SixToolStripMenuItem.Checked = True
     End Sub

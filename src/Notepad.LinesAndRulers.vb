@@ -188,7 +188,7 @@ Partial Public Class Notepad
             .SubItems.Add(Q.Enough219311)
         End With
     End Sub
-    Private Sub MenuItem44_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem44.Click
+    Private Sub CopyTabTitle_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CopyTabTitleMenuItem.Click
         ' Clipboard.SetText throws on an empty string, so the selected tab needs a non-empty title
         ' here.
         My.Computer.Clipboard.SetText(DisplayTabControl.SelectedTab.Text)

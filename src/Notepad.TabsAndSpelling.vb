@@ -104,8 +104,8 @@ Partial Public Class Notepad
             End If
         Next
 
-        Label6.Text = StringTable.Decode(124400) & SymbolCount
-        Label4.Text = StringTable.Decode(124446) & NumberCount
+        SymbolCountLabel.Text = StringTable.Decode(124400) & SymbolCount
+        NumberCountLabel.Text = StringTable.Decode(124446) & NumberCount
         ' The date labels show the current weekday, date, year and time in the current culture.
         WeekdayLabel.Text = Date.Now.ToString("dddd")
         DateLabel.Text = Date.Now.ToString("MMMM d")
@@ -234,7 +234,7 @@ Partial Public Class Notepad
         End If
         ' The window hides to the tray only when this option is checked. Otherwise it stays
         ' minimised in the taskbar.
-        If ToolStripMenuItem100.Checked = True Then
+        If MinimizeToTrayMenuItem.Checked = True Then
             If Me.WindowState = FormWindowState.Minimized Then
                 RulerControl.MouseTrackingOn = False
                 ' Once hidden, the tray icon is the only way back, through RestoreFromTray.
@@ -278,11 +278,11 @@ Partial Public Class Notepad
             .SubItems.Add(StringTable.Decode(125168))
         End With
     End Sub
-    Private Sub ToggleSound(ByVal sender As Object, ByVal e As EventArgs) Handles EnableSoundToolStripMenuItem3.Click
-        If EnableSoundToolStripMenuItem3.Checked = True Then
-            SoundToolStripMenuItem3.Enabled = False
+    Private Sub ToggleSound(ByVal sender As Object, ByVal e As EventArgs) Handles EnableSoundToolStripMenuItem.Click
+        If EnableSoundToolStripMenuItem.Checked = True Then
+            SoundToolStripMenuItem.Enabled = False
         Else
-            SoundToolStripMenuItem3.Enabled = True
+            SoundToolStripMenuItem.Enabled = True
         End If
         With Logger.ListView1.Items.Add(StringTable.Decode(125196))
             .SubItems.Add(Date.Now)

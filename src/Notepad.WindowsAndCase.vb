@@ -51,7 +51,7 @@ Partial Public Class Notepad
 		End With
 	End Sub
 
-	Private Sub CloseAllTabsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmCloseOtherTabs.Click, CloseToolStripMenuItem1.Click
+	Private Sub CloseAllTabsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmCloseOtherTabs.Click, CloseOtherTabsToolStripMenuItem.Click
 		Dim i As Integer
 		' Runs from the end because RemoveAt shifts the later indices down. The selected tab is
 		' the only one kept.
@@ -63,7 +63,7 @@ Partial Public Class Notepad
 	End Sub
 
 	Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmCloseAll.Click
-		CloseToolStripMenuItem1.PerformClick()
+		CloseOtherTabsToolStripMenuItem.PerformClick()
 		With Logger.ListView1.Items.Add("Closing all Tabs")
 			.SubItems.Add(Date.Now)
 			.SubItems.Add("Close All Tabs")
@@ -124,9 +124,9 @@ Partial Public Class Notepad
 			WindowToolStripMenuItem.DropDownItems.RemoveAt(i)
 		Next
 		If DisplayTabControl.TabPages.Count = 0 Then
-			CloseToolStripMenuItem1.Visible = False
+			CloseOtherTabsToolStripMenuItem.Visible = False
 		Else
-			CloseToolStripMenuItem1.Visible = True
+			CloseOtherTabsToolStripMenuItem.Visible = True
 			Dim wnd As TabPage
 			For Each wnd In DisplayTabControl.TabPages
 				windowlist.Add(wnd)
@@ -426,13 +426,13 @@ Partial Public Class Notepad
 		' to three digits and a dot, or a host ending in a 2–4 letter suffix and a slash. It
 		' allows one level of nested parentheses inside the link. The last character may not be a
 		' space or trailing punctuation, so a sentence's closing period stays in the text.
-		Dim ir As String = "(?i)\b((?:[a-z][\w-]+:(?:/{1,3}|[a-z0-9%])|www\d{0,3}[.]|[a-z0-9.\-]+[.][a-z]{2,4}/)(?:[^\s()<>]+|\(([^\s()<>]+|(\([^\s()<>]+\)))*\))+(?:\(([^\s()<>]+|(\([^\s()<>]+\)))*\)|[^\s`!()\[\]{};:'"".,<>?«»“”‘’]))"
-		Dim msg As New Regex(ir)
+		Dim urlPattern As String = "(?i)\b((?:[a-z][\w-]+:(?:/{1,3}|[a-z0-9%])|www\d{0,3}[.]|[a-z0-9.\-]+[.][a-z]{2,4}/)(?:[^\s()<>]+|\(([^\s()<>]+|(\([^\s()<>]+\)))*\))+(?:\(([^\s()<>]+|(\([^\s()<>]+\)))*\)|[^\s`!()\[\]{};:'"".,<>?«»“”‘’]))"
+		Dim urlRegex As New Regex(urlPattern)
 
 		' Only the selected text is searched and rewritten. If there is no link in it, the
 		' selection is collapsed and the text is left unchanged.
-		If msg.IsMatch(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText) Then
-			CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = msg.Replace(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText, "")
+		If urlRegex.IsMatch(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText) Then
+			CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = urlRegex.Replace(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText, "")
 		Else
 			CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength = 0
 		End If

@@ -347,7 +347,7 @@ Partial Class Notepad
         Me.WindowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CreateTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CreateCorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.CloseToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CloseOtherTabsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NewCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TestSaveOutPutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -395,14 +395,14 @@ Partial Class Notepad
         Me.CutMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.PasteMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.UnicodeCharToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.Label6 = New System.Windows.Forms.ToolStripStatusLabel
-        Me.Label4 = New System.Windows.Forms.ToolStripStatusLabel
-        Me.ToolStripMenuItem100 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SymbolCountLabel = New System.Windows.Forms.ToolStripStatusLabel
+        Me.NumberCountLabel = New System.Windows.Forms.ToolStripStatusLabel
+        Me.MinimizeToTrayMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MaxLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EncroToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SpeakToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.EnableSoundToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SoundToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.EnableSoundToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SoundToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ConsoleMessageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ChangelogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -421,7 +421,7 @@ Partial Class Notepad
         Me.TabsAppearanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExpertSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.WordPress = New System.Windows.Forms.ToolStripMenuItem
-        Me.MenuItem44 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CopyTabTitleMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OpenWebsite = New System.Windows.Forms.ToolStripMenuItem
         Me.OpenHelpProject = New System.Windows.Forms.ToolStripMenuItem
         Me.OpenWebLink = New System.Windows.Forms.ToolStripMenuItem
@@ -691,7 +691,7 @@ Partial Class Notepad
         Me.OneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TwoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ThreeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.FoudToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FourToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FiveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SixToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboveButton = New System.Windows.Forms.ToolStripButton
@@ -3335,24 +3335,24 @@ Partial Class Notepad
         Me.UnicodeCharToolStripMenuItem.Text = "&Unicode Character..."
         Me.menuEdit.DropDownItems.Add(Me.UnicodeCharToolStripMenuItem)
         '
-        'Label6
+        'SymbolCountLabel
         '
-        Me.Label6.Name = "Label6"
-        Me.Label6.Text = "Label6"
-        Me.StatusStrip1.Items.Add(Me.Label6)
+        Me.SymbolCountLabel.Name = "SymbolCountLabel"
+        Me.SymbolCountLabel.Text = "Label6"
+        Me.StatusStrip1.Items.Add(Me.SymbolCountLabel)
         '
-        'Label4
+        'NumberCountLabel
         '
-        Me.Label4.Name = "Label4"
-        Me.Label4.Text = "Label4"
-        Me.StatusStrip1.Items.Add(Me.Label4)
+        Me.NumberCountLabel.Name = "NumberCountLabel"
+        Me.NumberCountLabel.Text = "Label4"
+        Me.StatusStrip1.Items.Add(Me.NumberCountLabel)
         '
-        'ToolStripMenuItem100
+        'MinimizeToTrayMenuItem
         '
-        Me.ToolStripMenuItem100.CheckOnClick = True
-        Me.ToolStripMenuItem100.Name = "ToolStripMenuItem100"
-        Me.ToolStripMenuItem100.Text = "Minimize to &Tray"
-        Me.menuSearch.DropDownItems.Add(Me.ToolStripMenuItem100)
+        Me.MinimizeToTrayMenuItem.CheckOnClick = True
+        Me.MinimizeToTrayMenuItem.Name = "MinimizeToTrayMenuItem"
+        Me.MinimizeToTrayMenuItem.Text = "Minimize to &Tray"
+        Me.menuSearch.DropDownItems.Add(Me.MinimizeToTrayMenuItem)
         '
         'MaxLToolStripMenuItem
         '
@@ -3372,18 +3372,18 @@ Partial Class Notepad
         Me.SpeakToolStripMenuItem.Text = "S&peak"
         Me.menuTools.DropDownItems.Add(Me.SpeakToolStripMenuItem)
         '
-        'EnableSoundToolStripMenuItem3
+        'EnableSoundToolStripMenuItem
         '
-        Me.EnableSoundToolStripMenuItem3.CheckOnClick = True
-        Me.EnableSoundToolStripMenuItem3.Name = "EnableSoundToolStripMenuItem3"
-        Me.EnableSoundToolStripMenuItem3.Text = "Enable &Sound"
-        Me.menuTools.DropDownItems.Add(Me.EnableSoundToolStripMenuItem3)
+        Me.EnableSoundToolStripMenuItem.CheckOnClick = True
+        Me.EnableSoundToolStripMenuItem.Name = "EnableSoundToolStripMenuItem"
+        Me.EnableSoundToolStripMenuItem.Text = "Enable &Sound"
+        Me.menuTools.DropDownItems.Add(Me.EnableSoundToolStripMenuItem)
         '
-        'SoundToolStripMenuItem3
+        'SoundToolStripMenuItem
         '
-        Me.SoundToolStripMenuItem3.Name = "SoundToolStripMenuItem3"
-        Me.SoundToolStripMenuItem3.Text = "Sound"
-        Me.menuTools.DropDownItems.Add(Me.SoundToolStripMenuItem3)
+        Me.SoundToolStripMenuItem.Name = "SoundToolStripMenuItem"
+        Me.SoundToolStripMenuItem.Text = "Sound"
+        Me.menuTools.DropDownItems.Add(Me.SoundToolStripMenuItem)
         '
         'ConsoleMessageToolStripMenuItem
         '
@@ -3826,11 +3826,11 @@ Partial Class Notepad
         Me.ThreeToolStripMenuItem.Text = "T&hree"
         Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.ThreeToolStripMenuItem)
         '
-        'FoudToolStripMenuItem
+        'FourToolStripMenuItem
         '
-        Me.FoudToolStripMenuItem.Name = "FoudToolStripMenuItem"
-        Me.FoudToolStripMenuItem.Text = "&Four"
-        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.FoudToolStripMenuItem)
+        Me.FourToolStripMenuItem.Name = "FourToolStripMenuItem"
+        Me.FourToolStripMenuItem.Text = "&Four"
+        Me.BulletIndentToolStripMenuItem.DropDownItems.Add(Me.FourToolStripMenuItem)
         '
         'FiveToolStripMenuItem
         '
@@ -4019,11 +4019,11 @@ Partial Class Notepad
         Me.CreateCorToolStripMenuItem.Text = "&New Tab"
         Me.WindowToolStripMenuItem.DropDownItems.Add(Me.CreateCorToolStripMenuItem)
         '
-        'CloseToolStripMenuItem1
+        'CloseOtherTabsToolStripMenuItem
         '
-        Me.CloseToolStripMenuItem1.Name = "CloseToolStripMenuItem1"
-        Me.CloseToolStripMenuItem1.Text = "C&lose Other Tabs"
-        Me.WindowToolStripMenuItem.DropDownItems.Add(Me.CloseToolStripMenuItem1)
+        Me.CloseOtherTabsToolStripMenuItem.Name = "CloseOtherTabsToolStripMenuItem"
+        Me.CloseOtherTabsToolStripMenuItem.Text = "C&lose Other Tabs"
+        Me.WindowToolStripMenuItem.DropDownItems.Add(Me.CloseOtherTabsToolStripMenuItem)
         '
         'NewCToolStripMenuItem
         '
@@ -4345,11 +4345,11 @@ Partial Class Notepad
         Me.WordPress.Text = "WordPress"
         Me.menuTools.DropDownItems.Add(Me.WordPress)
         '
-        'MenuItem44
+        'CopyTabTitleMenuItem
         '
-        Me.MenuItem44.Name = "MenuItem44"
-        Me.MenuItem44.Text = "Copy Tab Title"
-        Me.cmnuPreviewText.Items.Add(Me.MenuItem44)
+        Me.CopyTabTitleMenuItem.Name = "CopyTabTitleMenuItem"
+        Me.CopyTabTitleMenuItem.Text = "Copy Tab Title"
+        Me.cmnuPreviewText.Items.Add(Me.CopyTabTitleMenuItem)
         '
         'OpenWebsite
         '
@@ -5168,14 +5168,14 @@ Partial Class Notepad
     Friend WithEvents NewTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PasteMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UnicodeCharToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Label6 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents Label4 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents ToolStripMenuItem100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SymbolCountLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents NumberCountLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents MinimizeToTrayMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MaxLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EncroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SpeakToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EnableSoundToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SoundToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnableSoundToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SoundToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ConsoleMessageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChangelogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -5394,7 +5394,7 @@ Partial Class Notepad
     Friend WithEvents OneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TwoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ThreeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FoudToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FiveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboveButton As System.Windows.Forms.ToolStripButton
@@ -5426,7 +5426,7 @@ Partial Class Notepad
     Friend WithEvents WindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CreateTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CreateCorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CloseToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseOtherTabsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TestSaveOutPutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -5480,7 +5480,7 @@ Partial Class Notepad
     Friend WithEvents TabsAppearanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExpertSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WordPress As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem44 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyTabTitleMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenWebsite As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenHelpProject As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenWebLink As System.Windows.Forms.ToolStripMenuItem

@@ -177,7 +177,7 @@ Public Class Notepad10Tests
     <Fact>
     Public Sub CopiesTheTabTitleAndTheFindAndReplaceTexts()
         Editor("")
-        Window.MenuItem44.PerformClick()
+        Window.CopyTabTitleMenuItem.PerformClick()
         Assert.Equal(Window.DisplayTabControl.SelectedTab.Text, Clipboard.GetText())
         App.Forms.Find.textToFind.Text = "needle"
         App.Forms.Find.ReplaceText.Text = "thread"

@@ -65,7 +65,7 @@ Public Class Notepad5Tests
     Public Sub BulletIndentItemsSetZeroToTwentyFivePixels()
         Dim box = Editor("text")
         Dim f = App.Forms.Notepad
-        Dim group = {f.OneToolStripMenuItem, f.TwoToolStripMenuItem, f.ThreeToolStripMenuItem, f.FoudToolStripMenuItem, f.FiveToolStripMenuItem, f.SixToolStripMenuItem}
+        Dim group = {f.OneToolStripMenuItem, f.TwoToolStripMenuItem, f.ThreeToolStripMenuItem, f.FourToolStripMenuItem, f.FiveToolStripMenuItem, f.SixToolStripMenuItem}
         For i = 5 To 0 Step -1
             group(i).PerformClick()
             Assert.Equal(i * 5, box.BulletIndent)

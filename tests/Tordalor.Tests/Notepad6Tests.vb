@@ -111,11 +111,11 @@ Public Class Notepad6Tests
         box.WordWrap = False
         Try
             Dim until = Date.Now.AddSeconds(3)
-            While W.Label6.Text <> "1244002" AndAlso Date.Now < until
+            While W.SymbolCountLabel.Text <> "1244002" AndAlso Date.Now < until
                 Application.DoEvents()
             End While
-            Assert.Equal("1244002", W.Label6.Text)
-            Assert.Equal("1244462", W.Label4.Text)
+            Assert.Equal("1244002", W.SymbolCountLabel.Text)
+            Assert.Equal("1244462", W.NumberCountLabel.Text)
             Assert.Equal("124470", W.Text)
             Assert.True(W.SaveFileButton.Enabled)
             Assert.True(W.ReadOnlyToolStripMenuItem.Checked And W.ActivatedToolStripMenuItem.Checked)
@@ -220,7 +220,7 @@ Public Class Notepad6Tests
     <Fact>
     Public Sub MinimisedWindowGoesToTheTrayAndComesBackOnDoubleClick()
         Editor()
-        W.ToolStripMenuItem100.Checked = True
+        W.MinimizeToTrayMenuItem.Checked = True
         Try
             ReportState(FormWindowState.Minimized)
             W.Width += 1
@@ -231,7 +231,7 @@ Public Class Notepad6Tests
             doubleClick.Invoke(W.NotifyIconTaskBarIcon, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
             Assert.False(W.NotifyIconTaskBarIcon.Visible)
         Finally
-            W.ToolStripMenuItem100.Checked = False
+            W.MinimizeToTrayMenuItem.Checked = False
             ReportState(FormWindowState.Normal)
             W.Show()
         End Try
@@ -278,10 +278,10 @@ Public Class Notepad6Tests
     <Fact>
     Public Sub SoundOptionDisablesTheSoundItem()
         Editor()
-        W.EnableSoundToolStripMenuItem3.PerformClick()
-        Assert.False(W.SoundToolStripMenuItem3.Enabled)
-        W.EnableSoundToolStripMenuItem3.PerformClick()
-        Assert.True(W.SoundToolStripMenuItem3.Enabled)
+        W.EnableSoundToolStripMenuItem.PerformClick()
+        Assert.False(W.SoundToolStripMenuItem.Enabled)
+        W.EnableSoundToolStripMenuItem.PerformClick()
+        Assert.True(W.SoundToolStripMenuItem.Enabled)
         Assert.Equal("125196", LastLog())
     End Sub
 
