@@ -22,7 +22,7 @@ Partial Public Class Notepad
 
                     For Each y As Object In DisplayTabControl.SelectedTab.Controls
                         If TypeOf y Is RichTextBoxPrintCtrl Then
-                            Dim rtb As New StreamReader(x)
+                            Dim reader As New StreamReader(x)
                             Dim enc As System.Text.UTF8Encoding = New System.Text.UTF8Encoding
                             Dim detectEncodingFromByteOrderMarks As Boolean = True
                             ' The file is read as one string in UTF-8 unless a byte order mark
@@ -33,7 +33,7 @@ Partial Public Class Notepad
                                 ' Rich text is loaded as such, so an rtf file shows its document
                                 ' and not its markup.
                                 If InStr(Lines, "{\rtf") = 1 Then y.Rtf = Lines Else y.Text = Lines
-                                rtb.Close()
+                                reader.Close()
                                 Parser.Close()
                             End Using
                         End If
@@ -44,13 +44,13 @@ Partial Public Class Notepad
 
                     For Each y As Object In DisplayTabControl.SelectedTab.Controls
                         If TypeOf y Is RichTextBoxPrintCtrl Then
-                            Dim rtb As New StreamReader(x)
+                            Dim reader As New StreamReader(x)
                             Dim enc As System.Text.UTF8Encoding = New System.Text.UTF8Encoding
                             Dim detectEncodingFromByteOrderMarks As Boolean = True
                             Using Parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(x, enc, detectEncodingFromByteOrderMarks)
                                 Dim Lines = Parser.ReadToEnd()
                                 y.Text = Lines
-                                rtb.Close()
+                                reader.Close()
                                 Parser.Close()
                             End Using
                         End If

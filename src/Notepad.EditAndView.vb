@@ -9,7 +9,7 @@ Partial Public Class Notepad
     ''' </summary>
     Private nextPrintChar As Integer
 
-    Private Sub IndentOption3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption3.Click
+    Private Sub Indent10MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption3.Click
         ' Every handler here expects the selected tab to hold a RichTextBoxPrintCtrl as its first
         ' control. With no selected tab or another control type, the CType line throws.
         ' SelectionIndent applies to the paragraphs under the selection, and the checks below keep
@@ -23,7 +23,7 @@ Partial Public Class Notepad
         IndentOption5.Checked = False
         IndentOption6.Checked = False
     End Sub
-    Private Sub IndentOption4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption4.Click
+    Private Sub Indent15MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption4.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectionIndent = 15
         IndentOption1.Checked = False
@@ -33,7 +33,7 @@ Partial Public Class Notepad
         IndentOption5.Checked = False
         IndentOption6.Checked = False
     End Sub
-    Private Sub IndentOption5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption5.Click
+    Private Sub Indent20MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption5.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectionIndent = 20
         IndentOption1.Checked = False
@@ -43,7 +43,7 @@ Partial Public Class Notepad
         IndentOption5.Checked = True
         IndentOption6.Checked = False
     End Sub
-    Private Sub IndentOption6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption6.Click
+    Private Sub Indent25MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption6.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectionIndent = 25
         IndentOption1.Checked = False
@@ -225,8 +225,6 @@ Partial Public Class Notepad
         RichTextBoxPrintCtrl).SelectAll()
     End Sub
     Private Sub UpperCaseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmSelectionUpperCase.Click, UpperToolStripMenuItem.Click
-        Dim InHand As String = CType(DisplayTabControl.SelectedTab.Controls.Item(0),
-        RichTextBox).SelectedText.ToUpper
         ' ToUpper follows the current culture's casing rules, and the result replaces the
         ' selection in place.
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
@@ -235,8 +233,6 @@ Partial Public Class Notepad
         RichTextBoxPrintCtrl).SelectedText.ToUpper
     End Sub
     Private Sub LowerCaseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim InHand As String = CType(DisplayTabControl.SelectedTab.Controls.Item(0),
-        RichTextBoxPrintCtrl).SelectedText.ToLower
         ' ToLower follows the current culture's casing rules, and the result replaces the
         ' selection in place.
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 

@@ -83,7 +83,7 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub OpenMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles iOpen.Click
+    Private Sub OpenButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles iOpen.Click
 
        ' Opening always goes through Funcs, whatever format item is checked.
        Funcs.FileManipulation.Open(DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl))
@@ -163,7 +163,7 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub RedoMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedoToolstrip.Click
+    Private Sub RedoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedoToolstrip.Click
 
        DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Redo()
 
@@ -192,8 +192,6 @@ Partial Public Class Notepad
     End Sub
 
     Private Sub LowerCaseMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles itmSelectionLowerCase.Click, LowerToolStripMenuItem.Click
-
-       Dim lowerText As String = DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToLower()
 
        ' Only the selected text changes; with no selection an empty string replaces nothing.
        DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = DirectCast(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToLower()

@@ -90,13 +90,13 @@ Partial Public Class Notepad
     Private Sub RemoveLinePrefix_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmOutdentSelectedText.Click
         Dim Line_Number, Line_Start As Integer
         Try
-            Dim X As IntPtr
+            Dim boxHandle As IntPtr
             If CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).TextLength > 0 Then
                 ' Hiding the selection and locking window updates keep the temporary one-character
                 ' selection below from being drawn.
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = True
-                X = CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle
-                LockWindowUpdate(X.ToInt32)
+                boxHandle = CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle
+                LockWindowUpdate(boxHandle.ToInt32)
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
 
                 Line_Number = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_FROM_CHAR, -1, 0)
@@ -140,8 +140,8 @@ Partial Public Class Notepad
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub TransparentMode_Click(ByVal sender As Object, ByVal e As EventArgs) Handles serkVysToolStripMenuItem.Click
-        If serkVysToolStripMenuItem.Checked = True Then
+    Private Sub TransparentMode_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TransparentToolStripMenuItem.Click
+        If TransparentToolStripMenuItem.Checked = True Then
             ' The form becomes 80% opaque.
             Me.Opacity = 0.8
         Else

@@ -320,7 +320,6 @@ Partial Public Class Notepad
 	End Sub
 
 	Private Sub toUpper_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toUpper.Click
-		Dim newStr As String = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToUpper()
 		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToUpper()
 		With Logger.ListView1.Items.Add("To UpperCase")
 			.SubItems.Add(Date.Now)

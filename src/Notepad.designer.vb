@@ -340,7 +340,7 @@ Partial Class Notepad
         Me.DateTimeShortMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DateTimeShortReverseMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DateTimeNormalMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.serkVysToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TransparentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ThanksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.UpdatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MaximizeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -4728,12 +4728,12 @@ Partial Class Notepad
         Me.DateTimeNormalMenuItem.Text = "Normal Date and Time"
         Me.itmRow.DropDownItems.Insert(Me.itmRow.DropDownItems.IndexOf(Me.DateTimeShortReverseMenuItem) + 1, Me.DateTimeNormalMenuItem)
         '
-        'serkVysToolStripMenuItem
+        'TransparentToolStripMenuItem
         '
-        Me.serkVysToolStripMenuItem.CheckOnClick = True
-        Me.serkVysToolStripMenuItem.Name = "serkVysToolStripMenuItem"
-        Me.serkVysToolStripMenuItem.Text = "&Transparent"
-        Me.menuSearch.DropDownItems.Add(Me.serkVysToolStripMenuItem)
+        Me.TransparentToolStripMenuItem.CheckOnClick = True
+        Me.TransparentToolStripMenuItem.Name = "TransparentToolStripMenuItem"
+        Me.TransparentToolStripMenuItem.Text = "&Transparent"
+        Me.menuSearch.DropDownItems.Add(Me.TransparentToolStripMenuItem)
         '
         'ToolStripPanel1
         '
@@ -5540,7 +5540,7 @@ Partial Class Notepad
     Friend WithEvents DateTimeShortMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DateTimeShortReverseMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DateTimeNormalMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents serkVysToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TransparentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private Const menuItemWidth As Integer = 250
     Private Const menuSeparatorWidth As Integer = 187
 End Class

@@ -129,9 +129,9 @@ Public Class Notepad12Tests
 
     <Fact>
     Public Sub TransparentTogglesTheOpacity()
-        Window.serkVysToolStripMenuItem.PerformClick()
+        Window.TransparentToolStripMenuItem.PerformClick()
         Assert.Equal(0.8, Window.Opacity, 2)
-        Window.serkVysToolStripMenuItem.PerformClick()
+        Window.TransparentToolStripMenuItem.PerformClick()
         Assert.Equal(1.0, Window.Opacity)
     End Sub
 
