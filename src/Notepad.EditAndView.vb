@@ -202,25 +202,25 @@ Partial Public Class Notepad
     ''' The context-menu clipboard actions act on the same editor as the main Edit menu but add no
     ''' log row.
     ''' </summary>
-    Private Sub CutContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextItem1.Click
+    Private Sub CutContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CutContextItem.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).Cut()
     End Sub
-    Private Sub CopyContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextItem2.Click
+    Private Sub CopyContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CopyContextItem.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).Copy()
     End Sub
-    Private Sub PasteContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextItem3.Click
+    Private Sub PasteContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteContextItem.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).Paste()
     End Sub
-    Private Sub DeleteContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextItem4.Click
+    Private Sub DeleteContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteContextItem.Click
         ' Assigning an empty string removes the selected text. With nothing selected, the text is
         ' unchanged.
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectedText = ""
     End Sub
-    Private Sub SelectAllContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextItem5.Click
+    Private Sub SelectAllContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectAllContextItem.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectAll()
     End Sub

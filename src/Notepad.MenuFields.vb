@@ -33,12 +33,12 @@ Partial Public Class Notepad
     Friend WithEvents MenuItem8 As ToolStripMenuItem
     Friend WithEvents MenuItem9 As ToolStripMenuItem
     Friend WithEvents EditorContextMenu As ContextMenuStrip
-    Friend WithEvents ContextItem1 As ToolStripMenuItem
-    Friend WithEvents ContextItem2 As ToolStripMenuItem
-    Friend WithEvents ContextItem3 As ToolStripMenuItem
-    Friend WithEvents ContextItem4 As ToolStripMenuItem
+    Friend WithEvents CutContextItem As ToolStripMenuItem
+    Friend WithEvents CopyContextItem As ToolStripMenuItem
+    Friend WithEvents PasteContextItem As ToolStripMenuItem
+    Friend WithEvents DeleteContextItem As ToolStripMenuItem
     Friend WithEvents ContextSeparator1 As ToolStripSeparator
-    Friend WithEvents ContextItem5 As ToolStripMenuItem
+    Friend WithEvents SelectAllContextItem As ToolStripMenuItem
     Friend WithEvents MenuSeparator2 As ToolStripSeparator
     Friend WithEvents MenuItem10 As ToolStripMenuItem
     Friend WithEvents MenuItem11 As ToolStripMenuItem

@@ -741,12 +741,12 @@ Partial Class Notepad
         Me.SuperToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SubToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ProtectTxtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ContextItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ContextItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ContextItem3 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ContextItem4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.CutContextItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CopyContextItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PasteContextItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DeleteContextItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextSeparator1 = New System.Windows.Forms.ToolStripSeparator
-        Me.ContextItem5 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SelectAllContextItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NewFileButton = New System.Windows.Forms.ToolStripButton
         Me.SaveFileButton = New System.Windows.Forms.ToolStripButton
         Me.PrintButton = New System.Windows.Forms.ToolStripButton
@@ -3013,7 +3013,7 @@ Partial Class Notepad
         '
         'EditorContextMenu
         '
-        Me.EditorContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ContextItem1, Me.ContextItem2, Me.ContextItem3, Me.ContextItem4, Me.ContextSeparator1, Me.ContextItem5})
+        Me.EditorContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutContextItem, Me.CopyContextItem, Me.PasteContextItem, Me.DeleteContextItem, Me.ContextSeparator1, Me.SelectAllContextItem})
         Me.EditorContextMenu.Name = "EditorContextMenu"
         Me.EditorContextMenu.Size = New System.Drawing.Size(135, 120)
         '
@@ -3149,34 +3149,34 @@ Partial Class Notepad
         Me.ProtectTxtToolStripMenuItem.Name = "ProtectTxtToolStripMenuItem"
         Me.ProtectTxtToolStripMenuItem.Text = "Pro&tect"
         '
-        'ContextItem1
+        'CutContextItem
         '
-        Me.ContextItem1.Name = "ContextItem1"
-        Me.ContextItem1.Text = "Cu&t"
+        Me.CutContextItem.Name = "CutContextItem"
+        Me.CutContextItem.Text = "Cu&t"
         '
-        'ContextItem2
+        'CopyContextItem
         '
-        Me.ContextItem2.Name = "ContextItem2"
-        Me.ContextItem2.Text = "&Copy"
+        Me.CopyContextItem.Name = "CopyContextItem"
+        Me.CopyContextItem.Text = "&Copy"
         '
-        'ContextItem3
+        'PasteContextItem
         '
-        Me.ContextItem3.Name = "ContextItem3"
-        Me.ContextItem3.Text = "&Paste"
+        Me.PasteContextItem.Name = "PasteContextItem"
+        Me.PasteContextItem.Text = "&Paste"
         '
-        'ContextItem4
+        'DeleteContextItem
         '
-        Me.ContextItem4.Name = "ContextItem4"
-        Me.ContextItem4.Text = "&Delete"
+        Me.DeleteContextItem.Name = "DeleteContextItem"
+        Me.DeleteContextItem.Text = "&Delete"
         '
         'ContextSeparator1
         '
         Me.ContextSeparator1.Name = "ContextSeparator1"
         '
-        'ContextItem5
+        'SelectAllContextItem
         '
-        Me.ContextItem5.Name = "ContextItem5"
-        Me.ContextItem5.Text = "Select &All"
+        Me.SelectAllContextItem.Name = "SelectAllContextItem"
+        Me.SelectAllContextItem.Text = "Select &All"
         '
         'NewFileButton
         '

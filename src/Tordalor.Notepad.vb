@@ -25,12 +25,7 @@ Partial Public Class Notepad
 
     Private Sub ReplaceAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ReplaceAllToolStripMenuItem.Click
 
-        Dim linototal As Boolean = False
         Dim TextToReplace As String = InputBox("Set text to replace", "Write text", "")
-
-        Dim ep As Integer = 0
-        Dim xp As Integer = 0
-        Dim lenso As Integer = 0
 
         ' This only reports whether the text occurs; nothing is replaced. InputBox returns "" on
         ' Cancel, and Contains("") is True, so Cancel or blank input reports that the text exists.
@@ -76,14 +71,14 @@ Partial Public Class Notepad
         Funcs.FileManipulation.NewDocument(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), Tordalor.RichTextBoxPrintCtrl))
         ' The tab caption returns to the default title because the tab now holds a new document.
         DisplayTabControl.SelectedTab.Text = MyLanguage.Title
-        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.newd)
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.NewDocument)
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.Created + ": " + MyLanguage.NewDocuments)
 
     End Sub
     Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmSelectAll.Click
         DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectAll()
-        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.selectAlld)
+        Dim item As ListViewItem = Logger.ListView1.Items.Add(MyLanguage.SelectAll)
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.Selected)
 
@@ -158,7 +153,7 @@ Partial Public Class Notepad
     End Function
     Private Sub PagePreview_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PagePreview.Click
 
-        ' Unlike printPreview, there is no empty-text check here; the preview shows whatever
+        ' Unlike showPrintPreview, there is no empty-text check here; the preview shows whatever
         ' PrintDocument1 draws.
         PrintDocument1.PrintController = New Printing.PreviewPrintController
         PrintPreviewDialog.Document = PrintDocument1
@@ -265,7 +260,7 @@ Partial Public Class Notepad
             CutToolstrip.Enabled = False
             itmCopy.Enabled = False
             itmCut.Enabled = False
-            ContextItem2.Enabled = False
+            CopyContextItem.Enabled = False
             itmDelete.Enabled = False
             DeleteToolstrip.Enabled = False
             itmSelectionUpperCase.Enabled = False
@@ -295,7 +290,7 @@ Partial Public Class Notepad
             itmDelete.Enabled = True
             DeleteToolstrip.Enabled = True
             itmCut.Enabled = True
-            ContextItem2.Enabled = True
+            CopyContextItem.Enabled = True
             itmSelectionUpperCase.Enabled = True
             itmSelectionLowerCase.Enabled = True
             itmSelectionTitleCase.Enabled = True
@@ -323,7 +318,7 @@ Partial Public Class Notepad
             itmDelete.Enabled = False
             DeleteToolstrip.Enabled = False
             itmCut.Enabled = False
-            ContextItem2.Enabled = False
+            CopyContextItem.Enabled = False
             itmSelectionUpperCase.Enabled = False
             itmSelectionLowerCase.Enabled = False
             itmSelectionTitleCase.Enabled = False
@@ -340,18 +335,18 @@ Partial Public Class Notepad
         If Clipboard.ContainsText() = True = True Then
             itmPaste.Enabled = True
             PasteToolstrip.Enabled = True
-            ContextItem3.Enabled = True
+            PasteContextItem.Enabled = True
         Else
             itmPaste.Enabled = False
             PasteToolstrip.Enabled = False
-            ContextItem3.Enabled = False
+            PasteContextItem.Enabled = False
         End If
 
         ' The context menu's Cut item follows the selection, as the other cut items do.
         If DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionLength <= 0 Then
-            ContextItem1.Enabled = False
+            CutContextItem.Enabled = False
         Else
-            ContextItem1.Enabled = True
+            CutContextItem.Enabled = True
         End If
         ' In VB, comparing a String with Nothing is also true for "". An emptied document lands
         ' here; Modified is cleared only for one not opened from or saved to a file, so emptying

@@ -139,20 +139,20 @@ Public Class Notepad5Tests
     Public Sub ContextMenuCutsCopiesPastesDeletesAndSelectsAll()
         Dim box = Editor("abc def")
         Dim f = App.Forms.Notepad
-        f.ContextItem5.PerformClick()
+        f.SelectAllContextItem.PerformClick()
         Assert.Equal(7, box.SelectionLength)
-        f.ContextItem2.PerformClick()
+        f.CopyContextItem.PerformClick()
         Assert.Equal("abc def", Clipboard.GetText())
         ' Cut follows the selection; Mono's Select raises SelectionChanged before it sets the length, so it is raised again.
         box.Select(0, 4)
         box.SelectionStart = 0
-        f.ContextItem1.PerformClick()
+        f.CutContextItem.PerformClick()
         Assert.Equal("def", box.Text)
         box.Select(3, 0)
-        f.ContextItem3.PerformClick()
+        f.PasteContextItem.PerformClick()
         Assert.Equal("defabc ", box.Text.Replace(vbLf, ""))
         box.Select(0, 3)
-        f.ContextItem4.PerformClick()
+        f.DeleteContextItem.PerformClick()
         Assert.Equal("abc ", box.Text.Replace(vbLf, ""))
     End Sub
 
