@@ -117,9 +117,9 @@ Partial Public Class Notepad
     End Sub
     Private Sub ShowLineNumbersToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmRowShowLineNumbers.Click
         If itmRowShowLineNumbers.Checked = True Then
-            DirectCast(VerticalRuler, Control).Visible = True
+            VerticalRuler.Visible = True
         Else
-            DirectCast(VerticalRuler, Control).Visible = False
+            VerticalRuler.Visible = False
         End If
         With Logger.ListView1.Items.Add(Q.LongExpectation18)
             .SubItems.Add(Date.Now)

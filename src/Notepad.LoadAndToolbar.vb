@@ -74,7 +74,7 @@ Partial Public Class Notepad
                 CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
         Catch exc As Exception
-            MessageBox.Show(exc.Message.ToString(), StringTable.Decode(118278))
+            MessageBox.Show(exc.Message, StringTable.Decode(118278))
         End Try
         ' The log entry is written even when nothing changed or an exception was shown.
         Dim lvi As System.Windows.Forms.ListViewItem
@@ -92,7 +92,7 @@ Partial Public Class Notepad
                 CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
         Catch exc As Exception
-            MessageBox.Show(exc.Message.ToString(), StringTable.Decode(118342))
+            MessageBox.Show(exc.Message, StringTable.Decode(118342))
         End Try
         Dim lvi As System.Windows.Forms.ListViewItem
         lvi = Logger.ListView1.Items.Add(StringTable.Decode(118356))
@@ -110,7 +110,7 @@ Partial Public Class Notepad
                 SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
         Catch exc As Exception
-            MessageBox.Show(exc.Message.ToString(), StringTable.Decode(118410))
+            MessageBox.Show(exc.Message, StringTable.Decode(118410))
         End Try
         Dim lvi As System.Windows.Forms.ListViewItem
         lvi = Logger.ListView1.Items.Add(StringTable.Decode(118424))
@@ -261,7 +261,7 @@ Partial Public Class Notepad
                 SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
             End If
         Catch exc As Exception
-            MessageBox.Show(exc.Message.ToString(), StringTable.Decode(119714))
+            MessageBox.Show(exc.Message, StringTable.Decode(119714))
         End Try
         Dim lvi As System.Windows.Forms.ListViewItem
         lvi = Logger.ListView1.Items.Add(StringTable.Decode(119728))
