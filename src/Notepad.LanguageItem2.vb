@@ -12,7 +12,7 @@ Partial Public Class Notepad
     ''' Runs on every click of language item 2 and ticks that item itself; the Checked state is
     ''' never read.
     ''' </summary>
-    Private Sub BuildToolStripMenuItem_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LanguageItem2.Click
+    Private Sub LanguageItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LanguageItem2.Click
         ' The new log row's first column is left blank. Sub-items are appended in column order, so
         ' the time goes in the second column and the third stays blank.
         Dim m As ListViewItem = Logger.ListView1.Items.Add("")

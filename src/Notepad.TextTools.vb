@@ -1,12 +1,6 @@
 Partial Public Class Notepad
     Inherits Form
 
-    Private Const LINE_INDEX As Integer = &HBB
-    Private Const LINE_FROM_CHAR As Integer = &HC9
-    ''' <summary>The same edit control messages as SendMessage (LINE_INDEX, LINE_FROM_CHAR), answered by it.</summary>
-    Private Function SendMessageA(ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
-        Return SendMessage(hWnd, msg, wParam, lParam)
-    End Function
     ''' <summary>
     ''' Stands for user32's LockWindowUpdate, which Mono lacks: the box's selection is hidden while
     ''' it is locked, so there is nothing more to hold back; it reports success.
@@ -71,10 +65,10 @@ Partial Public Class Notepad
                 Dim Line_Number As Integer
                 ' With no selection, passing -1 returns the line holding the caret, so the
                 ' selection is collapsed first.
-                Line_Number = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_FROM_CHAR, -1, 0)
+                Line_Number = SendMessage(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
 
                 Dim Line_Start As Integer
-                Line_Start = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_INDEX, Line_Number, 0)
+                Line_Start = SendMessage(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, Line_Number, 0)
 
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = StringTable.Decode(160124)
@@ -99,9 +93,9 @@ Partial Public Class Notepad
                 LockWindowUpdate(boxHandle.ToInt32)
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
 
-                Line_Number = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_FROM_CHAR, -1, 0)
+                Line_Number = SendMessage(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
 
-                Line_Start = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_INDEX, Line_Number, 0)
+                Line_Start = SendMessage(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, Line_Number, 0)
 
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
                 ' Only one character is taken, so only a one-character prefix can ever match and
