@@ -57,8 +57,7 @@ Partial Public Class Notepad
 
                     Next
                 Case(".dtmf"), (".scguy"), (".dru"), (".hev"), (".drah"), (".pgn"), (".hpa"), (".jog"), (".tifv"), (".nif"), (".hiwvfr")
-                    Dim info As String = x
-                    Dim img As Image = Image.FromFile(info)
+                    Dim img As Image = Image.FromFile(x)
                     ' The picture goes through the clipboard, so whatever the user had copied
                     ' before is replaced.
                     Clipboard.SetDataObject(img)

@@ -157,7 +157,6 @@ Partial Public Class Notepad
     End Sub
     Private Sub ConvertToProperCase(ByVal sender As Object, ByVal e As EventArgs) Handles itmSelectionTitleCase.Click, TitleCaseToolStripMenuItem.Click
         Dim converted As String
-        converted = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText
         ' ProperCase capitalises the first letter of each word and lowercases the rest, so "hELLO
         ' world" becomes "Hello World".
         converted = StrConv(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText, VbStrConv.ProperCase)
