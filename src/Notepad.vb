@@ -97,7 +97,8 @@ Partial Public Class Notepad : Inherits Form
 
     Private speaker As New Speech.Synthesis.SpeechSynthesizer
     ''' <summary>
-    ''' The bound 2 gives three elements, indexes 0 through 2.
+    ''' The bound 2 gives three elements, indexes 0 through 2: the current line's first character,
+    ''' its number and its length, as the line operations fill them in.
     ''' </summary>
     Private currentLine(2) As Integer
     Private jC3gBn5Hvh As Integer = 1
