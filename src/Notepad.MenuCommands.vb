@@ -214,7 +214,7 @@ Partial Public Class Notepad
 
     End Sub
 
-    Private Sub PrintDocument1_PrintPage2(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPageInBlack(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
        ' The whole text of the selected tab is drawn in the control's single Font at 100,100, so
        ' per-run formatting is not shown; HasMorePages is never set, so output is one page.

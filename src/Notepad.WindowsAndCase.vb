@@ -168,7 +168,7 @@ Partial Public Class Notepad
 		Dim y = System.Text.Encoding.UTF32.GetBytes(sOutPut)
 	End Sub
 
-	Private Sub DateToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateToolStripMenuItem.Click
+	Private Sub DateToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateToolStripMenuItem.Click
 		' AppendText adds the date at the end and keeps the text before it and its formatting. The
 		' date is written in the current culture's format, between two line breaks.
 		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).AppendText(System.Environment.NewLine & Date.Now() & System.Environment.NewLine)

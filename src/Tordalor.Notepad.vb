@@ -96,7 +96,7 @@ Partial Public Class Notepad
         item.SubItems.Add(Date.Now)
         item.SubItems.Add(MyLanguage.Showtoolbar)
     End Sub
-    Private Sub PrintDocument1_PrintPage3(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPageInBlue(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         ' The whole text is drawn in one call at 100,100 in blue with the editor's font.
         ' HasMorePages is never set, so output is a single page.
         e.Graphics.DrawString(DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Text, DirectCast(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).Font, Brushes.Blue, 100, 100)
