@@ -1,7 +1,7 @@
 Imports System.IO
 Imports App = Tordalor.My
 
-' The jobs of Notepad.12.vb, each used from its control in the main window.
+' The jobs of Notepad.TextTools.vb, each used from its control in the main window.
 <Collection("Program")>
 Public Class Notepad12Tests
 
@@ -129,9 +129,9 @@ Public Class Notepad12Tests
 
     <Fact>
     Public Sub TransparentTogglesTheOpacity()
-        Window.serkVysToolStripMenuItem.PerformClick()
+        Window.TransparentToolStripMenuItem.PerformClick()
         Assert.Equal(0.8, Window.Opacity, 2)
-        Window.serkVysToolStripMenuItem.PerformClick()
+        Window.TransparentToolStripMenuItem.PerformClick()
         Assert.Equal(1.0, Window.Opacity)
     End Sub
 

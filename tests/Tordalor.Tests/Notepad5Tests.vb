@@ -1,11 +1,11 @@
 Imports System.Drawing.Printing
 Imports App = Tordalor.My
 
-' Notepad.5.vb's jobs, used from their controls. Its look-up texts are hidden, so each log row and status text is its key.
+' Notepad.EditAndView.vb's jobs, used from their controls. Its look-up texts are hidden, so each log row and status text is its key.
 <Collection("Program")>
 Public Class Notepad5Tests
 
-    ''' <summary>Shows the window with an editor tab holding the given text (the Load that makes the first tab is Notepad.3.vb's).</summary>
+    ''' <summary>Shows the window with an editor tab holding the given text (the Load that makes the first tab is Notepad.LoadAndToolbar.vb's).</summary>
     Private Shared Function Editor(ByVal text As String) As Tordalor.RichTextBoxPrintCtrl
         Dim f = App.Forms.Notepad
         f.Show()
@@ -65,7 +65,7 @@ Public Class Notepad5Tests
     Public Sub BulletIndentItemsSetZeroToTwentyFivePixels()
         Dim box = Editor("text")
         Dim f = App.Forms.Notepad
-        Dim group = {f.OneToolStripMenuItem, f.TwoToolStripMenuItem, f.ThreeToolStripMenuItem, f.FoudToolStripMenuItem, f.FiveToolStripMenuItem, f.SixToolStripMenuItem}
+        Dim group = {f.OneToolStripMenuItem, f.TwoToolStripMenuItem, f.ThreeToolStripMenuItem, f.FourToolStripMenuItem, f.FiveToolStripMenuItem, f.SixToolStripMenuItem}
         For i = 5 To 0 Step -1
             group(i).PerformClick()
             Assert.Equal(i * 5, box.BulletIndent)
@@ -139,20 +139,20 @@ Public Class Notepad5Tests
     Public Sub ContextMenuCutsCopiesPastesDeletesAndSelectsAll()
         Dim box = Editor("abc def")
         Dim f = App.Forms.Notepad
-        f.ContextItem5.PerformClick()
+        f.SelectAllContextItem.PerformClick()
         Assert.Equal(7, box.SelectionLength)
-        f.ContextItem2.PerformClick()
+        f.CopyContextItem.PerformClick()
         Assert.Equal("abc def", Clipboard.GetText())
         ' Cut follows the selection; Mono's Select raises SelectionChanged before it sets the length, so it is raised again.
         box.Select(0, 4)
         box.SelectionStart = 0
-        f.ContextItem1.PerformClick()
+        f.CutContextItem.PerformClick()
         Assert.Equal("def", box.Text)
         box.Select(3, 0)
-        f.ContextItem3.PerformClick()
+        f.PasteContextItem.PerformClick()
         Assert.Equal("defabc ", box.Text.Replace(vbLf, ""))
         box.Select(0, 3)
-        f.ContextItem4.PerformClick()
+        f.DeleteContextItem.PerformClick()
         Assert.Equal("abc ", box.Text.Replace(vbLf, ""))
     End Sub
 

@@ -51,7 +51,7 @@ Partial Public Class Notepad
 		End With
 	End Sub
 
-	Private Sub CloseAllTabsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmCloseOtherTabs.Click, CloseToolStripMenuItem1.Click
+	Private Sub CloseAllTabsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmCloseOtherTabs.Click, CloseOtherTabsToolStripMenuItem.Click
 		Dim i As Integer
 		' Runs from the end because RemoveAt shifts the later indices down. The selected tab is
 		' the only one kept.
@@ -63,7 +63,7 @@ Partial Public Class Notepad
 	End Sub
 
 	Private Sub CloseAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmCloseAll.Click
-		CloseToolStripMenuItem1.PerformClick()
+		CloseOtherTabsToolStripMenuItem.PerformClick()
 		With Logger.ListView1.Items.Add("Closing all Tabs")
 			.SubItems.Add(Date.Now)
 			.SubItems.Add("Close All Tabs")
@@ -81,7 +81,7 @@ Partial Public Class Notepad
 		Dim NewRCTB As New RichTextBoxPrintCtrl()
 		Dim NewTabPage As New TabPage
 		NewTabPage.Controls.Add(NewRCTB)
-		lgDgMcKoDB.Add(NewRCTB)
+		editors.Add(NewRCTB)
 		NewRCTB.Dock = DockStyle.Fill
 		Dim TabCount As Integer
 		TabCount = (DisplayTabControl.TabPages.Count) + 1
@@ -124,9 +124,9 @@ Partial Public Class Notepad
 			WindowToolStripMenuItem.DropDownItems.RemoveAt(i)
 		Next
 		If DisplayTabControl.TabPages.Count = 0 Then
-			CloseToolStripMenuItem1.Visible = False
+			CloseOtherTabsToolStripMenuItem.Visible = False
 		Else
-			CloseToolStripMenuItem1.Visible = True
+			CloseOtherTabsToolStripMenuItem.Visible = True
 			Dim wnd As TabPage
 			For Each wnd In DisplayTabControl.TabPages
 				windowlist.Add(wnd)
@@ -168,7 +168,7 @@ Partial Public Class Notepad
 		Dim y = System.Text.Encoding.UTF32.GetBytes(sOutPut)
 	End Sub
 
-	Private Sub DateToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateToolStripMenuItem.Click
+	Private Sub DateToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateToolStripMenuItem.Click
 		' AppendText adds the date at the end and keeps the text before it and its formatting. The
 		' date is written in the current culture's format, between two line breaks.
 		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).AppendText(System.Environment.NewLine & Date.Now() & System.Environment.NewLine)
@@ -320,7 +320,6 @@ Partial Public Class Notepad
 	End Sub
 
 	Private Sub toUpper_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toUpper.Click
-		Dim newStr As String = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToUpper()
 		CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText.ToUpper()
 		With Logger.ListView1.Items.Add("To UpperCase")
 			.SubItems.Add(Date.Now)
@@ -395,7 +394,7 @@ Partial Public Class Notepad
 		End With
 	End Sub
 
-	Private Sub dtblclcki(ByVal path As String) Handles mruList.mruItemClick
+	Private Sub mruList_mruItemClick(ByVal path As String) Handles mruList.mruItemClick
 		Try
 			' Opens the path with its associated program. Focus is then returned to this form.
 			Call Process.Start(path)
@@ -405,7 +404,7 @@ Partial Public Class Notepad
 		End Try
 	End Sub
 
-	Private Sub FsSs_MruException(ByVal e As Tordalor.BrariLio.MRUMenu.MruException) Handles mruList.MruError
+	Private Sub mruList_MruError(ByVal e As Tordalor.BrariLio.MRUMenu.MruException) Handles mruList.MruError
 		' ChrW(13) separates the error type, message and inner exception in the box.
 		Dim msg As String = "Most recently used Fle Error:" & ChrW(13) & e.ErrorType.ToString() & ChrW(13)
 		msg &= ("Error Message:" & ChrW(13) & e.message & ChrW(13))
@@ -426,13 +425,13 @@ Partial Public Class Notepad
 		' to three digits and a dot, or a host ending in a 2–4 letter suffix and a slash. It
 		' allows one level of nested parentheses inside the link. The last character may not be a
 		' space or trailing punctuation, so a sentence's closing period stays in the text.
-		Dim ir As String = "(?i)\b((?:[a-z][\w-]+:(?:/{1,3}|[a-z0-9%])|www\d{0,3}[.]|[a-z0-9.\-]+[.][a-z]{2,4}/)(?:[^\s()<>]+|\(([^\s()<>]+|(\([^\s()<>]+\)))*\))+(?:\(([^\s()<>]+|(\([^\s()<>]+\)))*\)|[^\s`!()\[\]{};:'"".,<>?«»“”‘’]))"
-		Dim msg As New Regex(ir)
+		Dim urlPattern As String = "(?i)\b((?:[a-z][\w-]+:(?:/{1,3}|[a-z0-9%])|www\d{0,3}[.]|[a-z0-9.\-]+[.][a-z]{2,4}/)(?:[^\s()<>]+|\(([^\s()<>]+|(\([^\s()<>]+\)))*\))+(?:\(([^\s()<>]+|(\([^\s()<>]+\)))*\)|[^\s`!()\[\]{};:'"".,<>?«»“”‘’]))"
+		Dim urlRegex As New Regex(urlPattern)
 
 		' Only the selected text is searched and rewritten. If there is no link in it, the
 		' selection is collapsed and the text is left unchanged.
-		If msg.IsMatch(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText) Then
-			CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = msg.Replace(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText, "")
+		If urlRegex.IsMatch(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText) Then
+			CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText = urlRegex.Replace(CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectedText, "")
 		Else
 			CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength = 0
 		End If

@@ -1,17 +1,6 @@
 Partial Public Class Notepad
     Inherits Form
 
-    Private Const LINE_INDEX As Integer = &HBB
-    Private Const LINE_FROM_CHAR As Integer = &HC9
-    Private customizeDialog As CustomizeToolStrip
-    ''' <summary>Holder of the hidden texts this piece looks up by number: each is given as its key.</summary>
-    Private Function Rm(ByVal key As Integer) As String
-        Return key.ToString()
-    End Function
-    ''' <summary>The same edit control messages as SendMessage (LINE_INDEX, LINE_FROM_CHAR), answered by it.</summary>
-    Private Function SendMessageA(ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
-        Return SendMessage(hWnd, msg, wParam, lParam)
-    End Function
     ''' <summary>
     ''' Stands for user32's LockWindowUpdate, which Mono lacks: the box's selection is hidden while
     ''' it is locked, so there is nothing more to hold back; it reports success.
@@ -20,7 +9,7 @@ Partial Public Class Notepad
         Return True
     End Function
 
-    Private Sub SaveCopy_Click(ByVal e As Object, ByVal l As EventArgs) Handles SaveCopyMenuItem.Click
+    Private Sub SaveCopy_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveCopyMenuItem.Click
         Try
             Dim Itm As ListViewItem
             ' The checked format item picks which routine writes the copy.
@@ -32,23 +21,23 @@ Partial Public Class Notepad
                 FuncsUniTXT.FileManipulation.SaveAsCopy(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl))
             End If
             ' If saving throws, the message is shown and no log entry is added.
-            Itm = Logger.ListView1.Items.Add(Rm(160044))
+            Itm = Logger.ListView1.Items.Add(StringTable.Decode(160044))
             Itm.SubItems.Add(CStr(DateTime.Now))
-            Itm.SubItems.Add(Rm(160058))
+            Itm.SubItems.Add(StringTable.Decode(160058))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub DateTimeShort_Click(ByVal e As Object, ByVal l As EventArgs) Handles DateTimeShortMenuItem.Click
-        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160106)
+    Private Sub DateTimeShort_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DateTimeShortMenuItem.Click
+        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = StringTable.Decode(160106)
     End Sub
-    Private Sub DateTimeShortReverse_Click(ByVal e As Object, ByVal l As EventArgs) Handles DateTimeShortReverseMenuItem.Click
-        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160112)
+    Private Sub DateTimeShortReverse_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DateTimeShortReverseMenuItem.Click
+        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = StringTable.Decode(160112)
     End Sub
-    Private Sub DateTimeNormal_Click(ByVal e As Object, ByVal l As EventArgs) Handles DateTimeNormalMenuItem.Click
-        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160118)
+    Private Sub DateTimeNormal_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DateTimeNormalMenuItem.Click
+        CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = StringTable.Decode(160118)
     End Sub
-    Private Sub Superscript_Click(ByVal e As Object, ByVal l As EventArgs) Handles SuperToolStripMenuItem.Click
+    Private Sub Superscript_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SuperToolStripMenuItem.Click
         If SuperToolStripMenuItem.Checked = True Then
             ' Setting Checked from code does not raise the other item's Click handler, so only the
             ' menu mark is cleared. The offset below replaces the subscript one.
@@ -59,7 +48,7 @@ Partial Public Class Notepad
             CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 0
         End If
     End Sub
-    Private Sub Subscript_Click(ByVal e As Object, ByVal l As EventArgs) Handles SubToolStripMenuItem.Click
+    Private Sub Subscript_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SubToolStripMenuItem.Click
         If SubToolStripMenuItem.Checked = True Then
             SuperToolStripMenuItem.Checked = False
             ' A negative offset lowers the text below the baseline.
@@ -68,7 +57,7 @@ Partial Public Class Notepad
             CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionCharOffset = 0
         End If
     End Sub
-    Private Sub InsertLinePrefix_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmIndentSelectedText.Click
+    Private Sub InsertLinePrefix_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmIndentSelectedText.Click
         Try
             If CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).TextLength > 0 Then
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
@@ -76,13 +65,13 @@ Partial Public Class Notepad
                 Dim Line_Number As Integer
                 ' With no selection, passing -1 returns the line holding the caret, so the
                 ' selection is collapsed first.
-                Line_Number = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_FROM_CHAR, -1, 0)
+                Line_Number = SendMessage(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
 
                 Dim Line_Start As Integer
-                Line_Start = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_INDEX, Line_Number, 0)
+                Line_Start = SendMessage(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, Line_Number, 0)
 
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
-                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = Rm(160124)
+                CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = StringTable.Decode(160124)
 
                 ' The caret goes back to the line start, in front of the inserted text. Any
                 ' exception in this handler is swallowed.
@@ -92,21 +81,21 @@ Partial Public Class Notepad
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub RemoveLinePrefix_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmOutdentSelectedText.Click
+    Private Sub RemoveLinePrefix_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmOutdentSelectedText.Click
         Dim Line_Number, Line_Start As Integer
         Try
-            Dim X As IntPtr
+            Dim boxHandle As IntPtr
             If CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).TextLength > 0 Then
                 ' Hiding the selection and locking window updates keep the temporary one-character
                 ' selection below from being drawn.
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = True
-                X = CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle
-                LockWindowUpdate(X.ToInt32)
+                boxHandle = CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle
+                LockWindowUpdate(boxHandle.ToInt32)
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionLength = 0
 
-                Line_Number = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_FROM_CHAR, -1, 0)
+                Line_Number = SendMessage(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, EM_LINEFROMCHAR, -1, 0)
 
-                Line_Start = SendMessageA(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, LINE_INDEX, Line_Number, 0)
+                Line_Start = SendMessage(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).Handle, EM_LINEINDEX, Line_Number, 0)
 
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionStart = Line_Start
                 ' Only one character is taken, so only a one-character prefix can ever match and
@@ -115,7 +104,7 @@ Partial Public Class Notepad
 
                 ' The comparison ignores case, and the line is left unchanged when its first
                 ' character differs.
-                If String.Compare(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText, Rm(160134), True) = 0 Then
+                If String.Compare(CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText, StringTable.Decode(160134), True) = 0 Then
                     CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectedText = ""
                 End If
 
@@ -134,7 +123,7 @@ Partial Public Class Notepad
             CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).HideSelection = False
         End Try
     End Sub
-    Private Sub SelectionProtect_Click(ByVal e As Object, ByVal l As EventArgs) Handles ProtectTxtToolStripMenuItem.Click
+    Private Sub SelectionProtect_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ProtectTxtToolStripMenuItem.Click
         Try
             If ProtectTxtToolStripMenuItem.Checked = True Then
                 CType(Me.DisplayTabControl.SelectedTab.Controls(0), Tordalor.RichTextBoxPrintCtrl).SelectionProtected = True
@@ -145,17 +134,17 @@ Partial Public Class Notepad
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub TransparentMode_Click(ByVal e As Object, ByVal l As EventArgs) Handles serkVysToolStripMenuItem.Click
-        If serkVysToolStripMenuItem.Checked = True Then
+    Private Sub TransparentMode_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TransparentToolStripMenuItem.Click
+        If TransparentToolStripMenuItem.Checked = True Then
             ' The form becomes 80% opaque.
             Me.Opacity = 0.8
         Else
             Me.Opacity = 1
         End If
     End Sub
-    Private Sub CustomizeToolbar_Click(ByVal e As Object, ByVal l As EventArgs) Handles itmToolbarsRearrangeToolbars.Click
-        My.Settings.ToolStripSetting = acEg3wwI36.ShowDialog()
+    Private Sub CustomizeToolbar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles itmToolbarsRearrangeToolbars.Click
+        My.Settings.ToolStripSetting = customizeDialog.ShowDialog()
     End Sub
-    Private Sub Unused_Click(ByVal e As Object, ByVal l As EventArgs)
+    Private Sub Unused_Click(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 End Class

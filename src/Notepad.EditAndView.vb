@@ -4,12 +4,12 @@ Partial Public Class Notepad
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Despite its name, mPrintPage holds a character offset into the selected tab's text, not a
-    ''' page number. It carries the print position from one PrintPage event to the next.
+    ''' The character offset into the selected tab's text where the next page starts. It carries the
+    ''' print position from one PrintPage event to the next.
     ''' </summary>
-    Private mPrintPage As Integer
+    Private nextPrintChar As Integer
 
-    Private Sub threeToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption3.Click
+    Private Sub Indent10MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption3.Click
         ' Every handler here expects the selected tab to hold a RichTextBoxPrintCtrl as its first
         ' control. With no selected tab or another control type, the CType line throws.
         ' SelectionIndent applies to the paragraphs under the selection, and the checks below keep
@@ -23,7 +23,7 @@ Partial Public Class Notepad
         IndentOption5.Checked = False
         IndentOption6.Checked = False
     End Sub
-    Private Sub fourToolStripMenuItem3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption4.Click
+    Private Sub Indent15MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption4.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectionIndent = 15
         IndentOption1.Checked = False
@@ -33,7 +33,7 @@ Partial Public Class Notepad
         IndentOption5.Checked = False
         IndentOption6.Checked = False
     End Sub
-    Private Sub TheChtioiToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption5.Click
+    Private Sub Indent20MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption5.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectionIndent = 20
         IndentOption1.Checked = False
@@ -43,7 +43,7 @@ Partial Public Class Notepad
         IndentOption5.Checked = True
         IndentOption6.Checked = False
     End Sub
-    Private Sub sixToolStripMenuItem4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption6.Click
+    Private Sub Indent25MenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IndentOption6.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectionIndent = 25
         IndentOption1.Checked = False
@@ -53,7 +53,7 @@ Partial Public Class Notepad
         IndentOption5.Checked = False
         IndentOption6.Checked = True
     End Sub
-    Private Sub PoKaimonaToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toolsbuttonBulletRichText.Click
+    Private Sub BulletsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toolsbuttonBulletRichText.Click
         ' The branch follows the item's Checked state as it stands when Click fires, and this
         ' handler never flips it. BulletsMenuItem mirrors the same bullet state.
         If toolsbuttonBulletRichText.Checked = True Then
@@ -202,31 +202,29 @@ Partial Public Class Notepad
     ''' The context-menu clipboard actions act on the same editor as the main Edit menu but add no
     ''' log row.
     ''' </summary>
-    Private Sub CutContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextItem1.Click
+    Private Sub CutContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CutContextItem.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).Cut()
     End Sub
-    Private Sub CopyContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextItem2.Click
+    Private Sub CopyContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CopyContextItem.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).Copy()
     End Sub
-    Private Sub PasteContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextItem3.Click
+    Private Sub PasteContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteContextItem.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).Paste()
     End Sub
-    Private Sub DeleteContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextItem4.Click
+    Private Sub DeleteContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteContextItem.Click
         ' Assigning an empty string removes the selected text. With nothing selected, the text is
         ' unchanged.
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectedText = ""
     End Sub
-    Private Sub SelectAllContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextItem5.Click
+    Private Sub SelectAllContextMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectAllContextItem.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).SelectAll()
     End Sub
     Private Sub UpperCaseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles itmSelectionUpperCase.Click, UpperToolStripMenuItem.Click
-        Dim InHand As String = CType(DisplayTabControl.SelectedTab.Controls.Item(0),
-        RichTextBox).SelectedText.ToUpper
         ' ToUpper follows the current culture's casing rules, and the result replaces the
         ' selection in place.
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
@@ -235,8 +233,6 @@ Partial Public Class Notepad
         RichTextBoxPrintCtrl).SelectedText.ToUpper
     End Sub
     Private Sub LowerCaseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim InHand As String = CType(DisplayTabControl.SelectedTab.Controls.Item(0),
-        RichTextBoxPrintCtrl).SelectedText.ToLower
         ' ToLower follows the current culture's casing rules, and the result replaces the
         ' selection in place.
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
@@ -261,7 +257,7 @@ Partial Public Class Notepad
         OneToolStripMenuItem.Checked = True
         TwoToolStripMenuItem.Checked = False
         ThreeToolStripMenuItem.Checked = False
-        FoudToolStripMenuItem.Checked = False
+        FourToolStripMenuItem.Checked = False
         FiveToolStripMenuItem.Checked = False
         SixToolStripMenuItem.Checked = False
 
@@ -275,7 +271,7 @@ Partial Public Class Notepad
         OneToolStripMenuItem.Checked = False
         TwoToolStripMenuItem.Checked = True
         ThreeToolStripMenuItem.Checked = False
-        FoudToolStripMenuItem.Checked = False
+        FourToolStripMenuItem.Checked = False
         FiveToolStripMenuItem.Checked = False
         SixToolStripMenuItem.Checked = False
     End Sub
@@ -285,17 +281,17 @@ Partial Public Class Notepad
         OneToolStripMenuItem.Checked = False
         TwoToolStripMenuItem.Checked = False
         ThreeToolStripMenuItem.Checked = True
-        FoudToolStripMenuItem.Checked = False
+        FourToolStripMenuItem.Checked = False
         FiveToolStripMenuItem.Checked = False
         SixToolStripMenuItem.Checked = False
     End Sub
-    Private Sub FoudToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FoudToolStripMenuItem.Click
+    Private Sub FourToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FourToolStripMenuItem.Click
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).BulletIndent = 15
         OneToolStripMenuItem.Checked = False
         TwoToolStripMenuItem.Checked = False
         ThreeToolStripMenuItem.Checked = False
-        FoudToolStripMenuItem.Checked = True
+        FourToolStripMenuItem.Checked = True
         FiveToolStripMenuItem.Checked = False
         SixToolStripMenuItem.Checked = False
     End Sub
@@ -305,7 +301,7 @@ Partial Public Class Notepad
         OneToolStripMenuItem.Checked = False
         TwoToolStripMenuItem.Checked = False
         ThreeToolStripMenuItem.Checked = False
-        FoudToolStripMenuItem.Checked = False
+        FourToolStripMenuItem.Checked = False
         FiveToolStripMenuItem.Checked = True
         SixToolStripMenuItem.Checked = False
     End Sub
@@ -315,7 +311,7 @@ Partial Public Class Notepad
         OneToolStripMenuItem.Checked = False
         TwoToolStripMenuItem.Checked = False
         ThreeToolStripMenuItem.Checked = False
-        FoudToolStripMenuItem.Checked = False
+        FourToolStripMenuItem.Checked = False
         FiveToolStripMenuItem.Checked = False
         SixToolStripMenuItem.Checked = True
     End Sub
@@ -323,11 +319,11 @@ Partial Public Class Notepad
     Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
         ' This runs before every print or preview pass of PrintDocument1, so each pass starts
         ' again at the first character.
-        mPrintPage = 0 'beginnig of document
+        nextPrintChar = 0 'beginnig of document
     End Sub
 
     ''' <summary>
-    ''' Each call prints one page starting at mPrintPage, and the value it returns becomes the start
+    ''' Each call prints one page starting at nextPrintChar, and the value it returns becomes the start
     ''' of the next page. For example, with 5000 characters, a first page returning 2100 sets
     ''' HasMorePages, and the next call starts at 2100.
     ''' </summary>
@@ -335,13 +331,13 @@ Partial Public Class Notepad
         ' Mono draws a printer's text in points whatever the page unit, so a printer's page is laid out in
         ' points; a preview's page keeps its hundredths of an inch, the unit Mono measures preview text in.
         If Not PrintDocument1.PrintController.IsPreview Then e.Graphics.PageUnit = GraphicsUnit.Point
-        mPrintPage = CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
-        RichTextBoxPrintCtrl).Print(mPrintPage,
+        nextPrintChar = CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
+        RichTextBoxPrintCtrl).Print(nextPrintChar,
         CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).TextLength, e)
 
         ' Check for more pages. 
-        If mPrintPage < CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
+        If nextPrintChar < CType(DisplayTabControl.SelectedTab.Controls.Item(0), 
         RichTextBoxPrintCtrl).TextLength Then
             e.HasMorePages = True
         Else
