@@ -136,7 +136,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _AlertComplete = value
-            If _AlertComplete Then Notepad.HunspellDictionary.AlertComplete = True Else Notepad.HunspellDictionary.AlertComplete = False
+            If _AlertComplete Then Notepad.SpellChecker.AlertComplete = True Else Notepad.SpellChecker.AlertComplete = False
         End Set
     End Property
 
@@ -147,7 +147,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _IgnoreCaps = value
-            If _IgnoreCaps Then Notepad.HunspellDictionary.IgnoreAllCapsWords = True Else Notepad.HunspellDictionary.IgnoreAllCapsWords = False
+            If _IgnoreCaps Then Notepad.SpellChecker.IgnoreAllCapsWords = True Else Notepad.SpellChecker.IgnoreAllCapsWords = False
         End Set
     End Property
     <Category("Spell Check"), Description("Ignore HTML Tags when spell checking")> _
@@ -157,7 +157,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _IgnoreHTML = value
-            If _IgnoreHTML Then Notepad.HunspellDictionary.IgnoreHtml = True Else Notepad.HunspellDictionary.IgnoreHtml = False
+            If _IgnoreHTML Then Notepad.SpellChecker.IgnoreHtml = True Else Notepad.SpellChecker.IgnoreHtml = False
         End Set
     End Property
     <Category("Spell Check"), Description("Ignore Words with digits when spell checking")> _
@@ -167,7 +167,7 @@ Public Class ApplicationSettings
         End Get
         Set(ByVal value As Boolean)
             _IgnoreDigits = value
-            If _IgnoreDigits Then Notepad.HunspellDictionary.IgnoreWordsWithDigits = True Else Notepad.HunspellDictionary.IgnoreWordsWithDigits = False
+            If _IgnoreDigits Then Notepad.SpellChecker.IgnoreWordsWithDigits = True Else Notepad.SpellChecker.IgnoreWordsWithDigits = False
         End Set
     End Property
 

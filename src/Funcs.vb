@@ -220,7 +220,7 @@ Partial Public Class Funcs
                 .Size = My.Settings.MainFrmSize
                 .TopMost = My.Settings.AlwaysOnTop
                 .StatusBarMenuItem.Checked = My.Settings.SS
-                .MicrosoftWriteOptionToolStripMenuItem.Checked = My.Settings.DragDropT
+                .DragDropEditingToolStripMenuItem.Checked = My.Settings.DragDropT
                 .TEXT_edit.Font = My.Settings.Font
                 .TEXT_edit.ForeColor = My.Settings.TextColour
                 .TEXT_edit.BackColor = My.Settings.BackgroundColour
@@ -241,7 +241,7 @@ Partial Public Class Funcs
                 My.Settings.MainFrmSize = .Size
                 My.Settings.AlwaysOnTop = .TopMost
                 My.Settings.SS = .StatusBarMenuItem.Checked
-                My.Settings.DragDropT = .MicrosoftWriteOptionToolStripMenuItem.Checked
+                My.Settings.DragDropT = .DragDropEditingToolStripMenuItem.Checked
                 My.Settings.Font = .TEXT_edit.Font
                 My.Settings.TextColour = .TEXT_edit.ForeColor
                 My.Settings.BackgroundColour = .TEXT_edit.BackColor

@@ -194,7 +194,7 @@ Partial Public Class Notepad
 
         ' Drag-and-drop editing follows the menu check at load time only. Later changes to the
         ' check are not applied here.
-        If (MicrosoftWriteOptionToolStripMenuItem.Checked = True) Then
+        If (DragDropEditingToolStripMenuItem.Checked = True) Then
             CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = True
         Else
             CType(DisplayTabControl.SelectedTab.Controls.Item(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = False

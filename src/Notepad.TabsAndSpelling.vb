@@ -36,7 +36,7 @@ Partial Public Class Notepad
         CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).ContextMenuStrip = EditorContextMenu
         ' A new tab copies the current menu setting. ToggleAutoDragDrop changes only the selected
         ' tab, so each tab keeps its own value.
-        If MicrosoftWriteOptionToolStripMenuItem.Checked = True Then
+        If DragDropEditingToolStripMenuItem.Checked = True Then
             CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = True
         Else
             CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = False
@@ -193,8 +193,8 @@ Partial Public Class Notepad
         End With
     End Sub
 
-    Private Sub ToggleAutoDragDrop(ByVal sender As Object, ByVal e As EventArgs) Handles MicrosoftWriteOptionToolStripMenuItem.Click
-        If MicrosoftWriteOptionToolStripMenuItem.Checked = True Then
+    Private Sub ToggleAutoDragDrop(ByVal sender As Object, ByVal e As EventArgs) Handles DragDropEditingToolStripMenuItem.Click
+        If DragDropEditingToolStripMenuItem.Checked = True Then
             CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = True
         Else
             CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).EnableAutoDragDrop = False
@@ -298,8 +298,8 @@ Partial Public Class Notepad
             ' Text is given to the checker only when this file exists. Otherwise a message is
             ' shown and nothing is checked.
             If My.Computer.FileSystem.FileExists(Application.StartupPath & StringTable.Decode(125314)) Then
-                HunspellDictionary.Text = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text
-                HunspellDictionary.SpellCheck()
+                SpellChecker.Text = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text
+                SpellChecker.SpellCheck()
             Else
                 MsgBox(StringTable.Decode(125370), MsgBoxStyle.Exclamation, StringTable.Decode(125574))
             End If
@@ -313,7 +313,7 @@ Partial Public Class Notepad
         End With
     End Sub
 
-    Private Sub SpellChecker_Misspelling(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs) Handles HunspellDictionary.MisspelledWord
+    Private Sub SpellChecker_Misspelling(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs) Handles SpellChecker.MisspelledWord
         ' The caret and selection are saved before the word is selected to be marked, and put
         ' back after it. Marking keeps the text length, so the checks below leave them as they
         ' were.
@@ -334,7 +334,7 @@ Partial Public Class Notepad
         End If
         CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(start, length)
     End Sub
-    Private Sub SpellChecker_Replace(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.ReplaceWordEventArgs) Handles HunspellDictionary.ReplacedWord
+    Private Sub SpellChecker_Replace(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.ReplaceWordEventArgs) Handles SpellChecker.ReplacedWord
         Dim start As Integer = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionStart
         Dim length As Integer = CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).SelectionLength
 
@@ -352,19 +352,19 @@ Partial Public Class Notepad
         CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Select(start, length)
     End Sub
 
-    Private Sub SpellChecker_EndOfText(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs) Handles HunspellDictionary.EndOfText
+    Private Sub SpellChecker_EndOfText(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs) Handles SpellChecker.EndOfText
         ' Setting Text replaces the box content with the checker's plain text. When the box
         ' already holds that text, nothing changes and the marks made above stay.
-        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = HunspellDictionary.Text
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = SpellChecker.Text
     End Sub
     Private Sub WriteConsoleMessage(ByVal sender As Object, ByVal e As EventArgs) Handles ConsoleMessageToolStripMenuItem.Click
         Console.WriteLine(StringTable.Decode(125652))
 
     End Sub
 
-    Private Sub SpellChecker_Finished(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs) Handles HunspellDictionary.Finished
+    Private Sub SpellChecker_Finished(ByVal sender As System.Object, ByVal e As NetSpell.SpellChecker.SpellingEventArgs) Handles SpellChecker.Finished
         ' As at end of text, the box takes the checker's final text.
-        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = HunspellDictionary.Text
+        CType(DisplayTabControl.SelectedTab.Controls(0), RichTextBoxPrintCtrl).Text = SpellChecker.Text
 
 
     End Sub

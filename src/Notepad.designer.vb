@@ -326,7 +326,7 @@ Partial Class Notepad
         Me.ToolTipSchemaReplacements = New System.Windows.Forms.ToolTip(Me.components)
         Me.RulerControl = New Lyquidity.UtilityLibrary.Controls.RulerControl
         Me.NotifyIconTaskBarIcon = New System.Windows.Forms.NotifyIcon(Me.components)
-        Me.HunspellDictionary = New NetSpell.SpellChecker.Spelling(Me.components)
+        Me.SpellChecker = New NetSpell.SpellChecker.Spelling(Me.components)
         Me.DictionaryHunspell = New NetSpell.SpellChecker.Dictionary.WordDictionary(Me.components)
         Me.NotepadOpenFileNonText = New System.Windows.Forms.OpenFileDialog
         Me.NotepadOpenFile = New System.Windows.Forms.OpenFileDialog
@@ -730,7 +730,7 @@ Partial Class Notepad
         Me.ActivatedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.StatusBarMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FullScreenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.MicrosoftWriteOptionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DragDropEditingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BulletsMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.IndentOption1 = New System.Windows.Forms.ToolStripMenuItem
         Me.IndentOption2 = New System.Windows.Forms.ToolStripMenuItem
@@ -2151,7 +2151,7 @@ Partial Class Notepad
         'menuTools
         '
         Me.menuTools.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.menuTools.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmIncreaseFontSize, Me.itmDecreaseFontSize, Me.MicrosoftWriteOptionToolStripMenuItem})
+        Me.menuTools.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.itmIncreaseFontSize, Me.itmDecreaseFontSize, Me.DragDropEditingToolStripMenuItem})
         Me.menuTools.Name = "menuTools"
         Me.menuTools.Size = New System.Drawing.Size(93, 20)
         Me.menuTools.Text = ""
@@ -2983,9 +2983,9 @@ Partial Class Notepad
         Me.NotifyIconTaskBarIcon.Icon = CType(resources.GetObject("NotifyIconTaskBarIcon.Icon"), System.Drawing.Icon)
         Me.NotifyIconTaskBarIcon.Text = "NotifyIcon1"
         '
-        'HunspellDictionary
+        'SpellChecker
         '
-        Me.HunspellDictionary.Dictionary = Me.DictionaryHunspell
+        Me.SpellChecker.Dictionary = Me.DictionaryHunspell
         '
         'DictionaryHunspell
         '
@@ -3087,11 +3087,11 @@ Partial Class Notepad
         Me.FullScreenToolStripMenuItem.Name = "FullScreenToolStripMenuItem"
         Me.FullScreenToolStripMenuItem.Text = "F&ull Screen"
         '
-        'MicrosoftWriteOptionToolStripMenuItem
+        'DragDropEditingToolStripMenuItem
         '
-        Me.MicrosoftWriteOptionToolStripMenuItem.CheckOnClick = True
-        Me.MicrosoftWriteOptionToolStripMenuItem.Name = "MicrosoftWriteOptionToolStripMenuItem"
-        Me.MicrosoftWriteOptionToolStripMenuItem.Text = "&Drag and Drop Editing"
+        Me.DragDropEditingToolStripMenuItem.CheckOnClick = True
+        Me.DragDropEditingToolStripMenuItem.Name = "DragDropEditingToolStripMenuItem"
+        Me.DragDropEditingToolStripMenuItem.Text = "&Drag and Drop Editing"
         '
         'BulletsMenuItem
         '
@@ -5112,7 +5112,7 @@ Partial Class Notepad
     Friend WithEvents ToolTipSchemaReplacements As System.Windows.Forms.ToolTip
     Friend WithEvents RulerControl As Lyquidity.UtilityLibrary.Controls.RulerControl
     Friend WithEvents NotifyIconTaskBarIcon As System.Windows.Forms.NotifyIcon
-    Friend WithEvents HunspellDictionary As NetSpell.SpellChecker.Spelling
+    Friend WithEvents SpellChecker As NetSpell.SpellChecker.Spelling
     Friend WithEvents DictionaryHunspell As NetSpell.SpellChecker.Dictionary.WordDictionary
     Friend WithEvents NotepadOpenFileNonText As System.Windows.Forms.OpenFileDialog
     Friend WithEvents NotepadOpenFile As System.Windows.Forms.OpenFileDialog
@@ -5134,7 +5134,7 @@ Partial Class Notepad
     Friend WithEvents ActivatedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusBarMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FullScreenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MicrosoftWriteOptionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DragDropEditingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BulletsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IndentOption1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IndentOption2 As System.Windows.Forms.ToolStripMenuItem

@@ -62,7 +62,7 @@ Public Class Notepad6Tests
     Public Sub NewTabHasTheEditorMenuAndTheDragOptionWhichTogglesPerTab()
         Dim first = Editor()
         Dim count = W.DisplayTabControl.TabCount
-        W.MicrosoftWriteOptionToolStripMenuItem.Checked = True
+        W.DragDropEditingToolStripMenuItem.Checked = True
         W.NewTabToolStripMenuItem.PerformClick()
         Dim box = Editor()
         Assert.Equal(count + 1, W.DisplayTabControl.TabCount)
@@ -70,7 +70,7 @@ Public Class Notepad6Tests
         Assert.Same(W.EditorContextMenu, box.ContextMenuStrip)
         Assert.True(box.EnableAutoDragDrop)
 
-        W.MicrosoftWriteOptionToolStripMenuItem.PerformClick()
+        W.DragDropEditingToolStripMenuItem.PerformClick()
         Assert.False(box.EnableAutoDragDrop)
         Assert.Equal("124848", LastLog())
     End Sub
@@ -290,7 +290,7 @@ Public Class Notepad6Tests
     <Fact>
     Public Sub SpellCheckEventsEditTheTextAndTheMenuStopsAtTheGate()
         Dim box = Editor("Hello wrold here")
-        Dim checker = W.HunspellDictionary
+        Dim checker = W.SpellChecker
         Dim seen As String = Nothing
         Dim misspelled As Spelling.MisspelledWordEventHandler = Sub(s, e) seen = box.Text
         AddHandler checker.MisspelledWord, misspelled
